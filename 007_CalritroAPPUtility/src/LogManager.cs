@@ -1,0 +1,111 @@
+using Microsoft.Practices.EnterpriseLibrary.Common.Configuration;
+using Microsoft.Practices.EnterpriseLibrary.Logging;
+using Calritro.APP.Utility.Models;
+using System;
+using System.Web;
+using System.Web.Script.Serialization;
+
+namespace Calritro.APP.Utility
+{
+    public class LogManager
+    {
+        /// <summary>
+        /// LogErrors
+        /// </summary>
+        /// <param name="pLogDetails">pLogDetails</param>
+        public static void LogError(LogDetail pLogDetails)
+        {
+            try
+            {
+                LogWriter logWriter = EnterpriseLibraryContainer.Current.GetInstance<LogWriter>();
+
+                if (logWriter.IsLoggingEnabled() && pLogDetails != null)
+                {
+                    if (ConnectionManager.IsEmailErrorLog)
+                    {
+                        logWriter.Write(AppUtility.DealerCode + "::" + pLogDetails.Message + "::" + (pLogDetails.Exception != null ? ":" + pLogDetails.Exception.Message : string.Empty), "Email");
+                    }
+                    else
+                    {
+                        logWriter.Write(AppUtility.DealerCode + "::" + pLogDetails.Message + "::" + (pLogDetails.Exception != null ? ":" + pLogDetails.Exception.Message : string.Empty), "General");
+                    }
+                }
+            }
+            catch { }
+        }
+
+        /// <summary>
+        /// LogRequestes
+        /// </summary>
+        /// <param name="requestObject">Request Object</param>
+        public static void LogRequest(object requestObject)
+        {
+            try
+            {
+                LogWriter logWriter = EnterpriseLibraryContainer.Current.GetInstance<LogWriter>();
+                if (logWriter.IsLoggingEnabled() && requestObject != null)
+                {
+                    JavaScriptSerializer jss = new JavaScriptSerializer();
+                    logWriter.Write(jss.Serialize(requestObject), "General");
+                }
+            }
+            catch { }
+        }
+
+        /// <summary>
+        /// LogError with Request Object
+        /// </summary>
+        /// <param name="pLogDetails">Log Details</param>
+        /// <param name="requestObject">Request Object</param>
+        public static void LogErrorWithData(LogDetail pLogDetails, object requestObject)
+        {
+            try
+            {
+                LogWriter logWriter = EnterpriseLibraryContainer.Current.GetInstance<LogWriter>();
+
+                if (logWriter.IsLoggingEnabled() && pLogDetails != null)
+                {
+                    JavaScriptSerializer jss = new JavaScriptSerializer();
+                    string logMessage = AppUtility.DealerCode + "::" + pLogDetails.Message + "::" + (pLogDetails.Exception != null ? ":" + pLogDetails.Exception.Message + " " + Environment.NewLine + "Data:::::" + (requestObject != null ? jss.Serialize(requestObject) : string.Empty) : string.Empty) + "Browser:::" + HttpContext.Current.Request.UserAgent + " ClientIP:::" + HttpContext.Current.Request.UserHostAddress;
+                    if (ConnectionManager.IsEmailErrorLog)
+                    {
+                        logWriter.Write(logMessage, "Email");
+                    }
+                    else
+                    {
+                        logWriter.Write(logMessage, "General");
+                    }
+                }
+            }
+            catch { }
+        }
+
+        /// <summary>
+        /// LogError with Request Object without Session and Http Context
+        /// </summary>
+        /// <param name="pLogDetails">Log Details</param>
+        /// <param name="requestObject">Request Object</param>
+        public static void LogConsoleErrorWithData(LogDetail pLogDetails, object requestObject)
+        {
+            try
+            {
+                LogWriter logWriter = EnterpriseLibraryContainer.Current.GetInstance<LogWriter>();
+
+                if (logWriter.IsLoggingEnabled() && pLogDetails != null)
+                {
+                    JavaScriptSerializer jss = new JavaScriptSerializer();
+                    string logMessage = AppUtility.DealerCode + "::" + pLogDetails.Message + "::" + (pLogDetails.Exception != null ? ":" + pLogDetails.Exception.Message + " " + Environment.NewLine + "Data:::::" + (requestObject != null ? jss.Serialize(requestObject) : string.Empty) : string.Empty);
+                    if (ConnectionManager.IsEmailErrorLog)
+                    {
+                        logWriter.Write(logMessage, "Email");
+                    }
+                    else
+                    {
+                        logWriter.Write(logMessage, "General");
+                    }
+                }
+            }
+            catch { }
+        }
+    }
+}

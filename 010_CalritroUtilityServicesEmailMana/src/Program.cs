@@ -1,0 +1,148 @@
+using System;
+using System.Data;
+using System.Timers;
+using Calritro.APP.Utility;
+using Calritro.APP.Utility.Models;
+
+namespace Calritro.UtilityServices.EmailManager
+{
+    /// <summary>
+    /// Console host that loads company settings once, sends each category of mail once at startup,
+    /// and then repeats each send on its own timer.
+    /// </summary>
+    class Program
+    {
+        /// <summary>
+        /// These static fields are filled once by LoadBasicData. They stay null if loading fails,
+        /// and EmailUtility.SendAmazonEmail reads CompanyInfo from here.
+        /// </summary>
+        public static DataTable CompanyInfo;
+        public static DataTable Sites;
+        public static wcfUtilityService.SystemSetting[] sysSettings;
+        public static DataSet dsSiteChanel;
+        public static DataSet dsChannel;
+
+        private static void Main(string[] args)
+        {
+            Console.WriteLine("Start: " + DateTime.Now);
+            // This must run before any send so that the settings and company data are in place for
+            // the first round of mail.
+            LoadBasicData();
+            Console.WriteLine("loaded data: " + DateTime.Now);
+            var email = new EmailGenerator();
+            email.SendRentalEmail(EmailCategory.Rental);
+            email.sendPendingEmails(EmailCategory.General);
+            email.sendCampaignPendingEmails(EmailCategory.Campaign);
+
+            var t = new System.Timers.Timer();
+            t.Elapsed += new ElapsedEventHandler(t_Tick);
+            t.Enabled = true;
+            t.Start();
+            // The interval is changed after Start. Assigning Interval restarts the count, so the
+            // first General tick comes 300000 ms (5 min) after this line. Every later tick comes
+            // 200000 ms (about 3.3 min) apart.
+            t.Interval = 300000;
+
+            System.Timers.Timer t2 = new System.Timers.Timer();
+            t2.Elapsed += new ElapsedEventHandler(t_Tick_Campaign);
+            t2.Enabled = true;
+            t2.Start();
+            t2.Interval = 100000;
+
+            System.Timers.Timer t3 = new System.Timers.Timer();
+            t3.Elapsed += new ElapsedEventHandler(t_Tick_rental);
+            t3.Enabled = true;
+            t3.Start();
+            t3.Interval = 100000;
+            // Keeps the process alive while the timers fire on thread-pool threads. Typing "quit"
+            // ends Main.
+            while (true)
+            {
+                var str = Console.ReadLine();
+                if (str == "quit")
+                {
+                    return;
+                }
+            }
+        }
+
+        // This function triggers on some specified interval of time
+        private static void t_Tick(Object sender, ElapsedEventArgs e)
+        {
+            Console.WriteLine("Timer DateTime: " + DateTime.Now);
+            var email = new EmailGenerator();
+            email.sendPendingEmails(EmailCategory.General);
+            System.Timers.Timer t = (System.Timers.Timer)sender;
+            // Each handler resets Interval and Enabled on the timer that raised it. AutoReset
+            // stays true, so a slow send can overlap the next tick.
+            t.Interval = 200000;
+            t.Enabled = true;
+        }
+
+        private static void t_Tick_Campaign(Object sender, ElapsedEventArgs e)
+
+        {
+
+            Console.WriteLine("Timer DateTime: " + DateTime.Now);
+
+            var email = new EmailGenerator();
+            email.sendCampaignPendingEmails(EmailCategory.Campaign);
+
+            System.Timers.Timer t = (System.Timers.Timer)sender;
+
+            t.Interval = 100000;
+
+            t.Enabled = true;
+
+        }
+
+        private static void t_Tick_rental(Object sender, ElapsedEventArgs e)
+        {
+            Console.WriteLine("Timer DateTime: " + DateTime.Now);
+            var email = new EmailGenerator();
+            email.SendRentalEmail(EmailCategory.Rental);
+            System.Timers.Timer t = (System.Timers.Timer)sender;
+            t.Interval = 100000;
+            t.Enabled = true;
+        }
+
+        public static void LoadBasicData()
+        {
+            try
+            {
+
+                // Passes 0 as the first argument along with the dealer code. When the call returns
+                // no tables, the settings stay unset and sending still goes ahead.
+                var ds = ServiceUtility.MainService.GetBaseDataForEmail(0, ServiceUtility.DealerCode);
+                if (ds == null || ds.Tables == null || ds.Tables.Count == 0)
+                {
+                    LogManager.LogError(new LogDetail { Exception = new Exception("Log"), Message = "Failed base info ..." });
+                    return;
+                }
+                CompanyInfo = ds.Tables["tblCompany"];
+                Sites = ds.Tables["tblSite"];
+
+                var objSearch = new wcfUtilityService.SystemSettingSearchParams
+                                    {
+                                        SystemSettingID = new[] { 121, 130, 6, 16, 53, 108, 109, 48, 81, 63, 120, 116, 5, 1040 }
+                                    };
+                var objUtil = ServiceUtility.UtilityService.SystemSettingSearch(objSearch, ServiceUtility.UtilityAuthentication);
+                if (objUtil.IsError)
+                {
+                    LogManager.LogError(new LogDetail { Exception = new Exception("Log"), Message = "Failed System Settings ..." });
+                    return;
+                }
+                sysSettings = objUtil.BusinessObjectList;
+                dsSiteChanel = ServiceUtility.MainService.CustomizableReportSiteChannelList(0, ServiceUtility.DealerCode);
+                dsChannel = ServiceUtility.MainService.ChannelList(ServiceUtility.DealerCode);
+            }
+            catch (Exception ex)
+            {
+                // Any exception here is only logged, and startup continues with whatever fields
+                // were already assigned.
+                LogManager.LogConsoleErrorWithData(new LogDetail { Exception = ex, Message = "LoadBasicData" }, null);
+            }
+        }
+
+    }
+}

@@ -1,0 +1,93 @@
+namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
+    using System.Diagnostics;
+    using System.Web.Services;
+    using System.ComponentModel;
+    using System.Web.Services.Protocols;
+    using System.Xml.Serialization;
+
+    /// <remarks/>
+    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
+    [System.Diagnostics.DebuggerStepThroughAttribute()]
+    [System.ComponentModel.DesignerCategoryAttribute("code")]
+    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
+    public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
+        
+        /// <remarks/>
+        public event CampaignGroupSaveCompletedEventHandler CampaignGroupSaveCompleted;
+        
+        /// <remarks/>
+        public event CampaignListCompletedEventHandler CampaignListCompleted;
+        
+        /// <remarks/>
+        public event SaveCampaignForPreviousCustomerCompletedEventHandler SaveCampaignForPreviousCustomerCompleted;
+        
+        /// <remarks/>
+        public event SaveCampaignCompletedEventHandler SaveCampaignCompleted;
+        
+        /// <remarks/>
+        public event SaveCampaignCompressedCompletedEventHandler SaveCampaignCompressedCompleted;
+        
+        /// <remarks/>
+        public event CampaignSearchCompletedEventHandler CampaignSearchCompleted;
+        
+        /// <remarks/>
+        public event CampaignCodeValidationCompletedEventHandler CampaignCodeValidationCompleted;
+        
+        /// <remarks/>
+        public event CampaignCodeAndNameValidationCompletedEventHandler CampaignCodeAndNameValidationCompleted;
+        
+        /// <remarks/>
+        public event CampaignNameValidationCompletedEventHandler CampaignNameValidationCompleted;
+        
+        /// <remarks/>
+        public event CampaignProspectAccountManagerListCompletedEventHandler CampaignProspectAccountManagerListCompleted;
+        
+        /// <remarks/>
+        public event ListCampaignProspectListCompletedEventHandler ListCampaignProspectListCompleted;
+        
+        /// <remarks/>
+        public event CampaignProspectListByCustomerLeadIDCompletedEventHandler CampaignProspectListByCustomerLeadIDCompleted;
+        
+        /// <remarks/>
+        public event CampaignProspectListAdvancedAllocationDetailListCompletedEventHandler CampaignProspectListAdvancedAllocationDetailListCompleted;
+        
+        /// <remarks/>
+        public event CampaignLookUpListCompletedEventHandler CampaignLookUpListCompleted;
+        
+        /// <remarks/>
+        public event CampaignChannelListCompletedEventHandler CampaignChannelListCompleted;
+        
+        /// <remarks/>
+        public event CampaignStatusListCompletedEventHandler CampaignStatusListCompleted;
+        
+        /// <remarks/>
+        public event CallListAllocationListCompletedEventHandler CallListAllocationListCompleted;
+        
+        /// <remarks/>
+        public event CallListAllocationOptionListCompletedEventHandler CallListAllocationOptionListCompleted;
+        
+        /// <remarks/>
+        public event AllocationOptionListForOriginatingSiteAndAccountManagerCompletedEventHandler AllocationOptionListForOriginatingSiteAndAccountManagerCompleted;
+        
+        /// <remarks/>
+        public event CampaignAttachmentListCompletedEventHandler CampaignAttachmentListCompleted;
+        
+        /// <remarks/>
+        public event SaveCommunicationHistoryForMarketingCampaignCompletedEventHandler SaveCommunicationHistoryForMarketingCampaignCompleted;
+        
+        /// <remarks/>
+        public event BuiltQueryListCompletedEventHandler BuiltQueryListCompleted;
+        
+        /// <remarks/>
+        public event BuiltQueryListByIdCompletedEventHandler BuiltQueryListByIdCompleted;
+        
+        /// <remarks/>
+        public event BuiltQueryListByCampaignIdCompletedEventHandler BuiltQueryListByCampaignIdCompleted;
+        
+        /// <remarks/>
+        public event CheckQueryNameExistencyCompletedEventHandler CheckQueryNameExistencyCompleted;
+        
+        /// <remarks/>
+        public event SaveBuiltQueryCompletedEventHandler SaveBuiltQueryCompleted;
+    }
+}
