@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmCustomizableReportTemplateSearch
-    Inherits frmBase
+    Inherits Calritro.View.Common.frmBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -82,7 +82,7 @@ Partial Class frmCustomizableReportTemplateSearch
         Me.btnEdit.BackgroundImage = CType(resources.GetObject("btnEdit.BackgroundImage"), System.Drawing.Image)
         Me.btnEdit.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.btnEdit.Font = New System.Drawing.Font("Tahoma", 8.25!)
-        Me.btnEdit.Image = My.Resources.Resources.ss_sub_ok
+        Me.btnEdit.Image = Global.Calritro.View.Common.WinResourceFile.ss_sub_ok
         Me.btnEdit.Location = New System.Drawing.Point(391, 14)
         Me.btnEdit.Name = "btnEdit"
         Me.btnEdit.Size = New System.Drawing.Size(90, 38)
@@ -96,7 +96,7 @@ Partial Class frmCustomizableReportTemplateSearch
         Me.btnCancel.BackgroundImage = CType(resources.GetObject("btnCancel.BackgroundImage"), System.Drawing.Image)
         Me.btnCancel.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.btnCancel.Font = New System.Drawing.Font("Tahoma", 8.25!)
-        Me.btnCancel.Image = My.Resources.Resources.exit1
+        Me.btnCancel.Image = Global.Calritro.View.Common.WinResourceFile.exit1
         Me.btnCancel.Location = New System.Drawing.Point(579, 14)
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Size = New System.Drawing.Size(90, 38)
@@ -160,7 +160,7 @@ Partial Class frmCustomizableReportTemplateSearch
         Me.btnDelete.BackgroundImage = CType(resources.GetObject("btnDelete.BackgroundImage"), System.Drawing.Image)
         Me.btnDelete.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.btnDelete.Font = New System.Drawing.Font("Tahoma", 8.25!)
-        Me.btnDelete.Image = My.Resources.Resources.ss_sub_cancel
+        Me.btnDelete.Image = Global.Calritro.View.Common.WinResourceFile.ss_sub_cancel
         Me.btnDelete.Location = New System.Drawing.Point(485, 14)
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.Size = New System.Drawing.Size(90, 38)

@@ -81,7 +81,7 @@ Partial Class frmDataExport
         'pnlOTPConfirmation
         '
         Me.pnlOTPConfirmation.BackColor = System.Drawing.Color.Silver
-        Me.pnlOTPConfirmation.BackgroundImage = My.Resources.Resources.ss_inner_bg
+        Me.pnlOTPConfirmation.BackgroundImage = Global.Calritro.View.Common.WinResourceFile.ss_inner_bg
         Me.pnlOTPConfirmation.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.pnlOTPConfirmation.Controls.Add(Me.Label5)
         Me.pnlOTPConfirmation.Controls.Add(Me.lnkResendOTP)

@@ -914,7 +914,7 @@ Public Class frmDataExport
 
             dsEmpData.Tables("tblEmployee").Rows(0).Item("OTP") = randomNumber
 
-            EmailSent = objMail.Send(cMail.enumMailType.OneTimePasscode, dsEmpData, False, "", "", Nothing, "", Nothing, "", True, False, "", False)
+            EmailSent = objMail.Send(cMail.enumMailType.TwoFactorAuthenticateExportPerData, dsEmpData, False, "", "", Nothing, "", Nothing, "", True, False, "", False)
 
             Return EmailSent
 

@@ -28,7 +28,7 @@ Public Class frmDataExportRequest
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
-        Common.SetBusinessServiceURL(wsList.UtilityService)
+        Common.SetBusinessServiceURL(BusinessServices.UTILITY)
     End Sub
 
     Private Sub frmDataExportRequest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmImportExportTemplates
-    Inherits Calritro.View.frmBase
+    Inherits Calritro.View.Common.frmBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -64,7 +64,7 @@ Partial Class frmImportExportTemplates
         Me.btnClose.BackgroundImage = CType(resources.GetObject("btnClose.BackgroundImage"), System.Drawing.Image)
         Me.btnClose.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.btnClose.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnClose.Image = My.Resources.Resources.ss_sub_close
+        Me.btnClose.Image = Global.Calritro.View.Common.WinResourceFile.ss_sub_close
         Me.btnClose.Location = New System.Drawing.Point(98, 2)
         Me.btnClose.Margin = New System.Windows.Forms.Padding(2, 2, 0, 0)
         Me.btnClose.Name = "btnClose"
@@ -80,7 +80,7 @@ Partial Class frmImportExportTemplates
         Me.btnSave.BackgroundImage = CType(resources.GetObject("btnSave.BackgroundImage"), System.Drawing.Image)
         Me.btnSave.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.btnSave.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnSave.Image = My.Resources.Resources.ss_sub_save
+        Me.btnSave.Image = Global.Calritro.View.Common.WinResourceFile.ss_sub_save
         Me.btnSave.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnSave.Location = New System.Drawing.Point(6, 2)
         Me.btnSave.Margin = New System.Windows.Forms.Padding(2, 2, 0, 0)

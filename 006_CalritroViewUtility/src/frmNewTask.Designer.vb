@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmNewTask
-    Inherits Calritro.View.frmBase
+    Inherits Calritro.View.Common.frmBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -147,10 +147,10 @@ Partial Class frmNewTask
         'btnClose
         '
         Me.btnClose.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.btnClose.BackgroundImage = My.Resources.Resources.ss_inner_button_active
+        Me.btnClose.BackgroundImage = Global.Calritro.View.Common.WinResourceFile.ss_inner_button_active
         Me.btnClose.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.btnClose.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.btnClose.Image = My.Resources.Resources.ss_sub_close
+        Me.btnClose.Image = Global.Calritro.View.Common.WinResourceFile.ss_sub_close
         Me.btnClose.Location = New System.Drawing.Point(347, 6)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(90, 38)
@@ -172,10 +172,10 @@ Partial Class frmNewTask
         'btnGenerate
         '
         Me.btnGenerate.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.btnGenerate.BackgroundImage = My.Resources.Resources.ss_inner_button_active
+        Me.btnGenerate.BackgroundImage = Global.Calritro.View.Common.WinResourceFile.ss_inner_button_active
         Me.btnGenerate.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.btnGenerate.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.btnGenerate.Image = My.Resources.Resources.Generate
+        Me.btnGenerate.Image = Global.Calritro.View.Common.WinResourceFile.Generate
         Me.btnGenerate.Location = New System.Drawing.Point(251, 6)
         Me.btnGenerate.Name = "btnGenerate"
         Me.btnGenerate.Size = New System.Drawing.Size(90, 38)

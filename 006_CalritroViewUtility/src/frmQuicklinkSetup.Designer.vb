@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmQuickLinkSetup
-    Inherits Calritro.View.Utility.frmBase
+    Inherits Calritro.View.Common.frmBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -68,7 +68,7 @@ Partial Class frmQuickLinkSetup
         Me.btnSave.BackgroundImage = CType(resources.GetObject("btnSave.BackgroundImage"), System.Drawing.Image)
         Me.btnSave.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnSave.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnSave.Image = My.Resources.Resources.ss_sub_save
+        Me.btnSave.Image = Global.Calritro.View.Common.WinResourceFile.ss_sub_save
         Me.btnSave.Location = New System.Drawing.Point(986, 416)
         Me.btnSave.Name = "btnSave"
         Me.btnSave.Size = New System.Drawing.Size(90, 38)
@@ -83,7 +83,7 @@ Partial Class frmQuickLinkSetup
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnCancel.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnCancel.Image = My.Resources.Resources.ss_sub_close
+        Me.btnCancel.Image = Global.Calritro.View.Common.WinResourceFile.ss_sub_close
         Me.btnCancel.Location = New System.Drawing.Point(1082, 416)
         Me.btnCancel.Name = "btnCancel"
         Me.btnCancel.Size = New System.Drawing.Size(90, 38)
@@ -108,7 +108,7 @@ Partial Class frmQuickLinkSetup
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.BackgroundImage = My.Resources.Resources.ss_inner_bg
+        Me.BackgroundImage = Global.Calritro.View.Common.WinResourceFile.ss_inner_bg
         Me.ClientSize = New System.Drawing.Size(1184, 466)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.btnSave)

@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 Imports Calritro.View.Common
 
 Partial Public Class frmRequestProgress
-    Inherits Calritro.View.Utility.frmBase
+    Inherits Calritro.View.Common.frmBase
 
     Private Sub bkwProgress_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bkwProgress.DoWork
         Try

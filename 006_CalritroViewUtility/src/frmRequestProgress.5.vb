@@ -429,7 +429,7 @@ Partial Public Class frmRequestProgress
                 ' reporting Connected are added to the success lists.
                 If oBOInfo1.ErrorCode = 8 Then
 
-                    For Each conInfo As BusinessObjectOutOfContractInfo In oBOInfo1.BusinessObjectList
+                    For Each conInfo As ContractInfo In oBOInfo1.BusinessObjectList
                         For j As Integer = 0 To conInfo.ConnectionInfo.Length - 1
 
                             If conInfo.ConnectionInfo(j).Status = ConnectionStatusType.Connected Then
@@ -602,7 +602,7 @@ Partial Public Class frmRequestProgress
 
                 If oBOInfo1.ErrorCode = 8 Then
 
-                    For Each conInfo As BusinessObjectOutOfContractInfo In oBOInfo1.BusinessObjectList
+                    For Each conInfo As ContractInfo In oBOInfo1.BusinessObjectList
                         For j As Integer = 0 To conInfo.ConnectionInfo.Length - 1
 
                             If conInfo.ConnectionInfo(j).Status = ConnectionStatusType.Connected Then

@@ -6,7 +6,7 @@ Imports Calritro.View.Common.BSLContractEnums
 Imports Calritro.View.Common.ApplicantTypeEnums
 Imports Calritro.View
 Partial Public Class frmRequestProgress
-    Inherits Calritro.View.Utility.frmBase
+    Inherits Calritro.View.Common.frmBase
 
 #Region "Attrib"
 
@@ -143,4 +143,30 @@ Public Class CreditCheckDetails
         End Set
     End Property
 
+    ''' <summary>
+    ''' The number the credit check was made for; the EE path matches a connection's MSISDN to it.
+    ''' </summary>
+    Public Property PhoneNumber As String
+
+    ''' <summary>
+    ''' Predicate for the MVNE path: a check that the network referenced.
+    ''' </summary>
+    Public Function GetMVNECreditCheckDetails(ByVal check As CreditCheckDetails) As Boolean
+        Return Not String.IsNullOrEmpty(check.NetworkReferenceID)
+    End Function
+
+    ''' <summary>
+    ''' Predicate for the out-of-contract MVNO path: a check made with EE (network 21).
+    ''' </summary>
+    Public Function GetEECPCCheckDetails(ByVal check As CreditCheckDetails) As Boolean
+        Return check.NetworkID = 21
+    End Function
+
 End Class
+
+''' <summary>
+''' The additional settings GetEbusinessProcessAdditionalSettings returns for an eBusiness process.
+''' </summary>
+Public Enum EbusinessProcessAdditionalSettingsTypeEnum
+    CreditLimit = 1
+End Enum

@@ -99,6 +99,8 @@ Partial Public Class frmRequestProgress
     Dim frm As System.Windows.Forms.Form
     Dim intReqAtt As Integer = 0
     Dim strNewVendorTransactionIDOut As String = ""
+    Dim strSingleConnectionID As String = ""
+    Private Const ICCIDNoWithOutCountryCode As Integer = 89
     Dim lstSucConnPlusVendorTransactionID As New List(Of String)
     Dim EE_EBUSINESS_PROCESS_ID As Integer = 14
     Dim EE_NETWORK_ID As Integer = 21

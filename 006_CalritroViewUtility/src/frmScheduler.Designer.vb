@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmScheduler
-    Inherits Calritro.View.Utility.frmBase
+    Inherits Calritro.View.Common.frmBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -142,7 +142,7 @@ Partial Class frmScheduler
         'btnClose
         '
         Me.btnClose.Dock = System.Windows.Forms.DockStyle.Right
-        Me.btnClose.Image = My.Resources.Resources.ss_sub_close
+        Me.btnClose.Image = Global.Calritro.View.Common.WinResourceFile.ss_sub_close
         Me.btnClose.Location = New System.Drawing.Point(101, 0)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(90, 40)
