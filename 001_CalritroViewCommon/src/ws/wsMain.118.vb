@@ -306,7 +306,7 @@ Namespace ws
         End Sub
 
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/calritroservices/wsMain/TrackableItemList", RequestNamespace:="http://tempuri.org/calritroservices/wsMain", ResponseNamespace:="http://tempuri.org/calritroservices/wsMain", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)> _
-        Public Function TrackableItemList(ByVal SiteID As Integer, ByVal LocationID As Integer, ByVal ProductID As Integer, ByVal ItemStatusID As Integer, ByVal strDealerCode As String) As System.Data.DataSet
+        Public Overloads Function TrackableItemList(ByVal SiteID As Integer, ByVal LocationID As Integer, ByVal ProductID As Integer, ByVal ItemStatusID As Integer, ByVal strDealerCode As String) As System.Data.DataSet
             Dim results() As Object = Me.Invoke("TrackableItemList", New Object() {SiteID, LocationID, ProductID, ItemStatusID, strDealerCode})
             Return CType(results(0), System.Data.DataSet)
         End Function

@@ -337,7 +337,7 @@ Namespace ws
         
         '''<remarks/>
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/calritroservices/wsMain/CustomerAddressListCompressed", RequestNamespace:="http://tempuri.org/calritroservices/wsMain", ResponseNamespace:="http://tempuri.org/calritroservices/wsMain", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-        Public Function CustomerAddressListCompressed(ByVal iID As Integer, ByVal strDealerCode As String) As <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")> Byte()
+        Public Overloads Function CustomerAddressListCompressed(ByVal iID As Integer, ByVal strDealerCode As String) As <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")> Byte()
             ' The return value is declared as base64Binary, so the bytes travel as base64 text
             ' inside the XML and arrive here already decoded into a Byte array. Any further
             ' unpacking of those bytes is left to the caller. If the response element is empty,

@@ -386,7 +386,7 @@ Namespace ws
         
         '''<remarks/>
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/calritroservices/wsMain/DealerReturnReceiveOpenSelected", RequestNamespace:="http://tempuri.org/calritroservices/wsMain", ResponseNamespace:="http://tempuri.org/calritroservices/wsMain", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-        Public Function DealerReturnReceiveOpenSelected(ByVal SaleOrderID As Integer, ByVal strDealerCode As String) As System.Data.DataSet
+        Public Overloads Function DealerReturnReceiveOpenSelected(ByVal SaleOrderID As Integer, ByVal strDealerCode As String) As System.Data.DataSet
             ' SaleOrderID is sent first, then strDealerCode, matching the synchronous parameter
             ' order.
             Dim results() As Object = Me.Invoke("DealerReturnReceiveOpenSelected", New Object() {SaleOrderID, strDealerCode})

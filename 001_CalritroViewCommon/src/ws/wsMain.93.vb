@@ -373,7 +373,7 @@ Namespace ws
         End Function
         
         '''<remarks/>
-        Public Sub ReconciliationConnectionDetailListAsync(ByVal iConnectionID As Integer, ByVal iSaleOrderID As Integer, ByVal strDealerCode As String)
+        Public Overloads Sub ReconciliationConnectionDetailListAsync(ByVal iConnectionID As Integer, ByVal iSaleOrderID As Integer, ByVal strDealerCode As String)
             ' This passes Nothing as userState. Use the overload taking userState when several
             ' detail requests may be outstanding at once.
             Me.ReconciliationConnectionDetailListAsync(iConnectionID, iSaleOrderID, strDealerCode, Nothing)
