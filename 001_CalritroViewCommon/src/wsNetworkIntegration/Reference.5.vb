@@ -80,8 +80,9 @@ Namespace wsNetworkIntegration
     Public Delegate Sub ConnectCompletedEventHandler(ByVal sender As Object, ByVal e As ConnectCompletedEventArgs)
     
     ''' <summary>
-    ''' Values run from None = 0 to Reserved = 12. Connected is 3 here but 8 in
-    ''' NetworkConnectionStatus, so convert between the two by name, never by casting the integer.
+    ''' Values run from None = 0 to Reserved = 12, then the states the screens use. Connected is 3
+    ''' here but 8 in NetworkConnectionStatus, so convert between the two by name, never by casting
+    ''' the integer.
     ''' </summary>
     <System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/"),  _
      System.SerializableAttribute(),  _
@@ -113,6 +114,22 @@ Namespace wsNetworkIntegration
         SuspendedConnection
         
         Reserved
+        
+        Processing
+        
+        ToBeActivated
+        
+        Activated
+        
+        Active
+        
+        Live
+        
+        OutOfContractChange
+        
+        TransactSuccess
+        
+        VendorConnected
     End Enum
     
     ''' <summary>
@@ -142,6 +159,36 @@ Namespace wsNetworkIntegration
         EEtoEEMigration
         
         OrangeToEEMigration
+        
+        VasOnly
+        
+        Pre_Pay
+        
+        New_Connection
+        
+        Sim_Only
+        
+        Tariff_Upgrade
+        
+        Additional
+        
+        ExistingPAYG
+        
+        LesseeUpgrade
+        
+        HSIM
+        
+        MVNA
+        
+        MVNO
+        
+        MVNE
+        
+        NewConnection
+        
+        Replacement
+        
+        PrePayReplacement
     End Enum
     
     ''' <summary>
@@ -272,10 +319,25 @@ Namespace wsNetworkIntegration
         SimOnly
         
         UnSubsidised
+        
+        Obtain
+        
+        Keep
+        
+        BYOD
+        
+        TMobile
+        
+        CN
+        
+        S1
+        
+        WithHandSet
     End Enum
     
     ''' <summary>
-    ''' Values run from None = 0 to MultipleAddressesPrevoius = 11; Connected is 8.
+    ''' Values run from None = 0 to MultipleAddressesPrevoius = 11, then the statuses the screens
+    ''' test; Connected is 8.
     ''' </summary>
     <System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/"),  _
      System.SerializableAttribute(),  _
@@ -309,6 +371,16 @@ Namespace wsNetworkIntegration
         ''' sends.
         ''' </summary>
         MultipleAddressesPrevoius
+        
+        Approved
+        
+        ReferralOk
+        
+        BPO_Star_Referral
+        
+        MultipleTransactions_Current_Address_Found_MoveOn_Or_Change_Unknown_CreditStatus
+        
+        MultiAddressSearchReturnMAXMtellKeys_Please_select_the_previous_Address_key_to_continue
     End Enum
     
     <System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/"),  _
@@ -335,7 +407,7 @@ Namespace wsNetworkIntegration
     Public Enum OfferType
         
         ''' <summary>
-        ''' None = 0, Upgrade = 1, Blended = 2, AirTime = 3, Retention = 4.
+        ''' None = 0, Upgrade = 1, Blended = 2, AirTime = 3, Retention = 4, buyout_retention = 5.
         ''' </summary>
         None
         
@@ -346,6 +418,8 @@ Namespace wsNetworkIntegration
         AirTime
         
         Retention
+        
+        buyout_retention
     End Enum
     
     ''' <summary>
@@ -424,7 +498,7 @@ Namespace wsNetworkIntegration
     Public Delegate Sub SetEquipmentCompletedEventHandler(ByVal sender As Object, ByVal e As SetEquipmentCompletedEventArgs)
     
     ''' <summary>
-    ''' Values run from None = 0 to Sir = 9; Ms (5) comes after Dr, not next to Mrs.
+    ''' Values run from None = 0 to Sir = 9, then Blank, Unknown and NA; Ms (5) comes after Dr, not next to Mrs.
     ''' </summary>
     <System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/"),  _
      System.SerializableAttribute(),  _
@@ -450,6 +524,12 @@ Namespace wsNetworkIntegration
         Prof
         
         Sir
+        
+        Blank
+        
+        Unknown
+        
+        NA
     End Enum
     
     <System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/"),  _
