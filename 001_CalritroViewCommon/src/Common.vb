@@ -1637,6 +1637,69 @@ Public Module Common
         Return True
     End Function
 
+    Private Function MSWordPrint(ByVal dsReportData As DataSet, ByVal TemplateFileName As String, Optional ByVal iNumberofCopies As Integer = 0, Optional ByVal bPDFGenerate As Boolean = False, Optional ByRef PDFFilePath As String = "", Optional ByVal CurrencySymbol As String = "", Optional ByVal bHTMLGenerate As Boolean = False, Optional ByRef HTMLFilePath As String = "", Optional ByVal CustomizableReportTypeID As Integer = 0, Optional ByVal bExport As Boolean = False) As Boolean
+        Return MSWordPrintTemplate(dsReportData, TemplateFileName, iNumberofCopies, bPDFGenerate Or bExport, PDFFilePath, CurrencySymbol, cSession.ReportPrinter, 6)
+    End Function
+
+    Private Function MSWordPrintForRepairToken(ByVal dsReportData As DataSet, ByVal TemplateFileName As String, Optional ByVal iNumberofCopies As Integer = 0, Optional ByVal bPDFGenerate As Boolean = False, Optional ByRef PDFFilePath As String = "", Optional ByVal CurrencySymbol As String = "", Optional ByVal bHTMLGenerate As Boolean = False, Optional ByRef HTMLFilePath As String = "") As Boolean
+        Return MSWordPrintTemplate(dsReportData, TemplateFileName, iNumberofCopies, bPDFGenerate, PDFFilePath, CurrencySymbol, cSession.RepairTokenPrinter, 1023)
+    End Function
+
+    ''' <summary>
+    ''' Fills the &lt;Column|Format&gt; tags of a Word template from the first row of the report data
+    ''' (format D date, C currency), clears the unused tags, then saves a PDF beside the template or
+    ''' prints the copies (system setting iCopiesSettingID when none are given) on the printer.
+    ''' </summary>
+    Private Function MSWordPrintTemplate(ByVal dsReportData As DataSet, ByVal TemplateFileName As String, ByVal iNumberofCopies As Integer, ByVal bPDFGenerate As Boolean, ByRef PDFFilePath As String, ByVal CurrencySymbol As String, ByVal strPrinter As String, ByVal iCopiesSettingID As Integer) As Boolean
+        Dim wordApp As Microsoft.Office.Interop.Word.Application = Nothing
+        Dim wordDoc As Microsoft.Office.Interop.Word.Document = Nothing
+        Dim strName, strSection, strValue As String
+        Dim dtdate As Date
+        Dim nueamt As Decimal
+
+        Try
+            If CurrencySymbol = "" Then CurrencySymbol = cSession.CurrencySymbol
+            wordApp = New Microsoft.Office.Interop.Word.Application()
+            wordApp.Visible = False
+            wordDoc = wordApp.Documents.Open(TemplateFileName)
+
+            For Each match As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(wordDoc.Content.Text, "<[^<]+>")
+                strName = match.Value.Replace("<", "").Replace(">", "").Split("|")(0)
+                strSection = If(match.Value.Contains("|"), match.Value.Replace(">", "").Split("|")(1), "")
+                If dsReportData.Tables.Count > 0 AndAlso dsReportData.Tables(0).Rows.Count > 0 AndAlso dsReportData.Tables(0).Columns.Contains(strName) Then
+                    strValue = dsReportData.Tables(0).Rows(0)(strName).ToString
+                    If strSection = "D" AndAlso Date.TryParse(strValue, dtdate) Then strValue = dtdate.ToString(System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern)
+                    If strSection = "C" AndAlso Decimal.TryParse(strValue, nueamt) Then strValue = CurrencySymbol & Math.Round(nueamt, 2).ToString
+                    wordDoc.Content.Find.Execute(FindText:=match.Value, ReplaceWith:=strValue, Replace:=Microsoft.Office.Interop.Word.WdReplace.wdReplaceAll)
+                End If
+            Next
+
+            'Clear all the unused custom tags from the template
+            wordDoc.Content.Find.Execute(FindText:="\<([!\<]@)\>", MatchWildcards:=True, ReplaceWith:="", Replace:=Microsoft.Office.Interop.Word.WdReplace.wdReplaceAll)
+
+            If bPDFGenerate Then
+                If PDFFilePath = "" Then PDFFilePath = System.IO.Path.ChangeExtension(TemplateFileName, ".pdf")
+                wordDoc.ExportAsFixedFormat(PDFFilePath, Microsoft.Office.Interop.Word.WdExportFormat.wdExportFormatPDF)
+            Else
+                If iNumberofCopies = 0 Then
+                    If cSession.SystemSettings.Tables("tblSystemSetting").Select("SystemSettingID=" & iCopiesSettingID).Length > 0 Then
+                        iNumberofCopies = cSession.SystemSettings.Tables("tblSystemSetting").Select("SystemSettingID=" & iCopiesSettingID)(0)("Value")
+                    End If
+                    If iNumberofCopies = 0 Then iNumberofCopies = 1
+                End If
+                wordApp.ActivePrinter = strPrinter
+                wordDoc.PrintOut(Background:=False, Copies:=iNumberofCopies)
+            End If
+            Return True
+
+        Catch ex As Exception
+            Throw ex
+        Finally
+            If Not wordDoc Is Nothing Then wordDoc.Close(False)
+            If Not wordApp Is Nothing Then wordApp.Quit()
+        End Try
+    End Function
+
     Private Function OpenOfficePrintBoxLabel(ByVal dsReportData As DataSet, ByVal TemplateFileName As String, Optional ByVal iNumberofCopies As Integer = 0, Optional ByVal bPDFGenerate As Boolean = False, Optional ByRef PDFFilePath As String = "", Optional ByVal CurrencySymbol As String = "") As Boolean
 
         Dim templateEntry As ICSharpCode.SharpZipLib.Zip.ZipEntry = Nothing
@@ -2444,6 +2507,13 @@ Public Module Common
         PREPAY = 2
         UPGRADE = 3
         MIGRATE = 4
+    End Enum
+
+    ''' <summary>
+    ''' Reference types of quick link parameters whose lists the client builds itself.
+    ''' </summary>
+    Public Enum cReferenceType
+        QLIconName = 100
     End Enum
 
 #End Region

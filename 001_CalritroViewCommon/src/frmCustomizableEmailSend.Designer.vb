@@ -89,7 +89,7 @@ Partial Class frmCustomizableEmailSend
         Me.btnCancel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnCancel.BackgroundImage = CType(resources.GetObject("btnCancel.BackgroundImage"), System.Drawing.Image)
         Me.btnCancel.Font = New System.Drawing.Font("Tahoma", 8.25!)
-        Me.btnCancel.Image = Global.Calritro.View.Common.My.Resources.WinResourceFile.undo_24x24
+        Me.btnCancel.Image = Global.Calritro.View.Common.WinResourceFile.undo_24x24
         Me.btnCancel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnCancel.Location = New System.Drawing.Point(657, 9)
         Me.btnCancel.Name = "btnCancel"
@@ -103,7 +103,7 @@ Partial Class frmCustomizableEmailSend
         Me.btnOk.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnOk.BackgroundImage = CType(resources.GetObject("btnOk.BackgroundImage"), System.Drawing.Image)
         Me.btnOk.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnOk.Image = Global.Calritro.View.Common.My.Resources.WinResourceFile.check2
+        Me.btnOk.Image = Global.Calritro.View.Common.WinResourceFile.check2
         Me.btnOk.Location = New System.Drawing.Point(561, 9)
         Me.btnOk.Name = "btnOk"
         Me.btnOk.Size = New System.Drawing.Size(90, 38)

@@ -150,7 +150,7 @@ Partial Class frmMainTabbed
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(222, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.BackgroundImage = Global.WinResourceFile.ss_inner_bg
+        Me.BackgroundImage = Global.Calritro.View.Common.WinResourceFile.ss_inner_bg
         Me.ClientSize = New System.Drawing.Size(1016, 676)
         Me.Controls.Add(Me.ProgressBar1)
         Me.Controls.Add(Me.tcMain)

@@ -35,7 +35,7 @@ Partial Class frmMarketingMessage
         Me.btnClose.BackgroundImageLayout = My.MySettings.Default.ButtonBackgroundImageLayout
         Me.btnClose.FlatStyle = My.MySettings.Default.ButtonFlatStyle
         Me.btnClose.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnClose.Image = Calritro.View.WinResourceFile.ss_sub_close
+        Me.btnClose.Image = Global.Calritro.View.Common.WinResourceFile.ss_sub_close
         Me.btnClose.Location = New System.Drawing.Point(455, 251)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(90, 38)
@@ -49,7 +49,7 @@ Partial Class frmMarketingMessage
         Me.btnOk.BackgroundImageLayout = My.MySettings.Default.ButtonBackgroundImageLayout
         Me.btnOk.FlatStyle = My.MySettings.Default.ButtonFlatStyle
         Me.btnOk.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnOk.Image = Calritro.View.WinResourceFile.ss_sub_ok
+        Me.btnOk.Image = Global.Calritro.View.Common.WinResourceFile.ss_sub_ok
         Me.btnOk.Location = New System.Drawing.Point(359, 251)
         Me.btnOk.Name = "btnOk"
         Me.btnOk.Size = New System.Drawing.Size(90, 38)

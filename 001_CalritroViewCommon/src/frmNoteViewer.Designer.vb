@@ -44,7 +44,7 @@ Partial Class frmNoteViewer
         Me.btnClose.BackgroundImageLayout = My.MySettings.Default.ButtonBackgroundImageLayout
         Me.btnClose.FlatStyle = My.MySettings.Default.ButtonFlatStyle
         Me.btnClose.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnClose.Image = Calritro.View.WinResourceFile.ss_sub_close
+        Me.btnClose.Image = Global.Calritro.View.Common.WinResourceFile.ss_sub_close
         Me.btnClose.Location = New System.Drawing.Point(393, 251)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(90, 38)

@@ -1,4 +1,4 @@
-Namespace Calritro.Components
+Namespace Global.Calritro.Components
 ''' <summary>
 ''' Control class which inhertits from System.Windows.Forms.Panel
 ''' </summary>
