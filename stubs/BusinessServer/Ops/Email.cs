@@ -1,14 +1,21 @@
 // Part of the stand-in business server (see Server.cs): the operations the email manager calls (010 Program,
-// 011 EmailGenerator/AttachmentGenerator/BasicData, 009 RentalAttachmentGenerator), answered from the store.
+// 011 EmailGenerator/AttachmentGenerator/BasicData, 009 RentalAttachmentGenerator/CompanyDetailAccess), answered
+// from the store. Pending emails are pending while ProccessingStatusID is 1; the status calls change it.
 using System;
+using System.Collections.Generic;
 using System.Data;
+using System.IO;
+using System.IO.Compression;
 using System.Linq;
+using System.Runtime.Serialization.Formatters.Binary;
 
 namespace BusinessServer.Ops
 {
     static class Email
     {
-        // Base data (010 Program.LoadBasicData, 011 BasicData, 009 CompanyDetailAccess)
+        const int Pending = 1;
+
+        // Base data (010 Program.LoadBasicData, 011 BasicData and AttachmentGenerator, 009 CompanyDetailAccess)
 
         [Op("wsMain/GetBaseDataForEmail")]
         static object GetBaseDataForEmail(Call c)
@@ -26,7 +33,7 @@ namespace BusinessServer.Ops
         static object CustomizableReportSiteChannelList(Call c)
         {
             int site = c.Int("iSiteID");
-            return site == 0 ? c.Store.Copy("tblCustomizableReportSiteChannel") : c.Store.CopyWhere("tblCustomizableReportSiteChannel", "SiteID = " + site);
+            return c.Store.CopyWhere("tblCustomizableReportSiteChannel", site == 0 ? null : "SiteID = " + site);
         }
 
         [Op("IUtilityService/SystemSettingSearch")]
@@ -34,6 +41,182 @@ namespace BusinessServer.Ops
         {
             var ids = (int[])c.Arg("pSearchParams.SystemSettingID") ?? new int[0];
             return Call.Ok(c.Store.Rows("SystemSetting").Where(r => ids.Length == 0 || ids.Contains(Convert.ToInt32(r["ObjectID"]))));
+        }
+
+        // The pending email queue and its templates (ExternalUtilityService)
+
+        [Op("IExternalUtilityService/EmailPendingList")]
+        static object EmailPendingList(Call c)
+        {
+            return Call.Ok(c.Store.Rows("PendingEmail", "EmailCategoryID = " + c.Int("EmailType") + " AND ProccessingStatusID = " + Pending));
+        }
+
+        [Op("IExternalUtilityService/EmailTemplateList")]
+        static object EmailTemplateList(Call c)
+        {
+            return Call.Ok(c.Store.Rows("EmailTemplate"));
+        }
+
+        [Op("IExternalUtilityService/EmailTemplateListByEmailType")]
+        static object EmailTemplateListByEmailType(Call c)
+        {
+            return Call.Ok(c.Store.Rows("EmailTemplate", "EmailCategoryID = " + c.Int("EmailType")));
+        }
+
+        [Op("IExternalUtilityService/GetEmailDynamicData")]
+        static object GetEmailDynamicData(Call c)
+        {
+            return Call.Ok(c.Store.Rows("EmailDynamicData", "OwnerID = " + c.Int("pSearchParams.OwnerID") + " AND EmailTypeID = " + c.Int("pSearchParams.EmailTypeID"))
+                .Select(r => (string)r["Data"]).ToArray());
+        }
+
+        [Op("IExternalUtilityService/UpdatePendingEmailStatus")]
+        static object UpdatePendingEmailStatus(Call c)
+        {
+            foreach (var r in c.Store.Rows("PendingEmail", "ObjectID = " + c.Int("pSearchParams.PendingEmailQueueID")))
+                r["ProccessingStatusID"] = c.Int("pSearchParams.ProccessingStatusID");
+            return null;
+        }
+
+        // Campaigns (ExternalUtilityService, MarketingService)
+
+        [Op("IExternalUtilityService/CampaignEmailTemplateList")]
+        static object CampaignEmailTemplateList(Call c)
+        {
+            return Call.Ok(c.Store.Rows("CampaignEmailTemplate", "CampaignID = " + c.Int("CampaignEmailID")));
+        }
+
+        /// <summary>The next batch of the campaign's prospects that have no mail yet, and how many such prospects there are.</summary>
+        [Op("IExternalUtilityService/LoadProspectByCampaign")]
+        static object LoadProspectByCampaign(Call c)
+        {
+            var pending = c.Store.Rows("CampaignProspect", "CampaignID = " + c.Int("pSearchParam.CampaignID") + " AND CampaignEmailStatus = 0");
+            int batch = c.Int("pSearchParam.BatchSize");
+            return Call.Ok(new { Prospects = pending.Take(batch > 0 ? batch : pending.Length), PendingProspectCount = pending.Length });
+        }
+
+        [Op("IMarketingService/AddMarketingEmailtoCommunicationHistory")]
+        static object AddMarketingEmailtoCommunicationHistory(Call c)
+        {
+            var history = c.Store.Table("CustomerCommunicationHistory");
+            var row = history.NewRow();
+            foreach (DataColumn col in history.Columns)
+                row[col] = Shape.To(col.DataType, c.Arg("SaveParam." + col.ColumnName)) ?? DBNull.Value;
+            history.Rows.Add(row);
+            foreach (var p in c.Store.Rows("CampaignProspect", "CampaignProspectListID = " + c.Int("SaveParam.CampaignProspectListID")))
+                p["CampaignEmailStatus"] = c.Int("SaveParam.CampaignEmailStatus");
+            return Call.Ok(true);
+        }
+
+        /// <summary>The campaign's queue entry takes the status once none of its prospects waits for a mail.</summary>
+        [Op("IMarketingService/CompleteQueueMarketingCampaign")]
+        static object CompleteQueueMarketingCampaign(Call c)
+        {
+            int campaign = c.Int("pSaveParam.CampaignId");
+            if (c.Store.Rows("CampaignProspect", "CampaignID = " + campaign + " AND CampaignEmailStatus = 0").Length == 0)
+            {
+                foreach (var r in c.Store.Rows("PendingEmail", "ObjectID = " + c.Int("pSaveParam.PendingEmailQueueId")))
+                    r["ProccessingStatusID"] = c.Int("pSaveParam.ProcessingStatusId");
+                foreach (var r in c.Store.Rows("Campaign", "CampaignID = " + campaign))
+                    r["bCompleted"] = true;
+            }
+            return null;
+        }
+
+        [Op("IExternalUtilityService/UpdateEmailStatusForAmazon")]
+        static object UpdateEmailStatusForAmazon(Call c)
+        {
+            foreach (var r in c.Store.Rows("Campaign", "CampaignID = " + c.Int("pSaveParam.OwnerId")))
+                r["AmazonActionTypeID"] = c.Int("pSaveParam.ActionTypeId");
+            return null;
+        }
+
+        // Rental documents (RentalService, ExternalUtilityService)
+
+        /// <summary>The templates and tag mapping of a rental document type; type 0 gives the mapping of every type.</summary>
+        [Op("IRentalService/GetRentalDocumentPrintConfigurationDetails")]
+        static object GetRentalDocumentPrintConfigurationDetails(Call c)
+        {
+            int type = c.Int("searchParam.CustomizableReportTypeId");
+            string filter = type == 0 ? null : "CustomizableReportTypeId = " + type;
+            return Call.Ok(new
+            {
+                MappingDetails = c.Store.Rows("RentalDocumentMapping", filter),
+                TemplateContent = c.Store.Rows("RentalDocumentTemplate", filter)
+            });
+        }
+
+        /// <summary>A booking's print data as the rental service sends it: a GZip'd BinaryFormatter List&lt;string[,]&gt;, table 0 the header fields, later tables the section rows.</summary>
+        [Op("IRentalService/GetRentalDocumentPrintDetails")]
+        static object GetRentalDocumentPrintDetails(Call c)
+        {
+            var rows = c.Store.Rows("RentalPrintData", "RentalBookingId = " + c.Int("searchParam.RentalBookingId"));
+            if (rows.Length == 0) return Call.Ok(new object[0]);
+            var tables = new List<string[,]>();
+            foreach (var table in rows.GroupBy(r => Convert.ToInt32(r["TabelIndex"])).OrderBy(g => g.Key))
+            {
+                var cells = table.Select(r => ((string)r["Cells"]).Split('|')).ToArray();
+                var data = new string[cells.Length, cells.Max(x => x.Length)];
+                for (int i = 0; i < cells.Length; i++)
+                    for (int j = 0; j < cells[i].Length; j++) data[i, j] = cells[i][j];
+                tables.Add(data);
+            }
+            var bytes = new MemoryStream();
+            using (var zip = new GZipStream(bytes, CompressionMode.Compress))
+                new BinaryFormatter().Serialize(zip, tables);
+            return Call.Ok(new { DocumentData = bytes.ToArray() });
+        }
+
+        [Op("IRentalService/GetRentalOrderPrintAddtionalDocuments")]
+        static object GetRentalOrderPrintAddtionalDocuments(Call c)
+        {
+            var ids = c.Str("searchParam.RentalDetailIDs").Split(',').Where(s => s.Trim() != "").Select(s => s.Trim());
+            return Call.Ok(new { Documents = c.Store.Rows("RentalAdditionalDocument").Where(r => ids.Contains(Convert.ToString(r["RentalDetailID"]))) });
+        }
+
+        [Op("IExternalUtilityService/GetRentalSimSwapDetails")]
+        [Op("IExternalUtilityService/GetRentalDIDDetails")]
+        static object GetRentalEmailDetails(Call c)
+        {
+            return Call.Ok(c.Store.Rows("RentalEmailDetails", "RentalBookingDetailId = " + c.Int("rentalEmailDetailsParams.RentalBookingDetailId")));
+        }
+
+        // Attachments of the general mails (wsMain)
+
+        [Op("wsMain/InvoicePrinting")]
+        static object InvoicePrinting(Call c)
+        {
+            var ds = c.Store.CopyWhere("tblInvoice", "InvoiceID = " + c.Int("iInvoiceID"));
+            ds.Tables.Add(c.Store.Table("tblCompanyLogo").Copy());
+            return ds;
+        }
+
+        [Op("wsMain/InvoicePayments")]
+        static object InvoicePayments(Call c)
+        {
+            return c.Store.CopyWhere("tblInvoicePayments", "InvoiceID = " + c.Int("iInvoiceID"));
+        }
+
+        [Op("wsMain/CustomizableReportTemplateByCustomizableReportTemplateIDList")]
+        static object CustomizableReportTemplateByCustomizableReportTemplateIDList(Call c)
+        {
+            return c.Store.CopyWhere("tblCustomizableReportTemplate", "CustomizableReportTemplateID = " + c.Int("intCustomizableReportTemplateID"));
+        }
+
+        [Op("wsMain/LoadWelcomeLetterSaleDetails")]
+        static object LoadWelcomeLetterSaleDetails(Call c)
+        {
+            var sale = "SaleOrderID = " + c.Int("SaleOrderID");
+            var ds = c.Store.CopyWhere("tblWelcomeLetterConnectionDetails", sale);
+            ds.Merge(c.Store.CopyWhere("tblWelcomeLetterCustomerDetails", sale));
+            ds.Merge(c.Store.Copy("tblWelcomeLetterTemplateDetails"));
+            return ds;
+        }
+
+        [Op("wsMain/DespatchList")]
+        static object DespatchList(Call c)
+        {
+            return c.Store.CopyWhere("tblDespatchedTrackableNumbers", "DespatchID = " + c.Int("DespatchID"));
         }
     }
 }
