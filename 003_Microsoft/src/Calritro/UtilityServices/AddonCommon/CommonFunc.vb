@@ -210,6 +210,8 @@ Public Class CommonFunc
             Dim ReportFileName As String = Path.Combine(Path.GetDirectoryName(TemplateFileName), "INV.odt")
             Using zipRead As New ZipInputStream(File.OpenRead(TemplateFileName))
                 Using zipOutput As New ZipOutputStream(File.OpenWrite(ReportFileName))
+                    ' Zip64 entries make the document unreadable to LibreOffice.
+                    zipOutput.UseZip64 = UseZip64.Off
                     ' Entries are copied in the template's order. Only content.xml is swapped for
                     ' the filled XML.
                     While (InlineAssignHelper(szipEntry, zipRead.GetNextEntry()) IsNot Nothing)
@@ -388,6 +390,48 @@ Public Class CommonFunc
     End Function
 #End Region
 
+#Region "MS Word Print"
+
+    'MS Word Report printing: the Word template's <Name>, <Name|D> and <Name|C> tags take the first row of Tables(0)
+    Public Function MSWordPrint(ByVal dsReportData As DataSet, ByVal TemplateFileName As String, Optional ByVal iNumberofCopies As Integer = 0, Optional ByVal bPDFGenerate As Boolean = False, Optional ByRef PDFFilePath As String = "", Optional ByVal CurrencySymbol As String = "", Optional ByVal bHTMLGenerate As Boolean = False, Optional ByRef HTMLFilePath As String = "") As Boolean
+        Dim wordApp As New Microsoft.Office.Interop.Word.Application
+        Dim wordDoc As Document = Nothing
+        Try
+            wordApp.Visible = False
+            wordDoc = wordApp.Documents.Open(TemplateFileName)
+            For Each tag As Match In Regex.Matches(wordDoc.Content.Text, "<[^<]+>")
+                Dim colval() As String = tag.Value.Replace("<", "").Replace(">", "").Split("|")
+                If dsReportData.Tables(0).Columns.Contains(colval(0)) Then
+                    Dim replaceValue As String = dsReportData.Tables(0).Rows(0)(colval(0)).ToString()
+                    Dim dDate As Date
+                    Dim dAmount As Decimal
+                    If colval.Length > 1 AndAlso colval(1) = "D" AndAlso Date.TryParse(replaceValue, dDate) Then
+                        replaceValue = dDate.ToString(System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern)
+                    ElseIf colval.Length > 1 AndAlso colval(1) = "C" AndAlso Decimal.TryParse(replaceValue, dAmount) Then
+                        replaceValue = CurrencySymbol & Math.Round(dAmount, 2).ToString()
+                    End If
+                    wordDoc.Content.Find.Execute(FindText:=tag.Value, ReplaceWith:=replaceValue, Replace:=WdReplace.wdReplaceAll)
+                End If
+            Next
+            'Clear all the unused custom tags from the template
+            wordDoc.Content.Find.Execute(FindText:="\<([!\<]@)\>", MatchWildcards:=True, ReplaceWith:="", Replace:=WdReplace.wdReplaceAll)
+            If bPDFGenerate Then
+                PDFFilePath = Path.Combine(Path.GetDirectoryName(TemplateFileName), "INV.pdf")
+                wordDoc.ExportAsFixedFormat(PDFFilePath, WdExportFormat.wdExportFormatPDF)
+            Else
+                For I = 1 To iNumberofCopies
+                    wordDoc.PrintOut(Background:=False, Copies:=1)
+                Next
+            End If
+        Finally
+            If wordDoc IsNot Nothing Then wordDoc.Close(False)
+            wordApp.Quit()
+        End Try
+        Return True
+    End Function
+
+#End Region
+
     ''' <summary>
     ''' Gets the Open Office Installation path
     ''' </summary>
@@ -400,12 +444,13 @@ Public Class CommonFunc
         Dim regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(regKeyLocation)
 
         Try
-            For Each subKeyName In regKey.GetSubKeyNames()
+            ' An absent App Paths key (nothing registered) lists no subkeys, so "" is returned below.
+            For Each subKeyName In If(regKey?.GetSubKeyNames(), {})
                 Dim regSubKey As RegistryKey = regKey.OpenSubKey(subKeyName)
 
                 Try
-                    ' Compares the full key name with ordinary case-sensitive string equality.
-                    If regSubKey.Name = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths\soffice.exe" Then
+                    ' Registry key names are case-insensitive (Mono's emulated registry gives them in lower case).
+                    If String.Equals(regSubKey.Name, "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths\soffice.exe", StringComparison.OrdinalIgnoreCase) Then
                         ' If the Path value is absent this returns Nothing, which VB compares as
                         ' equal to "", so the caller treats it as not installed.
                         Return regSubKey.GetValue("Path")
