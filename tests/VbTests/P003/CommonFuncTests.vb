@@ -52,14 +52,15 @@ Namespace P003
 
         <Fact>
         Public Sub SetImageSizeLaysOutTheLogosOfAPreprintedInvoice()
-            Dim report As Object = New LogoReport()
-            report.ReportDefinition.Sections(0).ReportObjects("InvoicePreprintedSubReport").Width = 6000
-            Dim logoSection = report.OpenSubreport("crptInvoiceCompanyLogoSub.rpt").ReportDefinition.Sections("Section3")
+            Dim invoice As New LogoReport()
+            invoice.ReportDefinition.Sections(0).ReportObjects("InvoicePreprintedSubReport").Width = 6000
+            Dim logoSection = invoice.OpenSubreport("crptInvoiceCompanyLogoSub.rpt").ReportDefinition.Sections("Section3")
             Dim company As New DataSet()
             company.Tables.Add().Columns.AddRange({New DataColumn("ImageWidth", GetType(Decimal)), New DataColumn("ImageHeight", GetType(Decimal)),
                 New DataColumn("bLogoinActualSize", GetType(Boolean)), New DataColumn("SiteLogo", GetType(Byte())), New DataColumn("bUseSiteLogo", GetType(Boolean))})
             company.Tables(0).Rows.Add(1000D, 500D, True, New Byte() {1}, True)
 
+            Dim report As Object = invoice
             Call New CommonFunc().SetImageSize(report, company)
 
             Dim logo = logoSection.ReportObjects("Logo1")
