@@ -28,7 +28,7 @@ Public Class frmDataExportRequest
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
-        Common.SetBusinessServiceURL(BusinessServices.UTILITY)
+        Common.SetBusinessServiceURL(wsList.UtilityService)
     End Sub
 
     Private Sub frmDataExportRequest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -116,7 +116,7 @@ Public Class frmDataExportRequest
                 .Add(Common.AddDataGridViewColumn("SP Param Name", "ParamSPName", 170, False, colMaxLength:=50))
                 ' The cell values are ParamTypeID values from the service's type list, shown by
                 ' ParamTypeName.
-                Dim colParticipantList As DataGridViewComboBoxColumn = Common.AddDataGridViewColumn("Data Type", "ParamType", 200)
+                Dim colParticipantList As DataGridViewComboBoxColumn = Common.AddDataGridViewColumn("Data Type", "ParamType", 200, colType:=Common.GridColumnType.ComboBox)
                 colParticipantList.DataSource = arrParamType
                 colParticipantList.DisplayMember = "ParamTypeName"
                 colParticipantList.ValueMember = "ParamTypeID"

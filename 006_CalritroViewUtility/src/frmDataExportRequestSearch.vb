@@ -7,7 +7,7 @@ Imports Calritro.View.Common
 Public Class frmDataExportRequestSearch
 
     Private Sub frmDataExportRequestSearch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Common.SetBusinessServiceURL(BusinessServices.UTILITY)
+        Common.SetBusinessServiceURL(wsList.UtilityService)
         RereshData()
     End Sub
 
