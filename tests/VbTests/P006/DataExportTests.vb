@@ -1,0 +1,54 @@
+Imports System.Text.RegularExpressions
+Imports Calritro.View.Common
+
+Namespace P006
+
+    ''' <summary>
+    ''' frmDataExport and frmDataExportRequest against the stand-in business server.
+    ''' </summary>
+    Public Class DataExportTests
+
+        <Fact>
+        Public Sub PersonalDataExportNeedsTheEmailedCodeThenSavesTheFilteredRowsAsCsv()
+            Using desk As New Desk()
+                cSession.EmployeeData = New DataSet()
+                With cSession.EmployeeData.Tables.Add("tblEmployee")
+                    .Columns.Add("EmployeeID", GetType(Integer))
+                    .Columns.Add("Email")
+                    .Rows.Add(cSession.LogedInEmployeeID, "export.user@example.test")
+                End With
+                Dim csv As String = Path.Combine(desk.Server.Outbox, "contacts.csv")
+                desk.Step("frmDataExport", Sub(f)
+                                               Desk.Find(Of ListBox)(f, "lstExportType").SelectedValue = 1
+                                               Desk.Raise(f, "dgvDetails_CellClick", New DataGridViewCellEventArgs(4, 0))
+                                           End Sub)
+                desk.Step("frmDataExportLookup", Sub(f)
+                                                     Desk.Find(Of ListBox)(f, "lstLookup").SelectedIndex = 1
+                                                     Desk.Click(f, "btnSelect")
+                                                 End Sub)
+                desk.Step("frmDataExport", Sub(f)
+                                               Desk.Find(Of DataGridView)(f, "dgvDetails").Rows(1).Cells(3).Value = "01 Jan 2024"
+                                               Desk.Click(f, "btnExport")
+                                               desk.WaitUntil(Function() desk.Mails().Length > 0)
+                                               Dim code As String = Regex.Match(desk.Mails()(0), "data exporting: (\d{6})").Groups(1).Value
+                                               Desk.Find(Of TextBox)(f, "txtOneTimePassCode").Text = "0" & code.Substring(1)
+                                               Desk.Click(f, "btnOTPOK")
+                                               Desk.Find(Of TextBox)(f, "txtOneTimePassCode").Text = code
+                                               desk.Files.Enqueue(csv)
+                                               Desk.Click(f, "btnOTPOK")
+                                               Desk.Click(f, "btnCancel")
+                                           End Sub)
+
+                desk.Run("frmDataExport")
+
+                Assert.Contains("export.user@example.test", desk.Mails()(0))
+                Assert.Equal({"This export contains the personal information" & Environment.NewLine & "Do you want to continue ?",
+                              "Entered code is incorrect..." & Environment.NewLine & "Please enter the correct code.",
+                              "Data exported successfully"}, desk.Messages)
+                Assert.Equal({"CustomerID,SiteID,CreatedDate,FirstName,LastName,Email", "102,2,2024-05-10,Ben,Jones,ben.jones@example.test"}, File.ReadAllLines(csv))
+            End Using
+        End Sub
+
+    End Class
+
+End Namespace
