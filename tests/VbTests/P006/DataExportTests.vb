@@ -49,6 +49,41 @@ Namespace P006
             End Using
         End Sub
 
+        <Fact>
+        Public Sub EditsACommandAndItsParametersFromTheCommandList()
+            Using desk As New Desk()
+                desk.Step("frmDataExportRequestSearch", Sub(f)
+                                                            Dim grid As DataGridView = Desk.Find(Of DataGridView)(f, "dgvCommands")
+                                                            grid.CurrentCell = grid.Rows(1).Cells(0)
+                                                            Desk.Click(f, "btnEdit")
+                                                        End Sub)
+                desk.Step("frmDataExportRequest", Sub(f)
+                                                      Desk.Find(Of TextBox)(f, "txtName").Text = ""
+                                                      Desk.Click(f, "btnSave")
+                                                      Desk.Find(Of TextBox)(f, "txtName").Text = "Sales By Site And Date"
+                                                      Dim params As DataView = Desk.Find(Of DataGridView)(f, "dgvDetails").DataSource
+                                                      params(0)("ParamDisplayName") = "Store"
+                                                      params(0).EndEdit()
+                                                      Dim added As DataRowView = params.AddNew()
+                                                      added("ParamDisplayName") = "Sold From"
+                                                      added("ParamSPName") = "@SaleDate"
+                                                      added("ParamType") = 3
+                                                      added.EndEdit()
+                                                      Desk.Click(f, "btnSave")
+                                                  End Sub)
+                desk.Step("frmDataExportRequestSearch", Sub(f)
+                                                            Assert.Equal("Sales By Site And Date", Desk.Find(Of DataGridView)(f, "dgvCommands").Rows(1).Cells(0).Value)
+                                                            Desk.Click(f, "btnClose")
+                                                        End Sub)
+
+                desk.Run("frmDataExportRequestSearch")
+
+                Assert.Equal({"Name is required, Please enter a name", "Changes saved successfully"}, desk.Messages)
+                Assert.Equal({"Store|SiteID|4", "Sold From|SaleDate|3"},
+                             desk.Server.Store.Rows("ExportDataParam", "CommandID = 2").Select(Function(r) r("ParamDisplayName") & "|" & r("ParamSPName") & "|" & r("ParamType")).ToArray())
+            End Using
+        End Sub
+
     End Class
 
 End Namespace
