@@ -425,6 +425,15 @@ Public Class frmQuickLinkSetup
             MsgBox(ex.Message, MsgBoxStyle.Critical, "calritro connect")
         End Try
     End Sub
+    ''' <summary>
+    ''' A link without an icon holds DBNull, which Mono's image cell cannot paint, so it is shown as no image.
+    ''' </summary>
+    Private Sub dgvQuickLinks_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles dgvQuickLinks.CellFormatting
+        If IsDBNull(e.Value) AndAlso TypeOf dgvQuickLinks.Columns(e.ColumnIndex) Is DataGridViewImageColumn Then
+            e.Value = Nothing
+            e.FormattingApplied = True
+        End If
+    End Sub
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
             dgvQuickLinks.Update()

@@ -46,6 +46,7 @@ Namespace P006
             End With
             Common.oWS = New ws.wsMain With {.Url = BusinessServer.Server.Prefix & "V4/Service/wsMain.asmx"}
             Common.oWsUtilityAPI = Nothing
+            AddHandler Application.ThreadException, AddressOf OnThreadException
             shell = New frmMainTabbed()
             shell.MainForm = New Form With {.Name = "frmMain"}
             shell.Show()
@@ -134,8 +135,13 @@ Namespace P006
             End If
         End Sub
 
+        Private Sub OnThreadException(ByVal sender As Object, ByVal e As Threading.ThreadExceptionEventArgs)
+            failure = If(failure, e.Exception)
+        End Sub
+
         Public Sub Dispose() Implements IDisposable.Dispose
             tmrDriver.Stop()
+            RemoveHandler Application.ThreadException, AddressOf OnThreadException
             shell.Dispose()
             Server.Dispose()
         End Sub
