@@ -524,20 +524,21 @@ namespace BusinessServer.Ops
 
         /// <summary>
         /// Activates the contract's connections on the network (NetworkActivation): a connection with a SIM serial gets the
-        /// network's activated status, keeps its number or is given a new one, and gets a reference; one without stays
-        /// Incomplete. The contract is kept under its TransactionID for QueryStatus. ErrorCode 8 carries the per-connection
+        /// status the network reports for an activated connection of its type, keeps its number or is given a new one, and
+        /// gets a reference; one without stays Incomplete. The contract is kept under its TransactionID for QueryStatus. ErrorCode 8 carries the per-connection
         /// statuses.
         /// </summary>
         [Op("Connect")]
         static object Connect(Call c)
         {
             var contract = c.Arg("contractInfo");
-            var network = c.Store.Rows("NetworkActivation", "NetworkID = " + c.Int("networkID")).FirstOrDefault();
-            if (network == null) return new { IsError = true, Status = "Unknown network " + c.Int("networkID") };
+            var networks = c.Store.Rows("NetworkActivation", "NetworkID = " + c.Int("networkID"));
+            if (networks.Length == 0) return new { IsError = true, Status = "Unknown network " + c.Int("networkID") };
             var connections = c.Store.Table("NetworkConnection");
             string transaction = Text(contract, "TransactionID");
             foreach (var ci in Items(Shape.Member(contract, "ConnectionInfo")))
             {
+                var network = networks.FirstOrDefault(n => Equals(n["ConnectionType"], Text(ci, "ConnectionType"))) ?? networks.First(n => Convert.ToString(n["ConnectionType"]) == "");
                 var row = Add(connections, "NetworkConnectionID", c);
                 row["TransactionID"] = transaction;
                 row["NetworkID"] = network["NetworkID"];

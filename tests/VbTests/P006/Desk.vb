@@ -45,6 +45,7 @@ Namespace P006
                 .Add("Value", GetType(String))
             End With
             Common.oWS = New ws.wsMain With {.Url = BusinessServer.Server.Prefix & "V4/Service/wsMain.asmx"}
+            Common.oWS.cCalritroAuthenticationValue = New ws.cCalritroAuthentication With {.UserName = cSession.UserName, .Password = cSession.Password}
             Common.oWsUtilityAPI = Nothing
             AddHandler Application.ThreadException, AddressOf OnThreadException
             shell = New frmMainTabbed()
