@@ -63,6 +63,7 @@ Public Class cMail
         SendPrivacyPolicyPDF = 16
         SendEmailContractAgreement = 17
         SendEmailDealerLoginPassword = 18
+        SendDealerLoginDetails = SendEmailDealerLoginPassword
     End Enum
     Public Const CustomEmailType_OrderConfirmation As Integer = 3
     Public Const CustomEmailType_OrderApproval As Integer = 4

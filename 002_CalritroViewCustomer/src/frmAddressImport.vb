@@ -98,6 +98,19 @@ Public Class frmAddressImport
             dsAllData = New DataSet
             odaDataAdapterExcel.Fill(dsAllData, "tblData")
             ocOleDbConnection.Close()
+            ShowImportData(dsAllData)
+        Catch wx As Exception
+            ' Any failure, including a file that cannot be opened, is reported as an invalid
+            ' format.
+            MessageBox.Show("Invalid file format.", "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows the rows of tblData read from the Excel sheet or the CSV file and keeps them in
+    ''' mdsMain for the check and the upload.
+    ''' </summary>
+    Private Sub ShowImportData(ByVal dsAllData As DataSet)
             Dim counter As Integer = 1
 
             Dim row As Integer = 0
@@ -144,9 +157,32 @@ Public Class frmAddressImport
                 End If
                 counter = counter + 1
             Next
+    End Sub
+
+    ''' <summary>
+    ''' Reads the CSV file: the first line names the columns, each further line is a row of
+    ''' tblData. Quoted values may hold commas.
+    ''' </summary>
+    Private Sub ReadTextFile()
+        Try
+            Dim dsAllData As New DataSet
+            Dim dtData As DataTable = dsAllData.Tables.Add("tblData")
+            Using oParser As New Microsoft.VisualBasic.FileIO.TextFieldParser(sXlsFilepath)
+                oParser.TextFieldType = FileIO.FieldType.Delimited
+                oParser.SetDelimiters(",")
+                oParser.HasFieldsEnclosedInQuotes = True
+                Dim arrHeader() As String = oParser.ReadFields()
+                For i As Integer = 0 To arrHeader.Length - 1
+                    dtData.Columns.Add(IIf(arrHeader(i).Trim = "" Or dtData.Columns.Contains(arrHeader(i).Trim), "Column" & (i + 1), arrHeader(i).Trim))
+                Next
+                While Not oParser.EndOfData
+                    Dim arrFields() As String = oParser.ReadFields()
+                    If arrFields.Length > dtData.Columns.Count Then ReDim Preserve arrFields(dtData.Columns.Count - 1)
+                    dtData.Rows.Add(arrFields)
+                End While
+            End Using
+            ShowImportData(dsAllData)
         Catch wx As Exception
-            ' Any failure, including a file that cannot be opened, is reported as an invalid
-            ' format.
             MessageBox.Show("Invalid file format.", "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
@@ -688,8 +724,8 @@ Public Class frmAddressImport
                 ' AddMapToCells appends. FieldOrder is a grid column index, as saved from the keys
                 ' of lPropsSets.
                 If dgvMapData.Rows.Count > 3 Then
-                    If Not dgvMapData.Rows(lRow - 2).Cells(fld.FieldOrder) Is Nothing Then
-                        dgvMapData.Rows(lRow - 2).Cells(fld.FieldOrder).Value = fld.FieldID
+                    If Not dgvMapData.Rows(lRow - 2).Cells(fld.FieldOrder.Value) Is Nothing Then
+                        dgvMapData.Rows(lRow - 2).Cells(fld.FieldOrder.Value).Value = fld.FieldID
                         ix = ix + 1
                     End If
                 End If

@@ -1788,7 +1788,7 @@ Public Class frmCustomerUpgradeCheckEligibilityStatus
     ''' setting is null. An otherwise numeric number of 51 characters or more returns False without
     ''' a message.
     ''' </summary>
-    Public Function ValidatePhoneNumber(ByVal sPhoneNumber As String, ByVal bDispalyMessage As Boolean) As Boolean
+    Public Shared Function ValidatePhoneNumber(ByVal sPhoneNumber As String, ByVal bDispalyMessage As Boolean) As Boolean
         Try
             Dim intPhoneNocheckLength As Integer = 11
             If Not cSession.SystemSettings Is Nothing AndAlso cSession.SystemSettings.Tables("tblSystemSetting").Select("SystemSettingID=" & 110).Length > 0 Then

@@ -349,7 +349,7 @@ Public Class frmLeadNewContactCorporate
                 ' e-mail, and any other type is not checked. An empty value passes, and the
                 ' required-data rule is enforced in ValidateInput.
                 If ((dgvCommunication.Rows(e.RowIndex).Cells(0).Value = 1) Or (dgvCommunication.Rows(e.RowIndex).Cells(0).Value = 2) Or (dgvCommunication.Rows(e.RowIndex).Cells(0).Value = 4) Or (dgvCommunication.Rows(e.RowIndex).Cells(0).Value = 7) Or (dgvCommunication.Rows(e.RowIndex).Cells(0).Value = 8) Or (dgvCommunication.Rows(e.RowIndex).Cells(0).Value = 10) Or (dgvCommunication.Rows(e.RowIndex).Cells(0).Value = 11) Or (dgvCommunication.Rows(e.RowIndex).Cells(0).Value = 12) Or (dgvCommunication.Rows(e.RowIndex).Cells(0).Value = 13) Or (dgvCommunication.Rows(e.RowIndex).Cells(0).Value = 14) Or (dgvCommunication.Rows(e.RowIndex).Cells(0).Value = 15) Or (dgvCommunication.Rows(e.RowIndex).Cells(0).Value = 16) Or (dgvCommunication.Rows(e.RowIndex).Cells(0).Value = 18)) Then
-                    If (e.FormattedValue <> "" AndAlso Not ValidatePhoneNumber(e.FormattedValue, True)) Then
+                    If (e.FormattedValue <> "" AndAlso Not frmCustomerUpgradeCheckEligibilityStatus.ValidatePhoneNumber(e.FormattedValue, True)) Then
                         e.Cancel = True
                         Exit Sub
                     End If
