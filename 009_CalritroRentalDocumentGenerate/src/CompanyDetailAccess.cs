@@ -1,11 +1,7 @@
-using Calritro.APP.Data;
 using System;
 using System.Data;
 using Calritro.RentalDocumentGenerate.ServiceAccess;
 using Calritro.RentalDocumentGenerate.wcfUtilityService;
-using Calritro.RentalDocumentGenerate.Classes;
-using Calritro.Reports.Reports.Report_Module;
-using Calritro.Reports.Common;
 
 namespace Calritro.RentalDocumentGenerate
 {

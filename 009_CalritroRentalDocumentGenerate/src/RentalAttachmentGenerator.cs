@@ -269,7 +269,7 @@ private List<string> Invoice(int invoiceID, int CustomizableReportTemplateID, in
 					// branch records its output names in the returned list.
 					if (intCustomizableReportDocTypeID == 1)
 					{
-						CF.MSWordPrint(mergedDS, templateNameFull, invoiceHTMLTemplateId, pdfGen, out fileName, CurrSymbol, htmlGen, out htmlFileName);
+						CF.MSWordPrint(mergedDS, templateNameFull, invoiceHTMLTemplateId, pdfGen, ref fileName, CurrSymbol, htmlGen, ref htmlFileName);
 						if (!string.IsNullOrEmpty(htmlFileName))
 						{
 							filenamelist.Add(htmlFileName);
@@ -281,7 +281,7 @@ private List<string> Invoice(int invoiceID, int CustomizableReportTemplateID, in
 					}
 					else
 					{
-						CF.OpenOfficePrint(mergedDS, templateNameFull, invoiceHTMLTemplateId, pdfGen, out fileName, CurrSymbol, htmlGen, out htmlFileName, ReportPrinter);
+						CF.OpenOfficePrint(mergedDS, templateNameFull, invoiceHTMLTemplateId, pdfGen, ref fileName, CurrSymbol, htmlGen, ref htmlFileName, ReportPrinter);
 					}
 					string templateNameFull2 = dir + "\\" + invoiceDoc + ".pdf";
 					string templateNameFull3 = dir + "\\INV.pdf";

@@ -4,6 +4,7 @@ using System.Drawing.Imaging;
 using TheArtOfDev.HtmlRenderer.PdfSharp;
 using TheArtOfDev.HtmlRenderer.WinForms;
 using Calritro.APP.Utility;
+using Models = Calritro.APP.Utility.Models;
 using System.Text.RegularExpressions;
 using Calritro.UtilityServices;
 namespace Calritro.RentalDocumentGenerate

@@ -6,6 +6,7 @@ using System.Linq;
 using System.Diagnostics;
 using System.Drawing.Imaging;
 using Calritro.APP.Utility;
+using Models = Calritro.APP.Utility.Models;
 using Calritro.UtilityServices;
 namespace Calritro.RentalDocumentGenerate
 {

@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using System.Data;
 using System.Linq;
 using System.Text;
 using System.IO;
@@ -10,7 +11,7 @@ using Calritro.APP.Utility;
 using Calritro.APP.Utility.Models;
 using Calritro.PDFGenarator;
 
-namespace Calritro.UtilityServices.EmailManager
+namespace Calritro.UtilityServices.EmailManagerNew
 {
     /// <summary>
     /// Email Servie Utility
@@ -20,12 +21,22 @@ namespace Calritro.UtilityServices.EmailManager
     public class EmailUtility
     {
         /// <summary>
+        /// The dealer whose mail this instance sends.
+        /// </summary>
+        public string DealerCode { get; private set; }
+
+        public EmailUtility(string dealerCode)
+        {
+            DealerCode = dealerCode;
+        }
+
+        /// <summary>
         ///SEND EMAILS
         /// </summary>
         /// <param name="em">Email</param>
         /// <returns>true or false</returns>
         /// <seealso cref="Email">Email</seealso>
-        public static bool SendEmail(Email em)
+        public bool SendEmail(Email em)
         {
             try
             {
@@ -102,7 +113,7 @@ namespace Calritro.UtilityServices.EmailManager
         /// display name, BCC, custom headers or delivery notifications, and it never logs a
         /// successful send.
         /// </summary>
-        public static bool SendEmailWithAttachment(Email em, List<Attachment> att)
+        public bool SendEmailWithAttachment(Email em, List<Attachment> att)
         {
             try
             {
@@ -141,7 +152,7 @@ namespace Calritro.UtilityServices.EmailManager
         /// Sends with attachments loaded from the file paths in em.AttachementPaths. By default
         /// those files are deleted afterwards, whether the send succeeded or failed.
         /// </summary>
-        public static bool SendEmailWithAttachment(Email em, bool deleteaftersend = true)
+        public bool SendEmailWithAttachment(Email em, bool deleteaftersend = true)
         {
             // Created before the try so the finally block can dispose it. Disposing releases the
             // file handles the attachments hold, so it must come before the File.Delete calls.
@@ -215,20 +226,34 @@ namespace Calritro.UtilityServices.EmailManager
         }
 
         /// <summary>
-        /// Sends through Amazon SES with credentials and region read from the first CompanyInfo
-        /// row. It returns the SES message id, or null on any failure.
+        /// Sends through Amazon SES with the given credentials and region. It returns the SES
+        /// message id, or null on any failure.
         /// </summary>
-        public static string SendAmazonEmail(Email em)
+        public string SendAmazonEmail(Email em, string accessKey, string secretKey, string regionEndpoint)
+        {
+            var companyInfo = new DataTable();
+            companyInfo.Columns.Add("AmazonAccessKey");
+            companyInfo.Columns.Add("AmazonSecretKey");
+            companyInfo.Columns.Add("RegionEndPoint");
+            companyInfo.Rows.Add(accessKey, secretKey, regionEndpoint);
+            return SendAmazonEmail(em, companyInfo).AmazonMessageId;
+        }
+
+        /// <summary>
+        /// Sends through Amazon SES with credentials and region read from the first CompanyInfo
+        /// row. It returns the SES message id, or the error message on any failure.
+        /// </summary>
+        public EmailSendResult SendAmazonEmail(Email em, DataTable CompanyInfo)
         {
             try
             {
                 var accessKey = "";
                 var secretKey = "";
                 var regionEndpoint = "";
-                // When LoadBasicData never filled CompanyInfo, the keys and region stay empty
-                // strings. The send then fails and the method returns null.
-                var dr = Program.CompanyInfo != null && Program.CompanyInfo.Rows.Count > 0
-                    ? Program.CompanyInfo.Rows[0]
+                // When no company data was loaded, the keys and region stay empty strings. The
+                // send then fails and the result carries the error.
+                var dr = CompanyInfo != null && CompanyInfo.Rows.Count > 0
+                    ? CompanyInfo.Rows[0]
                     : null;
                 if (dr != null)
                 {
@@ -258,13 +283,13 @@ namespace Calritro.UtilityServices.EmailManager
                     };
                     var result = client.SendEmail(emSendRequest);
                     string messageId = result.MessageId;
-                    return messageId;
+                    return new EmailSendResult { IsSuccess = true, AmazonMessageId = messageId };
                 }
             }
             catch (Exception ex)
             {
                 LogManager.LogConsoleErrorWithData(new LogDetail { Exception = ex, Message = "EmailUtility.SendAmazonEmail" }, em);
-                return null;
+                return new EmailSendResult { IsSuccess = false, ErrorMessage = ex.Message };
             }
         }
 

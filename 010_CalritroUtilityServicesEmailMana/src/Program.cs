@@ -1,8 +1,12 @@
 using System;
+using System.Configuration;
 using System.Data;
+using System.IO;
 using System.Timers;
 using Calritro.APP.Utility;
 using Calritro.APP.Utility.Models;
+using Calritro.UtilityServices.EmailManagerNew;
+using wcfUtilityService = Calritro.RentalDocumentGenerate.wcfUtilityService;
 
 namespace Calritro.UtilityServices.EmailManager
 {
@@ -14,13 +18,33 @@ namespace Calritro.UtilityServices.EmailManager
     {
         /// <summary>
         /// These static fields are filled once by LoadBasicData. They stay null if loading fails,
-        /// and EmailUtility.SendAmazonEmail reads CompanyInfo from here.
+        /// and each send's EmailGenerator is made from them.
         /// </summary>
         public static DataTable CompanyInfo;
         public static DataTable Sites;
         public static wcfUtilityService.SystemSetting[] sysSettings;
         public static DataSet dsSiteChanel;
         public static DataSet dsChannel;
+        public static DataSet BaseData;
+
+        /// <summary>
+        /// The one dealer this console sends for, from the API settings, the service clients made
+        /// from that login, and the folder the senders log and build attachments in.
+        /// </summary>
+        public static emlServiceAuthentication Authentication = new emlServiceAuthentication
+        {
+            apiUserName = ConfigurationManager.AppSettings["APIUserName"],
+            apiPassword = ConfigurationManager.AppSettings["APIPassword"],
+            apiDealerCode = ConfigurationManager.AppSettings["APIDealerCode"],
+            apiBaseUrl = ConfigurationManager.AppSettings["APIBaseURL"]
+        };
+        private static ServiceUtility ServiceUtility = new ServiceUtility(Authentication);
+        public static LogRelatedData LogData = new LogRelatedData
+        {
+            FullPath = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Logs"),
+            ProfileName = Authentication.apiDealerCode,
+            LogFileName = "EmailManager.log"
+        };
 
         private static void Main(string[] args)
         {
@@ -29,10 +53,9 @@ namespace Calritro.UtilityServices.EmailManager
             // the first round of mail.
             LoadBasicData();
             Console.WriteLine("loaded data: " + DateTime.Now);
-            var email = new EmailGenerator();
-            email.SendRentalEmail(EmailCategory.Rental);
-            email.sendPendingEmails(EmailCategory.General);
-            email.sendCampaignPendingEmails(EmailCategory.Campaign);
+            Send(email => email.SendRentalEmail(EmailCategory.Rental));
+            Send(email => email.sendPendingEmails(EmailCategory.General));
+            Send(email => email.sendCampaignPendingEmails(EmailCategory.Campaign));
 
             var t = new System.Timers.Timer();
             t.Elapsed += new ElapsedEventHandler(t_Tick);
@@ -70,8 +93,7 @@ namespace Calritro.UtilityServices.EmailManager
         private static void t_Tick(Object sender, ElapsedEventArgs e)
         {
             Console.WriteLine("Timer DateTime: " + DateTime.Now);
-            var email = new EmailGenerator();
-            email.sendPendingEmails(EmailCategory.General);
+            Send(email => email.sendPendingEmails(EmailCategory.General));
             System.Timers.Timer t = (System.Timers.Timer)sender;
             // Each handler resets Interval and Enabled on the timer that raised it. AutoReset
             // stays true, so a slow send can overlap the next tick.
@@ -85,8 +107,7 @@ namespace Calritro.UtilityServices.EmailManager
 
             Console.WriteLine("Timer DateTime: " + DateTime.Now);
 
-            var email = new EmailGenerator();
-            email.sendCampaignPendingEmails(EmailCategory.Campaign);
+            Send(email => email.sendCampaignPendingEmails(EmailCategory.Campaign));
 
             System.Timers.Timer t = (System.Timers.Timer)sender;
 
@@ -99,11 +120,26 @@ namespace Calritro.UtilityServices.EmailManager
         private static void t_Tick_rental(Object sender, ElapsedEventArgs e)
         {
             Console.WriteLine("Timer DateTime: " + DateTime.Now);
-            var email = new EmailGenerator();
-            email.SendRentalEmail(EmailCategory.Rental);
+            Send(email => email.SendRentalEmail(EmailCategory.Rental));
             System.Timers.Timer t = (System.Timers.Timer)sender;
             t.Interval = 100000;
             t.Enabled = true;
+        }
+
+        /// <summary>
+        /// Runs one send on a generator made from the loaded data. The generator logs a failed
+        /// send and rethrows it for its host to see; the console logs it too and goes on.
+        /// </summary>
+        private static void Send(Action<EmailGenerator> send)
+        {
+            try
+            {
+                send(new EmailGenerator(Authentication, sysSettings, BaseData, LogData));
+            }
+            catch (Exception ex)
+            {
+                LogManager.LogConsoleErrorWithData(new LogDetail { Exception = ex, Message = "Program.Send" }, null);
+            }
         }
 
         public static void LoadBasicData()
@@ -114,6 +150,7 @@ namespace Calritro.UtilityServices.EmailManager
                 // Passes 0 as the first argument along with the dealer code. When the call returns
                 // no tables, the settings stay unset and sending still goes ahead.
                 var ds = ServiceUtility.MainService.GetBaseDataForEmail(0, ServiceUtility.DealerCode);
+                BaseData = ds;
                 if (ds == null || ds.Tables == null || ds.Tables.Count == 0)
                 {
                     LogManager.LogError(new LogDetail { Exception = new Exception("Log"), Message = "Failed base info ..." });

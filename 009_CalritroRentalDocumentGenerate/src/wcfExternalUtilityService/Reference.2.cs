@@ -79,10 +79,10 @@ namespace Calritro.RentalDocumentGenerate.wcfExternalUtilityService {
         System.Threading.Tasks.Task<BusinessObjectOutOfCampaignEmailTemplatet2eLgMXP> CampaignEmailTemplateListAsync(int CampaignEmailID, Authentication pAuthentication);
         
         [System.ServiceModel.OperationContractAttribute(Action="http://tempuri.org/IExternalUtilityService/LoadProspectByCampaign", ReplyAction="http://tempuri.org/IExternalUtilityService/LoadProspectByCampaignResponse")]
-        BusinessObjectOutOfProspectDetailst2eLgMXP LoadProspectByCampaign(int CampaignID, Authentication pAuthentication);
+        BusinessObjectOutOfEmaiCampaignProspectResultt2eLgMXP LoadProspectByCampaign(CampaignEmailSendSearchParam pSearchParam, Authentication pAuthentication);
         
         [System.ServiceModel.OperationContractAttribute(Action="http://tempuri.org/IExternalUtilityService/LoadProspectByCampaign", ReplyAction="http://tempuri.org/IExternalUtilityService/LoadProspectByCampaignResponse")]
-        System.Threading.Tasks.Task<BusinessObjectOutOfProspectDetailst2eLgMXP> LoadProspectByCampaignAsync(int CampaignID, Authentication pAuthentication);
+        System.Threading.Tasks.Task<BusinessObjectOutOfEmaiCampaignProspectResultt2eLgMXP> LoadProspectByCampaignAsync(CampaignEmailSendSearchParam pSearchParam, Authentication pAuthentication);
         
         [System.ServiceModel.OperationContractAttribute(Action="http://tempuri.org/IExternalUtilityService/GetRentalSimSwapDetails", ReplyAction="http://tempuri.org/IExternalUtilityService/GetRentalSimSwapDetailsResponse")]
         BusinessObjectOutOfRentalEmailDetailsDbrSBaXy GetRentalSimSwapDetails(RentalEmailDetailsParams rentalEmailDetailsParams, Authentication pAuthentication);
@@ -101,5 +101,8 @@ namespace Calritro.RentalDocumentGenerate.wcfExternalUtilityService {
         
         [System.ServiceModel.OperationContractAttribute(Action="http://tempuri.org/IExternalUtilityService/GetRentalDocumentEmailSendDetails", ReplyAction="http://tempuri.org/IExternalUtilityService/GetRentalDocumentEmailSendDetailsResponse")]
         System.Threading.Tasks.Task<BusinessObjectOutOfRentalDocumentEmailSendDetailResultt2eLgMXP> GetRentalDocumentEmailSendDetailsAsync(RentalDocumentEmailSendDetailSearchParam searchParam, Authentication pAuthentication);
+        
+        [System.ServiceModel.OperationContractAttribute(Action="http://tempuri.org/IExternalUtilityService/UpdateEmailStatusForAmazon", ReplyAction="http://tempuri.org/IExternalUtilityService/UpdateEmailStatusForAmazonResponse")]
+        void UpdateEmailStatusForAmazon(AmazonEmailSendSaveParam pSaveParam, Authentication pAuthentication);
     }
 }

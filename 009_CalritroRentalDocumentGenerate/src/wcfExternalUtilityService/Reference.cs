@@ -152,13 +152,13 @@ namespace Calritro.RentalDocumentGenerate.wcfExternalUtilityService {
         }
         
         /// <remarks/>
-        public Calritro.RentalDocumentGenerate.wcfExternalUtilityService.BusinessObjectOutOfProspectDetailst2eLgMXP LoadProspectByCampaign(int CampaignID, Calritro.RentalDocumentGenerate.wcfExternalUtilityService.Authentication pAuthentication) {
-            return base.Channel.LoadProspectByCampaign(CampaignID, pAuthentication);
+        public Calritro.RentalDocumentGenerate.wcfExternalUtilityService.BusinessObjectOutOfEmaiCampaignProspectResultt2eLgMXP LoadProspectByCampaign(Calritro.RentalDocumentGenerate.wcfExternalUtilityService.CampaignEmailSendSearchParam pSearchParam, Calritro.RentalDocumentGenerate.wcfExternalUtilityService.Authentication pAuthentication) {
+            return base.Channel.LoadProspectByCampaign(pSearchParam, pAuthentication);
         }
         
         /// <remarks/>
-        public System.Threading.Tasks.Task<Calritro.RentalDocumentGenerate.wcfExternalUtilityService.BusinessObjectOutOfProspectDetailst2eLgMXP> LoadProspectByCampaignAsync(int CampaignID, Calritro.RentalDocumentGenerate.wcfExternalUtilityService.Authentication pAuthentication) {
-            return base.Channel.LoadProspectByCampaignAsync(CampaignID, pAuthentication);
+        public System.Threading.Tasks.Task<Calritro.RentalDocumentGenerate.wcfExternalUtilityService.BusinessObjectOutOfEmaiCampaignProspectResultt2eLgMXP> LoadProspectByCampaignAsync(Calritro.RentalDocumentGenerate.wcfExternalUtilityService.CampaignEmailSendSearchParam pSearchParam, Calritro.RentalDocumentGenerate.wcfExternalUtilityService.Authentication pAuthentication) {
+            return base.Channel.LoadProspectByCampaignAsync(pSearchParam, pAuthentication);
         }
         
         /// <remarks/>
@@ -189,6 +189,11 @@ namespace Calritro.RentalDocumentGenerate.wcfExternalUtilityService {
         /// <remarks/>
         public System.Threading.Tasks.Task<Calritro.RentalDocumentGenerate.wcfExternalUtilityService.BusinessObjectOutOfRentalDocumentEmailSendDetailResultt2eLgMXP> GetRentalDocumentEmailSendDetailsAsync(Calritro.RentalDocumentGenerate.wcfExternalUtilityService.RentalDocumentEmailSendDetailSearchParam searchParam, Calritro.RentalDocumentGenerate.wcfExternalUtilityService.Authentication pAuthentication) {
             return base.Channel.GetRentalDocumentEmailSendDetailsAsync(searchParam, pAuthentication);
+        }
+        
+        /// <remarks/>
+        public void UpdateEmailStatusForAmazon(Calritro.RentalDocumentGenerate.wcfExternalUtilityService.AmazonEmailSendSaveParam pSaveParam, Calritro.RentalDocumentGenerate.wcfExternalUtilityService.Authentication pAuthentication) {
+            base.Channel.UpdateEmailStatusForAmazon(pSaveParam, pAuthentication);
         }
     }
 }

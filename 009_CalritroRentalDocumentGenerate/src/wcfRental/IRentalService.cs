@@ -311,5 +311,11 @@ namespace Calritro.RentalDocumentGenerate.wcfRental {
         
         [System.ServiceModel.OperationContractAttribute(Action="http://tempuri.org/IRentalService/UpdateFreezeDepositPayments", ReplyAction="http://tempuri.org/IRentalService/UpdateFreezeDepositPaymentsResponse")]
         System.Threading.Tasks.Task<BusinessObjectOutOfint> UpdateFreezeDepositPaymentsAsync(int CustomerCardFreezePaymentID, System.DateTime NewFreezeExpireDate, Authentication pAuthentication);
+        
+        [System.ServiceModel.OperationContractAttribute(Action="http://tempuri.org/IRentalService/GetRentalOrderPrintAddtionalDocuments", ReplyAction="http://tempuri.org/IRentalService/GetRentalOrderPrintAddtionalDocumentsResponse")]
+        BusinessObjectOutOfRentalDocAdditionalDocumentResultfmXGsXf8 GetRentalOrderPrintAddtionalDocuments(RentalDocAddtionalDocumentSearchParam searchParam, Authentication pAuthentication);
+        
+        [System.ServiceModel.OperationContractAttribute(Action="http://tempuri.org/IRentalService/GetRentalOrderPrintAddtionalDocuments", ReplyAction="http://tempuri.org/IRentalService/GetRentalOrderPrintAddtionalDocumentsResponse")]
+        System.Threading.Tasks.Task<BusinessObjectOutOfRentalDocAdditionalDocumentResultfmXGsXf8> GetRentalOrderPrintAddtionalDocumentsAsync(RentalDocAddtionalDocumentSearchParam searchParam, Authentication pAuthentication);
     }
 }

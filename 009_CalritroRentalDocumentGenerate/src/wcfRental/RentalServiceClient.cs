@@ -415,6 +415,14 @@ namespace Calritro.RentalDocumentGenerate.wcfRental {
             return base.Channel.GetRentalDocumentPrintCommonDetailsAsync(searchParam, pAuthentication);
         }
         
+        public BusinessObjectOutOfRentalDocAdditionalDocumentResultfmXGsXf8 GetRentalOrderPrintAddtionalDocuments(RentalDocAddtionalDocumentSearchParam searchParam, Authentication pAuthentication) {
+            return base.Channel.GetRentalOrderPrintAddtionalDocuments(searchParam, pAuthentication);
+        }
+        
+        public System.Threading.Tasks.Task<BusinessObjectOutOfRentalDocAdditionalDocumentResultfmXGsXf8> GetRentalOrderPrintAddtionalDocumentsAsync(RentalDocAddtionalDocumentSearchParam searchParam, Authentication pAuthentication) {
+            return base.Channel.GetRentalOrderPrintAddtionalDocumentsAsync(searchParam, pAuthentication);
+        }
+        
         public BusinessObjectOutOfFreezeDepositPaymentDetailsfmXGsXf8 GetFreezeDepositPaymentsGoingToExpire(int RefreezeDateAmount, Authentication pAuthentication) {
             return base.Channel.GetFreezeDepositPaymentsGoingToExpire(RefreezeDateAmount, pAuthentication);
         }

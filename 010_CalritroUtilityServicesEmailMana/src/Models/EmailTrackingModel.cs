@@ -1,4 +1,4 @@
-namespace Calritro.UtilityServices.EmailManager.Models
+namespace Calritro.UtilityServices.EmailManagerNew.Models
 {
     /// <summary>
     /// Holds the identifiers that link a sent campaign e-mail to its dealer, prospect list,

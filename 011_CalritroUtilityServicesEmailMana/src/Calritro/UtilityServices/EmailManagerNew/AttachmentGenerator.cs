@@ -1,6 +1,6 @@
 namespace Calritro.UtilityServices.EmailManagerNew
 {
-    using Calritro.UtilityServices.EmailManagerNew.wcfUtilityService;
+    using Calritro.RentalDocumentGenerate.wcfUtilityService;
     using System;
     using System.Collections.Generic;
     using System.Data;

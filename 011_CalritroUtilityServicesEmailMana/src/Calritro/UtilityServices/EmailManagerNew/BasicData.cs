@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using wcfUtilityService = Calritro.RentalDocumentGenerate.wcfUtilityService;
 
 namespace Calritro.UtilityServices.EmailManagerNew
 {

@@ -11,6 +11,8 @@ using System.Threading;
 using System.Xml;
 using System.Xml.Linq;
 using System.Xml.Xsl;
+using wcfExternalUtility = Calritro.RentalDocumentGenerate.wcfExternalUtilityService;
+using wcfUtilityService = Calritro.RentalDocumentGenerate.wcfUtilityService;
 
 namespace Calritro.UtilityServices.EmailManagerNew
 {
@@ -1691,15 +1693,15 @@ namespace Calritro.UtilityServices.EmailManagerNew
                 // Report type 0 asks for the print configuration. The mapping from the first
                 // result is shared by all rental emails in this run. It stays null if the call
                 // fails or returns nothing.
-                APP.Utility.wcfRental.RentalDocumentConfigurationSearchParam searchParams = new APP.Utility.wcfRental.RentalDocumentConfigurationSearchParam() { CustomizableReportTypeId = 0 };
-                APP.Utility.wcfRental.BusinessObjectOutOfRentalDocumentConfigurationResultfmXGsXf8 configRes = serUtil.RentalUtility.GetRentalDocumentPrintConfigurationDetails(searchParams, serUtil.RentalUtilityAuthentication);
+                RentalDocumentGenerate.wcfRental.RentalDocumentConfigurationSearchParam searchParams = new RentalDocumentGenerate.wcfRental.RentalDocumentConfigurationSearchParam() { CustomizableReportTypeId = 0 };
+                RentalDocumentGenerate.wcfRental.BusinessObjectOutOfRentalDocumentConfigurationResultfmXGsXf8 configRes = serUtil.RentalUtility.GetRentalDocumentPrintConfigurationDetails(searchParams, serUtil.RentalUtilityAuthentication);
 
                 if (!configRes.IsError)
                 {
-                    APP.Utility.wcfRental.RentalDocumentConfigurationResult[] resultData = configRes.BusinessObjectList;
+                    RentalDocumentGenerate.wcfRental.RentalDocumentConfigurationResult[] resultData = configRes.BusinessObjectList;
                     if (resultData != null && resultData.Count() > 0)
                     {
-                        APP.Utility.wcfRental.RentalDocumentConfigurationResult configResult = resultData[0];
+                        RentalDocumentGenerate.wcfRental.RentalDocumentConfigurationResult configResult = resultData[0];
                         documentMapModel = configResult.MappingDetails.Select(x => new Calritro.RentalDocumentGenerate.wcfRental.RentalDocumentConfigurationMapModel
                         {
                             CustomizableDataMappingId = x.CustomizableDataMappingId,
@@ -2011,18 +2013,18 @@ namespace Calritro.UtilityServices.EmailManagerNew
                                 // For outbound notes, extra stored documents for the same detail
                                 // lines are written out as PDFs named by ticks and attached as
                                 // well.
-                                APP.Utility.wcfRental.RentalDocAddtionalDocumentSearchParam searchParams = new APP.Utility.wcfRental.RentalDocAddtionalDocumentSearchParam() { RentalDetailIDs = detailIDs.Replace("-", ",").TrimEnd(',') };
-                                APP.Utility.wcfRental.BusinessObjectOutOfRentalDocAdditionalDocumentResultfmXGsXf8 res = serUtil.RentalUtility.GetRentalOrderPrintAddtionalDocuments(searchParams, serUtil.RentalUtilityAuthentication);
+                                RentalDocumentGenerate.wcfRental.RentalDocAddtionalDocumentSearchParam searchParams = new RentalDocumentGenerate.wcfRental.RentalDocAddtionalDocumentSearchParam() { RentalDetailIDs = detailIDs.Replace("-", ",").TrimEnd(',') };
+                                RentalDocumentGenerate.wcfRental.BusinessObjectOutOfRentalDocAdditionalDocumentResultfmXGsXf8 res = serUtil.RentalUtility.GetRentalOrderPrintAddtionalDocuments(searchParams, serUtil.RentalUtilityAuthentication);
                                 if (!res.IsError)
                                 {
                                     if (res.BusinessObjectList != null && res.BusinessObjectList.Count() > 0)
                                     {
-                                        APP.Utility.wcfRental.RentalDocAdditionalDocumentResult result = res.BusinessObjectList[0];
+                                        RentalDocumentGenerate.wcfRental.RentalDocAdditionalDocumentResult result = res.BusinessObjectList[0];
                                         if (result.Documents != null)
                                         {
                                             AppUtility appUtil = new AppUtility();
                                             Directory.CreateDirectory(addPath);
-                                            foreach (APP.Utility.wcfRental.RentalDocument md in result.Documents)
+                                            foreach (RentalDocumentGenerate.wcfRental.RentalDocument md in result.Documents)
                                             {
                                                 String pdfPath = addPath + "\\" + System.DateTime.Now.Ticks.ToString() + ".pdf";
                                                 File.WriteAllBytes(pdfPath, md.RentalDocumentPath);
@@ -2194,14 +2196,14 @@ namespace Calritro.UtilityServices.EmailManagerNew
 
                 if (emplyeeId != null)
                     employeeId = Convert.ToInt32(emplyeeId.Replace("EmployeeID|", "").Trim());
-                APP.Utility.wcfRental.RentalDocumentPrintSearchParam searchParams = new APP.Utility.wcfRental.RentalDocumentPrintSearchParam() { RentalBookingId = rentalbookingid, RentalDocTypeId = 0, PaymentId = paymentId, bReprint = false, EmployeeId = employeeId, DetailIDs = detailIDs.Replace('-', ',').TrimEnd(',') };
-                APP.Utility.wcfRental.BusinessObjectOutOfRentaDocumentPrintResultfmXGsXf8 res = serUtil.RentalUtility.GetRentalDocumentPrintDetails(searchParams, serUtil.RentalUtilityAuthentication);
+                RentalDocumentGenerate.wcfRental.RentalDocumentPrintSearchParam searchParams = new RentalDocumentGenerate.wcfRental.RentalDocumentPrintSearchParam() { RentalBookingId = rentalbookingid, RentalDocTypeId = 0, PaymentId = paymentId, bReprint = false, EmployeeId = employeeId, DetailIDs = detailIDs.Replace('-', ',').TrimEnd(',') };
+                RentalDocumentGenerate.wcfRental.BusinessObjectOutOfRentaDocumentPrintResultfmXGsXf8 res = serUtil.RentalUtility.GetRentalDocumentPrintDetails(searchParams, serUtil.RentalUtilityAuthentication);
                 if (!res.IsError)
                 {
                     if (res.BusinessObjectList != null && res.BusinessObjectList.Count() > 0)
                     {
-                        APP.Utility.wcfRental.RentaDocumentPrintResult[] resultData = res.BusinessObjectList;
-                        foreach (APP.Utility.wcfRental.RentaDocumentPrintResult rd in resultData)
+                        RentalDocumentGenerate.wcfRental.RentaDocumentPrintResult[] resultData = res.BusinessObjectList;
+                        foreach (RentalDocumentGenerate.wcfRental.RentaDocumentPrintResult rd in resultData)
                         {
                             byte[] document = rd.DocumentData;
                             // The print data is a gzip-compressed list of string tables. If there
@@ -2258,14 +2260,14 @@ namespace Calritro.UtilityServices.EmailManagerNew
                 if (emplyeeId != null)
                     employeeId = Convert.ToInt32(emplyeeId.Replace("EmployeeID|", "").Trim());
                 
-                APP.Utility.wcfRental.RentalDocumentPrintSearchParam searchParams = new APP.Utility.wcfRental.RentalDocumentPrintSearchParam() { RentalBookingId = rentalbookingid, RentalDocTypeId = 0, PaymentId = paymentId, bReprint = false, EmployeeId = employeeId, DetailIDs = detailIDs.Replace('-', ',').TrimEnd(',') };
-                APP.Utility.wcfRental.BusinessObjectOutOfRentaDocumentPrintResultfmXGsXf8 res = serUtil.RentalUtility.GetRentalDocumentPrintDetails(searchParams, serUtil.RentalUtilityAuthentication);
+                RentalDocumentGenerate.wcfRental.RentalDocumentPrintSearchParam searchParams = new RentalDocumentGenerate.wcfRental.RentalDocumentPrintSearchParam() { RentalBookingId = rentalbookingid, RentalDocTypeId = 0, PaymentId = paymentId, bReprint = false, EmployeeId = employeeId, DetailIDs = detailIDs.Replace('-', ',').TrimEnd(',') };
+                RentalDocumentGenerate.wcfRental.BusinessObjectOutOfRentaDocumentPrintResultfmXGsXf8 res = serUtil.RentalUtility.GetRentalDocumentPrintDetails(searchParams, serUtil.RentalUtilityAuthentication);
                 if (!res.IsError)
                 {
                     if (res.BusinessObjectList != null && res.BusinessObjectList.Count() > 0)
                     {
-                        APP.Utility.wcfRental.RentaDocumentPrintResult[] resultData = res.BusinessObjectList;
-                        foreach (APP.Utility.wcfRental.RentaDocumentPrintResult rd in resultData)
+                        RentalDocumentGenerate.wcfRental.RentaDocumentPrintResult[] resultData = res.BusinessObjectList;
+                        foreach (RentalDocumentGenerate.wcfRental.RentaDocumentPrintResult rd in resultData)
                         {
                             byte[] document = rd.DocumentData;
                             // The print data is a gzip-compressed list of string tables. If there
@@ -2322,14 +2324,14 @@ namespace Calritro.UtilityServices.EmailManagerNew
 
                 if (emplyeeId != null)
                     employeeId = Convert.ToInt32(emplyeeId.Replace("EmployeeID|", "").Trim());
-                APP.Utility.wcfRental.RentalDocumentPrintSearchParam searchParams = new APP.Utility.wcfRental.RentalDocumentPrintSearchParam() { RentalBookingId = rentalbookingid, RentalDocTypeId = 0, PaymentId = paymentId, bReprint = false, EmployeeId = employeeId, DetailIDs = detailIDs.Replace('-', ',').TrimEnd(',') };
-                APP.Utility.wcfRental.BusinessObjectOutOfRentaDocumentPrintResultfmXGsXf8 res = serUtil.RentalUtility.GetRentalDocumentPrintDetails(searchParams, serUtil.RentalUtilityAuthentication);
+                RentalDocumentGenerate.wcfRental.RentalDocumentPrintSearchParam searchParams = new RentalDocumentGenerate.wcfRental.RentalDocumentPrintSearchParam() { RentalBookingId = rentalbookingid, RentalDocTypeId = 0, PaymentId = paymentId, bReprint = false, EmployeeId = employeeId, DetailIDs = detailIDs.Replace('-', ',').TrimEnd(',') };
+                RentalDocumentGenerate.wcfRental.BusinessObjectOutOfRentaDocumentPrintResultfmXGsXf8 res = serUtil.RentalUtility.GetRentalDocumentPrintDetails(searchParams, serUtil.RentalUtilityAuthentication);
                 if (!res.IsError)
                 {
                     if (res.BusinessObjectList != null && res.BusinessObjectList.Count() > 0)
                     {
-                        APP.Utility.wcfRental.RentaDocumentPrintResult[] resultData = res.BusinessObjectList;
-                        foreach (APP.Utility.wcfRental.RentaDocumentPrintResult rd in resultData)
+                        RentalDocumentGenerate.wcfRental.RentaDocumentPrintResult[] resultData = res.BusinessObjectList;
+                        foreach (RentalDocumentGenerate.wcfRental.RentaDocumentPrintResult rd in resultData)
                         {
                             byte[] document = rd.DocumentData;
                             // The print data is a gzip-compressed list of string tables. If there
@@ -2386,14 +2388,14 @@ namespace Calritro.UtilityServices.EmailManagerNew
 
                 if (emplyeeId != null)
                     employeeId = Convert.ToInt32(emplyeeId.Replace("EmployeeID|", "").Trim());
-                APP.Utility.wcfRental.RentalDocumentPrintSearchParam searchParams = new APP.Utility.wcfRental.RentalDocumentPrintSearchParam() { RentalBookingId = rentalbookingid, RentalDocTypeId = 0, PaymentId = paymentId, bReprint = false, EmployeeId = employeeId, DetailIDs = detailIDs.Replace('-', ',').TrimEnd(',') };
-                APP.Utility.wcfRental.BusinessObjectOutOfRentaDocumentPrintResultfmXGsXf8 res = serUtil.RentalUtility.GetRentalDocumentPrintDetails(searchParams, serUtil.RentalUtilityAuthentication);
+                RentalDocumentGenerate.wcfRental.RentalDocumentPrintSearchParam searchParams = new RentalDocumentGenerate.wcfRental.RentalDocumentPrintSearchParam() { RentalBookingId = rentalbookingid, RentalDocTypeId = 0, PaymentId = paymentId, bReprint = false, EmployeeId = employeeId, DetailIDs = detailIDs.Replace('-', ',').TrimEnd(',') };
+                RentalDocumentGenerate.wcfRental.BusinessObjectOutOfRentaDocumentPrintResultfmXGsXf8 res = serUtil.RentalUtility.GetRentalDocumentPrintDetails(searchParams, serUtil.RentalUtilityAuthentication);
                 if (!res.IsError)
                 {
                     if (res.BusinessObjectList != null && res.BusinessObjectList.Count() > 0)
                     {
-                        APP.Utility.wcfRental.RentaDocumentPrintResult[] resultData = res.BusinessObjectList;
-                        foreach (APP.Utility.wcfRental.RentaDocumentPrintResult rd in resultData)
+                        RentalDocumentGenerate.wcfRental.RentaDocumentPrintResult[] resultData = res.BusinessObjectList;
+                        foreach (RentalDocumentGenerate.wcfRental.RentaDocumentPrintResult rd in resultData)
                         {
                             byte[] document = rd.DocumentData;
                             // The print data is a gzip-compressed list of string tables. If there
@@ -2449,14 +2451,14 @@ namespace Calritro.UtilityServices.EmailManagerNew
 
                 if (emplyeeId != null)
                     employeeId = Convert.ToInt32(emplyeeId.Replace("EmployeeID|", "").Trim());
-                APP.Utility.wcfRental.RentalDocumentPrintSearchParam searchParams = new APP.Utility.wcfRental.RentalDocumentPrintSearchParam() { RentalBookingId = rentalbookingid, RentalDocTypeId = 0, PaymentId = paymentId, bReprint = false, EmployeeId = employeeId, DetailIDs = detailIDs.Replace('-', ',').TrimEnd(',') };
-                APP.Utility.wcfRental.BusinessObjectOutOfRentaDocumentPrintResultfmXGsXf8 res = serUtil.RentalUtility.GetRentalDocumentPrintDetails(searchParams, serUtil.RentalUtilityAuthentication);
+                RentalDocumentGenerate.wcfRental.RentalDocumentPrintSearchParam searchParams = new RentalDocumentGenerate.wcfRental.RentalDocumentPrintSearchParam() { RentalBookingId = rentalbookingid, RentalDocTypeId = 0, PaymentId = paymentId, bReprint = false, EmployeeId = employeeId, DetailIDs = detailIDs.Replace('-', ',').TrimEnd(',') };
+                RentalDocumentGenerate.wcfRental.BusinessObjectOutOfRentaDocumentPrintResultfmXGsXf8 res = serUtil.RentalUtility.GetRentalDocumentPrintDetails(searchParams, serUtil.RentalUtilityAuthentication);
                 if (!res.IsError)
                 {
                     if (res.BusinessObjectList != null && res.BusinessObjectList.Count() > 0)
                     {
-                        APP.Utility.wcfRental.RentaDocumentPrintResult[] resultData = res.BusinessObjectList;
-                        foreach (APP.Utility.wcfRental.RentaDocumentPrintResult rd in resultData)
+                        RentalDocumentGenerate.wcfRental.RentaDocumentPrintResult[] resultData = res.BusinessObjectList;
+                        foreach (RentalDocumentGenerate.wcfRental.RentaDocumentPrintResult rd in resultData)
                         {
                             byte[] document = rd.DocumentData;
                             // The print data is a gzip-compressed list of string tables. If there

@@ -1,9 +1,11 @@
 using System.ServiceModel;
-using Calritro.UtilityServices.EmailManagerNew.wcfExternalUtility;
-using Calritro.UtilityServices.EmailManagerNew.wcfUtilityService;
+using Calritro.RentalDocumentGenerate.wcfExternalUtilityService;
+using Calritro.RentalDocumentGenerate.wcfUtilityService;
 using Calritro.UtilityServices.EmailManagerNew.wsMainService;
 using wcfMarketing = Calritro.APP.Utility.wcfMarketing;
-using wcfRental = Calritro.APP.Utility.wcfRental;
+using wcfRental = Calritro.RentalDocumentGenerate.wcfRental;
+using wcfExternalUtility = Calritro.RentalDocumentGenerate.wcfExternalUtilityService;
+using wcfUtilityService = Calritro.RentalDocumentGenerate.wcfUtilityService;
 
 namespace Calritro.UtilityServices.EmailManagerNew
 {

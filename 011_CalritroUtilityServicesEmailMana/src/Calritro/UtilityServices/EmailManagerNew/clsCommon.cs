@@ -243,4 +243,51 @@ namespace Calritro.UtilityServices.EmailManagerNew
         ExportInvoiceDetailsToPDF=5,
 
     }
+    /// <summary>
+    /// The system settings the attachments read, by their IDs (the ObjectID of a SystemSetting).
+    /// The rental invoice of 009 reads 6, 48, 53, 63, 81, 116 and 120 for the same purposes; the
+    /// others take the remaining IDs that BasicData requests, in the order they are first read.
+    /// </summary>
+    public enum SysName
+    {
+        Print_Always_Recepient = 6,
+        Use_Alternative_Invoice = 48,
+        Display_Vatreg_Number = 53,
+        Print_Site_Address_On_Invoice = 63,
+        Use_Alternative_CreditNote = 81,
+        LogoNotRequired = 116,
+        DisplayPaymentTermsOnInvoice = 120,
+        Use_A_F1_Invoice_Format = 121,
+        Apply_VAT_percentage = 130,
+        DisplaySiteAddressInDocuments = 16,
+        Use_A_F1_StatementFormat = 108,
+        HideCreditLimit = 109
+    }
+    /// <summary>
+    /// The InvoiceTypeID of an invoice row.
+    /// </summary>
+    public enum CustomerPaymentSource
+    {
+        Invoice = 1,
+        CreditNote = 2
+    }
+    /// <summary>
+    /// The invoice layouts that the invoice and credit note format settings select.
+    /// </summary>
+    public enum InvoiceAlternateFomat
+    {
+        Default = 1,
+        Alternate = 2,
+        PrePrinted_01 = 3,
+        PrePrinted_02 = 4,
+        Alternate2 = 5,
+        Alternate3 = 6
+    }
+    /// <summary>
+    /// The customizable report types of the site-channel template table.
+    /// </summary>
+    public enum ReportType
+    {
+        Invoice = 1
+    }
 }

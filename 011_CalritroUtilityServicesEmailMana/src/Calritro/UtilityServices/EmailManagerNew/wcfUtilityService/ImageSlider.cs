@@ -1,4 +1,4 @@
-namespace Calritro.UtilityServices.EmailManagerNew.wcfUtilityService {
+namespace Calritro.RentalDocumentGenerate.wcfUtilityService {
     [System.SerializableAttribute()]
     [System.Runtime.Serialization.DataContractAttribute(Name="ImageSlider", Namespace="http://schemas.datacontract.org/2004/07/Calritro.Business.Models.ApplicationDataSetUp")]
     [System.Diagnostics.DebuggerStepThroughAttribute()]
