@@ -6,7 +6,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     using System.Xml.Serialization;
     using System.ComponentModel;
     using Calritro.APP.Utility;
-    using Calritro.RentalDocumentGenerate.Classes;
     
     
     /// <remarks/>

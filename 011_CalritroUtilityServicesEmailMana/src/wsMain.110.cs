@@ -367,9 +367,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnInvoicePaymentsOperationCompleted(object arg) {
-            if ((this.InvoicePaymentsCompleted != null)) {
+            if ((this.InvoicePaymentsCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.InvoicePaymentsCompleted(this, new InvoicePaymentsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.InvoicePaymentsCompletedEvent?.Invoke(this, new InvoicePaymentsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -411,9 +411,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// property of the event args. With no handler attached, it is lost.
         /// </summary>
         private void OnInvoiceSaveOperationCompleted(object arg) {
-            if ((this.InvoiceSaveCompleted != null)) {
+            if ((this.InvoiceSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.InvoiceSaveCompleted(this, new InvoiceSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.InvoiceSaveCompletedEvent?.Invoke(this, new InvoiceSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -476,9 +476,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// array and the returned message.
         /// </summary>
         private void OnDistributionInvoiceSaveDataSetOperationCompleted(object arg) {
-            if ((this.DistributionInvoiceSaveDataSetCompleted != null)) {
+            if ((this.DistributionInvoiceSaveDataSetCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.DistributionInvoiceSaveDataSetCompleted(this, new DistributionInvoiceSaveDataSetCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.DistributionInvoiceSaveDataSetCompletedEvent?.Invoke(this, new DistributionInvoiceSaveDataSetCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -530,9 +530,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// occurred.
         /// </summary>
         private void OnDistributionInvoiceSaveOperationCompleted(object arg) {
-            if ((this.DistributionInvoiceSaveCompleted != null)) {
+            if ((this.DistributionInvoiceSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.DistributionInvoiceSaveCompleted(this, new DistributionInvoiceSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.DistributionInvoiceSaveCompletedEvent?.Invoke(this, new DistributionInvoiceSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -572,9 +572,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnInvoiceSaveWithOutAllocationOperationCompleted(object arg) {
-            if ((this.InvoiceSaveWithOutAllocationCompleted != null)) {
+            if ((this.InvoiceSaveWithOutAllocationCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.InvoiceSaveWithOutAllocationCompleted(this, new InvoiceSaveWithOutAllocationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.InvoiceSaveWithOutAllocationCompletedEvent?.Invoke(this, new InvoiceSaveWithOutAllocationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -623,9 +623,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// handler attached, it is dropped.
         /// </summary>
         private void OnSearchPendingInvoiceOperationCompleted(object arg) {
-            if ((this.SearchPendingInvoiceCompleted != null)) {
+            if ((this.SearchPendingInvoiceCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SearchPendingInvoiceCompleted(this, new SearchPendingInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SearchPendingInvoiceCompletedEvent?.Invoke(this, new SearchPendingInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
     }

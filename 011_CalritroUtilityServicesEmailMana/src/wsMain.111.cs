@@ -8,10 +8,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
 
 
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         
         
@@ -56,9 +52,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSearchPrintPendingInvoiceOperationCompleted(object arg) {
-            if ((this.SearchPrintPendingInvoiceCompleted != null)) {
+            if ((this.SearchPrintPendingInvoiceCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SearchPrintPendingInvoiceCompleted(this, new SearchPrintPendingInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SearchPrintPendingInvoiceCompletedEvent?.Invoke(this, new SearchPrintPendingInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -95,9 +91,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSearchInvoiceOperationCompleted(object arg) {
-            if ((this.SearchInvoiceCompleted != null)) {
+            if ((this.SearchInvoiceCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SearchInvoiceCompleted(this, new SearchInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SearchInvoiceCompletedEvent?.Invoke(this, new SearchInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -144,9 +140,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSearchInvoicewithSaleNoteOperationCompleted(object arg) {
-            if ((this.SearchInvoicewithSaleNoteCompleted != null)) {
+            if ((this.SearchInvoicewithSaleNoteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SearchInvoicewithSaleNoteCompleted(this, new SearchInvoicewithSaleNoteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SearchInvoicewithSaleNoteCompletedEvent?.Invoke(this, new SearchInvoicewithSaleNoteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -191,9 +187,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSearchInvoiceWithOrderRefOperationCompleted(object arg) {
-            if ((this.SearchInvoiceWithOrderRefCompleted != null)) {
+            if ((this.SearchInvoiceWithOrderRefCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SearchInvoiceWithOrderRefCompleted(this, new SearchInvoiceWithOrderRefCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SearchInvoiceWithOrderRefCompletedEvent?.Invoke(this, new SearchInvoiceWithOrderRefCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -235,9 +231,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnPendingInvoiceCreditNotePrintForManagerOperationCompleted(object arg) {
-            if ((this.PendingInvoiceCreditNotePrintForManagerCompleted != null)) {
+            if ((this.PendingInvoiceCreditNotePrintForManagerCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.PendingInvoiceCreditNotePrintForManagerCompleted(this, new PendingInvoiceCreditNotePrintForManagerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.PendingInvoiceCreditNotePrintForManagerCompletedEvent?.Invoke(this, new PendingInvoiceCreditNotePrintForManagerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -279,9 +275,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnPendingInvoiceCreditNoteCompleteForManagerOperationCompleted(object arg) {
-            if ((this.PendingInvoiceCreditNoteCompleteForManagerCompleted != null)) {
+            if ((this.PendingInvoiceCreditNoteCompleteForManagerCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.PendingInvoiceCreditNoteCompleteForManagerCompleted(this, new PendingInvoiceCreditNoteCompleteForManagerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.PendingInvoiceCreditNoteCompleteForManagerCompletedEvent?.Invoke(this, new PendingInvoiceCreditNoteCompleteForManagerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -311,9 +307,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnInvoicePendingListByteOperationCompleted(object arg) {
-            if ((this.InvoicePendingListByteCompleted != null)) {
+            if ((this.InvoicePendingListByteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.InvoicePendingListByteCompleted(this, new InvoicePendingListByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.InvoicePendingListByteCompletedEvent?.Invoke(this, new InvoicePendingListByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -343,9 +339,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnInvoicePrintPendingListByteOperationCompleted(object arg) {
-            if ((this.InvoicePrintPendingListByteCompleted != null)) {
+            if ((this.InvoicePrintPendingListByteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.InvoicePrintPendingListByteCompleted(this, new InvoicePrintPendingListByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.InvoicePrintPendingListByteCompletedEvent?.Invoke(this, new InvoicePrintPendingListByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -376,9 +372,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnUpdateInvoiceStatusIDOperationCompleted(object arg) {
-            if ((this.UpdateInvoiceStatusIDCompleted != null)) {
+            if ((this.UpdateInvoiceStatusIDCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.UpdateInvoiceStatusIDCompleted(this, new UpdateInvoiceStatusIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.UpdateInvoiceStatusIDCompletedEvent?.Invoke(this, new UpdateInvoiceStatusIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -409,9 +405,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnUpdateInvoicePrintedStatusOperationCompleted(object arg) {
-            if ((this.UpdateInvoicePrintedStatusCompleted != null)) {
+            if ((this.UpdateInvoicePrintedStatusCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.UpdateInvoicePrintedStatusCompleted(this, new UpdateInvoicePrintedStatusCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.UpdateInvoicePrintedStatusCompletedEvent?.Invoke(this, new UpdateInvoicePrintedStatusCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -442,9 +438,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnUpdateInvoiceStatusID_2OperationCompleted(object arg) {
-            if ((this.UpdateInvoiceStatusID_2Completed != null)) {
+            if ((this.UpdateInvoiceStatusID_2CompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.UpdateInvoiceStatusID_2Completed(this, new UpdateInvoiceStatusID_2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.UpdateInvoiceStatusID_2CompletedEvent?.Invoke(this, new UpdateInvoiceStatusID_2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -477,9 +473,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCreateInvoicesForSaleOrderOperationCompleted(object arg) {
-            if ((this.CreateInvoicesForSaleOrderCompleted != null)) {
+            if ((this.CreateInvoicesForSaleOrderCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CreateInvoicesForSaleOrderCompleted(this, new CreateInvoicesForSaleOrderCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CreateInvoicesForSaleOrderCompletedEvent?.Invoke(this, new CreateInvoicesForSaleOrderCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -512,9 +508,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCreateInvoicesAndPrintForSaleOrderOperationCompleted(object arg) {
-            if ((this.CreateInvoicesAndPrintForSaleOrderCompleted != null)) {
+            if ((this.CreateInvoicesAndPrintForSaleOrderCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CreateInvoicesAndPrintForSaleOrderCompleted(this, new CreateInvoicesAndPrintForSaleOrderCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CreateInvoicesAndPrintForSaleOrderCompletedEvent?.Invoke(this, new CreateInvoicesAndPrintForSaleOrderCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

@@ -29,13 +29,13 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// packed in arg. With no subscriber the result is dropped without notice.
         /// </summary>
         private void OnInvoiceReportOperationCompleted(object arg) {
-            if ((this.InvoiceReportCompleted != null)) {
+            if ((this.InvoiceReportCompletedEvent != null)) {
                 // The arg passed to a SendOrPostCallback set up by InvokeAsync is always
                 // InvokeCompletedEventArgs, so this cast holds for callbacks wired by this class.
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Error and Cancelled are passed on without being checked. The handler must
                 // inspect them before using the results.
-                this.InvoiceReportCompleted(this, new InvoiceReportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.InvoiceReportCompletedEvent?.Invoke(this, new InvoiceReportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -81,11 +81,11 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// signal.
         /// </summary>
         private void OnChangeSaleEmployeeInInvoiceOperationCompleted(object arg) {
-            if ((this.ChangeSaleEmployeeInInvoiceCompleted != null)) {
+            if ((this.ChangeSaleEmployeeInInvoiceCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // The boolean outcome travels in Results. A handler should check Error first,
                 // because Results is empty when the call failed.
-                this.ChangeSaleEmployeeInInvoiceCompleted(this, new ChangeSaleEmployeeInInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ChangeSaleEmployeeInInvoiceCompletedEvent?.Invoke(this, new ChangeSaleEmployeeInInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -130,9 +130,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// which blocks that context.
         /// </summary>
         private void OnInvoiceDateUpdateOperationCompleted(object arg) {
-            if ((this.InvoiceDateUpdateCompleted != null)) {
+            if ((this.InvoiceDateUpdateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.InvoiceDateUpdateCompleted(this, new InvoiceDateUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.InvoiceDateUpdateCompletedEvent?.Invoke(this, new InvoiceDateUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -170,9 +170,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Dropped silently when nothing subscribes to SupplierReturnStatusListCompleted.
         /// </summary>
         private void OnSupplierReturnStatusListOperationCompleted(object arg) {
-            if ((this.SupplierReturnStatusListCompleted != null)) {
+            if ((this.SupplierReturnStatusListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SupplierReturnStatusListCompleted(this, new SupplierReturnStatusListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SupplierReturnStatusListCompletedEvent?.Invoke(this, new SupplierReturnStatusListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -218,9 +218,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// check Error first.
         /// </summary>
         private void OnSupplierReturnLookupListOperationCompleted(object arg) {
-            if ((this.SupplierReturnLookupListCompleted != null)) {
+            if ((this.SupplierReturnLookupListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SupplierReturnLookupListCompleted(this, new SupplierReturnLookupListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SupplierReturnLookupListCompletedEvent?.Invoke(this, new SupplierReturnLookupListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -251,9 +251,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSupplierReturnTrackableItemOperationCompleted(object arg) {
-            if ((this.SupplierReturnTrackableItemCompleted != null)) {
+            if ((this.SupplierReturnTrackableItemCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SupplierReturnTrackableItemCompleted(this, new SupplierReturnTrackableItemCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SupplierReturnTrackableItemCompletedEvent?.Invoke(this, new SupplierReturnTrackableItemCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

@@ -1,8 +1,4 @@
 namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         private void OnPINTrackableItemListOperationCompleted(object arg) {
             if ((this.PINTrackableItemListCompleted != null)) {

@@ -504,9 +504,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// The result is discarded if no handler is attached.
         /// </summary>
         private void OnGRNDetailProductSearchOperationCompleted(object arg) {
-            if ((this.GRNDetailProductSearchCompleted != null)) {
+            if ((this.GRNDetailProductSearchCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GRNDetailProductSearchCompleted(this, new GRNDetailProductSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GRNDetailProductSearchCompletedEvent?.Invoke(this, new GRNDetailProductSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -550,9 +550,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// No handler means the quantity is lost.
         /// </summary>
         private void OnGetNotRemovableQtyForDeallocateOperationCompleted(object arg) {
-            if ((this.GetNotRemovableQtyForDeallocateCompleted != null)) {
+            if ((this.GetNotRemovableQtyForDeallocateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetNotRemovableQtyForDeallocateCompleted(this, new GetNotRemovableQtyForDeallocateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetNotRemovableQtyForDeallocateCompletedEvent?.Invoke(this, new GetNotRemovableQtyForDeallocateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -599,9 +599,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Raised only when subscribed.
         /// </summary>
         private void OnCheckIsRemovableForDeallocationOperationCompleted(object arg) {
-            if ((this.CheckIsRemovableForDeallocationCompleted != null)) {
+            if ((this.CheckIsRemovableForDeallocationCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CheckIsRemovableForDeallocationCompleted(this, new CheckIsRemovableForDeallocationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CheckIsRemovableForDeallocationCompletedEvent?.Invoke(this, new CheckIsRemovableForDeallocationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -652,9 +652,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// The result is dropped without a subscriber.
         /// </summary>
         private void OnGetGRNReportOperationCompleted(object arg) {
-            if ((this.GetGRNReportCompleted != null)) {
+            if ((this.GetGRNReportCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetGRNReportCompleted(this, new GetGRNReportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetGRNReportCompletedEvent?.Invoke(this, new GetGRNReportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -702,9 +702,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Raised only with a handler attached.
         /// </summary>
         private void OnGetStockWriteOffReportDetailsOperationCompleted(object arg) {
-            if ((this.GetStockWriteOffReportDetailsCompleted != null)) {
+            if ((this.GetStockWriteOffReportDetailsCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetStockWriteOffReportDetailsCompleted(this, new GetStockWriteOffReportDetailsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetStockWriteOffReportDetailsCompletedEvent?.Invoke(this, new GetStockWriteOffReportDetailsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -749,9 +749,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Discarded if nothing is subscribed.
         /// </summary>
         private void OnGetGRNSupplierInvoiceOperationCompleted(object arg) {
-            if ((this.GetGRNSupplierInvoiceCompleted != null)) {
+            if ((this.GetGRNSupplierInvoiceCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetGRNSupplierInvoiceCompleted(this, new GetGRNSupplierInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetGRNSupplierInvoiceCompletedEvent?.Invoke(this, new GetGRNSupplierInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -792,9 +792,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Raised only when a handler is attached.
         /// </summary>
         private void OnDespatchlistForGRNOperationCompleted(object arg) {
-            if ((this.DespatchlistForGRNCompleted != null)) {
+            if ((this.DespatchlistForGRNCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.DespatchlistForGRNCompleted(this, new DespatchlistForGRNCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.DespatchlistForGRNCompletedEvent?.Invoke(this, new DespatchlistForGRNCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
     }

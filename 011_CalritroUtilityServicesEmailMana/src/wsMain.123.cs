@@ -10,15 +10,11 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     
     
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         private void OnIsTrackableNumberExistOperationCompleted(object arg) {
-            if ((this.IsTrackableNumberExistCompleted != null)) {
+            if ((this.IsTrackableNumberExistCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.IsTrackableNumberExistCompleted(this, new IsTrackableNumberExistCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.IsTrackableNumberExistCompletedEvent?.Invoke(this, new IsTrackableNumberExistCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -48,9 +44,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnTrackableNumberValidationForGRNFileImportOperationCompleted(object arg) {
-            if ((this.TrackableNumberValidationForGRNFileImportCompleted != null)) {
+            if ((this.TrackableNumberValidationForGRNFileImportCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.TrackableNumberValidationForGRNFileImportCompleted(this, new TrackableNumberValidationForGRNFileImportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.TrackableNumberValidationForGRNFileImportCompletedEvent?.Invoke(this, new TrackableNumberValidationForGRNFileImportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -82,9 +78,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnTrackableNumberValidationForGRNFileImport1OperationCompleted(object arg) {
-            if ((this.TrackableNumberValidationForGRNFileImport1Completed != null)) {
+            if ((this.TrackableNumberValidationForGRNFileImport1CompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.TrackableNumberValidationForGRNFileImport1Completed(this, new TrackableNumberValidationForGRNFileImport1CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.TrackableNumberValidationForGRNFileImport1CompletedEvent?.Invoke(this, new TrackableNumberValidationForGRNFileImport1CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -136,9 +132,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnTrackableNumberValidationForGRNFileImportWithSaveOperationCompleted(object arg) {
-            if ((this.TrackableNumberValidationForGRNFileImportWithSaveCompleted != null)) {
+            if ((this.TrackableNumberValidationForGRNFileImportWithSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.TrackableNumberValidationForGRNFileImportWithSaveCompleted(this, new TrackableNumberValidationForGRNFileImportWithSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.TrackableNumberValidationForGRNFileImportWithSaveCompletedEvent?.Invoke(this, new TrackableNumberValidationForGRNFileImportWithSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

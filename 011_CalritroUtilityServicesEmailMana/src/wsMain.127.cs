@@ -60,12 +60,12 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// callers who need the error must subscribe before starting the call.
         /// </summary>
         private void OnInventoryAuditListOperationCompleted(object arg) {
-            if ((this.InventoryAuditListCompleted != null)) {
+            if ((this.InventoryAuditListCompletedEvent != null)) {
                 // The argument is always the InvokeCompletedEventArgs that InvokeAsync passes to
                 // the callback registered above, so this cast holds for every completion routed
                 // here.
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.InventoryAuditListCompleted(this, new InventoryAuditListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.InventoryAuditListCompletedEvent?.Invoke(this, new InventoryAuditListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -96,9 +96,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnInventoryAuditDetailListOperationCompleted(object arg) {
-            if ((this.InventoryAuditDetailListCompleted != null)) {
+            if ((this.InventoryAuditDetailListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.InventoryAuditDetailListCompleted(this, new InventoryAuditDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.InventoryAuditDetailListCompletedEvent?.Invoke(this, new InventoryAuditDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -134,9 +134,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// discarded.
         /// </summary>
         private void OnSaveInventoryAuditOperationCompleted(object arg) {
-            if ((this.SaveInventoryAuditCompleted != null)) {
+            if ((this.SaveInventoryAuditCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaveInventoryAuditCompleted(this, new SaveInventoryAuditCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaveInventoryAuditCompletedEvent?.Invoke(this, new SaveInventoryAuditCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -172,9 +172,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// discarded.
         /// </summary>
         private void OnSaveInventoryAuditDetailOperationCompleted(object arg) {
-            if ((this.SaveInventoryAuditDetailCompleted != null)) {
+            if ((this.SaveInventoryAuditDetailCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaveInventoryAuditDetailCompleted(this, new SaveInventoryAuditDetailCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaveInventoryAuditDetailCompletedEvent?.Invoke(this, new SaveInventoryAuditDetailCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -214,9 +214,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// are discarded.
         /// </summary>
         private void OnSaveInventoryAuditWithAuditDetailsOperationCompleted(object arg) {
-            if ((this.SaveInventoryAuditWithAuditDetailsCompleted != null)) {
+            if ((this.SaveInventoryAuditWithAuditDetailsCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaveInventoryAuditWithAuditDetailsCompleted(this, new SaveInventoryAuditWithAuditDetailsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaveInventoryAuditWithAuditDetailsCompletedEvent?.Invoke(this, new SaveInventoryAuditWithAuditDetailsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -247,9 +247,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnGRNBatchNumbersOperationCompleted(object arg) {
-            if ((this.GRNBatchNumbersCompleted != null)) {
+            if ((this.GRNBatchNumbersCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GRNBatchNumbersCompleted(this, new GRNBatchNumbersCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GRNBatchNumbersCompletedEvent?.Invoke(this, new GRNBatchNumbersCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -276,9 +276,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnGRNStatusListOperationCompleted(object arg) {
-            if ((this.GRNStatusListCompleted != null)) {
+            if ((this.GRNStatusListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GRNStatusListCompleted(this, new GRNStatusListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GRNStatusListCompletedEvent?.Invoke(this, new GRNStatusListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -307,9 +307,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnPurchaseOrderGRNListOperationCompleted(object arg) {
-            if ((this.PurchaseOrderGRNListCompleted != null)) {
+            if ((this.PurchaseOrderGRNListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.PurchaseOrderGRNListCompleted(this, new PurchaseOrderGRNListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.PurchaseOrderGRNListCompletedEvent?.Invoke(this, new PurchaseOrderGRNListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

@@ -1,8 +1,4 @@
 namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
-    [System.CodeDom.Compiler.GeneratedCode("System.Web.Services", "4.6.1586.0")]
-    [System.ComponentModel.DesignerCategory("code")]
-    [System.Web.Services.WebServiceBinding(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
-    [System.Diagnostics.DebuggerStepThrough()]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         public void GetScanedItemForBlindStockTakeAsync(string sProductCodeBarCodeTrackableNo, string sSelectedDepartments, int iItemStatus, int iSiteID, int iLocationID, int iContainerID, string strDealerCode, object userState) {
             if ((this.GetScanedItemForBlindStockTakeOperationCompleted == null)) {
@@ -47,9 +43,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnStockTakeStatusListOperationCompleted(object arg) {
-            if ((this.StockTakeStatusListCompleted != null)) {
+            if ((this.StockTakeStatusListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.StockTakeStatusListCompleted(this, new StockTakeStatusListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.StockTakeStatusListCompletedEvent?.Invoke(this, new StockTakeStatusListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -77,9 +73,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnBlindStockTakeExportListOperationCompleted(object arg) {
-            if ((this.BlindStockTakeExportListCompleted != null)) {
+            if ((this.BlindStockTakeExportListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.BlindStockTakeExportListCompleted(this, new BlindStockTakeExportListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.BlindStockTakeExportListCompletedEvent?.Invoke(this, new BlindStockTakeExportListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -105,9 +101,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnPendingStockTakeListOperationCompleted(object arg) {
-            if ((this.PendingStockTakeListCompleted != null)) {
+            if ((this.PendingStockTakeListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.PendingStockTakeListCompleted(this, new PendingStockTakeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.PendingStockTakeListCompletedEvent?.Invoke(this, new PendingStockTakeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -135,9 +131,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnStockTakeFileImportDetailSaveOperationCompleted(object arg) {
-            if ((this.StockTakeFileImportDetailSaveCompleted != null)) {
+            if ((this.StockTakeFileImportDetailSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.StockTakeFileImportDetailSaveCompleted(this, new StockTakeFileImportDetailSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.StockTakeFileImportDetailSaveCompletedEvent?.Invoke(this, new StockTakeFileImportDetailSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -171,9 +167,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnStockDetailForProductOperationCompleted(object arg) {
-            if ((this.StockDetailForProductCompleted != null)) {
+            if ((this.StockDetailForProductCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.StockDetailForProductCompleted(this, new StockDetailForProductCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.StockDetailForProductCompletedEvent?.Invoke(this, new StockDetailForProductCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -212,9 +208,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnListStockTakingReportOperationCompleted(object arg) {
-            if ((this.ListStockTakingReportCompleted != null)) {
+            if ((this.ListStockTakingReportCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ListStockTakingReportCompleted(this, new ListStockTakingReportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ListStockTakingReportCompletedEvent?.Invoke(this, new ListStockTakingReportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -240,9 +236,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnListStockTakesOperationCompleted(object arg) {
-            if ((this.ListStockTakesCompleted != null)) {
+            if ((this.ListStockTakesCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ListStockTakesCompleted(this, new ListStockTakesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ListStockTakesCompletedEvent?.Invoke(this, new ListStockTakesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -270,9 +266,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLatestStockTakeListOperationCompleted(object arg) {
-            if ((this.LatestStockTakeListCompleted != null)) {
+            if ((this.LatestStockTakeListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LatestStockTakeListCompleted(this, new LatestStockTakeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LatestStockTakeListCompletedEvent?.Invoke(this, new LatestStockTakeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -298,9 +294,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSaveStockTakeOperationCompleted(object arg) {
-            if ((this.SaveStockTakeCompleted != null)) {
+            if ((this.SaveStockTakeCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaveStockTakeCompleted(this, new SaveStockTakeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaveStockTakeCompletedEvent?.Invoke(this, new SaveStockTakeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -324,9 +320,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnStockTransferStatusTypeListOperationCompleted(object arg) {
-            if ((this.StockTransferStatusTypeListCompleted != null)) {
+            if ((this.StockTransferStatusTypeListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.StockTransferStatusTypeListCompleted(this, new StockTransferStatusTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.StockTransferStatusTypeListCompletedEvent?.Invoke(this, new StockTransferStatusTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -350,9 +346,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnTransactionTypeListOperationCompleted(object arg) {
-            if ((this.TransactionTypeListCompleted != null)) {
+            if ((this.TransactionTypeListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.TransactionTypeListCompleted(this, new TransactionTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.TransactionTypeListCompletedEvent?.Invoke(this, new TransactionTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -390,9 +386,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnInternalTransferProductListOperationCompleted(object arg) {
-            if ((this.InternalTransferProductListCompleted != null)) {
+            if ((this.InternalTransferProductListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.InternalTransferProductListCompleted(this, new InternalTransferProductListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.InternalTransferProductListCompletedEvent?.Invoke(this, new InternalTransferProductListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -432,9 +428,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnStockTransferSearchOperationCompleted(object arg) {
-            if ((this.StockTransferSearchCompleted != null)) {
+            if ((this.StockTransferSearchCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.StockTransferSearchCompleted(this, new StockTransferSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.StockTransferSearchCompletedEvent?.Invoke(this, new StockTransferSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -476,9 +472,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnGoodsInTransitReportOperationCompleted(object arg) {
-            if ((this.GoodsInTransitReportCompleted != null)) {
+            if ((this.GoodsInTransitReportCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GoodsInTransitReportCompleted(this, new GoodsInTransitReportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GoodsInTransitReportCompletedEvent?.Invoke(this, new GoodsInTransitReportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -504,9 +500,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnRptStockTransferListOperationCompleted(object arg) {
-            if ((this.RptStockTransferListCompleted != null)) {
+            if ((this.RptStockTransferListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.RptStockTransferListCompleted(this, new RptStockTransferListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.RptStockTransferListCompletedEvent?.Invoke(this, new RptStockTransferListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

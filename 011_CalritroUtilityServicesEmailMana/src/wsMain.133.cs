@@ -9,10 +9,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     
     
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         
         private System.Threading.SendOrPostCallback SaleOrderSearchChannelByteforSaleFulFillmentWithNoteOperationCompleted;
@@ -29,19 +25,12 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         
         private System.Threading.SendOrPostCallback SaleOrderSearchChannelByteWithNoteforAllTypesOperationCompleted;
         
-        private SaleOrderSearchChannelByteforSaleFulFillmentWithNoteCompletedEventHandler SaleOrderSearchChannelByteforSaleFulFillmentWithNoteCompleted;
         
-        private SaleOrderSearchChannelByteforSaleFulFillmentWithNotesCompletedEventHandler SaleOrderSearchChannelByteforSaleFulFillmentWithNotesCompleted;
         
-        private SaleOrderSearchForChannelReturnableOnlyWithNoteCompletedEventHandler SaleOrderSearchForChannelReturnableOnlyWithNoteCompleted;
         
-        private SaleOrderSearchForChannelReturnableOnlyWithNotesCompletedEventHandler SaleOrderSearchForChannelReturnableOnlyWithNotesCompleted;
         
-        private SaleOrderSearchChannelByteWithNoteCompletedEventHandler SaleOrderSearchChannelByteWithNoteCompleted;
         
-        private SaleOrderSearchChannelByteWithNotesCompletedEventHandler SaleOrderSearchChannelByteWithNotesCompleted;
         
-        private SaleOrderSearchChannelByteWithNoteforAllTypesCompletedEventHandler SaleOrderSearchChannelByteWithNoteforAllTypesCompleted;
         
         /// <remarks/>
         [System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/calritroservices/wsMain/SaleOrderSearchChannelByteforSaleFulFillm" +

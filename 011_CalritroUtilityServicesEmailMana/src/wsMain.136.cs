@@ -181,9 +181,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// accessor has to cast it.
         /// </summary>
         private void OnSaleOrderConnectionListOperationCompleted(object arg) {
-            if ((this.SaleOrderConnectionListCompleted != null)) {
+            if ((this.SaleOrderConnectionListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderConnectionListCompleted(this, new SaleOrderConnectionListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderConnectionListCompletedEvent?.Invoke(this, new SaleOrderConnectionListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -225,9 +225,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// An unsubscribed completion discards the result of the reconciliation call.
         /// </summary>
         private void OnSaleOrderConnectionListForReconciliationOperationCompleted(object arg) {
-            if ((this.SaleOrderConnectionListForReconciliationCompleted != null)) {
+            if ((this.SaleOrderConnectionListForReconciliationCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderConnectionListForReconciliationCompleted(this, new SaleOrderConnectionListForReconciliationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderConnectionListForReconciliationCompletedEvent?.Invoke(this, new SaleOrderConnectionListForReconciliationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -274,9 +274,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// or the error.
         /// </summary>
         private void OnSaleOrderSearchForPendingFulfilmentInvoiceOperationCompleted(object arg) {
-            if ((this.SaleOrderSearchForPendingFulfilmentInvoiceCompleted != null)) {
+            if ((this.SaleOrderSearchForPendingFulfilmentInvoiceCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderSearchForPendingFulfilmentInvoiceCompleted(this, new SaleOrderSearchForPendingFulfilmentInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderSearchForPendingFulfilmentInvoiceCompletedEvent?.Invoke(this, new SaleOrderSearchForPendingFulfilmentInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -323,9 +323,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// The byte array is left inside Results. The typed args decide how to cast it.
         /// </summary>
         private void OnSaleOrderSearchForPendingFulfilmentInvoiceByteOperationCompleted(object arg) {
-            if ((this.SaleOrderSearchForPendingFulfilmentInvoiceByteCompleted != null)) {
+            if ((this.SaleOrderSearchForPendingFulfilmentInvoiceByteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderSearchForPendingFulfilmentInvoiceByteCompleted(this, new SaleOrderSearchForPendingFulfilmentInvoiceByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderSearchForPendingFulfilmentInvoiceByteCompletedEvent?.Invoke(this, new SaleOrderSearchForPendingFulfilmentInvoiceByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -365,9 +365,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// The completion is dropped if no handler is attached.
         /// </summary>
         private void OnSaleOrderSearchForFulfilmentInvoiceOperationCompleted(object arg) {
-            if ((this.SaleOrderSearchForFulfilmentInvoiceCompleted != null)) {
+            if ((this.SaleOrderSearchForFulfilmentInvoiceCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderSearchForFulfilmentInvoiceCompleted(this, new SaleOrderSearchForFulfilmentInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderSearchForFulfilmentInvoiceCompletedEvent?.Invoke(this, new SaleOrderSearchForFulfilmentInvoiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -413,9 +413,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Without a subscriber, both the summary result and any fault are lost.
         /// </summary>
         private void OnCommissionDiscrepancySummaryOperationCompleted(object arg) {
-            if ((this.CommissionDiscrepancySummaryCompleted != null)) {
+            if ((this.CommissionDiscrepancySummaryCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CommissionDiscrepancySummaryCompleted(this, new CommissionDiscrepancySummaryCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CommissionDiscrepancySummaryCompletedEvent?.Invoke(this, new CommissionDiscrepancySummaryCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
     
@@ -467,9 +467,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// An analysis completion without a handler is discarded.
         /// </summary>
         private void OnCommissionDiscrepancyAnalysisOperationCompleted(object arg) {
-            if ((this.CommissionDiscrepancyAnalysisCompleted != null)) {
+            if ((this.CommissionDiscrepancyAnalysisCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CommissionDiscrepancyAnalysisCompleted(this, new CommissionDiscrepancyAnalysisCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CommissionDiscrepancyAnalysisCompletedEvent?.Invoke(this, new CommissionDiscrepancyAnalysisCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -511,9 +511,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Error.
         /// </summary>
         private void OnSaleOrderDetailSaveUndoAllocationOperationCompleted(object arg) {
-            if ((this.SaleOrderDetailSaveUndoAllocationCompleted != null)) {
+            if ((this.SaleOrderDetailSaveUndoAllocationCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderDetailSaveUndoAllocationCompleted(this, new SaleOrderDetailSaveUndoAllocationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderDetailSaveUndoAllocationCompletedEvent?.Invoke(this, new SaleOrderDetailSaveUndoAllocationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -553,9 +553,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Error is the only signal of failure.
         /// </summary>
         private void OnSaleOrderDetailUpdateManualAllocationOperationCompleted(object arg) {
-            if ((this.SaleOrderDetailUpdateManualAllocationCompleted != null)) {
+            if ((this.SaleOrderDetailUpdateManualAllocationCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderDetailUpdateManualAllocationCompleted(this, new System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderDetailUpdateManualAllocationCompletedEvent?.Invoke(this, new System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -597,9 +597,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Without a subscriber, a failure of this write goes unnoticed by an asynchronous caller.
         /// </summary>
         private void OnSaleOrderDetailUpdateManualUndoAllocationOperationCompleted(object arg) {
-            if ((this.SaleOrderDetailUpdateManualUndoAllocationCompleted != null)) {
+            if ((this.SaleOrderDetailUpdateManualUndoAllocationCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderDetailUpdateManualUndoAllocationCompleted(this, new System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderDetailUpdateManualUndoAllocationCompletedEvent?.Invoke(this, new System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -646,9 +646,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// The bool result reaches the caller only through a subscribed handler and the typed args.
         /// </summary>
         private void OnSaleOrderCreditControlApprovedOperationCompleted(object arg) {
-            if ((this.SaleOrderCreditControlApprovedCompleted != null)) {
+            if ((this.SaleOrderCreditControlApprovedCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderCreditControlApprovedCompleted(this, new SaleOrderCreditControlApprovedCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderCreditControlApprovedCompletedEvent?.Invoke(this, new SaleOrderCreditControlApprovedCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 

@@ -2,10 +2,6 @@
 
 namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         
         /// <remarks/>
@@ -28,9 +24,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSaleOrderMoveCreditControlOperationCompleted(object arg) {
-            if ((this.SaleOrderMoveCreditControlCompleted != null)) {
+            if ((this.SaleOrderMoveCreditControlCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderMoveCreditControlCompleted(this, new SaleOrderMoveCreditControlCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderMoveCreditControlCompletedEvent?.Invoke(this, new SaleOrderMoveCreditControlCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -69,9 +65,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSaleOrderAuthoriseOperationCompleted(object arg) {
-            if ((this.SaleOrderAuthoriseCompleted != null)) {
+            if ((this.SaleOrderAuthoriseCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderAuthoriseCompleted(this, new SaleOrderAuthoriseCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderAuthoriseCompletedEvent?.Invoke(this, new SaleOrderAuthoriseCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -104,9 +100,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSaleOrderValidateOperationCompleted(object arg) {
-            if ((this.SaleOrderValidateCompleted != null)) {
+            if ((this.SaleOrderValidateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderValidateCompleted(this, new SaleOrderValidateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderValidateCompletedEvent?.Invoke(this, new SaleOrderValidateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -139,9 +135,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSaleOrderIdentityCheckOperationCompleted(object arg) {
-            if ((this.SaleOrderIdentityCheckCompleted != null)) {
+            if ((this.SaleOrderIdentityCheckCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderIdentityCheckCompleted(this, new SaleOrderIdentityCheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderIdentityCheckCompletedEvent?.Invoke(this, new SaleOrderIdentityCheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -174,9 +170,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSaleOrderRejectOperationCompleted(object arg) {
-            if ((this.SaleOrderRejectCompleted != null)) {
+            if ((this.SaleOrderRejectCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderRejectCompleted(this, new SaleOrderRejectCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderRejectCompletedEvent?.Invoke(this, new SaleOrderRejectCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -221,9 +217,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnRejectedOrderListForManagerOperationCompleted(object arg) {
-            if ((this.RejectedOrderListForManagerCompleted != null)) {
+            if ((this.RejectedOrderListForManagerCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.RejectedOrderListForManagerCompleted(this, new RejectedOrderListForManagerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.RejectedOrderListForManagerCompletedEvent?.Invoke(this, new RejectedOrderListForManagerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -269,9 +265,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnRejectedOrderListForManagerByteOperationCompleted(object arg) {
-            if ((this.RejectedOrderListForManagerByteCompleted != null)) {
+            if ((this.RejectedOrderListForManagerByteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.RejectedOrderListForManagerByteCompleted(this, new RejectedOrderListForManagerByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.RejectedOrderListForManagerByteCompletedEvent?.Invoke(this, new RejectedOrderListForManagerByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -298,9 +294,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnURUProfileListOperationCompleted(object arg) {
-            if ((this.URUProfileListCompleted != null)) {
+            if ((this.URUProfileListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.URUProfileListCompleted(this, new URUProfileListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.URUProfileListCompletedEvent?.Invoke(this, new URUProfileListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -329,9 +325,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnURUProfileDeatailListOperationCompleted(object arg) {
-            if ((this.URUProfileDeatailListCompleted != null)) {
+            if ((this.URUProfileDeatailListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.URUProfileDeatailListCompleted(this, new URUProfileDeatailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.URUProfileDeatailListCompletedEvent?.Invoke(this, new URUProfileDeatailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -360,9 +356,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSaleOrderHistoryListOperationCompleted(object arg) {
-            if ((this.SaleOrderHistoryListCompleted != null)) {
+            if ((this.SaleOrderHistoryListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderHistoryListCompleted(this, new SaleOrderHistoryListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderHistoryListCompletedEvent?.Invoke(this, new SaleOrderHistoryListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -391,9 +387,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnOriginalSaleOrderOperationCompleted(object arg) {
-            if ((this.OriginalSaleOrderCompleted != null)) {
+            if ((this.OriginalSaleOrderCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.OriginalSaleOrderCompleted(this, new OriginalSaleOrderCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.OriginalSaleOrderCompletedEvent?.Invoke(this, new OriginalSaleOrderCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -421,9 +417,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSalesAndConnectionSummaryLoadLookupOperationCompleted(object arg) {
-            if ((this.SalesAndConnectionSummaryLoadLookupCompleted != null)) {
+            if ((this.SalesAndConnectionSummaryLoadLookupCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SalesAndConnectionSummaryLoadLookupCompleted(this, new SalesAndConnectionSummaryLoadLookupCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SalesAndConnectionSummaryLoadLookupCompletedEvent?.Invoke(this, new SalesAndConnectionSummaryLoadLookupCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -462,9 +458,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSalesAndConnectionSummaryOperationCompleted(object arg) {
-            if ((this.SalesAndConnectionSummaryCompleted != null)) {
+            if ((this.SalesAndConnectionSummaryCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SalesAndConnectionSummaryCompleted(this, new SalesAndConnectionSummaryCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SalesAndConnectionSummaryCompletedEvent?.Invoke(this, new SalesAndConnectionSummaryCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

@@ -457,9 +457,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnPurchaseOrderSearch1OperationCompleted(object arg) {
-            if ((this.PurchaseOrderSearch1Completed != null)) {
+            if ((this.PurchaseOrderSearch1CompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.PurchaseOrderSearch1Completed(this, new PurchaseOrderSearch1CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.PurchaseOrderSearch1CompletedEvent?.Invoke(this, new PurchaseOrderSearch1CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -493,9 +493,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnPurchaseOrderBatchSearchOperationCompleted(object arg) {
-            if ((this.PurchaseOrderBatchSearchCompleted != null)) {
+            if ((this.PurchaseOrderBatchSearchCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.PurchaseOrderBatchSearchCompleted(this, new PurchaseOrderBatchSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.PurchaseOrderBatchSearchCompletedEvent?.Invoke(this, new PurchaseOrderBatchSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -530,9 +530,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAddressDeleteOperationCompleted(object arg) {
-            if ((this.AddressDeleteCompleted != null)) {
+            if ((this.AddressDeleteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AddressDeleteCompleted(this, new AddressDeleteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AddressDeleteCompletedEvent?.Invoke(this, new AddressDeleteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -567,9 +567,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// AddressSaveWithOutCompleted.
         /// </summary>
         private void OnAddressSaveWithOutOperationCompleted(object arg) {
-            if ((this.AddressSaveWithOutCompleted != null)) {
+            if ((this.AddressSaveWithOutCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AddressSaveWithOutCompleted(this, new AddressSaveWithOutCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AddressSaveWithOutCompletedEvent?.Invoke(this, new AddressSaveWithOutCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

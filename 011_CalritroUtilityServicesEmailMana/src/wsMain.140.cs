@@ -35,14 +35,14 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// any error, is silently dropped.
         /// </summary>
         private void OnAddressTypeListOperationCompleted(object arg) {
-            if ((this.AddressTypeListCompleted != null)) {
+            if ((this.AddressTypeListCompletedEvent != null)) {
                 // The base class always hands this callback an InvokeCompletedEventArgs, so the
                 // cast holds for every completion.
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Error, Cancelled and UserState are passed through unchanged. Handlers must check
                 // Error and Cancelled before using Results, because Results may not hold a reply
                 // when the call failed.
-                this.AddressTypeListCompleted(this, new AddressTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AddressTypeListCompletedEvent?.Invoke(this, new AddressTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -85,9 +85,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// the caller.
         /// </summary>
         private void OnAddressTypeSaveOperationCompleted(object arg) {
-            if ((this.AddressTypeSaveCompleted != null)) {
+            if ((this.AddressTypeSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AddressTypeSaveCompleted(this, new AddressTypeSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AddressTypeSaveCompletedEvent?.Invoke(this, new AddressTypeSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -121,9 +121,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCustomerReturnPolicyListOperationCompleted(object arg) {
-            if ((this.CustomerReturnPolicyListCompleted != null)) {
+            if ((this.CustomerReturnPolicyListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CustomerReturnPolicyListCompleted(this, new CustomerReturnPolicyListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CustomerReturnPolicyListCompletedEvent?.Invoke(this, new CustomerReturnPolicyListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -157,9 +157,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCustomerReturnPolicyUpdateOperationCompleted(object arg) {
-            if ((this.CustomerReturnPolicyUpdateCompleted != null)) {
+            if ((this.CustomerReturnPolicyUpdateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CustomerReturnPolicyUpdateCompleted(this, new CustomerReturnPolicyUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CustomerReturnPolicyUpdateCompletedEvent?.Invoke(this, new CustomerReturnPolicyUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -191,9 +191,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnWorkstationListByIDOperationCompleted(object arg) {
-            if ((this.WorkstationListByIDCompleted != null)) {
+            if ((this.WorkstationListByIDCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.WorkstationListByIDCompleted(this, new WorkstationListByIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.WorkstationListByIDCompletedEvent?.Invoke(this, new WorkstationListByIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -224,9 +224,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnWorkstationListOperationCompleted(object arg) {
-            if ((this.WorkstationListCompleted != null)) {
+            if ((this.WorkstationListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.WorkstationListCompleted(this, new WorkstationListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.WorkstationListCompletedEvent?.Invoke(this, new WorkstationListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -262,9 +262,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnWorkstationListBySiteOperationCompleted(object arg) {
-            if ((this.WorkstationListBySiteCompleted != null)) {
+            if ((this.WorkstationListBySiteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.WorkstationListBySiteCompleted(this, new WorkstationListBySiteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.WorkstationListBySiteCompletedEvent?.Invoke(this, new WorkstationListBySiteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -302,9 +302,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnWorkstationSaveOperationCompleted(object arg) {
-            if ((this.WorkstationSaveCompleted != null)) {
+            if ((this.WorkstationSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.WorkstationSaveCompleted(this, new WorkstationSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.WorkstationSaveCompletedEvent?.Invoke(this, new WorkstationSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -335,9 +335,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSaveWorkstationOperationCompleted(object arg) {
-            if ((this.SaveWorkstationCompleted != null)) {
+            if ((this.SaveWorkstationCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaveWorkstationCompleted(this, new SaveWorkstationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaveWorkstationCompletedEvent?.Invoke(this, new SaveWorkstationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -368,9 +368,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnWorkStationLabelPrinterSaveOperationCompleted(object arg) {
-            if ((this.WorkStationLabelPrinterSaveCompleted != null)) {
+            if ((this.WorkStationLabelPrinterSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.WorkStationLabelPrinterSaveCompleted(this, new WorkStationLabelPrinterSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.WorkStationLabelPrinterSaveCompletedEvent?.Invoke(this, new WorkStationLabelPrinterSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -405,9 +405,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnWorkStationLabelPrinterListOperationCompleted(object arg) {
-            if ((this.WorkStationLabelPrinterListCompleted != null)) {
+            if ((this.WorkStationLabelPrinterListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.WorkStationLabelPrinterListCompleted(this, new WorkStationLabelPrinterListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.WorkStationLabelPrinterListCompletedEvent?.Invoke(this, new WorkStationLabelPrinterListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -437,9 +437,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnManufacturerListOperationCompleted(object arg) {
-            if ((this.ManufacturerListCompleted != null)) {
+            if ((this.ManufacturerListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ManufacturerListCompleted(this, new ManufacturerListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ManufacturerListCompletedEvent?.Invoke(this, new ManufacturerListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -470,9 +470,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnManufacturerSaveOperationCompleted(object arg) {
-            if ((this.ManufacturerSaveCompleted != null)) {
+            if ((this.ManufacturerSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ManufacturerSaveCompleted(this, new ManufacturerSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ManufacturerSaveCompletedEvent?.Invoke(this, new ManufacturerSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -517,9 +517,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSiteLisenceListOperationCompleted(object arg) {
-            if ((this.SiteLisenceListCompleted != null)) {
+            if ((this.SiteLisenceListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SiteLisenceListCompleted(this, new SiteLisenceListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SiteLisenceListCompletedEvent?.Invoke(this, new SiteLisenceListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -549,9 +549,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSiteLisenceSaveOperationCompleted(object arg) {
-            if ((this.SiteLisenceSaveCompleted != null)) {
+            if ((this.SiteLisenceSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SiteLisenceSaveCompleted(this, new SiteLisenceSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SiteLisenceSaveCompletedEvent?.Invoke(this, new SiteLisenceSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -582,9 +582,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLatestLisenceInfoOperationCompleted(object arg) {
-            if ((this.LatestLisenceInfoCompleted != null)) {
+            if ((this.LatestLisenceInfoCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LatestLisenceInfoCompleted(this, new LatestLisenceInfoCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LatestLisenceInfoCompletedEvent?.Invoke(this, new LatestLisenceInfoCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -615,9 +615,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnDiscountCategoryListOperationCompleted(object arg) {
-            if ((this.DiscountCategoryListCompleted != null)) {
+            if ((this.DiscountCategoryListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.DiscountCategoryListCompleted(this, new DiscountCategoryListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.DiscountCategoryListCompletedEvent?.Invoke(this, new DiscountCategoryListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -650,9 +650,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnDiscountCategorySaveOperationCompleted(object arg) {
-            if ((this.DiscountCategorySaveCompleted != null)) {
+            if ((this.DiscountCategorySaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.DiscountCategorySaveCompleted(this, new DiscountCategorySaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.DiscountCategorySaveCompletedEvent?.Invoke(this, new DiscountCategorySaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
     }

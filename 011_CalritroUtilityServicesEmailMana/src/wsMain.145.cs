@@ -6,10 +6,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     using System.Xml.Serialization;
     
     
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         [System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/calritroservices/wsMain/LeadDataList", RequestNamespace="http://tempuri.org/calritroservices/wsMain", ResponseNamespace="http://tempuri.org/calritroservices/wsMain", Use=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)]
         public System.Data.DataSet LeadDataList(int iLeadID, string strDealerCode) {
@@ -33,9 +29,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadDataListOperationCompleted(object arg) {
-            if ((this.LeadDataListCompleted != null)) {
+            if ((this.LeadDataListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadDataListCompleted(this, new LeadDataListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadDataListCompletedEvent?.Invoke(this, new LeadDataListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -61,9 +57,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadContactCommunicationListOperationCompleted(object arg) {
-            if ((this.LeadContactCommunicationListCompleted != null)) {
+            if ((this.LeadContactCommunicationListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadContactCommunicationListCompleted(this, new LeadContactCommunicationListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadContactCommunicationListCompletedEvent?.Invoke(this, new LeadContactCommunicationListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -99,9 +95,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadOpportunitySelectOperationCompleted(object arg) {
-            if ((this.LeadOpportunitySelectCompleted != null)) {
+            if ((this.LeadOpportunitySelectCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadOpportunitySelectCompleted(this, new LeadOpportunitySelectCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadOpportunitySelectCompletedEvent?.Invoke(this, new LeadOpportunitySelectCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -165,9 +161,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSearchLeadForDisplayingOperationCompleted(object arg) {
-            if ((this.SearchLeadForDisplayingCompleted != null)) {
+            if ((this.SearchLeadForDisplayingCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SearchLeadForDisplayingCompleted(this, new SearchLeadForDisplayingCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SearchLeadForDisplayingCompletedEvent?.Invoke(this, new SearchLeadForDisplayingCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -193,9 +189,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadDeleteAsMarkOperationCompleted(object arg) {
-            if ((this.LeadDeleteAsMarkCompleted != null)) {
+            if ((this.LeadDeleteAsMarkCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadDeleteAsMarkCompleted(this, new LeadDeleteAsMarkCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadDeleteAsMarkCompletedEvent?.Invoke(this, new LeadDeleteAsMarkCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -222,9 +218,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCustomerAllDataLoadOperationCompleted(object arg) {
-            if ((this.CustomerAllDataLoadCompleted != null)) {
+            if ((this.CustomerAllDataLoadCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CustomerAllDataLoadCompleted(this, new CustomerAllDataLoadCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CustomerAllDataLoadCompletedEvent?.Invoke(this, new CustomerAllDataLoadCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -251,9 +247,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCustomerAllDataLoadByteOperationCompleted(object arg) {
-            if ((this.CustomerAllDataLoadByteCompleted != null)) {
+            if ((this.CustomerAllDataLoadByteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CustomerAllDataLoadByteCompleted(this, new CustomerAllDataLoadByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CustomerAllDataLoadByteCompletedEvent?.Invoke(this, new CustomerAllDataLoadByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -280,9 +276,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadAllDataLoadByteOperationCompleted(object arg) {
-            if ((this.LeadAllDataLoadByteCompleted != null)) {
+            if ((this.LeadAllDataLoadByteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadAllDataLoadByteCompleted(this, new LeadAllDataLoadByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadAllDataLoadByteCompletedEvent?.Invoke(this, new LeadAllDataLoadByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -307,9 +303,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCustomerB2BAllLookupDataDataLoadOperationCompleted(object arg) {
-            if ((this.CustomerB2BAllLookupDataDataLoadCompleted != null)) {
+            if ((this.CustomerB2BAllLookupDataDataLoadCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CustomerB2BAllLookupDataDataLoadCompleted(this, new CustomerB2BAllLookupDataDataLoadCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CustomerB2BAllLookupDataDataLoadCompletedEvent?.Invoke(this, new CustomerB2BAllLookupDataDataLoadCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -336,9 +332,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCustomerB2BAllDataLoadOperationCompleted(object arg) {
-            if ((this.CustomerB2BAllDataLoadCompleted != null)) {
+            if ((this.CustomerB2BAllDataLoadCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CustomerB2BAllDataLoadCompleted(this, new CustomerB2BAllDataLoadCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CustomerB2BAllDataLoadCompletedEvent?.Invoke(this, new CustomerB2BAllDataLoadCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -365,9 +361,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCustomerB2BAllDataLoadByteOperationCompleted(object arg) {
-            if ((this.CustomerB2BAllDataLoadByteCompleted != null)) {
+            if ((this.CustomerB2BAllDataLoadByteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CustomerB2BAllDataLoadByteCompleted(this, new CustomerB2BAllDataLoadByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CustomerB2BAllDataLoadByteCompletedEvent?.Invoke(this, new CustomerB2BAllDataLoadByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -392,9 +388,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnDealerAllLookupDataDataLoadOperationCompleted(object arg) {
-            if ((this.DealerAllLookupDataDataLoadCompleted != null)) {
+            if ((this.DealerAllLookupDataDataLoadCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.DealerAllLookupDataDataLoadCompleted(this, new DealerAllLookupDataDataLoadCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.DealerAllLookupDataDataLoadCompletedEvent?.Invoke(this, new DealerAllLookupDataDataLoadCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -421,9 +417,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnDealerAllDataLoadOperationCompleted(object arg) {
-            if ((this.DealerAllDataLoadCompleted != null)) {
+            if ((this.DealerAllDataLoadCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.DealerAllDataLoadCompleted(this, new DealerAllDataLoadCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.DealerAllDataLoadCompletedEvent?.Invoke(this, new DealerAllDataLoadCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -450,9 +446,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnDealerAllDataLoadByteOperationCompleted(object arg) {
-            if ((this.DealerAllDataLoadByteCompleted != null)) {
+            if ((this.DealerAllDataLoadByteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.DealerAllDataLoadByteCompleted(this, new DealerAllDataLoadByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.DealerAllDataLoadByteCompletedEvent?.Invoke(this, new DealerAllDataLoadByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -476,9 +472,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnDirectAccessDealerConnectionsOperationCompleted(object arg) {
-            if ((this.DirectAccessDealerConnectionsCompleted != null)) {
+            if ((this.DirectAccessDealerConnectionsCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.DirectAccessDealerConnectionsCompleted(this, new DirectAccessDealerConnectionsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.DirectAccessDealerConnectionsCompletedEvent?.Invoke(this, new DirectAccessDealerConnectionsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -504,9 +500,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCheckCustomerTransactionsOperationCompleted(object arg) {
-            if ((this.CheckCustomerTransactionsCompleted != null)) {
+            if ((this.CheckCustomerTransactionsCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CheckCustomerTransactionsCompleted(this, new CheckCustomerTransactionsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CheckCustomerTransactionsCompletedEvent?.Invoke(this, new CheckCustomerTransactionsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
     }

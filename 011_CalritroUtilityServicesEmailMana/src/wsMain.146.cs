@@ -6,10 +6,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     using System.Data;
     
     
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         [System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/calritroservices/wsMain/ContactCommunicationDataUpdate", RequestNamespace="http://tempuri.org/calritroservices/wsMain", ResponseNamespace="http://tempuri.org/calritroservices/wsMain", Use=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)]
         public int ContactCommunicationDataUpdate(int ProspectTypeID, int CustomerID, int CommunicationTypeID, int StatusID, string PhoneNo, string strDealerCode, int ContactCommunicationID, int LastContactedByID, int ContactID) {
@@ -47,9 +43,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnContactCommunicationDataUpdateOperationCompleted(object arg) {
-            if ((this.ContactCommunicationDataUpdateCompleted != null)) {
+            if ((this.ContactCommunicationDataUpdateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ContactCommunicationDataUpdateCompleted(this, new ContactCommunicationDataUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ContactCommunicationDataUpdateCompletedEvent?.Invoke(this, new ContactCommunicationDataUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -77,9 +73,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnContactCommunicationDataUpdatesOperationCompleted(object arg) {
-            if ((this.ContactCommunicationDataUpdatesCompleted != null)) {
+            if ((this.ContactCommunicationDataUpdatesCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ContactCommunicationDataUpdatesCompleted(this, new ContactCommunicationDataUpdatesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ContactCommunicationDataUpdatesCompletedEvent?.Invoke(this, new ContactCommunicationDataUpdatesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -117,9 +113,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCustomerConnectionListOperationCompleted(object arg) {
-            if ((this.CustomerConnectionListCompleted != null)) {
+            if ((this.CustomerConnectionListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CustomerConnectionListCompleted(this, new CustomerConnectionListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CustomerConnectionListCompletedEvent?.Invoke(this, new CustomerConnectionListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -149,9 +145,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnGetCustomerLatestContractEndDateOperationCompleted(object arg) {
-            if ((this.GetCustomerLatestContractEndDateCompleted != null)) {
+            if ((this.GetCustomerLatestContractEndDateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetCustomerLatestContractEndDateCompleted(this, new GetCustomerLatestContractEndDateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetCustomerLatestContractEndDateCompletedEvent?.Invoke(this, new GetCustomerLatestContractEndDateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -186,9 +182,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnGetCustomerLatestContractEndDate1OperationCompleted(object arg) {
-            if ((this.GetCustomerLatestContractEndDate1Completed != null)) {
+            if ((this.GetCustomerLatestContractEndDate1CompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetCustomerLatestContractEndDate1Completed(this, new GetCustomerLatestContractEndDate1CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetCustomerLatestContractEndDate1CompletedEvent?.Invoke(this, new GetCustomerLatestContractEndDate1CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -217,9 +213,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCustomerInitialByteListOperationCompleted(object arg) {
-            if ((this.CustomerInitialByteListCompleted != null)) {
+            if ((this.CustomerInitialByteListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CustomerInitialByteListCompleted(this, new CustomerInitialByteListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CustomerInitialByteListCompletedEvent?.Invoke(this, new CustomerInitialByteListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -257,9 +253,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnConnectionDefinitionSearchOperationCompleted(object arg) {
-            if ((this.ConnectionDefinitionSearchCompleted != null)) {
+            if ((this.ConnectionDefinitionSearchCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ConnectionDefinitionSearchCompleted(this, new ConnectionDefinitionSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionDefinitionSearchCompletedEvent?.Invoke(this, new ConnectionDefinitionSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -286,9 +282,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnListConnectionDefinitionForServiceProviderOperationCompleted(object arg) {
-            if ((this.ListConnectionDefinitionForServiceProviderCompleted != null)) {
+            if ((this.ListConnectionDefinitionForServiceProviderCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ListConnectionDefinitionForServiceProviderCompleted(this, new ListConnectionDefinitionForServiceProviderCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ListConnectionDefinitionForServiceProviderCompletedEvent?.Invoke(this, new ListConnectionDefinitionForServiceProviderCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -315,9 +311,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnListConnectionDefinitionForSychronisingIDOperationCompleted(object arg) {
-            if ((this.ListConnectionDefinitionForSychronisingIDCompleted != null)) {
+            if ((this.ListConnectionDefinitionForSychronisingIDCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ListConnectionDefinitionForSychronisingIDCompleted(this, new ListConnectionDefinitionForSychronisingIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ListConnectionDefinitionForSychronisingIDCompletedEvent?.Invoke(this, new ListConnectionDefinitionForSychronisingIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

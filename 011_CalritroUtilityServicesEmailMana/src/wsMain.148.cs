@@ -112,11 +112,11 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// lost.
         /// </summary>
         private void OnConnectionDefinitionServiceProviderCommissionSaveOperationCompleted(object arg) {
-            if ((this.ConnectionDefinitionServiceProviderCommissionSaveCompleted != null)) {
+            if ((this.ConnectionDefinitionServiceProviderCommissionSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Cancelled and Error are forwarded so handlers can tell a failed or cancelled
                 // save from a successful one.
-                this.ConnectionDefinitionServiceProviderCommissionSaveCompleted(this, new ConnectionDefinitionServiceProviderCommissionSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionDefinitionServiceProviderCommissionSaveCompletedEvent?.Invoke(this, new ConnectionDefinitionServiceProviderCommissionSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -156,11 +156,11 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Completion for the component commission list. Without a subscriber nothing is reported.
         /// </summary>
         private void OnConnectionDefinitionComponentServiceProviderCommissionListOperationCompleted(object arg) {
-            if ((this.ConnectionDefinitionComponentServiceProviderCommissionListCompleted != null)) {
+            if ((this.ConnectionDefinitionComponentServiceProviderCommissionListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Raised on the context captured at InvokeAsync time, not on a worker thread, when
                 // such a context exists.
-                this.ConnectionDefinitionComponentServiceProviderCommissionListCompleted(this, new ConnectionDefinitionComponentServiceProviderCommissionListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionDefinitionComponentServiceProviderCommissionListCompletedEvent?.Invoke(this, new ConnectionDefinitionComponentServiceProviderCommissionListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -204,11 +204,11 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// lost.
         /// </summary>
         private void OnConnectionDefinitionComponentValidateProductTypeOperationCompleted(object arg) {
-            if ((this.ConnectionDefinitionComponentValidateProductTypeCompleted != null)) {
+            if ((this.ConnectionDefinitionComponentValidateProductTypeCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Handlers should read Error before using the result, since a failed call still
                 // raises this event.
-                this.ConnectionDefinitionComponentValidateProductTypeCompleted(this, new ConnectionDefinitionComponentValidateProductTypeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionDefinitionComponentValidateProductTypeCompletedEvent?.Invoke(this, new ConnectionDefinitionComponentValidateProductTypeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -251,11 +251,11 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// error are dropped.
         /// </summary>
         private void OnConnectionDefinitionValidateServiceProviderOperationCompleted(object arg) {
-            if ((this.ConnectionDefinitionValidateServiceProviderCompleted != null)) {
+            if ((this.ConnectionDefinitionValidateServiceProviderCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Raw results are wrapped unchanged. The bool is read from the event args, not
                 // here.
-                this.ConnectionDefinitionValidateServiceProviderCompleted(this, new ConnectionDefinitionValidateServiceProviderCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionDefinitionValidateServiceProviderCompletedEvent?.Invoke(this, new ConnectionDefinitionValidateServiceProviderCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -303,11 +303,11 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Completion for the type check. Without a handler, the int result is discarded.
         /// </summary>
         private void OnConnectionDefinitionValidateTypeOperationCompleted(object arg) {
-            if ((this.ConnectionDefinitionValidateTypeCompleted != null)) {
+            if ((this.ConnectionDefinitionValidateTypeCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Error and Cancelled travel with the result, so a zero result from a failed call
                 // should not be trusted without checking Error.
-                this.ConnectionDefinitionValidateTypeCompleted(this, new ConnectionDefinitionValidateTypeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionDefinitionValidateTypeCompletedEvent?.Invoke(this, new ConnectionDefinitionValidateTypeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -347,10 +347,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Completion for the source list. Without a subscriber, nothing is reported.
         /// </summary>
         private void OnSourceListOperationCompleted(object arg) {
-            if ((this.SourceListCompleted != null)) {
+            if ((this.SourceListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Results, Error, Cancelled and UserState are passed straight through.
-                this.SourceListCompleted(this, new SourceListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SourceListCompletedEvent?.Invoke(this, new SourceListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -389,10 +389,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Completion for the source update. Without a handler, a failed update is silently lost.
         /// </summary>
         private void OnSourceUpdateOperationCompleted(object arg) {
-            if ((this.SourceUpdateCompleted != null)) {
+            if ((this.SourceUpdateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Forwarded unchanged to subscribers.
-                this.SourceUpdateCompleted(this, new SourceUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SourceUpdateCompletedEvent?.Invoke(this, new SourceUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -429,10 +429,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Completion for the marital status list. Without a subscriber, nothing is reported.
         /// </summary>
         private void OnMaritalStatusListOperationCompleted(object arg) {
-            if ((this.MaritalStatusListCompleted != null)) {
+            if ((this.MaritalStatusListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Raised on the context captured when the call began.
-                this.MaritalStatusListCompleted(this, new MaritalStatusListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.MaritalStatusListCompletedEvent?.Invoke(this, new MaritalStatusListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -467,10 +467,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Completion for the report format list. Without a subscriber, nothing is reported.
         /// </summary>
         private void OnReportFormatListOperationCompleted(object arg) {
-            if ((this.ReportFormatListCompleted != null)) {
+            if ((this.ReportFormatListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Forwarded unchanged.
-                this.ReportFormatListCompleted(this, new ReportFormatListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ReportFormatListCompletedEvent?.Invoke(this, new ReportFormatListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -510,10 +510,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Completion for the employment status list. Without a subscriber, nothing is reported.
         /// </summary>
         private void OnEmployeementStatusListOperationCompleted(object arg) {
-            if ((this.EmployeementStatusListCompleted != null)) {
+            if ((this.EmployeementStatusListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Forwarded unchanged.
-                this.EmployeementStatusListCompleted(this, new EmployeementStatusListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.EmployeementStatusListCompletedEvent?.Invoke(this, new EmployeementStatusListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -550,10 +550,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Completion for the bank list. Without a subscriber, nothing is reported.
         /// </summary>
         private void OnBankListOperationCompleted(object arg) {
-            if ((this.BankListCompleted != null)) {
+            if ((this.BankListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Forwarded unchanged.
-                this.BankListCompleted(this, new BankListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.BankListCompletedEvent?.Invoke(this, new BankListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -591,10 +591,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Completion for the attribute category list. Without a subscriber, nothing is reported.
         /// </summary>
         private void OnAttributeCategoryListOperationCompleted(object arg) {
-            if ((this.AttributeCategoryListCompleted != null)) {
+            if ((this.AttributeCategoryListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Forwarded unchanged.
-                this.AttributeCategoryListCompleted(this, new AttributeCategoryListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AttributeCategoryListCompletedEvent?.Invoke(this, new AttributeCategoryListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -632,10 +632,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Completion for the attribute category save. Without a handler, errors are lost.
         /// </summary>
         private void OnAttributeCategorySaveOperationCompleted(object arg) {
-            if ((this.AttributeCategorySaveCompleted != null)) {
+            if ((this.AttributeCategorySaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Forwarded unchanged.
-                this.AttributeCategorySaveCompleted(this, new AttributeCategorySaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AttributeCategorySaveCompletedEvent?.Invoke(this, new AttributeCategorySaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -672,10 +672,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Completion for the attribute list. Without a subscriber, nothing is reported.
         /// </summary>
         private void OnAttributeListOperationCompleted(object arg) {
-            if ((this.AttributeListCompleted != null)) {
+            if ((this.AttributeListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Forwarded unchanged.
-                this.AttributeListCompleted(this, new AttributeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AttributeListCompletedEvent?.Invoke(this, new AttributeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -713,10 +713,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Completion for the attribute save. Without a handler, errors are lost.
         /// </summary>
         private void OnAttributeSaveOperationCompleted(object arg) {
-            if ((this.AttributeSaveCompleted != null)) {
+            if ((this.AttributeSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Forwarded unchanged.
-                this.AttributeSaveCompleted(this, new AttributeSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AttributeSaveCompletedEvent?.Invoke(this, new AttributeSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

@@ -42,7 +42,7 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService
             // If nobody has subscribed, the result is dropped without notice, and so is any server
             // fault or transport error in invokeArgs.Error. A caller using the Async overloads
             // must subscribe before calling to see either.
-            if ((this.DefaultAddressListCompleted != null))
+            if ((this.DefaultAddressListCompletedEvent != null))
             {
                 // The framework always passes an InvokeCompletedEventArgs here, so this cast does
                 // not fail on that path.
@@ -50,7 +50,7 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService
                 // Results, Error and Cancelled are forwarded as received. When Error is set, the
                 // typed Result property of the event args does not return a usable DataSet, so
                 // handlers should check Error first.
-                this.DefaultAddressListCompleted(this, new DefaultAddressListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.DefaultAddressListCompletedEvent?.Invoke(this, new DefaultAddressListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -105,10 +105,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService
         {
             // With no subscriber, failures go unseen, as with every completion handler in this
             // class.
-            if ((this.DeliverAddressLengthListCompleted != null))
+            if ((this.DeliverAddressLengthListCompletedEvent != null))
             {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.DeliverAddressLengthListCompleted(this, new DeliverAddressLengthListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.DeliverAddressLengthListCompletedEvent?.Invoke(this, new DeliverAddressLengthListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -149,10 +149,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService
         /// </summary>
         private void OnDeliveryAddressLengthSaveOperationCompleted(object arg)
         {
-            if ((this.DeliveryAddressLengthSaveCompleted != null))
+            if ((this.DeliveryAddressLengthSaveCompletedEvent != null))
             {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.DeliveryAddressLengthSaveCompleted(this, new DeliveryAddressLengthSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.DeliveryAddressLengthSaveCompletedEvent?.Invoke(this, new DeliveryAddressLengthSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -187,10 +187,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService
 
         private void OnViewDeliverAddressLengthOperationCompleted(object arg)
         {
-            if ((this.ViewDeliverAddressLengthCompleted != null))
+            if ((this.ViewDeliverAddressLengthCompletedEvent != null))
             {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ViewDeliverAddressLengthCompleted(this, new ViewDeliverAddressLengthCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ViewDeliverAddressLengthCompletedEvent?.Invoke(this, new ViewDeliverAddressLengthCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -225,10 +225,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService
 
         private void OnGetSaleOrderDeliveryAddressOperationCompleted(object arg)
         {
-            if ((this.GetSaleOrderDeliveryAddressCompleted != null))
+            if ((this.GetSaleOrderDeliveryAddressCompletedEvent != null))
             {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetSaleOrderDeliveryAddressCompleted(this, new GetSaleOrderDeliveryAddressCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetSaleOrderDeliveryAddressCompletedEvent?.Invoke(this, new GetSaleOrderDeliveryAddressCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -264,10 +264,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService
 
         private void OnAddressListOperationCompleted(object arg)
         {
-            if ((this.AddressListCompleted != null))
+            if ((this.AddressListCompletedEvent != null))
             {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AddressListCompleted(this, new AddressListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AddressListCompletedEvent?.Invoke(this, new AddressListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -304,10 +304,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService
 
         private void OnAddressByObjectTypeListOperationCompleted(object arg)
         {
-            if ((this.AddressByObjectTypeListCompleted != null))
+            if ((this.AddressByObjectTypeListCompletedEvent != null))
             {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AddressByObjectTypeListCompleted(this, new AddressByObjectTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AddressByObjectTypeListCompletedEvent?.Invoke(this, new AddressByObjectTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -347,10 +347,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService
 
         private void OnOwnerAddressByObjectTypeListOperationCompleted(object arg)
         {
-            if ((this.OwnerAddressByObjectTypeListCompleted != null))
+            if ((this.OwnerAddressByObjectTypeListCompletedEvent != null))
             {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.OwnerAddressByObjectTypeListCompleted(this, new OwnerAddressByObjectTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.OwnerAddressByObjectTypeListCompletedEvent?.Invoke(this, new OwnerAddressByObjectTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -393,10 +393,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService
 
         private void OnAddressSaveOperationCompleted(object arg)
         {
-            if ((this.AddressSaveCompleted != null))
+            if ((this.AddressSaveCompletedEvent != null))
             {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AddressSaveCompleted(this, new AddressSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AddressSaveCompletedEvent?.Invoke(this, new AddressSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -431,10 +431,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService
 
         private void OnActiveServiceProviderList_AllowDirectAccessisFalseOperationCompleted(object arg)
         {
-            if ((this.ActiveServiceProviderList_AllowDirectAccessisFalseCompleted != null))
+            if ((this.ActiveServiceProviderList_AllowDirectAccessisFalseCompletedEvent != null))
             {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ActiveServiceProviderList_AllowDirectAccessisFalseCompleted(this, new ActiveServiceProviderList_AllowDirectAccessisFalseCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ActiveServiceProviderList_AllowDirectAccessisFalseCompletedEvent?.Invoke(this, new ActiveServiceProviderList_AllowDirectAccessisFalseCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -477,10 +477,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService
 
         private void OnSupplierForSynchronizingOperationCompleted(object arg)
         {
-            if ((this.SupplierForSynchronizingCompleted != null))
+            if ((this.SupplierForSynchronizingCompletedEvent != null))
             {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SupplierForSynchronizingCompleted(this, new SupplierForSynchronizingCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SupplierForSynchronizingCompletedEvent?.Invoke(this, new SupplierForSynchronizingCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 

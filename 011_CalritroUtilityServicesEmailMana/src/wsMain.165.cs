@@ -6,10 +6,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     using System.Xml.Serialization;
     using System.ComponentModel;
 
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
 
         [System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/calritroservices/wsMain/ProductCategoryTangibleActiveList", RequestElementName="ProductCategoryTangibleActiveList", RequestNamespace="http://tempuri.org/calritroservices/wsMain", ResponseElementName="ProductCategoryTangibleActiveListResponse", ResponseNamespace="http://tempuri.org/calritroservices/wsMain", Use=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)]
@@ -68,9 +64,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnReconciliationTypeListOperationCompleted(object arg) {
-            if ((this.ReconciliationTypeListCompleted != null)) {
+            if ((this.ReconciliationTypeListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ReconciliationTypeListCompleted(this, new ReconciliationTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ReconciliationTypeListCompletedEvent?.Invoke(this, new ReconciliationTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -101,9 +97,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryTangibleListByteOperationCompleted(object arg) {
-            if ((this.ProductCategoryTangibleListByteCompleted != null)) {
+            if ((this.ProductCategoryTangibleListByteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryTangibleListByteCompleted(this, new ProductCategoryTangibleListByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryTangibleListByteCompletedEvent?.Invoke(this, new ProductCategoryTangibleListByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -131,9 +127,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryListForSupplierOperationCompleted(object arg) {
-            if ((this.ProductCategoryListForSupplierCompleted != null)) {
+            if ((this.ProductCategoryListForSupplierCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryListForSupplierCompleted(this, new ProductCategoryListForSupplierCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryListForSupplierCompletedEvent?.Invoke(this, new ProductCategoryListForSupplierCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -163,9 +159,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategorySearchOperationCompleted(object arg) {
-            if ((this.ProductCategorySearchCompleted != null)) {
+            if ((this.ProductCategorySearchCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategorySearchCompleted(this, new ProductCategorySearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategorySearchCompletedEvent?.Invoke(this, new ProductCategorySearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -191,9 +187,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategorySaveOperationCompleted(object arg) {
-            if ((this.ProductCategorySaveCompleted != null)) {
+            if ((this.ProductCategorySaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategorySaveCompleted(this, new ProductCategorySaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategorySaveCompletedEvent?.Invoke(this, new ProductCategorySaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -219,9 +215,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategorySaveAndReturnOperationCompleted(object arg) {
-            if ((this.ProductCategorySaveAndReturnCompleted != null)) {
+            if ((this.ProductCategorySaveAndReturnCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategorySaveAndReturnCompleted(this, new ProductCategorySaveAndReturnCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategorySaveAndReturnCompletedEvent?.Invoke(this, new ProductCategorySaveAndReturnCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -249,9 +245,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryCashBackPaymentTermListOperationCompleted(object arg) {
-            if ((this.ProductCategoryCashBackPaymentTermListCompleted != null)) {
+            if ((this.ProductCategoryCashBackPaymentTermListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryCashBackPaymentTermListCompleted(this, new ProductCategoryCashBackPaymentTermListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryCashBackPaymentTermListCompletedEvent?.Invoke(this, new ProductCategoryCashBackPaymentTermListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -281,9 +277,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryCashBackPaymentTermSaveOperationCompleted(object arg) {
-            if ((this.ProductCategoryCashBackPaymentTermSaveCompleted != null)) {
+            if ((this.ProductCategoryCashBackPaymentTermSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryCashBackPaymentTermSaveCompleted(this, new ProductCategoryCashBackPaymentTermSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryCashBackPaymentTermSaveCompletedEvent?.Invoke(this, new ProductCategoryCashBackPaymentTermSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -315,9 +311,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryCommissionSearchOperationCompleted(object arg) {
-            if ((this.ProductCategoryCommissionSearchCompleted != null)) {
+            if ((this.ProductCategoryCommissionSearchCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryCommissionSearchCompleted(this, new ProductCategoryCommissionSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryCommissionSearchCompletedEvent?.Invoke(this, new ProductCategoryCommissionSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -349,9 +345,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryCommissionListOperationCompleted(object arg) {
-            if ((this.ProductCategoryCommissionListCompleted != null)) {
+            if ((this.ProductCategoryCommissionListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryCommissionListCompleted(this, new ProductCategoryCommissionListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryCommissionListCompletedEvent?.Invoke(this, new ProductCategoryCommissionListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -383,9 +379,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryCommissionInfoOperationCompleted(object arg) {
-            if ((this.ProductCategoryCommissionInfoCompleted != null)) {
+            if ((this.ProductCategoryCommissionInfoCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryCommissionInfoCompleted(this, new ProductCategoryCommissionInfoCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryCommissionInfoCompletedEvent?.Invoke(this, new ProductCategoryCommissionInfoCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -419,9 +415,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryCommissionForSynchronizingOperationCompleted(object arg) {
-            if ((this.ProductCategoryCommissionForSynchronizingCompleted != null)) {
+            if ((this.ProductCategoryCommissionForSynchronizingCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryCommissionForSynchronizingCompleted(this, new ProductCategoryCommissionForSynchronizingCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryCommissionForSynchronizingCompletedEvent?.Invoke(this, new ProductCategoryCommissionForSynchronizingCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -447,9 +443,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryCommissionListForCategoryOperationCompleted(object arg) {
-            if ((this.ProductCategoryCommissionListForCategoryCompleted != null)) {
+            if ((this.ProductCategoryCommissionListForCategoryCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryCommissionListForCategoryCompleted(this, new ProductCategoryCommissionListForCategoryCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryCommissionListForCategoryCompletedEvent?.Invoke(this, new ProductCategoryCommissionListForCategoryCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -475,9 +471,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryCommissionElementListOperationCompleted(object arg) {
-            if ((this.ProductCategoryCommissionElementListCompleted != null)) {
+            if ((this.ProductCategoryCommissionElementListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryCommissionElementListCompleted(this, new ProductCategoryCommissionElementListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryCommissionElementListCompletedEvent?.Invoke(this, new ProductCategoryCommissionElementListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
     }

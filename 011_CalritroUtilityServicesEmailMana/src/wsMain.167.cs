@@ -1,9 +1,5 @@
 namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
 
         private System.Threading.SendOrPostCallback ProductSearchOperationCompleted;
@@ -49,20 +45,10 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// <remarks/>
         public event ProductSearchForProductSetup1CompletedEventHandler ProductSearchForProductSetup1Completed;
 
-        /// <remarks/>
-        public event ProductSearchForSaleOrderPOCompletedEventHandler ProductSearchForSaleOrderPOCompleted;
 
-        /// <remarks/>
-        public event ExportFileColumnListCompletedEventHandler ExportFileColumnListCompleted;
 
-        /// <remarks/>
-        public event ProductSynchronisingSearch1CompletedEventHandler ProductSynchronisingSearch1Completed;
 
-        /// <remarks/>
-        public event ProductSynchronisingSearchForServiceCompletedEventHandler ProductSynchronisingSearchForServiceCompleted;
 
-        /// <remarks/>
-        public event ProductSearchRetailCompletedEventHandler ProductSearchRetailCompleted;
 
         private void OnProductNameValidationOperationCompleted(object arg) {
             if ((this.ProductNameValidationCompleted != null)) {
@@ -421,9 +407,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnProductSearchForSaleOrderPOOperationCompleted(object arg) {
-            if ((this.ProductSearchForSaleOrderPOCompleted != null)) {
+            if ((this.ProductSearchForSaleOrderPOCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductSearchForSaleOrderPOCompleted(this, new ProductSearchForSaleOrderPOCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductSearchForSaleOrderPOCompletedEvent?.Invoke(this, new ProductSearchForSaleOrderPOCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -452,9 +438,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnExportFileColumnListOperationCompleted(object arg) {
-            if ((this.ExportFileColumnListCompleted != null)) {
+            if ((this.ExportFileColumnListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ExportFileColumnListCompleted(this, new ExportFileColumnListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ExportFileColumnListCompletedEvent?.Invoke(this, new ExportFileColumnListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -501,9 +487,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnProductSynchronisingSearch1OperationCompleted(object arg) {
-            if ((this.ProductSynchronisingSearch1Completed != null)) {
+            if ((this.ProductSynchronisingSearch1CompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductSynchronisingSearch1Completed(this, new ProductSynchronisingSearch1CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductSynchronisingSearch1CompletedEvent?.Invoke(this, new ProductSynchronisingSearch1CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -536,9 +522,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnProductSynchronisingSearchForServiceOperationCompleted(object arg) {
-            if ((this.ProductSynchronisingSearchForServiceCompleted != null)) {
+            if ((this.ProductSynchronisingSearchForServiceCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductSynchronisingSearchForServiceCompleted(this, new ProductSynchronisingSearchForServiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductSynchronisingSearchForServiceCompletedEvent?.Invoke(this, new ProductSynchronisingSearchForServiceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -597,9 +583,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnProductSearchRetailOperationCompleted(object arg) {
-            if ((this.ProductSearchRetailCompleted != null)) {
+            if ((this.ProductSearchRetailCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductSearchRetailCompleted(this, new ProductSearchRetailCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductSearchRetailCompletedEvent?.Invoke(this, new ProductSearchRetailCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
     }

@@ -76,12 +76,12 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         private void OnProductSearchChannelByte2OperationCompleted(object arg) {
             // With no subscriber, the result is dropped without notice, and so is any error or
             // cancellation. Subscribe before calling the Async method, or failures are never seen.
-            if ((this.ProductSearchChannelByte2Completed != null)) {
+            if ((this.ProductSearchChannelByte2CompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // The raw Results array, the Error, the Cancelled flag and the caller's userState
                 // are handed on unchanged. The caller uses userState to tell overlapping calls
                 // apart.
-                this.ProductSearchChannelByte2Completed(this, new ProductSearchChannelByte2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductSearchChannelByte2CompletedEvent?.Invoke(this, new ProductSearchChannelByte2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -203,9 +203,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// event is skipped when no handler is attached, so any error is lost.
         /// </summary>
         private void OnProductSearchChannelByConnectionTypeByteOperationCompleted(object arg) {
-            if ((this.ProductSearchChannelByConnectionTypeByteCompleted != null)) {
+            if ((this.ProductSearchChannelByConnectionTypeByteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductSearchChannelByConnectionTypeByteCompleted(this, new ProductSearchChannelByConnectionTypeByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductSearchChannelByConnectionTypeByteCompletedEvent?.Invoke(this, new ProductSearchChannelByConnectionTypeByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -246,9 +246,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// failure are discarded.
         /// </summary>
         private void OnListProductsInFulfillemtSiteOperationCompleted(object arg) {
-            if ((this.ListProductsInFulfillemtSiteCompleted != null)) {
+            if ((this.ListProductsInFulfillemtSiteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ListProductsInFulfillemtSiteCompleted(this, new ListProductsInFulfillemtSiteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ListProductsInFulfillemtSiteCompletedEvent?.Invoke(this, new ListProductsInFulfillemtSiteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -300,9 +300,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// anywhere.
         /// </summary>
         private void OnProductSupplierSearchAltOperationCompleted(object arg) {
-            if ((this.ProductSupplierSearchAltCompleted != null)) {
+            if ((this.ProductSupplierSearchAltCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductSupplierSearchAltCompleted(this, new ProductSupplierSearchAltCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductSupplierSearchAltCompletedEvent?.Invoke(this, new ProductSupplierSearchAltCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -360,9 +360,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// subscriber.
         /// </summary>
         private void OnConnectionProductSearchOperationCompleted(object arg) {
-            if ((this.ConnectionProductSearchCompleted != null)) {
+            if ((this.ConnectionProductSearchCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ConnectionProductSearchCompleted(this, new ConnectionProductSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionProductSearchCompletedEvent?.Invoke(this, new ConnectionProductSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -422,9 +422,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// With no subscriber, the result and any error of this call are dropped.
         /// </summary>
         private void OnConnectionProductSearchByConnectionTypeOperationCompleted(object arg) {
-            if ((this.ConnectionProductSearchByConnectionTypeCompleted != null)) {
+            if ((this.ConnectionProductSearchByConnectionTypeCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ConnectionProductSearchByConnectionTypeCompleted(this, new ConnectionProductSearchByConnectionTypeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionProductSearchByConnectionTypeCompletedEvent?.Invoke(this, new ConnectionProductSearchByConnectionTypeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -466,9 +466,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// The outcome is lost if ProductSearchSaleCompleted has no handler.
         /// </summary>
         private void OnProductSearchSaleOperationCompleted(object arg) {
-            if ((this.ProductSearchSaleCompleted != null)) {
+            if ((this.ProductSearchSaleCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductSearchSaleCompleted(this, new ProductSearchSaleCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductSearchSaleCompletedEvent?.Invoke(this, new ProductSearchSaleCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -508,9 +508,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// The outcome is lost if ProductSearchByBarcodeCompleted has no handler.
         /// </summary>
         private void OnProductSearchByBarcodeOperationCompleted(object arg) {
-            if ((this.ProductSearchByBarcodeCompleted != null)) {
+            if ((this.ProductSearchByBarcodeCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductSearchByBarcodeCompleted(this, new ProductSearchByBarcodeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductSearchByBarcodeCompletedEvent?.Invoke(this, new ProductSearchByBarcodeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -547,9 +547,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// The outcome is lost if ProductListAddOnCompleted has no handler.
         /// </summary>
         private void OnProductListAddOnOperationCompleted(object arg) {
-            if ((this.ProductListAddOnCompleted != null)) {
+            if ((this.ProductListAddOnCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductListAddOnCompleted(this, new ProductListAddOnCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductListAddOnCompletedEvent?.Invoke(this, new ProductListAddOnCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

@@ -514,9 +514,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductClassList1OperationCompleted(object arg) {
-            if ((this.ProductClassList1Completed != null)) {
+            if ((this.ProductClassList1CompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductClassList1Completed(this, new ProductClassList1CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductClassList1CompletedEvent?.Invoke(this, new ProductClassList1CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -568,9 +568,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductClassList2OperationCompleted(object arg) {
-            if ((this.ProductClassList2Completed != null)) {
+            if ((this.ProductClassList2CompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductClassList2Completed(this, new ProductClassList2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductClassList2CompletedEvent?.Invoke(this, new ProductClassList2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -600,9 +600,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductClassListWithLookupDataOperationCompleted(object arg) {
-            if ((this.ProductClassListWithLookupDataCompleted != null)) {
+            if ((this.ProductClassListWithLookupDataCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductClassListWithLookupDataCompleted(this, new ProductClassListWithLookupDataCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductClassListWithLookupDataCompletedEvent?.Invoke(this, new ProductClassListWithLookupDataCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -635,9 +635,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductClassSaveOperationCompleted(object arg) {
-            if ((this.ProductClassSaveCompleted != null)) {
+            if ((this.ProductClassSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductClassSaveCompleted(this, new ProductClassSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductClassSaveCompletedEvent?.Invoke(this, new ProductClassSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -672,9 +672,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// If no handler is attached, the completed result is discarded.
         /// </summary>
         private void OnProductClassCountryTaxGroupOperationCompleted(object arg) {
-            if ((this.ProductClassCountryTaxGroupCompleted != null)) {
+            if ((this.ProductClassCountryTaxGroupCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductClassCountryTaxGroupCompleted(this, new ProductClassCountryTaxGroupCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductClassCountryTaxGroupCompletedEvent?.Invoke(this, new ProductClassCountryTaxGroupCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
     }

@@ -65,16 +65,8 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// <remarks/>
         public event CommissionStatementCheckFileValidityCompletedEventHandler CommissionStatementCheckFileValidityCompleted;
 
-        /// <remarks/>
-        public event CommissionStatementConfigurationNameValidationCompletedEventHandler CommissionStatementConfigurationNameValidationCompleted;
 
-        /// <remarks/>
-        public event CommissionStatementReferenceValidationCompletedEventHandler CommissionStatementReferenceValidationCompleted;
 
-        /// <remarks/>
-        public event AutoCommissionReconciliationSaveCompletedEventHandler AutoCommissionReconciliationSaveCompleted;
 
-        /// <remarks/>
-        public event AutoCommissionReconciliationSave_LogicInDALCompletedEventHandler AutoCommissionReconciliationSave_LogicInDALCompleted;
     }
 }

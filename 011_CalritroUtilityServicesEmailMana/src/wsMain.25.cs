@@ -6,26 +6,12 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         
-        /// <remarks/>
-        public event AutoCommissionReconciliationSave_LogicInDAL_CommpressedCompletedEventHandler AutoCommissionReconciliationSave_LogicInDAL_CommpressedCompleted;
         
-        /// <remarks/>
-        public event ReturnItemValidateCompletedEventHandler ReturnItemValidateCompleted;
         
-        /// <remarks/>
-        public event HeadOfficeReturnStatusListCompletedEventHandler HeadOfficeReturnStatusListCompleted;
         
-        /// <remarks/>
-        public event HeadOfficeReturnReasonListCompletedEventHandler HeadOfficeReturnReasonListCompleted;
         
-        /// <remarks/>
-        public event HeadOfficeReturnSearchCompletedEventHandler HeadOfficeReturnSearchCompleted;
         
-        /// <remarks/>
-        public event HeadOfficeReturnAdvancedSearchCompletedEventHandler HeadOfficeReturnAdvancedSearchCompleted;
         
-        /// <remarks/>
-        public event UpdateReceivingStatusCompletedEventHandler UpdateReceivingStatusCompleted;
         
         /// <remarks/>
         public event HeadOfficeReturnSelectCompletedEventHandler HeadOfficeReturnSelectCompleted;

@@ -5,26 +5,12 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// <remarks/>
         public event SaleOrderSearchChannelByteWithNoteforAllTypesCompletedEventHandler SaleOrderSearchChannelByteWithNoteforAllTypesCompleted;
         
-        /// <remarks/>
-        public event SaleOrderSearchChannelByteWithNoteforAllTypeCompletedEventHandler SaleOrderSearchChannelByteWithNoteforAllTypeCompleted;
         
-        /// <remarks/>
-        public event SaleOrderSearchForChannelWithNoteCompletedEventHandler SaleOrderSearchForChannelWithNoteCompleted;
         
-        /// <remarks/>
-        public event SaleOrderSearchForChannelWithNotesCompletedEventHandler SaleOrderSearchForChannelWithNotesCompleted;
         
-        /// <remarks/>
-        public event SaleOrderSearchForChannelWithNoteforAllTypesCompletedEventHandler SaleOrderSearchForChannelWithNoteforAllTypesCompleted;
         
-        /// <remarks/>
-        public event SaleOrderSearchForChannelWithNoteforAllTypeCompletedEventHandler SaleOrderSearchForChannelWithNoteforAllTypeCompleted;
         
-        /// <remarks/>
-        public event SaleOrderSearchForChannelReturnableOnlyCompletedEventHandler SaleOrderSearchForChannelReturnableOnlyCompleted;
         
-        /// <remarks/>
-        public event SaleOrderSearchChannelByteCompletedEventHandler SaleOrderSearchChannelByteCompleted;
         
         /// <remarks/>
         public event SaleOrderSearchChannelByteforSaleFulFillmentCompletedEventHandler SaleOrderSearchChannelByteforSaleFulFillmentCompleted;

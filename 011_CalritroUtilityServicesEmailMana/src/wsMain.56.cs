@@ -5,8 +5,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     
     
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
-        /// <remarks/>
-        public event CustomerListForEmailingCompletedEventHandler CustomerListForEmailingCompleted;
         
         /// <remarks/>
         public event CustomerListAllCompletedEventHandler CustomerListAllCompleted;

@@ -51,22 +51,15 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         
         public event ProductActiveUpdateCompletedEventHandler ProductActiveUpdateCompleted;
         
-        public event ProductNameValidationCompletedEventHandler ProductNameValidationCompleted;
         
-        public event ProductSearchCompletedEventHandler ProductSearchCompleted;
         
-        public event ProductSearchForProductSetupCompletedEventHandler ProductSearchForProductSetupCompleted;
         
-        public event ProductSearchForRepairProductsCompletedEventHandler ProductSearchForRepairProductsCompleted;
         
-        public event GPAnalysisByRepairOrderCompletedEventHandler GPAnalysisByRepairOrderCompleted;
         
-        public event ProductSynchronisingSearchCompletedEventHandler ProductSynchronisingSearchCompleted;
         
         /// <summary>
         /// The "1" suffix keeps this name distinct from ProductSearchForProductSetupCompleted. The
         /// two events cannot be merged, because each has its own handler type.
         /// </summary>
-        public event ProductSearchForProductSetup1CompletedEventHandler ProductSearchForProductSetup1Completed;
     }
 }

@@ -8,10 +8,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     
     
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         
         /// <remarks/>
@@ -49,9 +45,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnB2BCustomerSaveOperationCompleted(object arg) {
-            if ((this.B2BCustomerSaveCompleted != null)) {
+            if ((this.B2BCustomerSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.B2BCustomerSaveCompleted(this, new B2BCustomerSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.B2BCustomerSaveCompletedEvent?.Invoke(this, new B2BCustomerSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -99,9 +95,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnSaleHandsetTariffMatrixByteListWithGPOperationCompleted(object arg) {
-            if ((this.SaleHandsetTariffMatrixByteListWithGPCompleted != null)) {
+            if ((this.SaleHandsetTariffMatrixByteListWithGPCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleHandsetTariffMatrixByteListWithGPCompleted(this, new SaleHandsetTariffMatrixByteListWithGPCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleHandsetTariffMatrixByteListWithGPCompletedEvent?.Invoke(this, new SaleHandsetTariffMatrixByteListWithGPCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -130,9 +126,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnListProofFieldOperationCompleted(object arg) {
-            if ((this.ListProofFieldCompleted != null)) {
+            if ((this.ListProofFieldCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ListProofFieldCompleted(this, new ListProofFieldCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ListProofFieldCompletedEvent?.Invoke(this, new ListProofFieldCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -161,9 +157,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnListProofFieldValueOperationCompleted(object arg) {
-            if ((this.ListProofFieldValueCompleted != null)) {
+            if ((this.ListProofFieldValueCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ListProofFieldValueCompleted(this, new ListProofFieldValueCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ListProofFieldValueCompletedEvent?.Invoke(this, new ListProofFieldValueCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -192,9 +188,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnListProofFieldValueForProofOperationCompleted(object arg) {
-            if ((this.ListProofFieldValueForProofCompleted != null)) {
+            if ((this.ListProofFieldValueForProofCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ListProofFieldValueForProofCompleted(this, new ListProofFieldValueForProofCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ListProofFieldValueForProofCompletedEvent?.Invoke(this, new ListProofFieldValueForProofCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -227,9 +223,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnGetSupplierSiteCodeOperationCompleted(object arg) {
-            if ((this.GetSupplierSiteCodeCompleted != null)) {
+            if ((this.GetSupplierSiteCodeCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetSupplierSiteCodeCompleted(this, new GetSupplierSiteCodeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetSupplierSiteCodeCompletedEvent?.Invoke(this, new GetSupplierSiteCodeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -260,9 +256,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnImportAndSaveANSFileOperationCompleted(object arg) {
-            if ((this.ImportAndSaveANSFileCompleted != null)) {
+            if ((this.ImportAndSaveANSFileCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ImportAndSaveANSFileCompleted(this, new ImportAndSaveANSFileCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ImportAndSaveANSFileCompletedEvent?.Invoke(this, new ImportAndSaveANSFileCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -293,9 +289,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnExistingCustomerOperationCompleted(object arg) {
-            if ((this.ExistingCustomerCompleted != null)) {
+            if ((this.ExistingCustomerCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ExistingCustomerCompleted(this, new ExistingCustomerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ExistingCustomerCompletedEvent?.Invoke(this, new ExistingCustomerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -326,9 +322,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnExistingCustomerToTheNetworkOperationCompleted(object arg) {
-            if ((this.ExistingCustomerToTheNetworkCompleted != null)) {
+            if ((this.ExistingCustomerToTheNetworkCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ExistingCustomerToTheNetworkCompleted(this, new ExistingCustomerToTheNetworkCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ExistingCustomerToTheNetworkCompletedEvent?.Invoke(this, new ExistingCustomerToTheNetworkCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -359,9 +355,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnGetEbusinessProcessAdditionalSettingsOperationCompleted(object arg) {
-            if ((this.GetEbusinessProcessAdditionalSettingsCompleted != null)) {
+            if ((this.GetEbusinessProcessAdditionalSettingsCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetEbusinessProcessAdditionalSettingsCompleted(this, new GetEbusinessProcessAdditionalSettingsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetEbusinessProcessAdditionalSettingsCompletedEvent?.Invoke(this, new GetEbusinessProcessAdditionalSettingsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -390,9 +386,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnGetNetworkListOperationCompleted(object arg) {
-            if ((this.GetNetworkListCompleted != null)) {
+            if ((this.GetNetworkListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetNetworkListCompleted(this, new GetNetworkListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetNetworkListCompletedEvent?.Invoke(this, new GetNetworkListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -419,9 +415,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnGetSystemSettingsOnLoginOperationCompleted(object arg) {
-            if ((this.GetSystemSettingsOnLoginCompleted != null)) {
+            if ((this.GetSystemSettingsOnLoginCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetSystemSettingsOnLoginCompleted(this, new GetSystemSettingsOnLoginCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetSystemSettingsOnLoginCompletedEvent?.Invoke(this, new GetSystemSettingsOnLoginCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -475,9 +471,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnEmployeeLoginWithLockingOperationCompleted(object arg) {
-            if ((this.EmployeeLoginWithLockingCompleted != null)) {
+            if ((this.EmployeeLoginWithLockingCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.EmployeeLoginWithLockingCompleted(this, new EmployeeLoginWithLockingCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.EmployeeLoginWithLockingCompletedEvent?.Invoke(this, new EmployeeLoginWithLockingCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -513,9 +509,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnInitDataByteListOptimizedOperationCompleted(object arg) {
-            if ((this.InitDataByteListOptimizedCompleted != null)) {
+            if ((this.InitDataByteListOptimizedCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.InitDataByteListOptimizedCompleted(this, new InitDataByteListOptimizedCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.InitDataByteListOptimizedCompletedEvent?.Invoke(this, new InitDataByteListOptimizedCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -544,9 +540,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnSiteListNewOperationCompleted(object arg) {
-            if ((this.SiteListNewCompleted != null)) {
+            if ((this.SiteListNewCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SiteListNewCompleted(this, new SiteListNewCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SiteListNewCompletedEvent?.Invoke(this, new SiteListNewCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
     }

@@ -8,10 +8,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     
     
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         
         private System.Threading.SendOrPostCallback RepairOrderSelectForTokenOperationCompleted;
@@ -32,32 +28,14 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
 
         private System.Threading.SendOrPostCallback ProductSearchChannelWithPriceBookByteOperationCompleted;
 
-        /// <remarks/>
-        public event RepairOrderSelectForTokenCompletedEventHandler RepairOrderSelectForTokenCompleted;
 
-        /// <remarks/>
-        public event RepairItemRecievingPendingSearchForManagerCompletedEventHandler RepairItemRecievingPendingSearchForManagerCompleted;
 
-        /// <remarks/>
-        public event RepairItemInspectionPendingSearchForManagerCompletedEventHandler RepairItemInspectionPendingSearchForManagerCompleted;
 
-        /// <remarks/>
-        public event RepairInprogressSearchForManagerCompletedEventHandler RepairInprogressSearchForManagerCompleted;
 
-        /// <remarks/>
-        public event LoanPhoneReturnPendingSearchForManagerCompletedEventHandler LoanPhoneReturnPendingSearchForManagerCompleted;
 
-        /// <remarks/>
-        public event RepairItemCheckOutSearchForManagerCompletedEventHandler RepairItemCheckOutSearchForManagerCompleted;
 
-        /// <remarks/>
-        public event TrackableItemListForDespatchWithRangeCompletedEventHandler TrackableItemListForDespatchWithRangeCompleted;
 
-        /// <remarks/>
-        public event ProductSearchChannelWithPriceBookCompletedEventHandler ProductSearchChannelWithPriceBookCompleted;
 
-        /// <remarks/>
-        public event ProductSearchChannelWithPriceBookByteCompletedEventHandler ProductSearchChannelWithPriceBookByteCompleted;
 
         /// <remarks/>
         public void RepairOrderSelectForTokenAsync(int RepairOrderID, string strDealerCode, object userState) {

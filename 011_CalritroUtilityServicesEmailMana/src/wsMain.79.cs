@@ -9,10 +9,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     
     
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         /// <remarks/>
         public void AccountIntegrationSupplierReturnDetailListAsync(string strDealerCode, object userState) {
@@ -24,9 +20,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAccountIntegrationSupplierReturnDetailListOperationCompleted(object arg) {
-            if ((this.AccountIntegrationSupplierReturnDetailListCompleted != null)) {
+            if ((this.AccountIntegrationSupplierReturnDetailListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AccountIntegrationSupplierReturnDetailListCompleted(this, new AccountIntegrationSupplierReturnDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AccountIntegrationSupplierReturnDetailListCompletedEvent?.Invoke(this, new AccountIntegrationSupplierReturnDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -56,9 +52,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAccountIntegrationPostPostSupplierReturnUpdateOperationCompleted(object arg) {
-            if ((this.AccountIntegrationPostPostSupplierReturnUpdateCompleted != null)) {
+            if ((this.AccountIntegrationPostPostSupplierReturnUpdateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AccountIntegrationPostPostSupplierReturnUpdateCompleted(this, new AccountIntegrationPostPostSupplierReturnUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AccountIntegrationPostPostSupplierReturnUpdateCompletedEvent?.Invoke(this, new AccountIntegrationPostPostSupplierReturnUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -85,9 +81,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAccountIntegrationSelfBillDetailListOperationCompleted(object arg) {
-            if ((this.AccountIntegrationSelfBillDetailListCompleted != null)) {
+            if ((this.AccountIntegrationSelfBillDetailListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AccountIntegrationSelfBillDetailListCompleted(this, new AccountIntegrationSelfBillDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AccountIntegrationSelfBillDetailListCompletedEvent?.Invoke(this, new AccountIntegrationSelfBillDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -116,9 +112,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAccountIntegrationSelfBillUpdateOperationCompleted(object arg) {
-            if ((this.AccountIntegrationSelfBillUpdateCompleted != null)) {
+            if ((this.AccountIntegrationSelfBillUpdateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AccountIntegrationSelfBillUpdateCompleted(this, new AccountIntegrationSelfBillUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AccountIntegrationSelfBillUpdateCompletedEvent?.Invoke(this, new AccountIntegrationSelfBillUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -145,9 +141,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAccountIntegrationPaymentDetailListOperationCompleted(object arg) {
-            if ((this.AccountIntegrationPaymentDetailListCompleted != null)) {
+            if ((this.AccountIntegrationPaymentDetailListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AccountIntegrationPaymentDetailListCompleted(this, new AccountIntegrationPaymentDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AccountIntegrationPaymentDetailListCompletedEvent?.Invoke(this, new AccountIntegrationPaymentDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -176,9 +172,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAccountIntegrationPaymentUpdateOperationCompleted(object arg) {
-            if ((this.AccountIntegrationPaymentUpdateCompleted != null)) {
+            if ((this.AccountIntegrationPaymentUpdateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AccountIntegrationPaymentUpdateCompleted(this, new AccountIntegrationPaymentUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AccountIntegrationPaymentUpdateCompletedEvent?.Invoke(this, new AccountIntegrationPaymentUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -205,9 +201,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAccountIntegrationGRNDetailListOperationCompleted(object arg) {
-            if ((this.AccountIntegrationGRNDetailListCompleted != null)) {
+            if ((this.AccountIntegrationGRNDetailListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AccountIntegrationGRNDetailListCompleted(this, new AccountIntegrationGRNDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AccountIntegrationGRNDetailListCompletedEvent?.Invoke(this, new AccountIntegrationGRNDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -236,9 +232,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAccountIntegrationGRNUpdateOperationCompleted(object arg) {
-            if ((this.AccountIntegrationGRNUpdateCompleted != null)) {
+            if ((this.AccountIntegrationGRNUpdateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AccountIntegrationGRNUpdateCompleted(this, new AccountIntegrationGRNUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AccountIntegrationGRNUpdateCompletedEvent?.Invoke(this, new AccountIntegrationGRNUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -267,9 +263,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAccountIntegrationInvalidTransactionsOperationCompleted(object arg) {
-            if ((this.AccountIntegrationInvalidTransactionsCompleted != null)) {
+            if ((this.AccountIntegrationInvalidTransactionsCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AccountIntegrationInvalidTransactionsCompleted(this, new AccountIntegrationInvalidTransactionsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AccountIntegrationInvalidTransactionsCompletedEvent?.Invoke(this, new AccountIntegrationInvalidTransactionsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -306,9 +302,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSaleOrderPaymentOperationCompleted(object arg) {
-            if ((this.SaleOrderPaymentCompleted != null)) {
+            if ((this.SaleOrderPaymentCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderPaymentCompleted(this, new SaleOrderPaymentCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderPaymentCompletedEvent?.Invoke(this, new SaleOrderPaymentCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -339,9 +335,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnValidateDistributerEmplayeeOperationCompleted(object arg) {
-            if ((this.ValidateDistributerEmplayeeCompleted != null)) {
+            if ((this.ValidateDistributerEmplayeeCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ValidateDistributerEmplayeeCompleted(this, new ValidateDistributerEmplayeeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ValidateDistributerEmplayeeCompletedEvent?.Invoke(this, new ValidateDistributerEmplayeeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -370,9 +366,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnListEmployeeOperationCompleted(object arg) {
-            if ((this.ListEmployeeCompleted != null)) {
+            if ((this.ListEmployeeCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ListEmployeeCompleted(this, new ListEmployeeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ListEmployeeCompletedEvent?.Invoke(this, new ListEmployeeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

@@ -3,10 +3,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     
     
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         /// <remarks/>
         [System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/calritroservices/wsMain/PreSalesPipelineSearch", RequestNamespace="http://tempuri.org/calritroservices/wsMain", ResponseNamespace="http://tempuri.org/calritroservices/wsMain", Use=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)]
@@ -201,9 +197,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnPreSalePipelineSaleOrderDetailListOperationCompleted(object arg) {
-            if ((this.PreSalePipelineSaleOrderDetailListCompleted != null)) {
+            if ((this.PreSalePipelineSaleOrderDetailListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.PreSalePipelineSaleOrderDetailListCompleted(this, new PreSalePipelineSaleOrderDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.PreSalePipelineSaleOrderDetailListCompletedEvent?.Invoke(this, new PreSalePipelineSaleOrderDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -234,9 +230,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnOutboundCallListOperationCompleted(object arg) {
-            if ((this.OutboundCallListCompleted != null)) {
+            if ((this.OutboundCallListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.OutboundCallListCompleted(this, new OutboundCallListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.OutboundCallListCompletedEvent?.Invoke(this, new OutboundCallListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -265,9 +261,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadImportFieldListOperationCompleted(object arg) {
-            if ((this.LeadImportFieldListCompleted != null)) {
+            if ((this.LeadImportFieldListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadImportFieldListCompleted(this, new LeadImportFieldListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadImportFieldListCompletedEvent?.Invoke(this, new LeadImportFieldListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -301,9 +297,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadImportFieldListLeadImport_DuplicateValidationRuleListOperationCompleted(object arg) {
-            if ((this.LeadImportFieldListLeadImport_DuplicateValidationRuleListCompleted != null)) {
+            if ((this.LeadImportFieldListLeadImport_DuplicateValidationRuleListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadImportFieldListLeadImport_DuplicateValidationRuleListCompleted(this, new LeadImportFieldListLeadImport_DuplicateValidationRuleListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadImportFieldListLeadImport_DuplicateValidationRuleListCompletedEvent?.Invoke(this, new LeadImportFieldListLeadImport_DuplicateValidationRuleListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -334,9 +330,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadImportFieldConfigurationListOperationCompleted(object arg) {
-            if ((this.LeadImportFieldConfigurationListCompleted != null)) {
+            if ((this.LeadImportFieldConfigurationListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadImportFieldConfigurationListCompleted(this, new LeadImportFieldConfigurationListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadImportFieldConfigurationListCompletedEvent?.Invoke(this, new LeadImportFieldConfigurationListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -367,9 +363,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadImportFieldConfigurationInsertOperationCompleted(object arg) {
-            if ((this.LeadImportFieldConfigurationInsertCompleted != null)) {
+            if ((this.LeadImportFieldConfigurationInsertCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadImportFieldConfigurationInsertCompleted(this, new LeadImportFieldConfigurationInsertCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadImportFieldConfigurationInsertCompletedEvent?.Invoke(this, new LeadImportFieldConfigurationInsertCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -398,9 +394,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadImportFieldConfigurationDetailInsertOperationCompleted(object arg) {
-            if ((this.LeadImportFieldConfigurationDetailInsertCompleted != null)) {
+            if ((this.LeadImportFieldConfigurationDetailInsertCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadImportFieldConfigurationDetailInsertCompleted(this, new System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadImportFieldConfigurationDetailInsertCompletedEvent?.Invoke(this, new System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -429,9 +425,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadImportFieldConfigurationDetailListOperationCompleted(object arg) {
-            if ((this.LeadImportFieldConfigurationDetailListCompleted != null)) {
+            if ((this.LeadImportFieldConfigurationDetailListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadImportFieldConfigurationDetailListCompleted(this, new LeadImportFieldConfigurationDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadImportFieldConfigurationDetailListCompletedEvent?.Invoke(this, new LeadImportFieldConfigurationDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -461,9 +457,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadImportListOperationCompleted(object arg) {
-            if ((this.LeadImportListCompleted != null)) {
+            if ((this.LeadImportListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadImportListCompleted(this, new LeadImportListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadImportListCompletedEvent?.Invoke(this, new LeadImportListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -492,9 +488,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadImportSaveOperationCompleted(object arg) {
-            if ((this.LeadImportSaveCompleted != null)) {
+            if ((this.LeadImportSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadImportSaveCompleted(this, new LeadImportSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadImportSaveCompletedEvent?.Invoke(this, new LeadImportSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -524,9 +520,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadImportDetailListOperationCompleted(object arg) {
-            if ((this.LeadImportDetailListCompleted != null)) {
+            if ((this.LeadImportDetailListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadImportDetailListCompleted(this, new LeadImportDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadImportDetailListCompletedEvent?.Invoke(this, new LeadImportDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
     }

@@ -9,10 +9,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     
     
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         /// <remarks/>
         [System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/calritroservices/wsMain/LeadImportDetailSave", RequestNamespace="http://tempuri.org/calritroservices/wsMain", ResponseNamespace="http://tempuri.org/calritroservices/wsMain", Use=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)]
@@ -40,9 +36,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnLeadImportDetailSaveOperationCompleted(object arg) {
-            if ((this.LeadImportDetailSaveCompleted != null)) {
+            if ((this.LeadImportDetailSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.LeadImportDetailSaveCompleted(this, new LeadImportDetailSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.LeadImportDetailSaveCompletedEvent?.Invoke(this, new LeadImportDetailSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -76,9 +72,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnImportedLeadDetailSearchOperationCompleted(object arg) {
-            if ((this.ImportedLeadDetailSearchCompleted != null)) {
+            if ((this.ImportedLeadDetailSearchCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ImportedLeadDetailSearchCompleted(this, new ImportedLeadDetailSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ImportedLeadDetailSearchCompletedEvent?.Invoke(this, new ImportedLeadDetailSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -111,9 +107,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProcessSuspectedDuplicateActionOperationCompleted(object arg) {
-            if ((this.ProcessSuspectedDuplicateActionCompleted != null)) {
+            if ((this.ProcessSuspectedDuplicateActionCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProcessSuspectedDuplicateActionCompleted(this, new ProcessSuspectedDuplicateActionCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProcessSuspectedDuplicateActionCompletedEvent?.Invoke(this, new ProcessSuspectedDuplicateActionCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -142,9 +138,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProspectDuplicatePreviewListOperationCompleted(object arg) {
-            if ((this.ProspectDuplicatePreviewListCompleted != null)) {
+            if ((this.ProspectDuplicatePreviewListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProspectDuplicatePreviewListCompleted(this, new ProspectDuplicatePreviewListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProspectDuplicatePreviewListCompletedEvent?.Invoke(this, new ProspectDuplicatePreviewListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -173,9 +169,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCampaignReAssignOptionListOperationCompleted(object arg) {
-            if ((this.CampaignReAssignOptionListCompleted != null)) {
+            if ((this.CampaignReAssignOptionListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CampaignReAssignOptionListCompleted(this, new CampaignReAssignOptionListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CampaignReAssignOptionListCompletedEvent?.Invoke(this, new CampaignReAssignOptionListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -200,9 +196,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnGetServiceTimeoutOperationCompleted(object arg) {
-            if ((this.GetServiceTimeoutCompleted != null)) {
+            if ((this.GetServiceTimeoutCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetServiceTimeoutCompleted(this, new GetServiceTimeoutCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetServiceTimeoutCompletedEvent?.Invoke(this, new GetServiceTimeoutCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -227,9 +223,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnGetExternalServiceTimeoutOperationCompleted(object arg) {
-            if ((this.GetExternalServiceTimeoutCompleted != null)) {
+            if ((this.GetExternalServiceTimeoutCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetExternalServiceTimeoutCompleted(this, new GetExternalServiceTimeoutCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetExternalServiceTimeoutCompletedEvent?.Invoke(this, new GetExternalServiceTimeoutCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -266,9 +262,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSaleOrderCancelListOperationCompleted(object arg) {
-            if ((this.SaleOrderCancelListCompleted != null)) {
+            if ((this.SaleOrderCancelListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderCancelListCompleted(this, new SaleOrderCancelListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderCancelListCompletedEvent?.Invoke(this, new SaleOrderCancelListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -297,9 +293,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSaleBasePickListPrintAllowOperationCompleted(object arg) {
-            if ((this.SaleBasePickListPrintAllowCompleted != null)) {
+            if ((this.SaleBasePickListPrintAllowCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleBasePickListPrintAllowCompleted(this, new SaleBasePickListPrintAllowCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleBasePickListPrintAllowCompletedEvent?.Invoke(this, new SaleBasePickListPrintAllowCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -330,9 +326,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSaleOrderDesPatchAndInvoiceUpdatetOperationCompleted(object arg) {
-            if ((this.SaleOrderDesPatchAndInvoiceUpdatetCompleted != null)) {
+            if ((this.SaleOrderDesPatchAndInvoiceUpdatetCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderDesPatchAndInvoiceUpdatetCompleted(this, new SaleOrderDesPatchAndInvoiceUpdatetCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderDesPatchAndInvoiceUpdatetCompletedEvent?.Invoke(this, new SaleOrderDesPatchAndInvoiceUpdatetCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -367,9 +363,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnGetContraDetailsOperationCompleted(object arg) {
-            if ((this.GetContraDetailsCompleted != null)) {
+            if ((this.GetContraDetailsCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetContraDetailsCompleted(this, new GetContraDetailsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetContraDetailsCompletedEvent?.Invoke(this, new GetContraDetailsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -406,9 +402,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCommissionNameOperationCompleted(object arg) {
-            if ((this.CommissionNameCompleted != null)) {
+            if ((this.CommissionNameCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CommissionNameCompleted(this, new CommissionNameCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CommissionNameCompletedEvent?.Invoke(this, new CommissionNameCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -435,9 +431,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnElementTypeListOperationCompleted(object arg) {
-            if ((this.ElementTypeListCompleted != null)) {
+            if ((this.ElementTypeListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ElementTypeListCompleted(this, new ElementTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ElementTypeListCompletedEvent?.Invoke(this, new ElementTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -475,9 +471,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryListForSupplier_NetworkCheckForTariffOperationCompleted(object arg) {
-            if ((this.ProductCategoryListForSupplier_NetworkCheckForTariffCompleted != null)) {
+            if ((this.ProductCategoryListForSupplier_NetworkCheckForTariffCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryListForSupplier_NetworkCheckForTariffCompleted(this, new ProductCategoryListForSupplier_NetworkCheckForTariffCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryListForSupplier_NetworkCheckForTariffCompletedEvent?.Invoke(this, new ProductCategoryListForSupplier_NetworkCheckForTariffCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

@@ -8,10 +8,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     
     
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         
         /// <remarks/>
@@ -165,9 +161,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnConnectionImportErrorListOperationCompleted(object arg) {
-            if ((this.ConnectionImportErrorListCompleted != null)) {
+            if ((this.ConnectionImportErrorListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ConnectionImportErrorListCompleted(this, new ConnectionImportErrorListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionImportErrorListCompletedEvent?.Invoke(this, new ConnectionImportErrorListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -196,9 +192,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnConnectionImportSettingListOperationCompleted(object arg) {
-            if ((this.ConnectionImportSettingListCompleted != null)) {
+            if ((this.ConnectionImportSettingListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ConnectionImportSettingListCompleted(this, new ConnectionImportSettingListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionImportSettingListCompletedEvent?.Invoke(this, new ConnectionImportSettingListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -227,9 +223,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnConnectionImportSettingsSaveOperationCompleted(object arg) {
-            if ((this.ConnectionImportSettingsSaveCompleted != null)) {
+            if ((this.ConnectionImportSettingsSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ConnectionImportSettingsSaveCompleted(this, new ConnectionImportSettingsSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionImportSettingsSaveCompletedEvent?.Invoke(this, new ConnectionImportSettingsSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -263,9 +259,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnGetUnknownMainSharerUpgradeMigrateTarifsForNetworkOperationCompleted(object arg) {
-            if ((this.GetUnknownMainSharerUpgradeMigrateTarifsForNetworkCompleted != null)) {
+            if ((this.GetUnknownMainSharerUpgradeMigrateTarifsForNetworkCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetUnknownMainSharerUpgradeMigrateTarifsForNetworkCompleted(this, new GetUnknownMainSharerUpgradeMigrateTarifsForNetworkCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetUnknownMainSharerUpgradeMigrateTarifsForNetworkCompletedEvent?.Invoke(this, new GetUnknownMainSharerUpgradeMigrateTarifsForNetworkCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -296,9 +292,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnConnectionImportListOperationCompleted(object arg) {
-            if ((this.ConnectionImportListCompleted != null)) {
+            if ((this.ConnectionImportListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ConnectionImportListCompleted(this, new ConnectionImportListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionImportListCompletedEvent?.Invoke(this, new ConnectionImportListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -329,9 +325,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnConnectionImportHistoryListOperationCompleted(object arg) {
-            if ((this.ConnectionImportHistoryListCompleted != null)) {
+            if ((this.ConnectionImportHistoryListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ConnectionImportHistoryListCompleted(this, new ConnectionImportHistoryListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionImportHistoryListCompletedEvent?.Invoke(this, new ConnectionImportHistoryListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -362,9 +358,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnThreeConnectionFileInsertOperationCompleted(object arg) {
-            if ((this.ThreeConnectionFileInsertCompleted != null)) {
+            if ((this.ThreeConnectionFileInsertCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ThreeConnectionFileInsertCompleted(this, new ThreeConnectionFileInsertCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ThreeConnectionFileInsertCompletedEvent?.Invoke(this, new ThreeConnectionFileInsertCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -395,9 +391,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnTMobileConnectionFileInsertOperationCompleted(object arg) {
-            if ((this.TMobileConnectionFileInsertCompleted != null)) {
+            if ((this.TMobileConnectionFileInsertCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.TMobileConnectionFileInsertCompleted(this, new TMobileConnectionFileInsertCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.TMobileConnectionFileInsertCompletedEvent?.Invoke(this, new TMobileConnectionFileInsertCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -428,9 +424,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnDealerConnectionFileInsertOperationCompleted(object arg) {
-            if ((this.DealerConnectionFileInsertCompleted != null)) {
+            if ((this.DealerConnectionFileInsertCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.DealerConnectionFileInsertCompleted(this, new DealerConnectionFileInsertCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.DealerConnectionFileInsertCompletedEvent?.Invoke(this, new DealerConnectionFileInsertCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -461,9 +457,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnOrangeConnectionFileInsertOperationCompleted(object arg) {
-            if ((this.OrangeConnectionFileInsertCompleted != null)) {
+            if ((this.OrangeConnectionFileInsertCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.OrangeConnectionFileInsertCompleted(this, new OrangeConnectionFileInsertCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.OrangeConnectionFileInsertCompletedEvent?.Invoke(this, new OrangeConnectionFileInsertCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -492,9 +488,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnPrepayConnectionFileInsertOperationCompleted(object arg) {
-            if ((this.PrepayConnectionFileInsertCompleted != null)) {
+            if ((this.PrepayConnectionFileInsertCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.PrepayConnectionFileInsertCompleted(this, new PrepayConnectionFileInsertCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.PrepayConnectionFileInsertCompletedEvent?.Invoke(this, new PrepayConnectionFileInsertCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -529,9 +525,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnPrepayConnectionFileInsert1OperationCompleted(object arg) {
-            if ((this.PrepayConnectionFileInsert1Completed != null)) {
+            if ((this.PrepayConnectionFileInsert1CompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.PrepayConnectionFileInsert1Completed(this, new PrepayConnectionFileInsert1CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.PrepayConnectionFileInsert1CompletedEvent?.Invoke(this, new PrepayConnectionFileInsert1CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

@@ -35,13 +35,13 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
             // If nothing is subscribed, the outcome is dropped, including any Error. A caller that
             // uses the Async form without handling PrepayConnectionFileUpdateCompleted never
             // learns whether the call failed.
-            if ((this.PrepayConnectionFileUpdateCompleted != null)) {
+            if ((this.PrepayConnectionFileUpdateCompletedEvent != null)) {
                 // The framework always passes an InvokeCompletedEventArgs here, so this cast holds
                 // for callbacks raised by InvokeAsync.
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Results, Error, Cancelled and UserState are copied into the typed args in that
                 // order. Subscribers should check Error and Cancelled before reading the result.
-                this.PrepayConnectionFileUpdateCompleted(this, new PrepayConnectionFileUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.PrepayConnectionFileUpdateCompletedEvent?.Invoke(this, new PrepayConnectionFileUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -85,11 +85,11 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// If no handler is attached, the finished list request is discarded without notice.
         /// </summary>
         private void OnPrepayConnectionFileListOperationCompleted(object arg) {
-            if ((this.PrepayConnectionFileListCompleted != null)) {
+            if ((this.PrepayConnectionFileListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // The returned DataSet reaches subscribers only through these event args, built
                 // from the raw results array.
-                this.PrepayConnectionFileListCompleted(this, new PrepayConnectionFileListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.PrepayConnectionFileListCompletedEvent?.Invoke(this, new PrepayConnectionFileListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -130,9 +130,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// are lost.
         /// </summary>
         private void OnTrackableItemSearchForDealerOperationCompleted(object arg) {
-            if ((this.TrackableItemSearchForDealerCompleted != null)) {
+            if ((this.TrackableItemSearchForDealerCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.TrackableItemSearchForDealerCompleted(this, new TrackableItemSearchForDealerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.TrackableItemSearchForDealerCompletedEvent?.Invoke(this, new TrackableItemSearchForDealerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -177,9 +177,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// dropped.
         /// </summary>
         private void OnProductSupplierCodeUpdateOperationCompleted(object arg) {
-            if ((this.ProductSupplierCodeUpdateCompleted != null)) {
+            if ((this.ProductSupplierCodeUpdateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductSupplierCodeUpdateCompleted(this, new ProductSupplierCodeUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductSupplierCodeUpdateCompletedEvent?.Invoke(this, new ProductSupplierCodeUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -213,9 +213,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// When nothing is subscribed, completion is silent.
         /// </summary>
         private void OnSelectNetworkDealerForImportOperationCompleted(object arg) {
-            if ((this.SelectNetworkDealerForImportCompleted != null)) {
+            if ((this.SelectNetworkDealerForImportCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SelectNetworkDealerForImportCompleted(this, new SelectNetworkDealerForImportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SelectNetworkDealerForImportCompletedEvent?.Invoke(this, new SelectNetworkDealerForImportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -251,9 +251,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// An unhandled completion, including a failure, is dropped when no handler is attached.
         /// </summary>
         private void OnConnectionImportMandatoryFieldListOperationCompleted(object arg) {
-            if ((this.ConnectionImportMandatoryFieldListCompleted != null)) {
+            if ((this.ConnectionImportMandatoryFieldListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ConnectionImportMandatoryFieldListCompleted(this, new ConnectionImportMandatoryFieldListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionImportMandatoryFieldListCompletedEvent?.Invoke(this, new ConnectionImportMandatoryFieldListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -293,9 +293,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// If no one subscribes, the outcome of the save, success or error, is not reported.
         /// </summary>
         private void OnSaveConnectionConfigurationOperationCompleted(object arg) {
-            if ((this.SaveConnectionConfigurationCompleted != null)) {
+            if ((this.SaveConnectionConfigurationCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaveConnectionConfigurationCompleted(this, new SaveConnectionConfigurationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaveConnectionConfigurationCompletedEvent?.Invoke(this, new SaveConnectionConfigurationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -333,9 +333,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Save errors are lost if no handler is attached.
         /// </summary>
         private void OnSaveItemReceivingConfigurationOperationCompleted(object arg) {
-            if ((this.SaveItemReceivingConfigurationCompleted != null)) {
+            if ((this.SaveItemReceivingConfigurationCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaveItemReceivingConfigurationCompleted(this, new SaveItemReceivingConfigurationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaveItemReceivingConfigurationCompletedEvent?.Invoke(this, new SaveItemReceivingConfigurationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -373,9 +373,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// A completion with no subscriber is discarded.
         /// </summary>
         private void OnSaveConnectionConfigurationDetailOperationCompleted(object arg) {
-            if ((this.SaveConnectionConfigurationDetailCompleted != null)) {
+            if ((this.SaveConnectionConfigurationDetailCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaveConnectionConfigurationDetailCompleted(this, new SaveConnectionConfigurationDetailCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaveConnectionConfigurationDetailCompletedEvent?.Invoke(this, new SaveConnectionConfigurationDetailCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -412,9 +412,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// A failure goes unreported without a subscriber.
         /// </summary>
         private void OnSaveItemReceivingConfigurationDetailOperationCompleted(object arg) {
-            if ((this.SaveItemReceivingConfigurationDetailCompleted != null)) {
+            if ((this.SaveItemReceivingConfigurationDetailCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaveItemReceivingConfigurationDetailCompleted(this, new SaveItemReceivingConfigurationDetailCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaveItemReceivingConfigurationDetailCompletedEvent?.Invoke(this, new SaveItemReceivingConfigurationDetailCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -454,9 +454,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Completion is dropped when no handler is attached.
         /// </summary>
         private void OnConnectionConfigurationListOperationCompleted(object arg) {
-            if ((this.ConnectionConfigurationListCompleted != null)) {
+            if ((this.ConnectionConfigurationListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ConnectionConfigurationListCompleted(this, new ConnectionConfigurationListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionConfigurationListCompletedEvent?.Invoke(this, new ConnectionConfigurationListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -495,9 +495,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Silent when there is no subscriber.
         /// </summary>
         private void OnSupplierConfigurationListOperationCompleted(object arg) {
-            if ((this.SupplierConfigurationListCompleted != null)) {
+            if ((this.SupplierConfigurationListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SupplierConfigurationListCompleted(this, new SupplierConfigurationListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SupplierConfigurationListCompletedEvent?.Invoke(this, new SupplierConfigurationListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -530,9 +530,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// An unhandled completion is discarded.
         /// </summary>
         private void OnConnectionImportMapListOperationCompleted(object arg) {
-            if ((this.ConnectionImportMapListCompleted != null)) {
+            if ((this.ConnectionImportMapListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ConnectionImportMapListCompleted(this, new ConnectionImportMapListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionImportMapListCompletedEvent?.Invoke(this, new ConnectionImportMapListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

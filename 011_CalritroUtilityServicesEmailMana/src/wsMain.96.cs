@@ -4,10 +4,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     
     
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
 
         /// <remarks/>
@@ -39,9 +35,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnGetSalesToExportOperationCompleted(object arg) {
-            if ((this.GetSalesToExportCompleted != null)) {
+            if ((this.GetSalesToExportCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetSalesToExportCompleted(this, new GetSalesToExportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetSalesToExportCompletedEvent?.Invoke(this, new GetSalesToExportCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -70,9 +66,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnSaveDealerReturnOperationCompleted(object arg) {
-            if ((this.SaveDealerReturnCompleted != null)) {
+            if ((this.SaveDealerReturnCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaveDealerReturnCompleted(this, new SaveDealerReturnCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaveDealerReturnCompletedEvent?.Invoke(this, new SaveDealerReturnCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -101,9 +97,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnSaveDealerReturnWithTransactionOperationCompleted(object arg) {
-            if ((this.SaveDealerReturnWithTransactionCompleted != null)) {
+            if ((this.SaveDealerReturnWithTransactionCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaveDealerReturnWithTransactionCompleted(this, new SaveDealerReturnWithTransactionCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaveDealerReturnWithTransactionCompletedEvent?.Invoke(this, new SaveDealerReturnWithTransactionCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -133,9 +129,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnSaveDealerReturnWithTransactionByteOperationCompleted(object arg) {
-            if ((this.SaveDealerReturnWithTransactionByteCompleted != null)) {
+            if ((this.SaveDealerReturnWithTransactionByteCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaveDealerReturnWithTransactionByteCompleted(this, new SaveDealerReturnWithTransactionByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaveDealerReturnWithTransactionByteCompletedEvent?.Invoke(this, new SaveDealerReturnWithTransactionByteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -170,9 +166,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnClockInOutSelectOperationCompleted(object arg) {
-            if ((this.ClockInOutSelectCompleted != null)) {
+            if ((this.ClockInOutSelectCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ClockInOutSelectCompleted(this, new ClockInOutSelectCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ClockInOutSelectCompletedEvent?.Invoke(this, new ClockInOutSelectCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -201,9 +197,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnClockInOutUpdateOperationCompleted(object arg) {
-            if ((this.ClockInOutUpdateCompleted != null)) {
+            if ((this.ClockInOutUpdateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ClockInOutUpdateCompleted(this, new ClockInOutUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ClockInOutUpdateCompletedEvent?.Invoke(this, new ClockInOutUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -246,9 +242,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnAttendanceListOperationCompleted(object arg) {
-            if ((this.AttendanceListCompleted != null)) {
+            if ((this.AttendanceListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AttendanceListCompleted(this, new AttendanceListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AttendanceListCompletedEvent?.Invoke(this, new AttendanceListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -277,9 +273,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnClockInTimeReasonCodeSelectOperationCompleted(object arg) {
-            if ((this.ClockInTimeReasonCodeSelectCompleted != null)) {
+            if ((this.ClockInTimeReasonCodeSelectCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ClockInTimeReasonCodeSelectCompleted(this, new ClockInTimeReasonCodeSelectCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ClockInTimeReasonCodeSelectCompletedEvent?.Invoke(this, new ClockInTimeReasonCodeSelectCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -308,9 +304,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnClockInTimeReasonSelectOperationCompleted(object arg) {
-            if ((this.ClockInTimeReasonSelectCompleted != null)) {
+            if ((this.ClockInTimeReasonSelectCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ClockInTimeReasonSelectCompleted(this, new ClockInTimeReasonSelectCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ClockInTimeReasonSelectCompletedEvent?.Invoke(this, new ClockInTimeReasonSelectCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -339,9 +335,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnClockInTimeReasonUpdateOperationCompleted(object arg) {
-            if ((this.ClockInTimeReasonUpdateCompleted != null)) {
+            if ((this.ClockInTimeReasonUpdateCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ClockInTimeReasonUpdateCompleted(this, new ClockInTimeReasonUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ClockInTimeReasonUpdateCompletedEvent?.Invoke(this, new ClockInTimeReasonUpdateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -370,9 +366,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnSaveInsuranceOperationCompleted(object arg) {
-            if ((this.SaveInsuranceCompleted != null)) {
+            if ((this.SaveInsuranceCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaveInsuranceCompleted(this, new SaveInsuranceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaveInsuranceCompletedEvent?.Invoke(this, new SaveInsuranceCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -399,9 +395,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnEBusinessSupplierListOperationCompleted(object arg) {
-            if ((this.EBusinessSupplierListCompleted != null)) {
+            if ((this.EBusinessSupplierListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.EBusinessSupplierListCompleted(this, new EBusinessSupplierListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.EBusinessSupplierListCompletedEvent?.Invoke(this, new EBusinessSupplierListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -430,9 +426,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnEBusinessSupplierListBySupplierTypeOperationCompleted(object arg) {
-            if ((this.EBusinessSupplierListBySupplierTypeCompleted != null)) {
+            if ((this.EBusinessSupplierListBySupplierTypeCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.EBusinessSupplierListBySupplierTypeCompleted(this, new EBusinessSupplierListBySupplierTypeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.EBusinessSupplierListBySupplierTypeCompletedEvent?.Invoke(this, new EBusinessSupplierListBySupplierTypeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -465,9 +461,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnSaleDataListOperationCompleted(object arg) {
-            if ((this.SaleDataListCompleted != null)) {
+            if ((this.SaleDataListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleDataListCompleted(this, new SaleDataListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleDataListCompletedEvent?.Invoke(this, new SaleDataListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -496,9 +492,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnSaleDataListForSeletedInvoicesOperationCompleted(object arg) {
-            if ((this.SaleDataListForSeletedInvoicesCompleted != null)) {
+            if ((this.SaleDataListForSeletedInvoicesCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleDataListForSeletedInvoicesCompleted(this, new SaleDataListForSeletedInvoicesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleDataListForSeletedInvoicesCompletedEvent?.Invoke(this, new SaleDataListForSeletedInvoicesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 
@@ -537,9 +533,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
 
         private void OnSaleDataSearchOperationCompleted(object arg) {
-            if ((this.SaleDataSearchCompleted != null)) {
+            if ((this.SaleDataSearchCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleDataSearchCompleted(this, new SaleDataSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleDataSearchCompletedEvent?.Invoke(this, new SaleDataSearchCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 

@@ -30,25 +30,15 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// Each event is raised only for calls started through the matching Async method; blocking
         /// calls never raise it. It fires on the context captured when that call began.
         /// </summary>
-        public event SearchConnectionsByteCompletedEventHandler SearchConnectionsByteCompleted;
 
-        public event ProofPendingConnectionSearchForManagerCompletedEventHandler ProofPendingConnectionSearchForManagerCompleted;
 
-        public event PACNumberPendingConnectionSearchForManagerCompletedEventHandler PACNumberPendingConnectionSearchForManagerCompleted;
 
-        public event CreditCheckPendingConnectionSearchForManagerCompletedEventHandler CreditCheckPendingConnectionSearchForManagerCompleted;
 
-        public event ConnectionPendingConnectionSearchForManagerCompletedEventHandler ConnectionPendingConnectionSearchForManagerCompleted;
 
-        public event SearchConnectionsCompletedEventHandler SearchConnectionsCompleted;
 
-        public event DealerConnectionSearchWithEmployeeCompletedEventHandler DealerConnectionSearchWithEmployeeCompleted;
 
-        public event DealerConnectionSearchCompletedEventHandler DealerConnectionSearchCompleted;
 
-        public event ConnectionComponentCommissionListCompletedEventHandler ConnectionComponentCommissionListCompleted;
 
-        public event ConnectionComponentCommissionListForComponentCompletedEventHandler ConnectionComponentCommissionListForComponentCompleted;
         
         /// <summary>
         /// This attribute names a member of this class by string, and the outgoing header is filled

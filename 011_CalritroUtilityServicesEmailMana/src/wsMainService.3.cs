@@ -8,10 +8,6 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
     
     
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.1586.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         
         /// <remarks/>
@@ -40,9 +36,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryCommissionElementListForIDOperationCompleted(object arg) {
-            if ((this.ProductCategoryCommissionElementListForIDCompleted != null)) {
+            if ((this.ProductCategoryCommissionElementListForIDCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryCommissionElementListForIDCompleted(this, new ProductCategoryCommissionElementListForIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryCommissionElementListForIDCompletedEvent?.Invoke(this, new ProductCategoryCommissionElementListForIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -71,9 +67,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryCommissionSaveOperationCompleted(object arg) {
-            if ((this.ProductCategoryCommissionSaveCompleted != null)) {
+            if ((this.ProductCategoryCommissionSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryCommissionSaveCompleted(this, new ProductCategoryCommissionSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryCommissionSaveCompletedEvent?.Invoke(this, new ProductCategoryCommissionSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -100,9 +96,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnListProductCategoryCommissionRuleOperationCompleted(object arg) {
-            if ((this.ListProductCategoryCommissionRuleCompleted != null)) {
+            if ((this.ListProductCategoryCommissionRuleCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ListProductCategoryCommissionRuleCompleted(this, new ListProductCategoryCommissionRuleCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ListProductCategoryCommissionRuleCompletedEvent?.Invoke(this, new ListProductCategoryCommissionRuleCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -139,9 +135,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryCommissionDetailListOperationCompleted(object arg) {
-            if ((this.ProductCategoryCommissionDetailListCompleted != null)) {
+            if ((this.ProductCategoryCommissionDetailListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryCommissionDetailListCompleted(this, new ProductCategoryCommissionDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryCommissionDetailListCompletedEvent?.Invoke(this, new ProductCategoryCommissionDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -181,9 +177,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryCommissionListByProductOperationCompleted(object arg) {
-            if ((this.ProductCategoryCommissionListByProductCompleted != null)) {
+            if ((this.ProductCategoryCommissionListByProductCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryCommissionListByProductCompleted(this, new ProductCategoryCommissionListByProductCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryCommissionListByProductCompletedEvent?.Invoke(this, new ProductCategoryCommissionListByProductCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -215,9 +211,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductCategoryCashBackPaymentTermDetailsListOperationCompleted(object arg) {
-            if ((this.ProductCategoryCashBackPaymentTermDetailsListCompleted != null)) {
+            if ((this.ProductCategoryCashBackPaymentTermDetailsListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductCategoryCashBackPaymentTermDetailsListCompleted(this, new ProductCategoryCashBackPaymentTermDetailsListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductCategoryCashBackPaymentTermDetailsListCompletedEvent?.Invoke(this, new ProductCategoryCashBackPaymentTermDetailsListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -244,9 +240,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductClassProductCategoryListOperationCompleted(object arg) {
-            if ((this.ProductClassProductCategoryListCompleted != null)) {
+            if ((this.ProductClassProductCategoryListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductClassProductCategoryListCompleted(this, new ProductClassProductCategoryListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductClassProductCategoryListCompletedEvent?.Invoke(this, new ProductClassProductCategoryListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -276,9 +272,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductClassProductCategoryListByNetworkIDOperationCompleted(object arg) {
-            if ((this.ProductClassProductCategoryListByNetworkIDCompleted != null)) {
+            if ((this.ProductClassProductCategoryListByNetworkIDCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductClassProductCategoryListByNetworkIDCompleted(this, new ProductClassProductCategoryListByNetworkIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductClassProductCategoryListByNetworkIDCompletedEvent?.Invoke(this, new ProductClassProductCategoryListByNetworkIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -307,9 +303,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductClassListByNetworkIDOperationCompleted(object arg) {
-            if ((this.ProductClassListByNetworkIDCompleted != null)) {
+            if ((this.ProductClassListByNetworkIDCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductClassListByNetworkIDCompleted(this, new ProductClassListByNetworkIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductClassListByNetworkIDCompletedEvent?.Invoke(this, new ProductClassListByNetworkIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -338,9 +334,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnProductClassProductCategorySaveOperationCompleted(object arg) {
-            if ((this.ProductClassProductCategorySaveCompleted != null)) {
+            if ((this.ProductClassProductCategorySaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ProductClassProductCategorySaveCompleted(this, new ProductClassProductCategorySaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ProductClassProductCategorySaveCompletedEvent?.Invoke(this, new ProductClassProductCategorySaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

@@ -31,9 +31,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnGetCustomersforAccManagerOperationCompleted(object arg) {
-            if ((this.GetCustomersforAccManagerCompleted != null)) {
+            if ((this.GetCustomersforAccManagerCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetCustomersforAccManagerCompleted(this, new GetCustomersforAccManagerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetCustomersforAccManagerCompletedEvent?.Invoke(this, new GetCustomersforAccManagerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -62,9 +62,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnCustomerListForSaleWithAddressListOperationCompleted(object arg) {
-            if ((this.CustomerListForSaleWithAddressListCompleted != null)) {
+            if ((this.CustomerListForSaleWithAddressListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.CustomerListForSaleWithAddressListCompleted(this, new CustomerListForSaleWithAddressListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.CustomerListForSaleWithAddressListCompletedEvent?.Invoke(this, new CustomerListForSaleWithAddressListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -94,9 +94,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnGetCv2AvsCheckLookUpOperationCompleted(object arg) {
-            if ((this.GetCv2AvsCheckLookUpCompleted != null)) {
+            if ((this.GetCv2AvsCheckLookUpCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetCv2AvsCheckLookUpCompleted(this, new GetCv2AvsCheckLookUpCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetCv2AvsCheckLookUpCompletedEvent?.Invoke(this, new GetCv2AvsCheckLookUpCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         

@@ -57,13 +57,13 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         private void OnGetNetworkIntegratePasswordOperationCompleted(object arg) {
             // If nothing subscribes to the Completed event, the result and any error are dropped
             // without notice. Attach the handler before starting the call.
-            if ((this.GetNetworkIntegratePasswordCompleted != null)) {
+            if ((this.GetNetworkIntegratePasswordCompletedEvent != null)) {
                 // The base class always passes InvokeCompletedEventArgs to this callback, so the
                 // cast cannot fail for calls started through InvokeAsync above.
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Error and Cancelled are forwarded unchanged. Reading the typed Result when Error
                 // is set throws, so check Error first.
-                this.GetNetworkIntegratePasswordCompleted(this, new GetNetworkIntegratePasswordCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetNetworkIntegratePasswordCompletedEvent?.Invoke(this, new GetNetworkIntegratePasswordCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -108,9 +108,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         /// there is a subscriber.
         /// </summary>
         private void OnNetworkChangePasswordRequestSaveOperationCompleted(object arg) {
-            if ((this.NetworkChangePasswordRequestSaveCompleted != null)) {
+            if ((this.NetworkChangePasswordRequestSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.NetworkChangePasswordRequestSaveCompleted(this, new NetworkChangePasswordRequestSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.NetworkChangePasswordRequestSaveCompletedEvent?.Invoke(this, new NetworkChangePasswordRequestSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -145,9 +145,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnNetworkChangePasswordRequestListOperationCompleted(object arg) {
-            if ((this.NetworkChangePasswordRequestListCompleted != null)) {
+            if ((this.NetworkChangePasswordRequestListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.NetworkChangePasswordRequestListCompleted(this, new NetworkChangePasswordRequestListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.NetworkChangePasswordRequestListCompletedEvent?.Invoke(this, new NetworkChangePasswordRequestListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -185,9 +185,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnConnectionForEligibilityCheckOperationCompleted(object arg) {
-            if ((this.ConnectionForEligibilityCheckCompleted != null)) {
+            if ((this.ConnectionForEligibilityCheckCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ConnectionForEligibilityCheckCompleted(this, new ConnectionForEligibilityCheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionForEligibilityCheckCompletedEvent?.Invoke(this, new ConnectionForEligibilityCheckCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -226,9 +226,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnConnectionForEligibilityCheckSaveOperationCompleted(object arg) {
-            if ((this.ConnectionForEligibilityCheckSaveCompleted != null)) {
+            if ((this.ConnectionForEligibilityCheckSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ConnectionForEligibilityCheckSaveCompleted(this, new ConnectionForEligibilityCheckSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ConnectionForEligibilityCheckSaveCompletedEvent?.Invoke(this, new ConnectionForEligibilityCheckSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -260,9 +260,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnGetWorkflowOperationCompleted(object arg) {
-            if ((this.GetWorkflowCompleted != null)) {
+            if ((this.GetWorkflowCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.GetWorkflowCompleted(this, new GetWorkflowCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.GetWorkflowCompletedEvent?.Invoke(this, new GetWorkflowCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -294,9 +294,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnWorkFlowSaveOperationCompleted(object arg) {
-            if ((this.WorkFlowSaveCompleted != null)) {
+            if ((this.WorkFlowSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.WorkFlowSaveCompleted(this, new WorkFlowSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.WorkFlowSaveCompletedEvent?.Invoke(this, new WorkFlowSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -331,9 +331,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnRetailSaleConnectionWizardLookupByteListOperationCompleted(object arg) {
-            if ((this.RetailSaleConnectionWizardLookupByteListCompleted != null)) {
+            if ((this.RetailSaleConnectionWizardLookupByteListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.RetailSaleConnectionWizardLookupByteListCompleted(this, new RetailSaleConnectionWizardLookupByteListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.RetailSaleConnectionWizardLookupByteListCompletedEvent?.Invoke(this, new RetailSaleConnectionWizardLookupByteListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -379,9 +379,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnReturnRejectConfirmOperationCompleted(object arg) {
-            if ((this.ReturnRejectConfirmCompleted != null)) {
+            if ((this.ReturnRejectConfirmCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ReturnRejectConfirmCompleted(this, new ReturnRejectConfirmCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ReturnRejectConfirmCompletedEvent?.Invoke(this, new ReturnRejectConfirmCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -409,9 +409,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnScheduleListOperationCompleted(object arg) {
-            if ((this.ScheduleListCompleted != null)) {
+            if ((this.ScheduleListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ScheduleListCompleted(this, new ScheduleListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ScheduleListCompletedEvent?.Invoke(this, new ScheduleListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -442,9 +442,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnScheduleSaveOperationCompleted(object arg) {
-            if ((this.ScheduleSaveCompleted != null)) {
+            if ((this.ScheduleSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.ScheduleSaveCompleted(this, new ScheduleSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.ScheduleSaveCompletedEvent?.Invoke(this, new ScheduleSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -472,9 +472,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnSaleOrderTypeListOperationCompleted(object arg) {
-            if ((this.SaleOrderTypeListCompleted != null)) {
+            if ((this.SaleOrderTypeListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.SaleOrderTypeListCompleted(this, new SaleOrderTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.SaleOrderTypeListCompletedEvent?.Invoke(this, new SaleOrderTypeListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -501,9 +501,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAccountIntegrationInvoiceDetailListOperationCompleted(object arg) {
-            if ((this.AccountIntegrationInvoiceDetailListCompleted != null)) {
+            if ((this.AccountIntegrationInvoiceDetailListCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AccountIntegrationInvoiceDetailListCompleted(this, new AccountIntegrationInvoiceDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AccountIntegrationInvoiceDetailListCompletedEvent?.Invoke(this, new AccountIntegrationInvoiceDetailListCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -541,9 +541,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAccountIntegrationInvoiceSaveOperationCompleted(object arg) {
-            if ((this.AccountIntegrationInvoiceSaveCompleted != null)) {
+            if ((this.AccountIntegrationInvoiceSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AccountIntegrationInvoiceSaveCompleted(this, new AccountIntegrationInvoiceSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AccountIntegrationInvoiceSaveCompletedEvent?.Invoke(this, new AccountIntegrationInvoiceSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -575,9 +575,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAccountIntegrationCustomerSaveOperationCompleted(object arg) {
-            if ((this.AccountIntegrationCustomerSaveCompleted != null)) {
+            if ((this.AccountIntegrationCustomerSaveCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AccountIntegrationCustomerSaveCompleted(this, new AccountIntegrationCustomerSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AccountIntegrationCustomerSaveCompletedEvent?.Invoke(this, new AccountIntegrationCustomerSaveCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -605,9 +605,9 @@ namespace Calritro.UtilityServices.EmailManagerNew.wsMainService {
         }
         
         private void OnAccountIntegrationProductInvoiceDetailOperationCompleted(object arg) {
-            if ((this.AccountIntegrationProductInvoiceDetailCompleted != null)) {
+            if ((this.AccountIntegrationProductInvoiceDetailCompletedEvent != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.AccountIntegrationProductInvoiceDetailCompleted(this, new AccountIntegrationProductInvoiceDetailCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.AccountIntegrationProductInvoiceDetailCompletedEvent?.Invoke(this, new AccountIntegrationProductInvoiceDetailCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
