@@ -671,7 +671,7 @@ Public Class frmAddressImport
             sXlsFilepath = oFileDialog.FileName
             ' Both this and the file-type line take the text after the last separator by reversing
             ' the string: "C:\data\list.xlsx" gives "list.xlsx", then "xlsx".
-            txtFileName.Text = StrReverse(Mid(StrReverse(oFileDialog.FileName), 1, InStr(StrReverse(oFileDialog.FileName), "\") - 1))
+            txtFileName.Text = StrReverse(Mid(StrReverse(oFileDialog.FileName), 1, InStr(StrReverse(oFileDialog.FileName), IO.Path.DirectorySeparatorChar) - 1))
             sXlsFileName = txtFileName.Text.Trim
 
             Application.DoEvents()

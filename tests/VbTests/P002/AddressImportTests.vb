@@ -30,7 +30,10 @@ Namespace P002
 
                                      PickFile(Path.Combine(folder, "gaps.csv"))
                                      Click(screen, "btnFileSearch")
-                                     OnForm("frmWebSaleMessage", Sub(message) check = CType(message, frmWebSaleMessage).sText)
+                                     OnForm("frmWebSaleMessage", Sub(message)
+                                                                     check = CType(message, frmWebSaleMessage).sText
+                                                                     Click(message, "btnOk")
+                                                                 End Sub)
                                      Click(screen, "btnImpot")
                                      Assert.Contains("2 : Post Code is required", check)
 

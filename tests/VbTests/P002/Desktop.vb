@@ -40,7 +40,7 @@ Namespace P002
             Dim failure As Exception = Nothing
             Messages.Clear() : Answers.Clear() : handlers.Clear() : answered.Clear()
             Dim ui As New Thread(Sub()
-                                     Dim timer As New Timer With {.Interval = 50}
+                                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
                                      AddHandler timer.Tick, AddressOf Answer
                                      timer.Start()
                                      Try
@@ -68,6 +68,7 @@ Namespace P002
             cSession.UserName = employee("UserName")
             cSession.Password = employee("Password")
             cSession.LogedInEmployeeID = employee("EmployeeID")
+            Common.oWS.cCalritroAuthenticationValue = New ws.cCalritroAuthentication With {.UserName = cSession.UserName, .Password = cSession.Password}
             cSession.LogedInSiteID = 1
             cSession.LogedInWorkstationID = 7
             cSession.isTabbedMain = 1
