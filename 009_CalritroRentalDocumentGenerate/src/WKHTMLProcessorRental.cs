@@ -23,6 +23,9 @@ namespace Calritro.RentalDocumentGenerate
             string wkPath = string.Empty;
             try
             {
+                // The path goes to an outside program, so callers' "\" separators are turned into
+                // this system's own (no change on Windows).
+                fileName = fileName.Replace('\\', Path.DirectorySeparatorChar);
                 if (!Directory.Exists(Path.GetDirectoryName(fileName)))
                 {
                     Directory.CreateDirectory(Path.GetDirectoryName(fileName));
