@@ -73,9 +73,10 @@ namespace BusinessServer
             foreach (var m in typeof(Server).Assembly.GetTypes().SelectMany(t => t.GetMethods(BindingFlags.Static | BindingFlags.Public | BindingFlags.NonPublic)))
                 foreach (OpAttribute op in m.GetCustomAttributes(typeof(OpAttribute), false))
                     handlers[op.Key.Trim('/')] = m;
-            smtp = new SmtpReceiver(Outbox);
             listener.Prefixes.Add(Prefix);
             listener.Start();
+            try { smtp = new SmtpReceiver(Outbox); }
+            catch (Exception) { listener.Close(); throw; }
             new Thread(Listen) { IsBackground = true }.Start();
         }
 
