@@ -952,7 +952,7 @@ Public Class frmCustomerUpgradeCheckEligibilityStatus
             ' checks. Only the "No" branch below replaces the proofs afterwards.
             If dsCustomer Is Nothing Then
                 dsCustomer = oWS.CustomerListAll(drCustomer("CustomerID"), cSession.DealerCode)
-                Dim mDsProof As DataSet = oWS.ProofList(0, drCustomer("CustomerID"), 0, 1, cSession.DealerCode)
+                Dim dsProofList As DataSet = oWS.ProofList(0, drCustomer("CustomerID"), 0, 1, cSession.DealerCode)
                 mdsCustomer = New DataSet
                 mdsAddress = New DataSet
                 mdsContactComunication = New DataSet
@@ -975,7 +975,7 @@ Public Class frmCustomerUpgradeCheckEligibilityStatus
                 mdsBank.Merge(dsCustomer.Tables("tblCustomerBankAccount"))
                 mdsBank.Tables("tblBankAddress").TableName = "tblAddress"
                 If dsCustomerProofSelected Is Nothing AndAlso bCustomerProofSelected = False Then
-                    mdsProof.Merge(mDsProof.Tables("tblProof"))
+                    mdsProof.Merge(dsProofList.Tables("tblProof"))
                 Else
                     mdsProof.Merge(dsCustomerProofSelected.Tables("tblProof"))
                 End If
