@@ -2,7 +2,8 @@
 // from the store -- data export commands and the export itself (wsUtility), report templates, network password
 // change requests with their job schedule and user rights (wsMain), import/export templates, reference data and
 // quick links (UtilityService API) -- and, for frmRequestProgress, the wsMain calls around a sale's activation and
-// the network integration service the sale's connections are activated with (NetworkService).
+// the activation calls of the network integration service (NetworkService Connect, Upgrade, QueryUpgradeStatus; its
+// credit vetting is Customer002's).
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -53,38 +54,38 @@ namespace BusinessServer.Ops
 
         // Data export (frmDataExport, frmDataExportLookup, frmDataExportRequest, frmDataExportRequestSearch)
 
-        [Op("ExportDataParamTypeList")]
+        [Op("tempuri.org/ExportDataParamTypeList")]
         static object ExportDataParamTypeList(Call c)
         {
             return Call.Ok(c.Store.Rows("ExportDataParamType"));
         }
 
-        [Op("ExportDataCommandList")]
+        [Op("tempuri.org/ExportDataCommandList")]
         static object ExportDataCommandList(Call c)
         {
             return Call.Ok(c.Store.Rows("ExportDataCommand"));
         }
 
-        [Op("ExportDataParamList")]
+        [Op("tempuri.org/ExportDataParamList")]
         static object ExportDataParamList(Call c)
         {
             return Call.Ok(c.Store.Rows("ExportDataParam"));
         }
 
-        [Op("ExportDataParamSelect")]
+        [Op("tempuri.org/ExportDataParamSelect")]
         static object ExportDataParamSelect(Call c)
         {
             return Call.Ok(c.Store.Rows("ExportDataParam", "CommandID = " + c.Int("CommandID")));
         }
 
-        [Op("ExportDataLookupList")]
+        [Op("tempuri.org/ExportDataLookupList")]
         static object ExportDataLookupList(Call c)
         {
             return Call.Ok(c.Store.Rows("ExportDataLookup", "DataTypeID = " + c.Int("DataTypeID")));
         }
 
         /// <summary>Adds or changes a command and adds, changes or deletes its parameters; a name taken by another command is error 1003.</summary>
-        [Op("ExportDataCommandSave")]
+        [Op("tempuri.org/ExportDataCommandSave")]
         static object ExportDataCommandSave(Call c)
         {
             var command = c.Arg("DataCommand");
@@ -120,7 +121,7 @@ namespace BusinessServer.Ops
         /// rows whose column ParamSPName equals it (a date parameter, yyyyMMdd, keeps the rows on or after it; a lookup
         /// left at 0 keeps all). The text is a heading line and a line per row, fields split by "|", gzip-compressed.
         /// </summary>
-        [Op("ExportedDataGetCompressed")]
+        [Op("tempuri.org/ExportedDataGetCompressed")]
         static object ExportedDataGetCompressed(Call c)
         {
             var command = c.Arg("DataCommand");
@@ -351,19 +352,19 @@ namespace BusinessServer.Ops
 
         // Import/export templates, reference data and quick links (UtilityService API)
 
-        [Op("ImportExportTemplatesList")]
+        [Op("tempuri.org/ImportExportTemplatesList")]
         static object ImportExportTemplatesList(Call c)
         {
             return Call.Ok(c.Store.Rows("ImportExportTemplates").Select(r => new { ObjectID = r["ObjectID"], TemplateName = r["TemplateName"] }));
         }
 
-        [Op("ImportExportTemplatesSelect")]
+        [Op("tempuri.org/ImportExportTemplatesSelect")]
         static object ImportExportTemplatesSelect(Call c)
         {
             return Call.Ok(c.Store.Rows("ImportExportTemplates", "ObjectID = " + c.Int("pImportExportTemplates.ObjectID")));
         }
 
-        [Op("ImportExportTemplatesSaveList")]
+        [Op("tempuri.org/ImportExportTemplatesSaveList")]
         static object ImportExportTemplatesSaveList(Call c)
         {
             var templates = c.Store.Table("ImportExportTemplates");
@@ -377,14 +378,14 @@ namespace BusinessServer.Ops
             return Call.Ok(saved);
         }
 
-        [Op("ReferenceDataSelect")]
+        [Op("tempuri.org/ReferenceDataSelect")]
         static object ReferenceDataSelect(Call c)
         {
             var types = (int[])c.Arg("pDataType") ?? new int[0];
             return Call.Ok(c.Store.Rows("ReferenceData").Where(r => types.Contains((int)r["DataType"])));
         }
 
-        [Op("QuicklinkTypeParameterList")]
+        [Op("tempuri.org/QuicklinkTypeParameterList")]
         static object QuicklinkTypeParameterList(Call c)
         {
             return Call.Ok(c.Store.Rows("QuickLinkTypeParameter", "QuickLinkTypeID = " + c.Int("qltSearchParams.QuickLinkTypeID")));
@@ -399,7 +400,7 @@ namespace BusinessServer.Ops
         }
 
         /// <summary>The links of a type, one entry per link and parameter, as the quick link grid reads them.</summary>
-        [Op("QuicklinkList")]
+        [Op("tempuri.org/QuicklinkList")]
         static object QuicklinkList(Call c)
         {
             return Call.Ok(c.Store.Rows("QuickLink", "QuicklinkTypeID = " + c.Int("qltSearchParams.QuickLinkTypeID"))
@@ -407,7 +408,7 @@ namespace BusinessServer.Ops
         }
 
         /// <summary>Entries with ID 0 are new links (one per link name and parameter); the others change the link and its parameter value.</summary>
-        [Op("QuickLinkSave")]
+        [Op("tempuri.org/QuickLinkSave")]
         static object QuickLinkSave(Call c)
         {
             var links = c.Store.Table("QuickLink");
@@ -431,7 +432,7 @@ namespace BusinessServer.Ops
         }
 
         /// <summary>The profile with its quick links, each with all its parameter values.</summary>
-        [Op("ProfileQuickLinkDataList")]
+        [Op("tempuri.org/ProfileQuickLinkDataList")]
         static object ProfileQuickLinkDataList(Call c)
         {
             int profile = c.Int("pSearchParams.ProfileID");
@@ -443,35 +444,10 @@ namespace BusinessServer.Ops
 
         // The sale's activation (frmRequestProgress, frmRequestProgressTMobile): wsMain calls
 
-        [Op("wsMain/EBusinessProcessList")]
-        static object EBusinessProcessList(Call c)
-        {
-            int id = c.Int("EBusinessProcessID");
-            return c.Store.CopyWhere("tblEBusinessProcess", id == 0 ? null : "EBusinessProcessID = " + id);
-        }
-
-        [Op("wsMain/GetNetworkIntegratePassword")]
-        static object GetNetworkIntegratePassword(Call c)
-        {
-            return c.Store.CopyWhere("tblNetworkIntegDetail", "NetworkID = " + c.Int("NetworkID"));
-        }
-
         [Op("wsMain/GetEbusinessProcessAdditionalSettings")]
         static object GetEbusinessProcessAdditionalSettings(Call c)
         {
             return c.Store.CopyWhere("tblEBusinessProcessAdditionalSetting", "EBusinessProcessID = " + c.Int("EbusinessProcessID") + " AND AdditionalSettingID = " + c.Int("AdditionalSettingID"));
-        }
-
-        [Op("wsMain/GetSupplierSiteCode")]
-        static object GetSupplierSiteCode(Call c)
-        {
-            return c.Store.CopyWhere("tblSupplierSite", "SupplierID = " + c.Int("SupplierID") + " AND SiteID = " + c.Int("SiteID"));
-        }
-
-        [Op("wsMain/CustomerListAll")]
-        static object CustomerListAll(Call c)
-        {
-            return c.Store.CopyWhere("tblAddressbyObjectType", "CustomerID = " + c.Int("CustomerID"));
         }
 
         [Op("wsMain/ListCustomerBankAccount")]
@@ -494,41 +470,14 @@ namespace BusinessServer.Ops
             return ds;
         }
 
-        /// <summary>Records the rows sent; returns the ID of the last.</summary>
-        [Op("wsMain/SaveNetworkIntegTransaction")]
-        static object SaveNetworkIntegTransaction(Call c)
-        {
-            var transactions = c.Store.Table("tblNetworkIntegTransaction");
-            int id = 0;
-            foreach (DataRow r in ((DataSet)c.Arg("dsChanges")).Tables["tblNetworkIntegTransaction"].Rows)
-            {
-                var row = Add(transactions, "NetworkIntegTransactionID", c);
-                Fill(row, r, r.Table.Columns.Cast<DataColumn>().Select(col => col.ColumnName).Where(transactions.Columns.Contains).ToArray());
-                id = (int)row["NetworkIntegTransactionID"];
-            }
-            return id;
-        }
-
         // The network integration service (NetworkService): a small network that keeps the contracts it is sent
-
-        /// <summary>Accepts (ErrorCode 1) an applicant with a name, a date of birth and a current address with a post code.</summary>
-        [Op("VetConsumer")]
-        static object VetConsumer(Call c)
-        {
-            var contract = c.Arg("contractInfo");
-            var applicant = Shape.Member(contract, "Applicant");
-            if (Text(applicant, "LastName") == "" || !(bool)Shape.Member(applicant, "DOBSpecified") || Text(Shape.Member(contract, "CurrentAddress"), "PostCode") == "")
-                return new { IsError = true, Status = "Credit check declined: the applicant's name, date of birth and current address are needed" };
-            return new { IsError = false, ErrorCode = 1, Status = "Accepted" };
-        }
 
         /// <summary>
         /// Activates the contract's connections on the network (NetworkActivation): a connection with a SIM serial gets the
         /// status the network reports for an activated connection of its type, keeps its number or is given a new one, and
-        /// gets a reference; one without stays Incomplete. The contract is kept under its TransactionID for QueryStatus. ErrorCode 8 carries the per-connection
-        /// statuses.
+        /// gets a reference; one without stays Incomplete. ErrorCode 8 carries the per-connection statuses.
         /// </summary>
-        [Op("Connect")]
+        [Op("tempuri.org/Connect")]
         static object Connect(Call c)
         {
             var contract = c.Arg("contractInfo");
@@ -552,12 +501,6 @@ namespace BusinessServer.Ops
             return Contract(c, transaction);
         }
 
-        [Op("QueryStatus")]
-        static object QueryStatus(Call c)
-        {
-            return Contract(c, c.Str("transactionID"));
-        }
-
         static object Contract(Call c, string transaction)
         {
             var rows = c.Store.Rows("NetworkConnection", "TransactionID = '" + transaction.Replace("'", "''") + "'");
@@ -567,7 +510,7 @@ namespace BusinessServer.Ops
         }
 
         /// <summary>Upgrades the number on the network; kept like a contract of one connection.</summary>
-        [Op("Upgrade")]
+        [Op("tempuri.org/Upgrade")]
         static object Upgrade(Call c)
         {
             var upgrade = c.Arg("upgradeInfo");
@@ -579,7 +522,7 @@ namespace BusinessServer.Ops
             return UpgradeReply(c, Text(upgrade, "TransactionID"));
         }
 
-        [Op("QueryUpgradeStatus")]
+        [Op("tempuri.org/QueryUpgradeStatus")]
         static object QueryUpgradeStatus(Call c)
         {
             return UpgradeReply(c, c.Str("transactionID"));

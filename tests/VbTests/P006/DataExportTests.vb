@@ -6,11 +6,17 @@ Namespace P006
     ''' <summary>
     ''' frmDataExport and frmDataExportRequest against the stand-in business server.
     ''' </summary>
+    <Collection("P006")>
     Public Class DataExportTests
+        Private ReadOnly fixture As ServerFixture
+
+        Public Sub New(ByVal fixture As ServerFixture)
+            Me.fixture = fixture
+        End Sub
 
         <Fact>
         Public Sub PersonalDataExportNeedsTheEmailedCodeThenSavesTheFilteredRowsAsCsv()
-            Using desk As New Desk()
+            Using desk As New Desk(fixture)
                 cSession.EmployeeData = New DataSet()
                 With cSession.EmployeeData.Tables.Add("tblEmployee")
                     .Columns.Add("EmployeeID", GetType(Integer))
@@ -51,7 +57,7 @@ Namespace P006
 
         <Fact>
         Public Sub EditsACommandAndItsParametersFromTheCommandList()
-            Using desk As New Desk()
+            Using desk As New Desk(fixture)
                 desk.Step("frmDataExportRequestSearch", Sub(f)
                                                             Dim grid As DataGridView = Desk.Find(Of DataGridView)(f, "dgvCommands")
                                                             grid.CurrentCell = grid.Rows(1).Cells(0)

@@ -22,10 +22,18 @@ Namespace P006
         Private WithEvents tmrDriver As New Timer With {.Interval = 50}
         Private ReadOnly running As New Stack(Of Form)
         Private failure As Exception
+        Private ReadOnly deadline As Date = Date.Now.AddSeconds(90)
+        Private ReadOnly testContext As Threading.SynchronizationContext = Threading.SynchronizationContext.Current
 
-        Public Sub New()
+        Public Sub New(ByVal fixture As ServerFixture)
             Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
-            Server = BusinessServer.Server.Start(Path.Combine(Path.GetTempPath(), "p006-outbox-" & Guid.NewGuid().ToString("N")))
+            ' This thread is the program's UI thread: background workers report back on it. Mono's context posts
+            ' through one control, made on the first thread that used WinForms, so it is made again on this one.
+            Dim marshaling As New Control()
+            marshaling.CreateControl()
+            GetType(WindowsFormsSynchronizationContext).GetField("invoke_control", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, marshaling)
+            Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+            Server = fixture.Server
             Dim login As DataRow = Server.Store.Table("tblEmployee").Rows(0)
             cSession.DealerCode = "DEMO"
             cSession.UserName = login("UserName")
@@ -106,14 +114,20 @@ Namespace P006
         Private Sub tmrDriver_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrDriver.Tick
             Dim forms As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToList()
             Dim top As Form = forms.LastOrDefault(Function(f) f.Modal)
+            If Date.Now > deadline AndAlso failure Is Nothing Then failure = New TimeoutException("open: " & String.Join(", ", forms.Select(Function(f) f.Name & "/" & f.Text)) & "; messages: " & String.Join(" | ", Messages))
             If top IsNot Nothing AndAlso failure IsNot Nothing Then top.Close()
             If top IsNot Nothing AndAlso top.Tag Is Me Then Return
             If top IsNot Nothing AndAlso top.GetType().Name = "MessageBoxForm" Then
                 top.Tag = Me
                 Messages.Add(CStr(Field(top, "msgbox_text")))
                 Dim buttons As MessageBoxButtons = Field(top, "msgbox_buttons")
-                top.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), If(buttons = MessageBoxButtons.YesNo OrElse buttons = MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK))
-                top.Close()
+                Dim answer As DialogResult = If(Answers.Count > 0, Answers.Dequeue(), If(buttons = MessageBoxButtons.YesNo OrElse buttons = MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK))
+                Dim box As Form = top
+                ' A worker thread's message box is closed on its own thread.
+                box.BeginInvoke(New MethodInvoker(Sub()
+                                                      box.DialogResult = answer
+                                                      box.Close()
+                                                  End Sub))
             ElseIf top IsNot Nothing AndAlso top.GetType().Name = "DialogForm" Then
                 top.Tag = Me
                 top.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = Files.Dequeue()
@@ -143,10 +157,30 @@ Namespace P006
         Public Sub Dispose() Implements IDisposable.Dispose
             tmrDriver.Stop()
             RemoveHandler Application.ThreadException, AddressOf OnThreadException
+            Threading.SynchronizationContext.SetSynchronizationContext(testContext)
             shell.Dispose()
+        End Sub
+
+    End Class
+
+    ''' <summary>
+    ''' One stand-in server for all P006 tests: a server started again on the same port can meet the client's
+    ''' connections to the one before.
+    ''' </summary>
+    Public NotInheritable Class ServerFixture
+        Implements IDisposable
+
+        Public ReadOnly Server As BusinessServer.Server = BusinessServer.Server.Start(Path.Combine(Path.GetTempPath(), "p006-outbox-" & Guid.NewGuid().ToString("N")))
+
+        Public Sub Dispose() Implements IDisposable.Dispose
             Server.Dispose()
         End Sub
 
+    End Class
+
+    <CollectionDefinition("P006")>
+    Public Class P006Collection
+        Implements ICollectionFixture(Of ServerFixture)
     End Class
 
 End Namespace

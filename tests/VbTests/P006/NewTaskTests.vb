@@ -5,7 +5,13 @@ Namespace P006
     ''' <summary>
     ''' frmNewTask with frmScheduler against the stand-in business server.
     ''' </summary>
+    <Collection("P006")>
     Public Class NewTaskTests
+        Private ReadOnly fixture As ServerFixture
+
+        Public Sub New(ByVal fixture As ServerFixture)
+            Me.fixture = fixture
+        End Sub
 
         ''' <summary>
         ''' Enters a site and its user in a new row of the grid as a user does: the site cell's combo box
@@ -27,7 +33,7 @@ Namespace P006
 
         <Fact>
         Public Sub CreatesARecurringPasswordChangeRequestOnTheScheduleSet()
-            Using desk As New Desk()
+            Using desk As New Desk(fixture)
                 ' frmNewTask signs its calls in as this user.
                 Dim admin As DataRow = desk.Server.Store.Table("tblEmployee").Rows.Add()
                 admin("EmployeeID") = 2

@@ -5,7 +5,13 @@ Namespace P006
     ''' <summary>
     ''' frmCustomizableReportTemplateSearch with frmReportTemplate against the stand-in business server.
     ''' </summary>
+    <Collection("P006")>
     Public Class ReportTemplateTests
+        Private ReadOnly fixture As ServerFixture
+
+        Public Sub New(ByVal fixture As ServerFixture)
+            Me.fixture = fixture
+        End Sub
 
         Private Shared Sub SelectRow(ByVal f As Form, ByVal index As Integer)
             Dim grid As DataGridView = Desk.Find(Of DataGridView)(f, "dgvResults")
@@ -14,7 +20,7 @@ Namespace P006
 
         <Fact>
         Public Sub SearchesCopiesOpensAndDeletesTemplates()
-            Using desk As New Desk()
+            Using desk As New Desk(fixture)
                 Dim document As String = Path.Combine(desk.Server.Outbox, "welcome.docx")
                 File.WriteAllBytes(document, New Byte() {80, 75, 3, 4, 1, 2, 3})
                 desk.Step("frmCustomizableReportTemplateSearch", Sub(f) CType(Desk.Find(Of ToolStrip)(f, "tsNewTemplate").Items(0), ToolStripSplitButton).DropDownItems("tsmiMSWord").PerformClick())

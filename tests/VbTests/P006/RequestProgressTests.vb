@@ -7,7 +7,13 @@ Namespace P006
     ''' frmRequestProgress and frmRequestProgressTMobile activate a saved sale's connections with the stand-in
     ''' network integration service, as the sale wizard opens them after the sale is saved.
     ''' </summary>
+    <Collection("P006")>
     Public Class RequestProgressTests
+        Private ReadOnly fixture As ServerFixture
+
+        Public Sub New(ByVal fixture As ServerFixture)
+            Me.fixture = fixture
+        End Sub
 
         ''' <summary>The saved sale: its order, one connection per network path, and what the session caches.</summary>
         Private Shared Function Sale(ByVal ParamArray connections() As Integer) As DataSet
@@ -44,13 +50,17 @@ Namespace P006
                                           "ResedentialStatusID", "AddressLine1", "AddressLine4", "City", "PostCode"}
                 t.Columns.Add(column, If(column = "BirthDay", GetType(Date), GetType(String)))
             Next
-            Return t.Rows.Add(501, 1, "Mr ", "David", "Evans", New Date(1985, 4, 12), "01132000000", "07700900777", "d.evans@example.test", 1, "Engineer", 1, "12 Park Road", "Headingley", "Leeds", "LS6 2AA")
+            Return t.Rows.Add(1, 1, "Mr ", "David", "Evans", New Date(1985, 4, 12), "01132000000", "07700900777", "d.evans@example.test", 1, "Engineer", 1, "12 Park Road", "Headingley", "Leeds", "LS6 2AA")
         End Function
 
         <Fact>
         Public Sub ActivatesEachNetworksConnectionsRecordsThemAndReturnsTheConnectedIDs()
-            Using desk As New Desk()
-                ' 101 Vodafone, 102 T-Mobile, 103 EE, 104 the MVNO process (30)
+            Using desk As New Desk(fixture)
+                ' 101 Vodafone, 102 T-Mobile, 103 EE, 104 the MVNO process (30); the sale's credit check was recorded.
+                Dim checked As DataRow = desk.Server.Store.Table("tblNetworkIntegTransaction").Rows.Add()
+                checked("NetworkIntegTransactionID") = 1
+                checked("VendorTransactionID") = "SALE9001-101"
+                checked("TransactionType") = 1
                 Dim progress As New frmRequestProgress(Sale(101, 102, 103, 104), New Dictionary(Of String, Integer) From {{"101", 11}, {"102", 13}, {"103", 14}, {"104", 30}})
                 progress.CustomerDatarow = Customer()
                 progress.SaleOrderID = 9001

@@ -5,7 +5,13 @@ Namespace P006
     ''' <summary>
     ''' frmImportExportTemplates and frmQuickLinkSetup, through their presenters, against the stand-in business server.
     ''' </summary>
+    <Collection("P006")>
     Public Class TemplateAndQuickLinkTests
+        Private ReadOnly fixture As ServerFixture
+
+        Public Sub New(ByVal fixture As ServerFixture)
+            Me.fixture = fixture
+        End Sub
 
         Private Shared Sub ClickCell(ByVal f As Form, ByVal grid As String, ByVal column As Integer, ByVal row As Integer)
             Dim dgv As DataGridView = Desk.Find(Of DataGridView)(f, grid)
@@ -15,7 +21,7 @@ Namespace P006
 
         <Fact>
         Public Sub UploadsAndDownloadsATemplateFile()
-            Using desk As New Desk()
+            Using desk As New Desk(fixture)
                 Dim upload As String = Path.Combine(desk.Server.Outbox, "pricebook.xlsx")
                 Dim download As String = Path.Combine(desk.Server.Outbox, "downloaded.xlsx")
                 File.WriteAllBytes(upload, New Byte() {80, 75, 3, 4, 20, 0, 6, 0})
@@ -40,7 +46,7 @@ Namespace P006
 
         <Fact>
         Public Sub SavesTheQuickLinksOfATypeAndFetchesTheProfilesLinksAgain()
-            Using desk As New Desk()
+            Using desk As New Desk(fixture)
                 desk.Step("frmQuickLinkSetup", Sub(f)
                                                    Dim links As DataTable = Desk.Find(Of DataGridView)(f, "dgvQuickLinks").DataSource
                                                    Assert.Equal({"Data Export|frmDataExport"}, links.Rows.Cast(Of DataRow)().Select(Function(r) r("QuicklinkName") & "|" & r("ScreenName")).ToArray())
