@@ -1,4 +1,5 @@
 using System.ServiceModel;
+using System.Xml;
 
 namespace Calritro.RentalDocumentGenerate.ServiceAccess
 {
@@ -18,19 +19,18 @@ namespace Calritro.RentalDocumentGenerate.ServiceAccess
         public static wcfUtilityService.UtilityServiceClient UtilityService { get; private set; }
 
         /// <summary>
-        /// The WCF clients take binding and contract from the client configuration of the host
-        /// program; only their addresses are set here.
+        /// The WCF clients speak plain SOAP over HTTP (basicHttpBinding) without size limits, as the
+        /// print data and templates carry whole documents; they need no client configuration.
         /// </summary>
         public static void InitialiseService(string userName, string password, string dealerCode, string baseServiceURL)
         {
             apiUserName = userName;
             apiPassword = password;
             DealerCode = dealerCode;
+            BasicHttpBinding binding = new BasicHttpBinding() { MaxReceivedMessageSize = int.MaxValue, ReaderQuotas = XmlDictionaryReaderQuotas.Max };
             MainService = new wsMainAppService.wsMain() { Url = baseServiceURL + "wsMain.asmx" };
-            RentalService = new wcfRental.RentalServiceClient();
-            RentalService.Endpoint.Address = new EndpointAddress(baseServiceURL + "RentalService.svc");
-            UtilityService = new wcfUtilityService.UtilityServiceClient();
-            UtilityService.Endpoint.Address = new EndpointAddress(baseServiceURL + "UtilityService.svc");
+            RentalService = new wcfRental.RentalServiceClient(binding, new EndpointAddress(baseServiceURL + "RentalService.svc"));
+            UtilityService = new wcfUtilityService.UtilityServiceClient(binding, new EndpointAddress(baseServiceURL + "UtilityService.svc"));
         }
 
         public static wcfRental.Authentication RentalServiceAuthentication
