@@ -19,7 +19,7 @@ namespace Calritro.Tests.P009
     {
         static readonly string Dir = Path.Combine(Path.GetTempPath(), "P009_" + Guid.NewGuid().ToString("N"));
 
-        static bool Generate(RentalDocumentType type, string savePath)
+        static bool Generate(RentalDocumentType type, string savePath, int objectId = 0)
         {
             return new RentalAttachmentGenerator().GenerateRentalReport(new GenerateRentalReportParam
             {
@@ -29,8 +29,13 @@ namespace Calritro.Tests.P009
                 Password = "api-pass",
                 DealerCode = "D001",
                 BaseServiceURL = Server.Prefix,
-                Document = new RentalOrderDocumentModel { ReportType = type, RentalBookingId = 8001, DetailIDs = "11,12", SavePath = savePath }
+                Document = new RentalOrderDocumentModel { ReportType = type, RentalBookingId = 8001, ObjectId = objectId, DetailIDs = "11,12", SavePath = savePath }
             });
+        }
+
+        static string Text(string pdf)
+        {
+            return Process.Start(new ProcessStartInfo("pdftotext", "\"" + pdf + "\" -") { UseShellExecute = false, RedirectStandardOutput = true }).StandardOutput.ReadToEnd();
         }
 
         [Fact]
@@ -74,10 +79,22 @@ namespace Calritro.Tests.P009
                     PdfPage page = PdfReader.Open(pdf, PdfDocumentOpenMode.Import).Pages[0];
                     // Dispatch and return notes are printed landscape.
                     Assert.Equal(type == RentalDocumentType.RentalDispatchNote || type == RentalDocumentType.RentalReturnNote, page.Width.Point > page.Height.Point);
-                    var text = Process.Start(new ProcessStartInfo("pdftotext", "\"" + pdf + "\" -") { UseShellExecute = false, RedirectStandardOutput = true }).StandardOutput.ReadToEnd();
+                    string text = Text(pdf);
                     Assert.Contains("Rita Renter", text);
                     Assert.Contains("Travel charger", text);
                 }
+
+                // The invoice's print data names no customizable template, so it is made by the invoice report.
+                DataTable invoiceHeader = server.Store.Table("tblCompanyLogo");
+                foreach (var cell in new Dictionary<string, object> { { "InvoiceSiteID", 1 }, { "CustomizableReportTemplateID", 0 }, { "InvoiceReference", "INV/9001" } })
+                {
+                    invoiceHeader.Columns.Add(cell.Key);
+                    invoiceHeader.Rows[0][cell.Key] = cell.Value;
+                }
+                string invoicePath = Path.Combine(Dir, "Invoice");
+                Directory.CreateDirectory(invoicePath);
+                Assert.True(Generate(RentalDocumentType.Invoice, invoicePath, 9001));
+                Assert.Contains("Calritro Demo Ltd", Text(Path.Combine(invoicePath, "INV9001.pdf")));
             }
         }
 
