@@ -1,0 +1,71 @@
+using System;
+using System.Data;
+using System.Diagnostics;
+using System.IO;
+using System.Windows.Forms;
+using Calritro.PDFGenarator;
+using Xunit;
+
+namespace Calritro.Tests.P008
+{
+    public class GenaratePDFTests
+    {
+        static string NewFolder()
+        {
+            string dir = Path.Combine(Path.GetTempPath(), "p008-" + Guid.NewGuid().ToString("N"));
+            Directory.CreateDirectory(dir);
+            return dir;
+        }
+
+        static DataTable Table(DataSet ds, string name, string columns, params object[][] rows)
+        {
+            DataTable table = ds.Tables.Add(name);
+            foreach (string column in columns.Split(','))
+                table.Columns.Add(column);
+            foreach (object[] row in rows)
+                table.Rows.Add(row);
+            return table;
+        }
+
+        [Fact]
+        public void WelcomeLetterComesOutAsPdfWithTheCustomersNameAndAddress()
+        {
+            // GenaratePDF runs <program folder>\ThirdParty\wkhtmltopdf\wkhtmltopdf.exe; under the test runner the
+            // program folder is the runner's, so the launcher that 008 ships is put there too.
+            string tool = Path.Combine(Application.StartupPath, "ThirdParty", "wkhtmltopdf", "wkhtmltopdf.exe");
+            if (!File.Exists(tool))
+            {
+                Directory.CreateDirectory(Path.GetDirectoryName(tool));
+                File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ThirdParty", "wkhtmltopdf", "wkhtmltopdf.exe"), tool);
+                Process.Start("chmod", "+x \"" + tool + "\"").WaitForExit();
+            }
+            DataSet ds = new DataSet();
+            Table(ds, "tblWelcomeLetterCustomerDetails", "CustomerName,AddressLine1,AddressLine2,AddressLine3,City,PostCode,MobileNumber,SaleOrderRef,Phrase,ConnectionID,CustomizableReportTemplateID",
+                new object[] { "Ada Lovelace", "12 Analytical Row", "Engine House", "", "London", "NW1 2AB", "07700900001", "SO-1001", "", "5", "" });
+            Table(ds, "tblWelcomeLetterConnectionDetails", "Name,MonthlyCharge,NoOfMinutes,NoOfTexts,MobileDataAmount,ConnectionDuration,RollOverMonths,ActivatedDate,HandSet,PhoneNumber,CustomizableReportTemplateID",
+                new object[] { "Unlimited 24", "25.00", "1000", "500", "5GB", "24", "0", "01/01/2024", "Phone X", "07700900123", "3" });
+            Table(ds, "tblWelcomeLetterTemplateDetails", "CustomizableReportTemplateID,bDefault,Name,PageNumber,TemplateContent",
+                new object[] { "3", "True", "Welcome", "1", "<html><body><p>Dear @@CustomerName()@@</p><p>@@AddressLine_1()@@, @@AddressLine_2()@@, @@City()@@ @@Postcode()@@</p><p>Tariff @@TariffName()@@ on @@PhoneNumber()@@</p></body></html>" });
+            string dir = NewFolder();
+
+            var files = new GenaratePDF().Generate(dir, false, "1001", ds);
+
+            Assert.Single(files);
+            Assert.Equal(Path.Combine(dir, "Welcome_07700900123.pdf"), files[0].Replace('\\', '/'));
+            Process pdftotext = Process.Start(new ProcessStartInfo("pdftotext", "\"" + files[0].Replace('\\', '/') + "\" -") { UseShellExecute = false, RedirectStandardOutput = true });
+            string text = pdftotext.StandardOutput.ReadToEnd();
+            pdftotext.WaitForExit();
+            Assert.Contains("Dear Ada Lovelace", text);
+            Assert.Contains("12 Analytical Row, Engine House, London NW1 2AB", text);
+            Assert.Contains("Tariff Unlimited 24 on 07700900123", text);
+        }
+
+        [Fact]
+        public void EmptyDataSetGivesNoLetter()
+        {
+            string dir = NewFolder();
+            Assert.Empty(new GenaratePDF().Generate(dir, false, "1001", new DataSet()));
+            Assert.Empty(Directory.GetFiles(dir));
+        }
+    }
+}
