@@ -14,7 +14,8 @@ namespace Calritro.Tests.P007
             using (var server = BusinessServer.Server.Start(Path.Combine(Path.GetTempPath(), "p007-" + reference)))
             {
                 var client = new MarketingServiceClient();
-                var login = new Authentication { UserName = "emailmanager", Password = "emailmanager", DealerCode = "DEMO" };
+                var employee = server.Store.Rows("tblEmployee")[0];
+                var login = new Authentication { UserName = (string)employee["UserName"], Password = (string)employee["Password"], DealerCode = "DEMO" };
 
                 var result = client.AddMarketingEmailtoCommunicationHistory(new CustomerCommunicationHistory
                 {
