@@ -11,7 +11,8 @@ namespace Calritro.Tests.P007
         public void CommunicationHistoryReachesTheMarketingServiceWithTheLogin()
         {
             string reference = Guid.NewGuid().ToString();
-            using (var server = BusinessServer.Server.Start(Path.Combine(Path.GetTempPath(), "p007-" + reference)))
+            string outbox = Path.Combine(Path.GetTempPath(), "p007-" + reference);
+            using (var server = BusinessServer.Server.Start(outbox))
             {
                 var client = new MarketingServiceClient();
                 var employee = server.Store.Rows("tblEmployee")[0];
@@ -26,6 +27,7 @@ namespace Calritro.Tests.P007
                 var row = server.Store.Rows("CustomerCommunicationHistory", "ReferenceId = '" + reference + "'");
                 Assert.Equal("ann@example.test", Assert.Single(row)["ReceiverAddress"]);
             }
+            Directory.Delete(outbox, true);
         }
     }
 }

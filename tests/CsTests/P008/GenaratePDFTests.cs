@@ -58,6 +58,7 @@ namespace Calritro.Tests.P008
             Assert.Contains("Dear Ada Lovelace", text);
             Assert.Contains("12 Analytical Row, Engine House, London NW1 2AB", text);
             Assert.Contains("Tariff Unlimited 24 on 07700900123", text);
+            Directory.Delete(dir, true);
         }
 
         [Fact]
@@ -66,6 +67,7 @@ namespace Calritro.Tests.P008
             string dir = NewFolder();
             Assert.Empty(new GenaratePDF().Generate(dir, false, "1001", new DataSet()));
             Assert.Empty(Directory.GetFiles(dir));
+            Directory.Delete(dir);
         }
     }
 }
