@@ -30,15 +30,6 @@ namespace Calritro.Tests.P008
         [Fact]
         public void WelcomeLetterComesOutAsPdfWithTheCustomersNameAndAddress()
         {
-            // GenaratePDF runs <program folder>\ThirdParty\wkhtmltopdf\wkhtmltopdf.exe; under the test runner the
-            // program folder is the runner's, so the launcher that 008 ships is put there too.
-            string tool = Path.Combine(Application.StartupPath, "ThirdParty", "wkhtmltopdf", "wkhtmltopdf.exe");
-            if (!File.Exists(tool))
-            {
-                Directory.CreateDirectory(Path.GetDirectoryName(tool));
-                File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ThirdParty", "wkhtmltopdf", "wkhtmltopdf.exe"), tool);
-                Process.Start("chmod", "+x \"" + tool + "\"").WaitForExit();
-            }
             DataSet ds = new DataSet();
             Table(ds, "tblWelcomeLetterCustomerDetails", "CustomerName,AddressLine1,AddressLine2,AddressLine3,City,PostCode,MobileNumber,SaleOrderRef,Phrase,ConnectionID,CustomizableReportTemplateID",
                 new object[] { "Ada Lovelace", "12 Analytical Row", "Engine House", "", "London", "NW1 2AB", "07700900001", "SO-1001", "", "5", "" });
