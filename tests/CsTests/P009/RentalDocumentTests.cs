@@ -19,9 +19,30 @@ namespace Calritro.Tests.P009
     {
         static readonly string Dir = Path.Combine(Path.GetTempPath(), "P009_" + Guid.NewGuid().ToString("N"));
 
+        /// <summary>
+        /// Asks for one document of booking 8001, in an application domain of its own: under Mono the first web
+        /// service client of a domain switches its configuration to System.Web's, which would hide the test
+        /// assembly's configuration from the tests that run after this one.
+        /// </summary>
         static bool Generate(RentalDocumentType type, string savePath, int objectId = 0)
         {
-            return new RentalAttachmentGenerator().GenerateRentalReport(new GenerateRentalReportParam
+            AppDomain domain = AppDomain.CreateDomain("P009", null, AppDomain.CurrentDomain.SetupInformation);
+            try
+            {
+                domain.SetData("request", new object[] { type, savePath, objectId });
+                domain.DoCallBack(GenerateInThisDomain);
+                return (bool)domain.GetData("generated");
+            }
+            finally
+            {
+                AppDomain.Unload(domain);
+            }
+        }
+
+        static void GenerateInThisDomain()
+        {
+            var request = (object[])AppDomain.CurrentDomain.GetData("request");
+            AppDomain.CurrentDomain.SetData("generated", new RentalAttachmentGenerator().GenerateRentalReport(new GenerateRentalReportParam
             {
                 HtmlProcessorType = 2,
                 wkhtmltopdfpath = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ThirdParty", "wkhtmltopdf"),
@@ -29,8 +50,8 @@ namespace Calritro.Tests.P009
                 Password = "api-pass",
                 DealerCode = "D001",
                 BaseServiceURL = Server.Prefix,
-                Document = new RentalOrderDocumentModel { ReportType = type, RentalBookingId = 8001, ObjectId = objectId, DetailIDs = "11,12", SavePath = savePath }
-            });
+                Document = new RentalOrderDocumentModel { ReportType = (RentalDocumentType)request[0], RentalBookingId = 8001, ObjectId = (int)request[2], DetailIDs = "11,12", SavePath = (string)request[1] }
+            }));
         }
 
         static string Text(string pdf)
