@@ -216,17 +216,6 @@ namespace Calritro.RentalDocumentGenerate.wcfExternalUtilityService {
         [System.Runtime.Serialization.DataMemberAttribute()] public string MetaData { get; set; }
     }
 
-    [System.Runtime.Serialization.DataContractAttribute(Name="BusinessObjectOutOfboolean", Namespace="http://schemas.datacontract.org/2004/07/Calritro.Business.Models")]
-    public class BusinessObjectOutOfboolean : object, System.Runtime.Serialization.IExtensibleDataObject {
-        public System.Runtime.Serialization.ExtensionDataObject ExtensionData { get; set; }
-        [System.Runtime.Serialization.DataMemberAttribute()] public int ActualRecordsCount { get; set; }
-        [System.Runtime.Serialization.DataMemberAttribute()] public bool[] BusinessObjectList { get; set; }
-        [System.Runtime.Serialization.DataMemberAttribute()] public int ErrorCode { get; set; }
-        [System.Runtime.Serialization.DataMemberAttribute()] public string ErrorMessage { get; set; }
-        [System.Runtime.Serialization.DataMemberAttribute()] public bool IsError { get; set; }
-        [System.Runtime.Serialization.DataMemberAttribute()] public string MetaData { get; set; }
-    }
-
     [System.Runtime.Serialization.DataContractAttribute(Name="BusinessObjectOutOfint", Namespace="http://schemas.datacontract.org/2004/07/Calritro.Business.Models")]
     public class BusinessObjectOutOfint : object, System.Runtime.Serialization.IExtensibleDataObject {
         public System.Runtime.Serialization.ExtensionDataObject ExtensionData { get; set; }
