@@ -1,0 +1,84 @@
+Imports Calritro.View.Common
+
+Namespace P001
+
+    ''' <summary>
+    ''' Starts the stand-in business server (with its SMTP receiver) once for the jobs of 001 that talk to it.
+    ''' </summary>
+    Public Class BusinessServerFixture
+        Implements IDisposable
+
+        Public ReadOnly Outbox As String = Path.Combine(Path.GetTempPath(), "p001-outbox-" & Guid.NewGuid().ToString("N"))
+        Public ReadOnly Server As BusinessServer.Server
+
+        Public Sub New()
+            Server = BusinessServer.Server.Start(Outbox)
+            Common.oWS = New ws.wsMain() With {.Url = BusinessServer.Server.Prefix & "Service/wsMain.asmx"}
+            Common.oWsReference = Nothing
+            cSession.DealerCode = "D001"
+            cSession.UserName = "desktop"
+            cSession.Password = "desktop-pass"
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Server.Dispose()
+            Directory.Delete(Outbox, True)
+        End Sub
+    End Class
+
+    Public Class ServerJobsTests
+        Implements IClassFixture(Of BusinessServerFixture)
+
+        Private ReadOnly fixture As BusinessServerFixture
+
+        Public Sub New(ByVal fixture As BusinessServerFixture)
+            Me.fixture = fixture
+        End Sub
+
+        <Fact>
+        Public Sub GetReferenceDataFillsTheSessionCacheFromTheServer()
+            cSession.ReferenceData = Nothing
+
+            Common.GetReferenceData({wsReference.ReferenceDataType.Title})
+
+            Assert.Equal({"Mr", "Mrs"}, cSession.ReferenceData(wsReference.ReferenceDataType.Title).Select(Function(r) r.Name).ToArray())
+            Assert.False(cSession.ReferenceData.ContainsKey(wsReference.ReferenceDataType.CommunicationType))
+        End Sub
+
+        <Fact>
+        Public Sub CMailSendSendsItsMailKindsThroughSmtpWithTheServersData()
+            cSession.CompanyData = Common.oWS.CompanyList(cSession.DealerCode)
+            Dim order As New DataSet()
+            With order.Tables.Add("tblSaleOrder")
+                For Each col As String In {"CustomerID", "SaleOrderRef", "InvoiceAddress", "DeliveryAddress", "DeliveryMethodID", "IsCancelRemainder", "IsPartialDeliveryAccepted", "IsBackOrdered"}
+                    .Columns.Add(col)
+                Next
+                .Rows.Add(1, "SO-1", "1 Market St", "2 Dock Rd", 1, False, False, False)
+            End With
+            With order.Tables.Add("tblSaleOrderDetail")
+                .Columns.Add("ProductName") : .Columns.Add("Quantity") : .Columns.Add("SellingPrice", GetType(Decimal)) : .Columns.Add("ExchangeRate", GetType(Decimal))
+                .Rows.Add("Handset", 2, 10D, 1D)
+            End With
+            Dim invoice As New DataSet()
+            invoice.Tables.Add("tblCustomer").Columns.Add("CustomerID")
+            invoice.Tables("tblCustomer").Rows.Add(1)
+            invoice.Tables.Add("tblInvoice").Columns.Add("InvoiceReference")
+            invoice.Tables("tblInvoice").Rows.Add("INV-7")
+
+            Assert.True(New cMail().Send(cMail.enumMailType.DistributionSaleAuthorized, order, False))
+            Assert.True(New cMail().Send(cMail.enumMailType.Invoice, invoice, False, strMessage:="Your invoice is attached."))
+
+            Dim mails As String() = Directory.GetFiles(fixture.Outbox).Select(Function(f) File.ReadAllText(f)).ToArray()
+            Assert.Equal(2, mails.Length)
+            Dim approved As String = mails.Single(Function(m) m.Contains("Subject: Your Order with Calritro Demo Ltd Approved: SO-1"))
+            Assert.Contains("To: jane@buyer.test", approved)
+            Dim approvedBody As String = System.Text.Encoding.UTF8.GetString(Convert.FromBase64String(approved.Substring(approved.IndexOf(vbCrLf & vbCrLf))))
+            Assert.Contains("Buyer Trading Ltd", approvedBody)
+            Assert.Contains("Next day courier", approvedBody)
+            Dim invoiceMail As String = mails.Single(Function(m) m.Contains("Subject: Invoice with Calritro Demo Ltd [INV-7]"))
+            Assert.Contains("Your invoice is attached.", invoiceMail)
+        End Sub
+
+    End Class
+
+End Namespace
