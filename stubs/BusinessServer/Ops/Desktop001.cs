@@ -1,6 +1,6 @@
 // Part of the stand-in business server (see Server.cs): the operations that 001's Common and cMail call
-// (reference data for the session cache, the company with its mail settings, the customer a mail goes to,
-// delivery methods), answered from the store.
+// (reference data for the session cache, email templates, the company with its mail settings, the customer a
+// mail goes to, delivery methods), answered from the store.
 using System;
 using System.Linq;
 
@@ -14,6 +14,13 @@ namespace BusinessServer.Ops
         {
             var types = ((Array)c.Arg("DataTypes") ?? new int[0]).Cast<object>().Select(Convert.ToInt32).ToArray();
             return Call.Ok(c.Store.Rows("ReferenceData").Where(r => types.Contains((int)r["DataType"])));
+        }
+
+        // ExternalUtilityService.asmx (SOAPAction http://tempuri.org/EmailTemplateList): mCommon.GetEmailTemplateList
+        [Op("tempuri.org/EmailTemplateList")]
+        static object EmailTemplateList(Call c)
+        {
+            return Call.Ok(c.Store.Rows("EmailTemplate"));
         }
 
         // wsMain: cMail and the session's company data
