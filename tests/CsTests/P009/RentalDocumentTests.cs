@@ -120,17 +120,13 @@ namespace Calritro.Tests.P009
         }
 
         [Fact]
-        public void GenerateRentalReport_fails_without_a_pdf_for_a_document_type_the_configuration_lacks()
+        public void GenerateRentalReport_fails_without_a_pdf_for_a_document_type_it_has_no_layout_for()
         {
-            using (var server = Server.Start(Path.Combine(Dir, "outbox")))
-            {
-                foreach (DataRow row in server.Store.Rows("RentalDocumentTemplate", "CustomizableReportTypeId = 10"))
-                    row.Delete();
-                string savePath = Path.Combine(Dir, "unconfigured");
+            string savePath = Path.Combine(Dir, "unknown");
 
-                Assert.False(Generate(RentalDocumentType.RentalPaymentNote, savePath));
-                Assert.False(Directory.Exists(savePath) && Directory.GetFiles(savePath).Any());
-            }
+            // A mail's criteria may name any DocumentTypeID; 11 is none of the rental documents.
+            Assert.False(Generate((RentalDocumentType)11, savePath));
+            Assert.False(Directory.Exists(savePath));
         }
 
         [Fact]
