@@ -48,8 +48,17 @@ Public NotInheritable Class cSession
     Public Shared isXP As Boolean
     Public Shared bUseLanguageTranslation As Boolean
     Public Shared bCreateMemoryErrorLogs As Boolean
-    Public Shared NormalMousePointer As Cursor = Cursors.Default
-    Public Shared BusyMousePointer As Cursor = Cursors.WaitCursor
+    ' Read on use: a cursor needs a display, which programs without forms (the email manager) don't have.
+    Public Shared ReadOnly Property NormalMousePointer As Cursor
+        Get
+            Return Cursors.Default
+        End Get
+    End Property
+    Public Shared ReadOnly Property BusyMousePointer As Cursor
+        Get
+            Return Cursors.WaitCursor
+        End Get
+    End Property
     Public Shared ReportPrinter As String = ""
     Public Shared RepairTokenPrinter As String = ""
     Public Shared BoxLabelPrinter As String = ""
