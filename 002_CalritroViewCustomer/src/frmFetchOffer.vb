@@ -106,18 +106,18 @@ Public Class frmFetchOffer
         'set control properties
         Try
             ' Creates a fresh table on each call, so calling this again drops any loaded offers.
-            ' The table is bound before its columns are added, so the grid builds its columns as
-            ' they are added. The styling loop and the DisplayIndex block below need those grid
-            ' columns to already exist.
+            ' The table is bound once its columns are added, so the grid builds its columns from
+            ' them. The styling loop and the DisplayIndex block below need those grid columns to
+            ' already exist.
             dtOffer = New DataTable
             dgvOffers.AllowUserToAddRows = False
             dgvOffers.AllowUserToResizeColumns = False
             dgvOffers.MultiSelect = False
             dgvOffers.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             GridStyling(dgvOffers)
-            dgvOffers.DataSource = dtOffer
 
             AddOfferGridViewColumns()
+            dgvOffers.DataSource = dtOffer
 
             'add column styling
             For Each gvCol As DataGridViewColumn In dgvOffers.Columns

@@ -44,8 +44,8 @@ Public Class frmMultipleAddresses
             dgvAddress.MultiSelect = False
             dgvAddress.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             mCommon.GridStyling(dgvAddress)
-            dgvAddress.DataSource = dtAddress
             AddGridViewColumns()
+            dgvAddress.DataSource = dtAddress
 
             For Each objColumn As DataGridViewColumn In dgvAddress.Columns
 

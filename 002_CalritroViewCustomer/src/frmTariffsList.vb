@@ -77,11 +77,10 @@ Public Class frmTariffsList
 
       Common.mCommon.GridStyling(dgvTariffsList)
 
-      dgvTariffsList.DataSource = dtTarriff
-
-      ' The columns are added after binding, so the grid generates its own columns from them, and
+      ' The columns are added before binding, so the grid generates its own columns from them, and
       ' the loop below can find each one by name.
       AddTarrifGridViewColumns()
+      dgvTariffsList.DataSource = dtTarriff
 
       For Each column In dgvTariffsList.Columns
 

@@ -175,7 +175,7 @@ Public Class frmTarrifAndServiceSelection
     End Property
 
     ''' <summary>
-    ''' The grid is bound before columns are added. The loop relies on the grid having generated one
+    ''' The grid is bound once the columns are added. The loop relies on the grid having generated one
     ''' column per DataTable column, named after it.
     ''' </summary>
     Private Sub SetTarrifGridStyles()
@@ -186,8 +186,8 @@ Public Class frmTarrifAndServiceSelection
             dgvTarriffs.MultiSelect = False
             dgvTarriffs.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             mCommon.GridStyling(dgvTarriffs)
-            dgvTarriffs.DataSource = dtTarriff
             AddTarrifGridViewColumns()
+            dgvTarriffs.DataSource = dtTarriff
             For Each column As DataGridViewColumn In dgvTarriffs.Columns
                 Select Case column.Name
                     Case "Selected"
@@ -322,8 +322,8 @@ Public Class frmTarrifAndServiceSelection
             dgvServices.MultiSelect = False
             dgvServices.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             mCommon.GridStyling(dgvServices)
-            dgvServices.DataSource = Me.dtService
             AddServiceGridViewColumns()
+            dgvServices.DataSource = Me.dtService
             For Each column As DataGridViewColumn In dgvServices.Columns
                 Select Case column.Name
                     Case "Selected"

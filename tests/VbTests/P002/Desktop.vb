@@ -35,10 +35,11 @@ Namespace P002
         Public Answers As New Queue(Of DialogResult)
         Private ReadOnly handlers As New List(Of KeyValuePair(Of String, Action(Of Form)))
         Private ReadOnly answered As New HashSet(Of Form)
+        Private ReadOnly failures As New List(Of Exception)
 
         Public Sub Run(ByVal fixture As ServerFixture, ByVal body As Action)
             Dim failure As Exception = Nothing
-            Messages.Clear() : Answers.Clear() : handlers.Clear() : answered.Clear()
+            Messages.Clear() : Answers.Clear() : handlers.Clear() : answered.Clear() : failures.Clear()
             Dim ui As New Thread(Sub()
                                      Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
                                      AddHandler timer.Tick, AddressOf Answer
@@ -46,6 +47,7 @@ Namespace P002
                                      Try
                                          Start(fixture.Server.Store)
                                          body()
+                                         If failures.Count > 0 Then Throw failures(0)
                                      Catch ex As Exception
                                          failure = ex
                                      End Try
@@ -102,25 +104,38 @@ Namespace P002
         End Sub
 
         Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                If Not f.Visible OrElse answered.Contains(f) Then Continue For
-                If f.GetType().Name = "MessageBoxForm" Then
-                    answered.Add(f)
-                    Messages.Add(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-                    Dim buttons As Button() = f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-                    Dim wanted As DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.None)
-                    Dim button As Button = If(buttons.FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.DialogResult = wanted), buttons(0))
-                    button.PerformClick()
-                    Return
-                End If
+            Dim shown = GetType(Form).GetField("shown_raised", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Dim forms As Form() = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.Enabled AndAlso CBool(shown.GetValue(f)) AndAlso Not answered.Contains(f)).ToArray()
+            Dim box As Form = forms.FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+            If box IsNot Nothing Then
+                answered.Add(box)
+                Messages.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                Dim buttons As Button() = box.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+                Dim wanted As DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.None)
+                Dim button As Button = If(buttons.FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.DialogResult = wanted), buttons(0))
+                button.PerformClick()
+                Return
+            End If
+            For Each f As Form In forms
                 Dim i As Integer = handlers.FindIndex(Function(h) h.Key = f.GetType().Name)
-                If i >= 0 Then
-                    answered.Add(f)
-                    Dim handler As Action(Of Form) = handlers(i).Value
-                    handlers.RemoveAt(i)
-                    handler(f)
-                    Return
-                End If
+                If i < 0 Then Continue For
+                answered.Add(f)
+                Dim handler As Action(Of Form) = handlers(i).Value
+                handlers.RemoveAt(i)
+                ' Run on a timer of its own: a timer does not tick again while its handler runs, and the handler may
+                ' open further windows that the answering timer must see.
+                Dim once As New System.Windows.Forms.Timer With {.Interval = 1}
+                AddHandler once.Tick, Sub()
+                                          once.Stop()
+                                          Try
+                                              handler(f)
+                                          Catch ex As Exception
+                                              failures.Add(ex)
+                                              f.Close()
+                                          End Try
+                                      End Sub
+                once.Start()
+                Return
             Next
         End Sub
 
@@ -140,11 +155,23 @@ Namespace P002
 
         Public Sub Click(ByVal parent As Control, ByVal name As String)
             Find(Of Button)(parent, name).PerformClick()
-            Application.DoEvents()
         End Sub
 
         Public Sub Enter(ByVal parent As Control, ByVal name As String, ByVal text As String)
             Find(Of Control)(parent, name).Text = text
+        End Sub
+
+        ''' <summary>Calls the screen's handler of a grid event, as the grid does when the user clicks a cell.</summary>
+        Public Sub Raise(ByVal form As Form, ByVal handler As String, ByVal grid As DataGridView, ByVal column As String, ByVal row As Integer)
+            form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, New Object() {grid, New DataGridViewCellEventArgs(grid.Columns(column).Index, row)})
+            Application.DoEvents()
+        End Sub
+
+        ''' <summary>Sets a company setting on the session's company data, adding it where the seed has none.</summary>
+        Public Sub CompanySetting(ByVal name As String, ByVal value As Object)
+            Dim company As DataTable = cSession.CompanyData.Tables(0)
+            If Not company.Columns.Contains(name) Then company.Columns.Add(name, value.GetType())
+            company.Rows(0)(name) = value
         End Sub
 
         ''' <summary>Picks a file in the open-file dialog the screen shows.</summary>

@@ -37,6 +37,79 @@ Namespace P002
             Assert.Equal({"A", ",71|3"}, {check("CreditClass"), check("ProofID")})
             Assert.Equal(saved("VendorTransactionID"), check("NetworkVendorTransactionID"))
         End Sub
+        <Fact>
+        Public Sub FetchOfferListsTheOffersWithinTheChargeLimitAndTheCtnUsageAndReturnsTheTickedOne()
+            Dim offers As New List(Of String)
+            Dim usage As String = ""
+            Dim chosen As wsNetworkIntegration.Offer = Nothing
+            Desktop.Run(fixture, Sub()
+                                     OnForm("frmFetchOffer", Sub(f)
+                                                                 Dim grid As DataGridView = Find(Of DataGridView)(f, "dgvOffers")
+                                                                 offers.AddRange(grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("OfferID").Value.ToString()))
+                                                                 OnForm("frmAverageUsage", Sub(u)
+                                                                                               usage = Find(Of Label)(u, "lblLocalMins").Text & " min, " & Find(Of Label)(u, "lblData").Text
+                                                                                               u.Close()
+                                                                                           End Sub)
+                                                                 Click(f, "btnChkUsage")
+                                                                 Raise(f, "dgvOffers_CellContentClick", grid, "Selected", 0)
+                                                                 Click(f, "btnSelect")
+                                                             End Sub)
+                                     Dim contract As New wsNetworkIntegration.ContractInfo With {.TransactionID = "T-1", .ExternalTransactionID = "APP-1",
+                                         .ConnectionInfo = {New wsNetworkIntegration.ConnectionInfo With {.MSISDN = "07700900789"}}}
+                                     Dim screen As frmBase = Desktop.Open("frmFetchOffer", Sub(f)
+                                                                                               CallByName(f, "NetworkID", CallType.Let, 21)
+                                                                                               CallByName(f, "MRC", CallType.Let, 25D)
+                                                                                               CallByName(f, "ApplyMRCThreshold", CallType.Let, "Y")
+                                                                                               CallByName(f, "ContractInfo", CallType.Let, contract)
+                                                                                           End Sub)
+                                     chosen = CallByName(screen, "OfferInfo", CallType.Get)
+                                 End Sub)
+            Assert.Equal({"EEUP20"}, offers.ToArray())
+            Assert.Equal("412 min, 3.5 GB", usage)
+            Assert.Equal("EEUP20", chosen.PricePlan.Code)
+        End Sub
+
+        <Fact>
+        Public Sub TariffSelectionReturnsThePlanWithItsServicesAndTheListsReturnTheChosenRow()
+            Dim selection As DataSet = Nothing
+            Dim tariff As DataRow = Nothing
+            Dim address As wsNetworkIntegration.Address = Nothing
+            Dim plans As New List(Of wsNetworkIntegration.PricePlan) From {New wsNetworkIntegration.PricePlan With {.Code = "H100", .Description = "600MIN", .RecurringCost = 20},
+                                                                            New wsNetworkIntegration.PricePlan With {.Code = "H200", .Description = "700MIN", .RecurringCost = 25}}
+            Desktop.Run(fixture, Sub()
+                                     OnForm("frmTarrifAndServiceSelection", Sub(f)
+                                                                                Raise(f, "dgvTarriffs_CellContentClick", Find(Of DataGridView)(f, "dgvTarriffs"), "Selected", 0)
+                                                                                Find(Of RadioButton)(f, "rbtAll").Checked = True
+                                                                                Dim services As DataGridView = Find(Of DataGridView)(f, "dgvServices")
+                                                                                Dim boost As Integer = services.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("Code").Value = "S100").Index
+                                                                                Raise(f, "dgvServices_CellContentClick", services, "Selected", boost)
+                                                                                Click(f, "btnSelect")
+                                                                            End Sub)
+                                     Dim screen As frmBase = Desktop.Open("frmTarrifAndServiceSelection", Sub(f)
+                                                                                                               CallByName(f, "ListPricePlan", CallType.Let, plans)
+                                                                                                               CallByName(f, "ContractInfo", CallType.Let, New wsNetworkIntegration.ContractInfo)
+                                                                                                           End Sub)
+                                     selection = CallByName(screen, "TariffAndTariffOption", CallType.Get)
+
+                                     Dim list As frmBase = Desktop.Open("frmTariffsList", Sub(f) CallByName(f, "ListPricePlan", CallType.Let, plans))
+                                     Find(Of DataGridView)(list, "dgvTariffsList").Rows(1).Selected = True
+                                     Click(list, "btnSelect")
+                                     tariff = CallByName(list, "SelectedPricePlan", CallType.Get)
+
+                                     OnForm("frmMultipleAddresses", Sub(f)
+                                                                        Dim grid As DataGridView = Find(Of DataGridView)(f, "dgvAddress")
+                                                                        grid.CurrentCell = grid.Rows(1).Cells("LineAddress")
+                                                                        Click(f, "btnSelect")
+                                                                    End Sub)
+                                     Dim addresses As New List(Of wsNetworkIntegration.Address) From {New wsNetworkIntegration.Address With {.AddressKey = "560", .AddressLine1 = "560 Harbour Road", .City = "Leeds"},
+                                                                                                     New wsNetworkIntegration.Address With {.AddressKey = "760", .AddressLine1 = "760 Hill Road", .City = "York"}}
+                                     address = CallByName(Desktop.Open("frmMultipleAddresses", Sub(f) CallByName(f, "ListAddress", CallType.Let, addresses)), "Address", CallType.Get)
+                                 End Sub)
+            Assert.Equal("H100", selection.Tables("tblTariff").Rows.Cast(Of DataRow).Single()("Code"))
+            Assert.Equal({"S100", "S200"}, selection.Tables("tblTariffOption").Rows.Cast(Of DataRow).Select(Function(r) r("Code").ToString()).OrderBy(Function(c) c).ToArray())
+            Assert.Equal("H200", tariff("Code"))
+            Assert.Equal("760", address.AddressKey)
+        End Sub
     End Class
 
 End Namespace
