@@ -101,7 +101,7 @@ namespace BusinessServer.Ops
                 foreach (DataColumn col in addresses.Columns)
                 {
                     if (!byObjectType.Columns.Contains(col.ColumnName)) byObjectType.Columns.Add(col.ColumnName, col.DataType);
-                    row[col.ColumnName] = r[col];
+                    row[col.ColumnName] = r[col.ColumnName];
                 }
                 byObjectType.Rows.Add(row);
             }
@@ -360,7 +360,7 @@ namespace BusinessServer.Ops
                     if (col.ColumnName != "EmployeeID")
                     {
                         if (!table.Columns.Contains(col.ColumnName)) table.Columns.Add(col.ColumnName, col.DataType);
-                        row[col.ColumnName] = r[col];
+                        row[col.ColumnName] = r[col.ColumnName];
                     }
                 saved.Merge(new[] { row });
             }
