@@ -59,6 +59,24 @@ Namespace P002
                                      Assert.Equal({"TM-55001", "VF-77120"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Reference").Value.ToString()).ToArray())
                                  End Sub)
         End Sub
+        <Fact>
+        Public Sub TestformOpensItsFourScreens()
+            Dim opened As New List(Of String)
+            Desktop.Run(fixture, Sub()
+                                     Dim harness As Form = Common.GetFormFromAssembly("Calritro.View.Customer", "testform")
+                                     harness.Show()
+                                     For Each screen In {"frmAddressImport", "frmMultipleAddresses", "frmTarrifAndServiceSelection", "frmFetchOffer"}
+                                         OnForm(screen, Sub(f)
+                                                            opened.Add(f.Name & " " & f.Controls.Find("dgvMapData", True).Concat(f.Controls.Find("dgvAddress", True)).Concat(f.Controls.Find("dgvTarriffs", True)).Concat(f.Controls.Find("dgvOffers", True)).Cast(Of DataGridView).Single().Rows.Count)
+                                                            f.Close()
+                                                        End Sub)
+                                     Next
+                                     For Each button In {"Button1", "Button2", "Button3", "Button4"}
+                                         Click(harness, button)
+                                     Next
+                                 End Sub)
+            Assert.Equal({"frmAddressImport 0", "frmMultipleAddresses 2", "frmTarrifAndServiceSelection 1", "frmFetchOffer 1"}, opened.ToArray())
+        End Sub
     End Class
 
 End Namespace

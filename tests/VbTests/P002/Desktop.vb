@@ -11,7 +11,13 @@ Namespace P002
     Public Class ServerFixture
         Implements IDisposable
 
-        Public ReadOnly Server As BusinessServer.Server = BusinessServer.Server.Start(Path.Combine(Path.GetTempPath(), "p002-outbox"), AppDomain.CurrentDomain.BaseDirectory)
+        Public Shared ReadOnly Outbox As String = Path.Combine(Path.GetTempPath(), "p002-outbox")
+        Public ReadOnly Server As BusinessServer.Server
+
+        Public Sub New()
+            If Directory.Exists(Outbox) Then Directory.Delete(Outbox, True)
+            Server = BusinessServer.Server.Start(Outbox, AppDomain.CurrentDomain.BaseDirectory)
+        End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
             Server.Dispose()
@@ -52,7 +58,7 @@ Namespace P002
                                          failure = ex
                                      End Try
                                      timer.Dispose()
-                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form).OrderBy(Function(o) If(TypeOf o Is frmMainTabbed, 0, 1)).ToArray()
                                          f.Dispose()
                                      Next
                                  End Sub)
