@@ -61,6 +61,7 @@ Namespace P002
                                                                                                CallByName(f, "MRC", CallType.Let, 25D)
                                                                                                CallByName(f, "ApplyMRCThreshold", CallType.Let, "Y")
                                                                                                CallByName(f, "ContractInfo", CallType.Let, contract)
+                                                                                               CallByName(f, "NetworkAuth", CallType.Let, NetworkLogin(21))
                                                                                            End Sub)
                                      chosen = CallByName(screen, "OfferInfo", CallType.Get)
                                  End Sub)
@@ -88,6 +89,7 @@ Namespace P002
                                      Dim screen As frmBase = Desktop.Open("frmTarrifAndServiceSelection", Sub(f)
                                                                                                                CallByName(f, "ListPricePlan", CallType.Let, plans)
                                                                                                                CallByName(f, "ContractInfo", CallType.Let, New wsNetworkIntegration.ContractInfo)
+                                                                                                               CallByName(f, "NetworkAuth", CallType.Let, NetworkLogin(5))
                                                                                                            End Sub)
                                      selection = CallByName(screen, "TariffAndTariffOption", CallType.Get)
 
@@ -110,6 +112,11 @@ Namespace P002
             Assert.Equal("H200", tariff("Code"))
             Assert.Equal("760", address.AddressKey)
         End Sub
+        ''' <summary>The dealer's login with the network, as the sale wizard hands it to the network screens.</summary>
+        Private Shared Function NetworkLogin(ByVal networkID As Integer) As wsNetworkIntegration.Authentication
+            Dim login As DataRow = Common.oWS.GetNetworkIntegratePassword(networkID, cSession.DealerCode).Tables("tblNetworkIntegDetail").Rows(0)
+            Return New wsNetworkIntegration.Authentication With {.UserName = login("UserName"), .Password = login("Password"), .DealerCode = login("DealerID")}
+        End Function
     End Class
 
 End Namespace
