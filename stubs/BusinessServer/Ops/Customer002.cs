@@ -302,15 +302,6 @@ namespace BusinessServer.Ops
             return c.Store.CopyWhere("tblCommunicationType", c.Int("iID") > 0 ? "CommunicationTypeID = " + c.Int("iID") : null);
         }
 
-        [Op("tempuri.org/GetReferenceData")]
-        static object GetReferenceData(Call c)
-        {
-            var list = new List<object>();
-            foreach (var type in (Array)c.Arg("DataTypes"))
-                list.AddRange(c.Store.Rows("tblReferenceData", "DataType = '" + type + "'").Select(r => new { DataType = Convert.ToInt32(type), ID = r["ID"], Name = r["Name"] }));
-            return Call.Ok(list);
-        }
-
         [Op("wsMain/SiteList")]
         static object SiteList(Call c)
         {

@@ -41,7 +41,7 @@ Namespace P001
 
             Common.GetReferenceData({wsReference.ReferenceDataType.Title})
 
-            Assert.Equal({"Mr", "Mrs"}, cSession.ReferenceData(wsReference.ReferenceDataType.Title).Select(Function(r) r.Name).ToArray())
+            Assert.Equal({"Mr", "Mrs", "Ms", "Dr"}, cSession.ReferenceData(wsReference.ReferenceDataType.Title).Select(Function(r) r.Name).ToArray())
             Assert.False(cSession.ReferenceData.ContainsKey(wsReference.ReferenceDataType.CommunicationType))
         End Sub
 
