@@ -1,0 +1,59 @@
+Imports System.Configuration
+Imports Calritro.View.Common
+
+''' <summary>
+''' The start of the desktop client. It logs in as the user, site and workstation that this
+''' program's settings name, loads the company, site and system-setting data from the business
+''' server, and runs the tabbed shell with frmMain as its first tab. Given an assembly and a form
+''' name, such as "Calritro.View.Customer frmContactCategory", it opens that screen as a tab too.
+''' </summary>
+Public Module Program
+
+    <STAThread()>
+    Public Sub Main(ByVal args() As String)
+        Application.EnableVisualStyles()
+        Application.Run(Start(args))
+    End Sub
+
+    ''' <summary>
+    ''' Fills cSession, shows the shell and opens the screen that args name; returns the shell.
+    ''' </summary>
+    Public Function Start(ByVal args() As String) As frmMainTabbed
+        Dim settings As Specialized.NameValueCollection = ConfigurationManager.AppSettings
+        cSession.DealerCode = settings("DealerCode")
+        cSession.UserName = settings("UserName")
+        cSession.Password = settings("Password")
+        cSession.UserFullName = settings("UserFullName")
+        cSession.LogedInEmployeeID = CInt(settings("LogedInEmployeeID"))
+        cSession.LogedInSiteID = CInt(settings("LogedInSiteID"))
+        cSession.LogedInWorkstationID = CInt(settings("LogedInWorkstationID"))
+        cSession.LogedInWorkstationReference = settings("LogedInWorkstationReference")
+        cSession.isTabbedMain = CInt(settings("isTabbedMain"))
+
+        ' The main service's address is 001's setting; Common derives the others from it.
+        oWS = New ws.wsMain()
+        SetBusinessServiceURL(0)
+        For Each api As APIServices In [Enum].GetValues(GetType(APIServices))
+            SetAPIServiceURL(api)
+        Next
+
+        cSession.CompanyData = oWS.CompanyList(cSession.DealerCode)
+        cSession.SiteList = oWS.SiteList(0, cSession.DealerCode)
+        cSession.LoggedInSite = oWS.SiteList(cSession.LogedInSiteID, cSession.DealerCode)
+        cSession.LogedInSiteName = cSession.LoggedInSite.Tables("tblSite").Rows(0)("SiteName")
+        cSession.CurrencySymbol = cSession.LoggedInSite.Tables("tblSite").Rows(0)("DefaultCurrencySymbol")
+        cSession.SystemSettings = oWS.SystemSettingList(0, cSession.DealerCode)
+        cSession.DBVersion = oWS.DBVersionList(cSession.DealerCode).Tables("tblDBVersion").Rows(0)("DBVersion")
+
+        Dim shell As New frmMainTabbed()
+        shell.MainForm = New frmMain()
+        shell.Show()
+        If args.Length >= 2 Then
+            ' Late bound, so that a screen derived from frmBase opens through frmBase's own Show.
+            Dim screen As Object = GetFormFromAssembly(args(0), args(1))
+            screen.Show()
+        End If
+        Return shell
+    End Function
+
+End Module
