@@ -6,6 +6,7 @@ using System.Linq;
 using System.Diagnostics;
 using System.Drawing.Imaging;
 using Calritro.APP.Utility;
+using Models = Calritro.APP.Utility.Models;
 using Calritro.UtilityServices;
 namespace Calritro.RentalDocumentGenerate
 {
@@ -22,6 +23,9 @@ namespace Calritro.RentalDocumentGenerate
             string wkPath = string.Empty;
             try
             {
+                // The path goes to an outside program, so callers' "\" separators are turned into
+                // this system's own (no change on Windows).
+                fileName = fileName.Replace('\\', Path.DirectorySeparatorChar);
                 if (!Directory.Exists(Path.GetDirectoryName(fileName)))
                 {
                     Directory.CreateDirectory(Path.GetDirectoryName(fileName));
