@@ -1,6 +1,6 @@
-// Part of the stand-in business server (see Server.cs): the operations the desktop client's start (CalritroDesktop
-// Program.Start) and 001's email dialog (frmCustomizableEmailSend through mCommon.GetEmailTemplateList) call,
-// answered from the store.
+// Part of the stand-in business server (see Server.cs): the operations that the desktop client's start calls
+// (CalritroDesktop Program.Start; its company comes from Desktop001's CompanyList) and 001's email dialog
+// (frmCustomizableEmailSend through mCommon.GetEmailTemplateList), answered from the store.
 using System.Data;
 using System.Linq;
 
@@ -8,12 +8,6 @@ namespace BusinessServer.Ops
 {
     static class Desktop
     {
-        [Op("wsMain/CompanyList")]
-        static object CompanyList(Call c)
-        {
-            return c.Store.Copy("tblCompany");
-        }
-
         /// <summary>The system settings as the desktop reads them (tblSystemSetting by SystemSettingID); ID 0 gives all.</summary>
         [Op("wsMain/SystemSettingList")]
         static object SystemSettingList(Call c)
