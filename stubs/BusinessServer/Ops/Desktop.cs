@@ -1,8 +1,7 @@
 // Part of the stand-in business server (see Server.cs): the operations that the desktop client's start calls
-// (CalritroDesktop Program.Start; its company comes from Desktop001's CompanyList) and 001's email dialog
-// (frmCustomizableEmailSend through mCommon.GetEmailTemplateList), answered from the store.
+// (CalritroDesktop Program.Start; its company comes from Desktop001's CompanyList, its sites from Customer002's
+// SiteList), answered from the store.
 using System.Data;
-using System.Linq;
 
 namespace BusinessServer.Ops
 {
@@ -28,13 +27,6 @@ namespace BusinessServer.Ops
         static object DBVersionList(Call c)
         {
             return c.Store.Copy("tblDBVersion");
-        }
-
-        /// <summary>The ASMX external utility service of the desktop: the email templates of every application.</summary>
-        [Op("tempuri.org/EmailTemplateList")]
-        static object EmailTemplateList(Call c)
-        {
-            return Call.Ok(c.Store.Rows("EmailTemplate").Concat(c.Store.Rows("DesktopEmailTemplate")));
         }
     }
 }

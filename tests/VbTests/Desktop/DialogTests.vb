@@ -42,7 +42,7 @@ Namespace Desktop
                     .Columns.Add("SaleOrderReference") : .Columns.Add("SaleOrderDate", GetType(DateTime))
                     .Rows.Add("SO-1", New DateTime(2024, 3, 1)) : .Rows.Add("SO-2", New DateTime(2024, 3, 2))
                 End With
-                Dim mail As New frmCustomizableEmailSend With {.EmailType = 7, .ApplicationID = 2, .MainPerson = "Ann Lee", .Reference = "INV-7", .EmailData = invoice}
+                Dim mail As New frmCustomizableEmailSend With {.EmailType = 7, .ApplicationID = 1, .MainPerson = "Ann Lee", .Reference = "INV-7", .EmailData = invoice}
                 Dim subject As String = Nothing
                 AddHandler mail.Shown, Sub()
                                            subject = Find(Of TextBox)(mail, "txtsubject").Text
