@@ -5,19 +5,6 @@ Imports Calritro.View.Common
 Namespace Desktop
 
     ''' <summary>
-    ''' Runs the stand-in business server for the tests of the desktop client.
-    ''' </summary>
-    Public Class BusinessServerFixture
-        Implements IDisposable
-
-        Public ReadOnly Server As BusinessServer.Server = BusinessServer.Server.Start(Path.Combine(Path.GetTempPath(), "desktop-outbox-" & Guid.NewGuid().ToString("N")))
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Server.Dispose()
-        End Sub
-    End Class
-
-    ''' <summary>
     ''' Starts the desktop client as its Sub Main does, with its App.config (the test assembly's config), and plays the
     ''' user's part in the dialogs it shows.
     ''' </summary>
@@ -26,7 +13,7 @@ Namespace Desktop
         ''' <summary>
         ''' Under the test runner two things of Mono keep the program's settings from it: the first SOAP proxy hands
         ''' ConfigurationManager to System.Web, and My.Settings are read from the runner's own .config. Both get the
-        ''' App.config back before the program's own start runs, from the working folder it is started in.
+        ''' App.config back before the program's own start runs, in its own folder as the start command runs it.
         ''' </summary>
         Public Function StartDesktop(ParamArray args() As String) As frmMainTabbed
             GetType(ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing,

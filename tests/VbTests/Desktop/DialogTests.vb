@@ -6,10 +6,7 @@ Namespace Desktop
     ''' 001's dialogs, opened in the running client as their callers open them.
     ''' </summary>
     Public Class DialogTests
-        Implements IClassFixture(Of BusinessServerFixture)
-
-        Public Sub New(ByVal server As BusinessServerFixture)
-        End Sub
+        Implements IClassFixture(Of P001.BusinessServerFixture)
 
         <Fact>
         Public Sub TheDialogsShowWhatTheyAreGivenAndReturnTheUsersAnswer()

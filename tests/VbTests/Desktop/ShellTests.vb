@@ -6,10 +6,7 @@ Namespace Desktop
     ''' The desktop client's start and its tabbed shell (under Xvfb, against the business server stand-in).
     ''' </summary>
     Public Class ShellTests
-        Implements IClassFixture(Of BusinessServerFixture)
-
-        Public Sub New(ByVal server As BusinessServerFixture)
-        End Sub
+        Implements IClassFixture(Of P001.BusinessServerFixture)
 
         <Fact>
         Public Sub TheShellOpensWithFrmMainAndTheSessionInItsStatusBar()
