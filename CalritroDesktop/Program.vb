@@ -19,7 +19,6 @@ Public Module Program
     ''' Fills cSession, shows the shell and opens the screen that args name; returns the shell.
     ''' </summary>
     Public Function Start(ByVal args() As String) As frmMainTabbed
-        ' Read before the first SOAP proxy is made: under Mono, System.Web then takes ConfigurationManager over.
         Dim settings As Specialized.NameValueCollection = ConfigurationManager.AppSettings
         cSession.DealerCode = settings("DealerCode")
         cSession.UserName = settings("UserName")
