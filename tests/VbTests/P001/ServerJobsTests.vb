@@ -53,7 +53,7 @@ Namespace P001
                 For Each col As String In {"CustomerID", "SaleOrderRef", "InvoiceAddress", "DeliveryAddress", "DeliveryMethodID", "IsCancelRemainder", "IsPartialDeliveryAccepted", "IsBackOrdered"}
                     .Columns.Add(col)
                 Next
-                .Rows.Add(1, "SO-1", "1 Market St", "2 Dock Rd", 1, False, False, False)
+                .Rows.Add(5, "SO-1", "1 Market St", "2 Dock Rd", 1, False, False, False)
             End With
             With order.Tables.Add("tblSaleOrderDetail")
                 .Columns.Add("ProductName") : .Columns.Add("Quantity") : .Columns.Add("SellingPrice", GetType(Decimal)) : .Columns.Add("ExchangeRate", GetType(Decimal))
@@ -61,7 +61,7 @@ Namespace P001
             End With
             Dim invoice As New DataSet()
             invoice.Tables.Add("tblCustomer").Columns.Add("CustomerID")
-            invoice.Tables("tblCustomer").Rows.Add(1)
+            invoice.Tables("tblCustomer").Rows.Add(5)
             invoice.Tables.Add("tblInvoice").Columns.Add("InvoiceReference")
             invoice.Tables("tblInvoice").Rows.Add("INV-7")
 
