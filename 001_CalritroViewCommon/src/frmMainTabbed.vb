@@ -126,6 +126,8 @@ Public Class frmMainTabbed
     ''' </summary>
     Private Sub frmMainTabbed_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
+            ' Application.Exit closes this form again; Mono, unlike .NET, does not stop that re-entry.
+            If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
             If cSession.isTabbedMain <> 0 Then
 
 

@@ -46,7 +46,9 @@ Namespace P003
                 Dim ex = Assert.Throws(Of Exception)(Function() New CommonFunc().OpenOfficePrint(data, template, 0, True, pdf, "£"))
                 Assert.Equal("Open Office is not installed", ex.Message)
             Finally
-                Registry.LocalMachine.CreateSubKey(AppPaths & "\soffice.exe").SetValue("Path", sofficePath)
+                Using key = Registry.LocalMachine.CreateSubKey(AppPaths & "\soffice.exe")
+                    key.SetValue("Path", sofficePath)
+                End Using
             End Try
         End Sub
 
