@@ -79,8 +79,12 @@ namespace BusinessServer.Ops
             return c.Store.CopyWhere("tblCustomerCreditReference", "CustomerID = " + c.Int("CustomerID"));
         }
 
-        /// <summary>A customer with its contact, addresses, communications and bank account, as the credit check reads them.</summary>
-        [Op("wsMain/CustomerListAll")]
+        /// <summary>
+        /// A customer with its contact, addresses, communications and bank account, as the credit checks read them (002
+        /// frmCustomerUpgradeCheckEligibilityStatus, 006 frmRequestProgress); the addresses are those of
+        /// tblAddressbyObjectType and the current and previous ones of tblAddress.
+        /// </summary>
+        [Op("calritroservices/wsMain/CustomerListAll")]
         static object CustomerListAll(Call c)
         {
             int id = c.Int("CustomerID");
@@ -90,7 +94,18 @@ namespace BusinessServer.Ops
             foreach (DataRow r in ds.Tables["tblCustomer"].Rows) contact.Rows.Add(r["CustomerID"], r["FirstName"], "", r["LastName"], 1);
             var addresses = c.Store.CopyWhere("tblAddress", "CustomerID = " + id + " AND AddressType IN ('Current', 'Previous')").Tables[0];
             addresses.DefaultView.Sort = "AddressType";
-            ds.Tables.Add(addresses.DefaultView.ToTable("tblAddressbyObjectType"));
+            var byObjectType = c.Store.CopyWhere("tblAddressbyObjectType", "CustomerID = " + id).Tables[0];
+            foreach (DataRow r in addresses.DefaultView.ToTable().Rows)
+            {
+                var row = byObjectType.NewRow();
+                foreach (DataColumn col in addresses.Columns)
+                {
+                    if (!byObjectType.Columns.Contains(col.ColumnName)) byObjectType.Columns.Add(col.ColumnName, col.DataType);
+                    row[col.ColumnName] = r[col.ColumnName];
+                }
+                byObjectType.Rows.Add(row);
+            }
+            ds.Tables.Add(byObjectType.Copy());
             var current = addresses.Clone();
             current.TableName = "tblAddress";
             ds.Tables.Add(current);
@@ -115,28 +130,6 @@ namespace BusinessServer.Ops
         static object NetworkSelect(Call c)
         {
             return c.Store.CopyWhere("tblNetwork", c.Int("NetworkID") > 0 ? "NetworkID = " + c.Int("NetworkID") : null);
-        }
-
-        [Op("wsMain/EBusinessProcessList")]
-        static object EBusinessProcessList(Call c)
-        {
-            return c.Store.CopyWhere("tblEBusinessProcess", c.Int("EBusinessProcessID") > 0 ? "EBusinessProcessID = " + c.Int("EBusinessProcessID") : null);
-        }
-
-        [Op("wsMain/GetNetworkIntegratePassword")]
-        static object GetNetworkIntegratePassword(Call c)
-        {
-            return c.Store.CopyWhere("tblNetworkIntegDetail", "NetworkID = " + c.Int("NetworkID"));
-        }
-
-        [Op("wsMain/SaveNetworkIntegTransaction")]
-        static object SaveNetworkIntegTransaction(Call c)
-        {
-            var saved = c.Store.Table("tblNetworkIntegTransaction");
-            int id = 0;
-            foreach (DataRow r in ((DataSet)c.Arg("dsChanges")).Tables["tblNetworkIntegTransaction"].Rows)
-                id = Insert(saved, r, "NetworkIntegTransactionID", c.Store.NextId("tblNetworkIntegTransaction", "NetworkIntegTransactionID"));
-            return id;
         }
 
         [Op("wsMain/NetworkIntegrationCreditCheckList")]
@@ -171,12 +164,6 @@ namespace BusinessServer.Ops
         static object ListProofFieldValueForProof(Call c)
         {
             return c.Store.CopyWhere("tblProofFieldValue", "ProofID = " + c.Int("ProofID"));
-        }
-
-        [Op("wsMain/GetSupplierSiteCode")]
-        static object GetSupplierSiteCode(Call c)
-        {
-            return c.Store.CopyWhere("tblSupplierSite", "SupplierID = " + c.Int("SupplierID") + " AND SiteID = " + c.Int("SiteID"));
         }
 
         /// <summary>Writes the checked eligibility (ResponseID, date, vendor transaction) back to the customer's connections.</summary>
@@ -315,15 +302,6 @@ namespace BusinessServer.Ops
             return c.Store.CopyWhere("tblCommunicationType", c.Int("iID") > 0 ? "CommunicationTypeID = " + c.Int("iID") : null);
         }
 
-        [Op("tempuri.org/GetReferenceData")]
-        static object GetReferenceData(Call c)
-        {
-            var list = new List<object>();
-            foreach (var type in (Array)c.Arg("DataTypes"))
-                list.AddRange(c.Store.Rows("tblReferenceData", "DataType = '" + type + "'").Select(r => new { DataType = Convert.ToInt32(type), ID = r["ID"], Name = r["Name"] }));
-            return Call.Ok(list);
-        }
-
         [Op("wsMain/SiteList")]
         static object SiteList(Call c)
         {
@@ -373,7 +351,7 @@ namespace BusinessServer.Ops
                     if (col.ColumnName != "EmployeeID")
                     {
                         if (!table.Columns.Contains(col.ColumnName)) table.Columns.Add(col.ColumnName, col.DataType);
-                        row[col.ColumnName] = r[col];
+                        row[col.ColumnName] = r[col.ColumnName];
                     }
                 saved.Merge(new[] { row });
             }
@@ -393,33 +371,31 @@ namespace BusinessServer.Ops
         }
 
         /// <summary>
-        /// Credit vetting: each number of the applicant must be a subscriber of the network that is not declined, and
-        /// at least one proof must be given; the credit class and deposit are the network's. The decision is kept under
-        /// an external transaction ID for QueryStatus.
+        /// Credit vetting. The applicant's name, date of birth and current post code are needed. T-Mobile (network 5)
+        /// decides by its records: each number of the applicant must be a subscriber that is not declined, and a proof
+        /// must be given (Approved, Declined, RequestInfo, with the subscriber's credit class and deposit); the other
+        /// networks accept (Accepted). ErrorCode is the status as the proxy's NetworkConnectionStatus numbers it.
         /// </summary>
         [Op("tempuri.org/VetConsumer")]
         static object VetConsumer(Call c)
         {
-            var numbers = ((Array)c.Arg("contractInfo.Applicant.Connections") ?? new object[0]).Cast<object>().Select(n => (string)Shape.Member(n, "PhoneNumber")).ToList();
-            var proofs = (Array)c.Arg("contractInfo.Applicant.Proofs");
-            var subs = numbers.Select(n => Subscriber(c, n)).ToList();
-            string status = subs.Count == 0 || subs.Any(s => s == null || (bool)s["bDeclined"]) ? "Declined" : proofs == null || proofs.Length == 0 ? "RequestInfo" : "Approved";
-            var first = subs.FirstOrDefault(s => s != null);
+            var applicant = c.Arg("contractInfo.Applicant");
+            if (Convert.ToString(Shape.Member(applicant, "LastName")) == "" || !(bool)Shape.Member(applicant, "DOBSpecified") || Convert.ToString(c.Arg("contractInfo.CurrentAddress.PostCode")) == "")
+                return new { IsError = true, Status = "Credit check declined: the applicant's name, date of birth and current address are needed" };
+            var proofs = (Array)Shape.Member(applicant, "Proofs");
+            var subs = ((Array)Shape.Member(applicant, "Connections") ?? new object[0]).Cast<object>().Select(n => Subscriber(c, (string)Shape.Member(n, "PhoneNumber"))).ToList();
+            string status = c.Int("networkID") != 5 ? "Accepted"
+                : subs.Count == 0 || subs.Any(s => s == null || (bool)s["bDeclined"]) ? "Declined" : proofs == null || proofs.Length == 0 ? "RequestInfo" : "Approved";
+            var sub = subs.FirstOrDefault(s => s != null);
             var external = "EXT-" + c.Str("contractInfo.TransactionID");
-            var t = c.Store.Data.Tables["NetworkVetting"] ?? c.Store.Data.Tables.Add("NetworkVetting");
-            if (t.Columns.Count == 0) { t.Columns.Add("ExternalTransactionID"); t.Columns.Add("Status"); }
-            t.Rows.Add(external, status);
-            return Contract(c, status, external, first, proofs);
-        }
-
-        [Op("tempuri.org/QueryStatus")]
-        static object QueryStatus(Call c)
-        {
-            var external = c.Str("transactionID").Split('|').Last();
-            var t = c.Store.Data.Tables["NetworkVetting"];
-            var row = t == null ? null : t.Select("ExternalTransactionID = '" + Quote(external) + "'").FirstOrDefault();
-            if (row == null) return new { IsError = true, Status = "Unknown transaction " + external };
-            return Contract(c, (string)row["Status"], external, null, null);
+            int code = (int)Enum.Parse(AppDomain.CurrentDomain.GetAssemblies().Select(a => a.GetType("Calritro.View.Common.wsNetworkIntegration.NetworkConnectionStatus")).First(t => t != null), status);
+            return new
+            {
+                IsError = false, ErrorCode = code, Status = status == "Approved" ? "" : status,
+                BusinessObjectList = new[] { new { TransactionID = external, ExternalTransactionID = external, ConnectionStatus = status, ConnectionsRequested = 1,
+                    CreditCheck = new { CreditClass = sub == null ? "" : sub["CreditClass"], DepositAmount = sub == null ? 0m : sub["DepositAmount"] },
+                    Applicant = new { Proofs = proofs } } }
+            };
         }
 
         /// <summary>The network's upgrade offers; for EE only to a number that is a subscriber.</summary>
@@ -477,19 +453,6 @@ namespace BusinessServer.Ops
         static DataRow Subscriber(Call c, string msisdn)
         {
             return c.Store.Rows("tblNetworkSubscriber", "NetworkID = " + c.Int("networkID") + " AND MSISDN = '" + Quote(msisdn) + "'").FirstOrDefault();
-        }
-
-        /// <summary>A vetting reply; ErrorCode carries the status as the number the proxy's NetworkConnectionStatus gives it.</summary>
-        static object Contract(Call c, string status, string external, DataRow sub, Array proofs)
-        {
-            int code = (int)Enum.Parse(AppDomain.CurrentDomain.GetAssemblies().Select(a => a.GetType("Calritro.View.Common.wsNetworkIntegration.NetworkConnectionStatus")).First(t => t != null), status);
-            return new
-            {
-                IsError = false, ErrorCode = code, Status = status == "Approved" ? "" : "Credit check: " + status,
-                BusinessObjectList = new[] { new { TransactionID = external, ExternalTransactionID = external, ConnectionStatus = status, ConnectionsRequested = 1,
-                    CreditCheck = new { CreditClass = sub == null ? "" : sub["CreditClass"], DepositAmount = sub == null ? 0m : sub["DepositAmount"] },
-                    Applicant = new { Proofs = proofs } } }
-            };
         }
 
         static DataTable DealerTable()

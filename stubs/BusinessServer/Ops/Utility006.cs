@@ -2,8 +2,8 @@
 // from the store -- data export commands and the export itself (wsUtility), report templates, network password
 // change requests with their job schedule and user rights (wsMain), import/export templates, reference data and
 // quick links (UtilityService API) -- and, for frmRequestProgress, the wsMain calls around a sale's activation and
-// the activation calls of the network integration service (NetworkService Connect, Upgrade, QueryUpgradeStatus; its
-// credit vetting is Customer002's).
+// the activation calls of the network integration service (NetworkService Connect, QueryStatus, Upgrade,
+// QueryUpgradeStatus; its credit vetting is Customer002's).
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -444,6 +444,25 @@ namespace BusinessServer.Ops
 
         // The sale's activation (frmRequestProgress, frmRequestProgressTMobile): wsMain calls
 
+        [Op("wsMain/EBusinessProcessList")]
+        static object EBusinessProcessList(Call c)
+        {
+            int id = c.Int("EBusinessProcessID");
+            return c.Store.CopyWhere("tblEBusinessProcess", id == 0 ? null : "EBusinessProcessID = " + id);
+        }
+
+        [Op("wsMain/GetNetworkIntegratePassword")]
+        static object GetNetworkIntegratePassword(Call c)
+        {
+            return c.Store.CopyWhere("tblNetworkIntegDetail", "NetworkID = " + c.Int("NetworkID"));
+        }
+
+        [Op("wsMain/GetSupplierSiteCode")]
+        static object GetSupplierSiteCode(Call c)
+        {
+            return c.Store.CopyWhere("tblSupplierSite", "SupplierID = " + c.Int("SupplierID") + " AND SiteID = " + c.Int("SiteID"));
+        }
+
         [Op("wsMain/GetEbusinessProcessAdditionalSettings")]
         static object GetEbusinessProcessAdditionalSettings(Call c)
         {
@@ -468,6 +487,21 @@ namespace BusinessServer.Ops
             foreach (DataRow r in c.Store.Table("tblNetworkIntegTransaction").Rows)
                 if (args.All(a => Convert.ToString(r[a.Column], CultureInfo.InvariantCulture) == a.Value)) t.ImportRow(r);
             return ds;
+        }
+
+        /// <summary>Records the rows sent; returns the ID of the last.</summary>
+        [Op("wsMain/SaveNetworkIntegTransaction")]
+        static object SaveNetworkIntegTransaction(Call c)
+        {
+            var transactions = c.Store.Table("tblNetworkIntegTransaction");
+            int id = 0;
+            foreach (DataRow r in ((DataSet)c.Arg("dsChanges")).Tables["tblNetworkIntegTransaction"].Rows)
+            {
+                var row = Add(transactions, "NetworkIntegTransactionID", c);
+                Fill(row, r, r.Table.Columns.Cast<DataColumn>().Select(col => col.ColumnName).Where(transactions.Columns.Contains).ToArray());
+                id = (int)row["NetworkIntegTransactionID"];
+            }
+            return id;
         }
 
         // The network integration service (NetworkService): a small network that keeps the contracts it is sent
@@ -499,6 +533,13 @@ namespace BusinessServer.Ops
                 row["ConnectionReference"] = activated ? network["Name"] + "-" + row["NetworkConnectionID"] : "";
             }
             return Contract(c, transaction);
+        }
+
+        /// <summary>The contract as the network holds it: the statuses its connections reached.</summary>
+        [Op("tempuri.org/QueryStatus")]
+        static object QueryStatus(Call c)
+        {
+            return Contract(c, c.Str("transactionID"));
         }
 
         static object Contract(Call c, string transaction)
