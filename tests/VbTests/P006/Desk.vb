@@ -44,9 +44,6 @@ Namespace P006
             cSession.UserProfileID = 1
             cSession.isTabbedMain = 1
             cSession.CompanyData = Server.Store.Copy("tblCompany")
-            For Each column As String In {"Domain", "BccEmailAddress", "bUseModernAuth", "FullAddress", "RegisteredName", "securityprotocol"}
-                If Not cSession.CompanyData.Tables(0).Columns.Contains(column) Then cSession.CompanyData.Tables(0).Columns.Add(column)
-            Next
             cSession.SystemSettings = New DataSet()
             With cSession.SystemSettings.Tables.Add("tblSystemSetting").Columns
                 .Add("SystemSettingID", GetType(Integer))
@@ -69,10 +66,7 @@ Namespace P006
 
         ''' <summary>Opens the screen as the desktop start does and runs the queued steps; returns the screen.</summary>
         Public Function Run(ByVal formName As String) As Form
-            Return Run(CType(Common.GetFormFromAssembly("Calritro.View.Utility", formName), frmBase))
-        End Function
-
-        Public Function Run(ByVal screen As frmBase) As Form
+            Dim screen As frmBase = Common.GetFormFromAssembly("Calritro.View.Utility", formName)
             screen.Show()
             WaitUntil(Function() steps.Count = 0 AndAlso running.Count = 0)
             Return screen
