@@ -23,7 +23,7 @@
 //   Shape.To turns by member name into the proxy's return type; Call.Ok(list) and Call.Error(text) make the
 //   BusinessObjectOutOf... replies. Throw new Fault("text") for a SOAP fault. Change c.Store on save/update calls.
 //   The login is checked before the handler: an operation that carries the cCalritroAuthentication SOAP header,
-//   or an argument of a type named Authentication, must name an employee of tblEmployee (UserName, Password),
+//   or the first argument of a type named Authentication, must name an employee of tblEmployee (UserName, Password),
 //   else it gets a fault "Authentication failed" ("Please supply credentials" without a header), or, where its
 //   result has IsError, IsError with ErrorMessage "Authentication failed".
 //
@@ -221,6 +221,7 @@ namespace BusinessServer
                     call.UserName = Convert.ToString(Shape.Member(call.Args[i], "UserName"));
                     call.Password = Convert.ToString(Shape.Member(call.Args[i], "Password"));
                     call.DealerCode = Convert.ToString(Shape.Member(call.Args[i], "DealerCode"));
+                    break;   // the first is the service login; a network's own login may follow it
                 }
             if (!asked) return null;
             return Store.Table("tblEmployee").Rows.Cast<System.Data.DataRow>().Any(r =>

@@ -34,13 +34,6 @@ Namespace P006
         <Fact>
         Public Sub CreatesARecurringPasswordChangeRequestOnTheScheduleSet()
             Using desk As New Desk(fixture)
-                ' frmNewTask signs its calls in as this user.
-                Dim admin As DataRow = desk.Server.Store.Table("tblEmployee").NewRow()
-                admin("EmployeeID") = desk.Server.Store.NextId("tblEmployee", "EmployeeID")
-                admin("UserName") = "administrator"
-                admin("Password") = "<password>"
-                admin("SiteID") = 1
-                admin.Table.Rows.Add(admin)
                 desk.Step("frmNewTask", Sub(f)
                                             Desk.Find(Of RadioButton)(f, "rbRecurring").Checked = True
                                             Desk.Click(f, "btnSchedule")
