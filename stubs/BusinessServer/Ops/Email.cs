@@ -187,7 +187,19 @@ namespace BusinessServer.Ops
         static object InvoicePrinting(Call c)
         {
             var ds = c.Store.CopyWhere("tblInvoice", "InvoiceID = " + c.Int("iInvoiceID"));
-            ds.Tables.Add(c.Store.Table("tblCompanyLogo").Copy());
+            var header = c.Store.Table("tblCompanyLogo").Copy();
+            // Beside the logo, the invoice's site, template (none: the invoice report) and reference.
+            if (ds.Tables[0].Rows.Count > 0)
+            {
+                DataRow invoice = ds.Tables[0].Rows[0];
+                header.Columns.Add("InvoiceSiteID", typeof(int)).DefaultValue = invoice["SiteID"];
+                header.Columns.Add("CustomizableReportTemplateID", typeof(int)).DefaultValue = 0;
+                header.Columns.Add("InvoiceReference").DefaultValue = invoice["InvoiceNumber"];
+                foreach (DataRow row in header.Rows)
+                    foreach (var col in new[] { "InvoiceSiteID", "CustomizableReportTemplateID", "InvoiceReference" })
+                        row[col] = header.Columns[col].DefaultValue;
+            }
+            ds.Tables.Add(header);
             return ds;
         }
 

@@ -19,30 +19,10 @@ namespace Calritro.Tests.P009
     {
         static readonly string Dir = Path.Combine(Path.GetTempPath(), "P009_" + Guid.NewGuid().ToString("N"));
 
-        /// <summary>
-        /// Asks for one document of booking 8001, in an application domain of its own: under Mono the first web
-        /// service client of a domain switches its configuration to System.Web's, which would hide the test
-        /// assembly's configuration from the tests that run after this one.
-        /// </summary>
+        /// <summary>Asks for one document of booking 8001.</summary>
         static bool Generate(RentalDocumentType type, string savePath, int objectId = 0)
         {
-            AppDomain domain = AppDomain.CreateDomain("P009", null, AppDomain.CurrentDomain.SetupInformation);
-            try
-            {
-                domain.SetData("request", new object[] { type, savePath, objectId });
-                domain.DoCallBack(GenerateInThisDomain);
-                return (bool)domain.GetData("generated");
-            }
-            finally
-            {
-                AppDomain.Unload(domain);
-            }
-        }
-
-        static void GenerateInThisDomain()
-        {
-            var request = (object[])AppDomain.CurrentDomain.GetData("request");
-            AppDomain.CurrentDomain.SetData("generated", new RentalAttachmentGenerator().GenerateRentalReport(new GenerateRentalReportParam
+            return new RentalAttachmentGenerator().GenerateRentalReport(new GenerateRentalReportParam
             {
                 HtmlProcessorType = 2,
                 wkhtmltopdfpath = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ThirdParty", "wkhtmltopdf"),
@@ -50,8 +30,8 @@ namespace Calritro.Tests.P009
                 Password = "api-pass",
                 DealerCode = "D001",
                 BaseServiceURL = Server.Prefix,
-                Document = new RentalOrderDocumentModel { ReportType = (RentalDocumentType)request[0], RentalBookingId = 8001, ObjectId = (int)request[2], DetailIDs = "11,12", SavePath = (string)request[1] }
-            }));
+                Document = new RentalOrderDocumentModel { ReportType = type, RentalBookingId = 8001, ObjectId = objectId, DetailIDs = "11,12", SavePath = savePath }
+            });
         }
 
         static string Text(string pdf)
@@ -106,16 +86,10 @@ namespace Calritro.Tests.P009
                 }
 
                 // The invoice's print data names no customizable template, so it is made by the invoice report.
-                DataTable invoiceHeader = server.Store.Table("tblCompanyLogo");
-                foreach (var cell in new Dictionary<string, object> { { "InvoiceSiteID", 1 }, { "CustomizableReportTemplateID", 0 }, { "InvoiceReference", "INV/9001" } })
-                {
-                    invoiceHeader.Columns.Add(cell.Key);
-                    invoiceHeader.Rows[0][cell.Key] = cell.Value;
-                }
                 string invoicePath = Path.Combine(Dir, "Invoice");
                 Directory.CreateDirectory(invoicePath);
                 Assert.True(Generate(RentalDocumentType.Invoice, invoicePath, 9001));
-                Assert.Contains("Calritro Demo Ltd", Text(Path.Combine(invoicePath, "INV9001.pdf")));
+                Assert.Contains("Calritro Demo Ltd", Text(Path.Combine(invoicePath, "INV-9001.pdf")));
             }
         }
 
