@@ -3,9 +3,10 @@ Imports Calritro.View.Common
 
 ''' <summary>
 ''' The start of the desktop client. It logs in as the user, site and workstation that this
-''' program's settings name, loads the company, site and system-setting data from the business
-''' server, and runs the tabbed shell with frmMain as its first tab. Given an assembly and a form
-''' name, such as "Calritro.View.Customer frmContactCategory", it opens that screen as a tab too.
+''' program's settings name, loads the company, site and system-setting data, the employee's data,
+''' rights and profile, the eBusiness processes and the product cache from the business server,
+''' and runs the tabbed shell with frmMain as its first tab. Given an assembly and a form name,
+''' such as "Calritro.View.Customer frmContactCategory", it opens that screen as a tab too.
 ''' </summary>
 Public Module Program
 
@@ -29,6 +30,10 @@ Public Module Program
         cSession.LogedInWorkstationID = CInt(settings("LogedInWorkstationID"))
         cSession.LogedInWorkstationReference = settings("LogedInWorkstationReference")
         cSession.isTabbedMain = CInt(settings("isTabbedMain"))
+        cSession.isMaximised = CInt(settings("isMaximised"))
+        cSession.isXP = CBool(settings("isXP"))
+        cSession.bUseLanguageTranslation = CBool(settings("bUseLanguageTranslation"))
+        cSession.bCreateMemoryErrorLogs = CBool(settings("bCreateMemoryErrorLogs"))
 
         ' The main service's address is 001's setting; Common derives the others from it.
         oWS = New ws.wsMain()
@@ -36,6 +41,8 @@ Public Module Program
         For Each api As APIServices In [Enum].GetValues(GetType(APIServices))
             SetAPIServiceURL(api)
         Next
+        ' The login that the protected operations of the main service carry in their SOAP header.
+        oWS.cCalritroAuthenticationValue = New ws.cCalritroAuthentication With {.UserName = cSession.UserName, .Password = cSession.Password}
 
         cSession.CompanyData = oWS.CompanyList(cSession.DealerCode)
         cSession.SiteList = oWS.SiteList(0, cSession.DealerCode)
@@ -44,6 +51,13 @@ Public Module Program
         cSession.CurrencySymbol = cSession.LoggedInSite.Tables("tblSite").Rows(0)("DefaultCurrencySymbol")
         cSession.SystemSettings = oWS.SystemSettingList(0, cSession.DealerCode)
         cSession.DBVersion = oWS.DBVersionList(cSession.DealerCode).Tables("tblDBVersion").Rows(0)("DBVersion")
+        cSession.EmployeeData = oWS.GetEmployeeList(cSession.LogedInEmployeeID, True, cSession.DealerCode)
+        ' The employee's rights in the desktop application (ID 1).
+        cSession.EmployeeFunction = oWS.EmployeeFunctionList(cSession.LogedInEmployeeID, 1, cSession.DealerCode)
+        cSession.UserProfileID = oWsUtilityAPI.ProfileUserList(New wsUtilityAPI.ProfileSearchParams With {.UserID = cSession.LogedInEmployeeID}, Auth_wsUtilityAPI).BusinessObjectList(0).ProfileID
+        cSession.EBusinessProcessList = oWS.EBusinessProcessList(0, cSession.DealerCode)
+        cSession.dsCache = oWS.ProductList(0, cSession.DealerCode)
+        cSession.dsCache.Merge(oWS.ProductClassList(0, False, 0, cSession.DealerCode))
 
         Dim shell As New frmMainTabbed()
         shell.MainForm = New frmMain()
