@@ -1,35 +1,32 @@
 Imports System.Windows.Forms
 Imports Calritro.View.Common
+Imports Calritro.Tests.Desktop
 
 Namespace P002
 
-    <Collection("P002")>
+    <Collection("Desktop")>
     Public Class ContactTests
-        Private ReadOnly fixture As ServerFixture
+        Private ReadOnly fixture As P001.BusinessServerFixture
 
-        Public Sub New(ByVal fixture As ServerFixture)
+        Public Sub New(ByVal fixture As P001.BusinessServerFixture)
             Me.fixture = fixture
         End Sub
 
         <Fact>
         Public Sub BankDetailsRefuseABadSortCodeAndLookTheBankUp()
-            Desktop.Run(fixture, Sub()
-                                     CompanySetting("UseBankInfoAutomation", True)
-                                     For Each setting In {"BankInfoServiceAddress", "BankInfoSystemIdentifier", "BankInfoAccountCode", "BankInfoLicenceNumber"}
-                                         CompanySetting(setting, "bank-lookup")
-                                     Next
-                                     Dim screen As frmBase = Desktop.Open("frmBankDetailsEE")
-                                     Enter(screen, "txtbankSortCode", "60-16")
-                                     Enter(screen, "txtBankAccountNumber", "31926819")
-                                     Enter(screen, "txtAccountHolderName", "John Smith")
-                                     Click(screen, "btnOK")
-                                     Assert.Contains("Please enter a valid sort code.", Messages.Single())
-                                     Enter(screen, "txtbankSortCode", "60-16-13")
-                                     Click(screen, "btnBank")
-                                     Assert.Equal({"National Westminster Bank", "Leeds City"}, {Find(Of TextBox)(screen, "txtBankName").Text, Find(Of TextBox)(screen, "txtBranchName").Text})
-                                     Click(screen, "btnOK")
-                                     Assert.Single(Messages)
-                                 End Sub)
+            Run(Sub()
+                    Dim screen As Form = Tab("frmBankDetailsEE")
+                    Enter(screen, "txtbankSortCode", "60-16")
+                    Enter(screen, "txtBankAccountNumber", "31926819")
+                    Enter(screen, "txtAccountHolderName", "John Smith")
+                    Click(screen, "btnOK")
+                    Assert.Contains("Please enter a valid sort code.", Messages.Single())
+                    Enter(screen, "txtbankSortCode", "60-16-13")
+                    Click(screen, "btnBank")
+                    Assert.Equal({"National Westminster Bank", "Leeds City"}, {Find(Of TextBox)(screen, "txtBankName").Text, Find(Of TextBox)(screen, "txtBranchName").Text})
+                    Click(screen, "btnOK")
+                    Assert.Single(Messages)
+                End Sub, "Calritro.View.Customer", "frmBankDetailsEE")
         End Sub
 
         <Fact>
@@ -51,45 +48,41 @@ Namespace P002
             communications.Rows.Add(12, 1, "01904000002", False, False, False)
             Dim saved As DataSet = Nothing
             Dim login As DataSet = Nothing
-            Desktop.Run(fixture, Sub()
-                                     For Each setting In {"Domain", "BccEmailAddress", "securityprotocol", "FullAddress", "RegisteredName"}
-                                         CompanySetting(setting, "")
-                                     Next
-                                     CompanySetting("bUseModernAuth", False)
-                                     OnForm("frmLeadNewContactCorporate", Sub(f)
-                                                                             Enter(f, "txtFirstName", "")
-                                                                             Click(f, "btnUpdate")
-                                                                             Assert.Equal("Please enter First Name.", Messages.Last())
-                                                                             Enter(f, "txtFirstName", "Anna")
-                                                                             OnForm("frmUserCredentials", Sub(credentials)
-                                                                                                              Enter(credentials, "txtUserName", "anna.berg")
-                                                                                                              Enter(credentials, "txtPassword", "portal42")
-                                                                                                              Enter(credentials, "txtRepassword", "portal42")
-                                                                                                              Find(Of ComboBox)(credentials, "cmbdefSite").SelectedIndex = 0
-                                                                                                              CType(Find(Of DataGridView)(credentials, "dgvRoles").DataSource, DataView)(0).Row("Allowed") = True
-                                                                                                              Click(credentials, "btnSendLoginDetails")
-                                                                                                              Click(credentials, "btnUpdate")
-                                                                                                          End Sub)
-                                                                             Click(f, "btnSetCredentials")
-                                                                             Dim grid As DataGridView = Find(Of DataGridView)(f, "dgvCommunication")
-                                                                             grid.CurrentCell = grid.Rows(1).Cells(1)
-                                                                             Answers.Enqueue(DialogResult.Yes)
-                                                                             Click(f, "btnRemove")
-                                                                             Click(f, "btnAdd")
-                                                                             communications.Rows(2).ItemArray = {DBNull.Value, 2, "07700900999", False, False, False}
-                                                                             Click(f, "btnUpdate")
-                                                                         End Sub)
-                                     Dim screen As frmBase = Desktop.Open("frmLeadNewContactCorporate", Sub(f)
-                                                                                                             CallByName(f, "CustomerTypeID", CallType.Let, 2)
-                                                                                                             CallByName(f, "InDataSet", CallType.Let, contact)
-                                                                                                         End Sub)
-                                     saved = CallByName(screen, "OutDataSet", CallType.Get)
-                                     login = CallByName(screen, "EmployeeData", CallType.Get)
-                                 End Sub)
+            Run(Sub()
+                    OnForm("frmLeadNewContactCorporate", Sub(f)
+                                                            Enter(f, "txtFirstName", "")
+                                                            Click(f, "btnUpdate")
+                                                            Assert.Equal("Please enter First Name.", Messages.Last())
+                                                            Enter(f, "txtFirstName", "Anna")
+                                                            OnForm("frmUserCredentials", Sub(credentials)
+                                                                                             Enter(credentials, "txtUserName", "anna.berg")
+                                                                                             Enter(credentials, "txtPassword", "portal42")
+                                                                                             Enter(credentials, "txtRepassword", "portal42")
+                                                                                             Find(Of ComboBox)(credentials, "cmbdefSite").SelectedIndex = 0
+                                                                                             CType(Find(Of DataGridView)(credentials, "dgvRoles").DataSource, DataView)(0).Row("Allowed") = True
+                                                                                             Click(credentials, "btnSendLoginDetails")
+                                                                                             Click(credentials, "btnUpdate")
+                                                                                         End Sub)
+                                                            Click(f, "btnSetCredentials")
+                                                            Dim grid As DataGridView = Find(Of DataGridView)(f, "dgvCommunication")
+                                                            grid.CurrentCell = grid.Rows(1).Cells(1)
+                                                            Answers.Enqueue(DialogResult.Yes)
+                                                            Click(f, "btnRemove")
+                                                            Click(f, "btnAdd")
+                                                            communications.Rows(2).ItemArray = {DBNull.Value, 2, "07700900999", False, False, False}
+                                                            Click(f, "btnUpdate")
+                                                        End Sub)
+                    Dim screen As Form = Open("Calritro.View.Customer", "frmLeadNewContactCorporate", Sub(f)
+                                                                                            CallByName(f, "CustomerTypeID", CallType.Let, 2)
+                                                                                            CallByName(f, "InDataSet", CallType.Let, contact)
+                                                                                        End Sub)
+                    saved = CallByName(screen, "OutDataSet", CallType.Get)
+                    login = CallByName(screen, "EmployeeData", CallType.Get)
+                End Sub)
             Assert.Equal({"anna@northwind.test False", "01904000002 True", "07700900999 False"},
                          saved.Tables("tblLeadContactCommunication").Rows.Cast(Of DataRow).Select(Function(r) r("CommunicationData") & " " & r("bDelete")).ToArray())
             Assert.Equal("anna.berg", login.Tables("tblEmployee").Rows(0)("UserName"))
-            Dim mail As String = File.ReadAllText(Directory.GetFiles(ServerFixture.Outbox, "*.eml").Single())
+            Dim mail As String = File.ReadAllText(Directory.GetFiles(fixture.Outbox, "*.eml").Single())
             Assert.Contains("anna@northwind.test", mail)
             Assert.Contains("User Name:- anna.berg", mail)
         End Sub

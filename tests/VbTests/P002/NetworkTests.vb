@@ -1,35 +1,36 @@
 Imports System.Windows.Forms
 Imports Calritro.View.Common
+Imports Calritro.Tests.Desktop
 
 Namespace P002
 
-    <Collection("P002")>
+    <Collection("Desktop")>
     Public Class NetworkTests
-        Private ReadOnly fixture As ServerFixture
+        Private ReadOnly fixture As P001.BusinessServerFixture
 
-        Public Sub New(ByVal fixture As ServerFixture)
+        Public Sub New(ByVal fixture As P001.BusinessServerFixture)
             Me.fixture = fixture
         End Sub
 
         <Fact>
         Public Sub UpgradeCheckVetsTheCustomersConnectionWithTheNetworkAndSavesTheResult()
             Dim tobeMade As DataTable = Nothing
-            Desktop.Run(fixture, Sub()
-                                     Dim customer As DataRow = Common.oWS.CustomerListAll(1, cSession.DealerCode).Tables("tblCustomer").Rows(0)
-                                     Dim screen As frmBase = Desktop.Open("frmCustomerUpgradeCheckEligibilityStatus", Sub(f) CallByName(f, "CustomerDataRow", CallType.Let, customer))
-                                     Dim grid As DataGridView = Find(Of DataGridView)(screen, "dgvUpgradeEligibilityStatus")
-                                     Dim connections As DataTable = grid.DataSource
-                                     Assert.Equal({"07700900123", "07700900456"}, connections.Rows.Cast(Of DataRow).Select(Function(r) r("PhoneNumber").ToString()).ToArray())
-                                     connections.Rows(0)("Select") = True
-                                     OnForm("frmProofSelection", Sub(proofs)
-                                                                     CType(Find(Of DataGridView)(proofs, "dgvProofs").DataSource, DataTable).Rows(0)("Select") = True
-                                                                     Click(proofs, "btnOK")
-                                                                 End Sub)
-                                     Click(screen, "btnCheck")
-                                     Assert.Equal(1, connections.Rows(0)("ResponseID"))
-                                     Click(screen, "btnComplete")
-                                     tobeMade = CallByName(screen, "ConnectionsTobeMade", CallType.Get)
-                                 End Sub)
+            Run(Sub()
+                    Dim customer As DataRow = Common.oWS.CustomerListAll(1, cSession.DealerCode).Tables("tblCustomer").Rows(0)
+                    Dim screen As Form = Open("Calritro.View.Customer", "frmCustomerUpgradeCheckEligibilityStatus", Sub(f) CallByName(f, "CustomerDataRow", CallType.Let, customer))
+                    Dim grid As DataGridView = Find(Of DataGridView)(screen, "dgvUpgradeEligibilityStatus")
+                    Dim connections As DataTable = grid.DataSource
+                    Assert.Equal({"07700900123", "07700900456"}, connections.Rows.Cast(Of DataRow).Select(Function(r) r("PhoneNumber").ToString()).ToArray())
+                    connections.Rows(0)("Select") = True
+                    OnForm("frmProofSelection", Sub(proofs)
+                                                    CType(Find(Of DataGridView)(proofs, "dgvProofs").DataSource, DataTable).Rows(0)("Select") = True
+                                                    Click(proofs, "btnOK")
+                                                End Sub)
+                    Click(screen, "btnCheck")
+                    Assert.Equal(1, connections.Rows(0)("ResponseID"))
+                    Click(screen, "btnComplete")
+                    tobeMade = CallByName(screen, "ConnectionsTobeMade", CallType.Get)
+                End Sub)
             Assert.Equal("07700900123", tobeMade.Rows.Cast(Of DataRow).Single()("PhoneNumber"))
             Dim saved As DataRow = fixture.Server.Store.Rows("tblConnection", "ConnectionID = 501").Single()
             Assert.Equal(1, saved("EligibleForUpgrade"))
@@ -42,29 +43,29 @@ Namespace P002
             Dim offers As New List(Of String)
             Dim usage As String = ""
             Dim chosen As wsNetworkIntegration.Offer = Nothing
-            Desktop.Run(fixture, Sub()
-                                     OnForm("frmFetchOffer", Sub(f)
-                                                                 Dim grid As DataGridView = Find(Of DataGridView)(f, "dgvOffers")
-                                                                 offers.AddRange(grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("OfferID").Value.ToString()))
-                                                                 OnForm("frmAverageUsage", Sub(u)
-                                                                                               usage = Find(Of Label)(u, "lblLocalMins").Text & " min, " & Find(Of Label)(u, "lblData").Text
-                                                                                               u.Close()
-                                                                                           End Sub)
-                                                                 Click(f, "btnChkUsage")
-                                                                 Raise(f, "dgvOffers_CellContentClick", grid, "Selected", 0)
-                                                                 Click(f, "btnSelect")
-                                                             End Sub)
-                                     Dim contract As New wsNetworkIntegration.ContractInfo With {.TransactionID = "T-1", .ExternalTransactionID = "APP-1",
-                                         .ConnectionInfo = {New wsNetworkIntegration.ConnectionInfo With {.MSISDN = "07700900789"}}}
-                                     Dim screen As frmBase = Desktop.Open("frmFetchOffer", Sub(f)
-                                                                                               CallByName(f, "NetworkID", CallType.Let, 21)
-                                                                                               CallByName(f, "MRC", CallType.Let, 25D)
-                                                                                               CallByName(f, "ApplyMRCThreshold", CallType.Let, "Y")
-                                                                                               CallByName(f, "ContractInfo", CallType.Let, contract)
-                                                                                               CallByName(f, "NetworkAuth", CallType.Let, NetworkLogin(21))
-                                                                                           End Sub)
-                                     chosen = CallByName(screen, "OfferInfo", CallType.Get)
-                                 End Sub)
+            Run(Sub()
+                    OnForm("frmFetchOffer", Sub(f)
+                                                Dim grid As DataGridView = Find(Of DataGridView)(f, "dgvOffers")
+                                                offers.AddRange(grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("OfferID").Value.ToString()))
+                                                OnForm("frmAverageUsage", Sub(u)
+                                                                              usage = Find(Of Label)(u, "lblLocalMins").Text & " min, " & Find(Of Label)(u, "lblData").Text
+                                                                              u.Close()
+                                                                          End Sub)
+                                                Click(f, "btnChkUsage")
+                                                Raise(f, "dgvOffers_CellContentClick", grid, New DataGridViewCellEventArgs(grid.Columns("Selected").Index, 0))
+                                                Click(f, "btnSelect")
+                                            End Sub)
+                    Dim contract As New wsNetworkIntegration.ContractInfo With {.TransactionID = "T-1", .ExternalTransactionID = "APP-1",
+                        .ConnectionInfo = {New wsNetworkIntegration.ConnectionInfo With {.MSISDN = "07700900789"}}}
+                    Dim screen As Form = Open("Calritro.View.Customer", "frmFetchOffer", Sub(f)
+                                                                              CallByName(f, "NetworkID", CallType.Let, 21)
+                                                                              CallByName(f, "MRC", CallType.Let, 25D)
+                                                                              CallByName(f, "ApplyMRCThreshold", CallType.Let, "Y")
+                                                                              CallByName(f, "ContractInfo", CallType.Let, contract)
+                                                                              CallByName(f, "NetworkAuth", CallType.Let, NetworkLogin(21))
+                                                                          End Sub)
+                    chosen = CallByName(screen, "OfferInfo", CallType.Get)
+                End Sub)
             Assert.Equal({"EEUP20"}, offers.ToArray())
             Assert.Equal("412 min, 3.5 GB", usage)
             Assert.Equal("EEUP20", chosen.PricePlan.Code)
@@ -77,36 +78,37 @@ Namespace P002
             Dim address As wsNetworkIntegration.Address = Nothing
             Dim plans As New List(Of wsNetworkIntegration.PricePlan) From {New wsNetworkIntegration.PricePlan With {.Code = "H100", .Description = "600MIN", .RecurringCost = 20},
                                                                             New wsNetworkIntegration.PricePlan With {.Code = "H200", .Description = "700MIN", .RecurringCost = 25}}
-            Desktop.Run(fixture, Sub()
-                                     OnForm("frmTarrifAndServiceSelection", Sub(f)
-                                                                                Raise(f, "dgvTarriffs_CellContentClick", Find(Of DataGridView)(f, "dgvTarriffs"), "Selected", 0)
-                                                                                Find(Of RadioButton)(f, "rbtAll").Checked = True
-                                                                                Dim services As DataGridView = Find(Of DataGridView)(f, "dgvServices")
-                                                                                Dim boost As Integer = services.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("Code").Value = "S100").Index
-                                                                                Raise(f, "dgvServices_CellContentClick", services, "Selected", boost)
-                                                                                Click(f, "btnSelect")
-                                                                            End Sub)
-                                     Dim screen As frmBase = Desktop.Open("frmTarrifAndServiceSelection", Sub(f)
-                                                                                                               CallByName(f, "ListPricePlan", CallType.Let, plans)
-                                                                                                               CallByName(f, "ContractInfo", CallType.Let, New wsNetworkIntegration.ContractInfo)
-                                                                                                               CallByName(f, "NetworkAuth", CallType.Let, NetworkLogin(5))
-                                                                                                           End Sub)
-                                     selection = CallByName(screen, "TariffAndTariffOption", CallType.Get)
+            Run(Sub()
+                    OnForm("frmTarrifAndServiceSelection", Sub(f)
+                                                               Dim tariffs As DataGridView = Find(Of DataGridView)(f, "dgvTarriffs")
+                                                               Raise(f, "dgvTarriffs_CellContentClick", tariffs, New DataGridViewCellEventArgs(tariffs.Columns("Selected").Index, 0))
+                                                               Find(Of RadioButton)(f, "rbtAll").Checked = True
+                                                               Dim services As DataGridView = Find(Of DataGridView)(f, "dgvServices")
+                                                               Dim boost As Integer = services.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("Code").Value = "S100").Index
+                                                               Raise(f, "dgvServices_CellContentClick", services, New DataGridViewCellEventArgs(services.Columns("Selected").Index, boost))
+                                                               Click(f, "btnSelect")
+                                                           End Sub)
+                    Dim screen As Form = Open("Calritro.View.Customer", "frmTarrifAndServiceSelection", Sub(f)
+                                                                                              CallByName(f, "ListPricePlan", CallType.Let, plans)
+                                                                                              CallByName(f, "ContractInfo", CallType.Let, New wsNetworkIntegration.ContractInfo)
+                                                                                              CallByName(f, "NetworkAuth", CallType.Let, NetworkLogin(5))
+                                                                                          End Sub)
+                    selection = CallByName(screen, "TariffAndTariffOption", CallType.Get)
 
-                                     Dim list As frmBase = Desktop.Open("frmTariffsList", Sub(f) CallByName(f, "ListPricePlan", CallType.Let, plans))
-                                     Find(Of DataGridView)(list, "dgvTariffsList").Rows(1).Selected = True
-                                     Click(list, "btnSelect")
-                                     tariff = CallByName(list, "SelectedPricePlan", CallType.Get)
+                    Dim list As Form = Open("Calritro.View.Customer", "frmTariffsList", Sub(f) CallByName(f, "ListPricePlan", CallType.Let, plans))
+                    Find(Of DataGridView)(list, "dgvTariffsList").Rows(1).Selected = True
+                    Click(list, "btnSelect")
+                    tariff = CallByName(list, "SelectedPricePlan", CallType.Get)
 
-                                     OnForm("frmMultipleAddresses", Sub(f)
-                                                                        Dim grid As DataGridView = Find(Of DataGridView)(f, "dgvAddress")
-                                                                        grid.CurrentCell = grid.Rows(1).Cells("LineAddress")
-                                                                        Click(f, "btnSelect")
-                                                                    End Sub)
-                                     Dim addresses As New List(Of wsNetworkIntegration.Address) From {New wsNetworkIntegration.Address With {.AddressKey = "560", .AddressLine1 = "560 Harbour Road", .City = "Leeds"},
-                                                                                                     New wsNetworkIntegration.Address With {.AddressKey = "760", .AddressLine1 = "760 Hill Road", .City = "York"}}
-                                     address = CallByName(Desktop.Open("frmMultipleAddresses", Sub(f) CallByName(f, "ListAddress", CallType.Let, addresses)), "Address", CallType.Get)
-                                 End Sub)
+                    OnForm("frmMultipleAddresses", Sub(f)
+                                                       Dim grid As DataGridView = Find(Of DataGridView)(f, "dgvAddress")
+                                                       grid.CurrentCell = grid.Rows(1).Cells("LineAddress")
+                                                       Click(f, "btnSelect")
+                                                   End Sub)
+                    Dim addresses As New List(Of wsNetworkIntegration.Address) From {New wsNetworkIntegration.Address With {.AddressKey = "560", .AddressLine1 = "560 Harbour Road", .City = "Leeds"},
+                                                                                    New wsNetworkIntegration.Address With {.AddressKey = "760", .AddressLine1 = "760 Hill Road", .City = "York"}}
+                    address = CallByName(Open("Calritro.View.Customer", "frmMultipleAddresses", Sub(f) CallByName(f, "ListAddress", CallType.Let, addresses)), "Address", CallType.Get)
+                End Sub)
             Assert.Equal("H100", selection.Tables("tblTariff").Rows.Cast(Of DataRow).Single()("Code"))
             Assert.Equal({"S100", "S200"}, selection.Tables("tblTariffOption").Rows.Cast(Of DataRow).Select(Function(r) r("Code").ToString()).OrderBy(Function(c) c).ToArray())
             Assert.Equal("H200", tariff("Code"))

@@ -1,69 +1,66 @@
 Imports Calritro.View.Common
+Imports Calritro.Tests.Desktop
 
 Namespace P006
 
     ''' <summary>
     ''' frmCustomizableReportTemplateSearch with frmReportTemplate against the stand-in business server.
     ''' </summary>
-    <Collection("P006")>
+    <Collection("Desktop")>
     Public Class ReportTemplateTests
-        Private ReadOnly fixture As ServerFixture
+        Private ReadOnly fixture As P001.BusinessServerFixture
 
-        Public Sub New(ByVal fixture As ServerFixture)
+        Public Sub New(ByVal fixture As P001.BusinessServerFixture)
             Me.fixture = fixture
         End Sub
 
         Private Shared Sub SelectRow(ByVal f As Form, ByVal index As Integer)
-            Dim grid As DataGridView = Desk.Find(Of DataGridView)(f, "dgvResults")
+            Dim grid As DataGridView = Find(Of DataGridView)(f, "dgvResults")
             grid.CurrentCell = grid.Rows(index).Cells(0)
         End Sub
 
         <Fact>
         Public Sub SearchesCopiesOpensAndDeletesTemplates()
-            Using desk As New Desk(fixture)
-                Dim document As String = Path.Combine(desk.Server.Outbox, "welcome.docx")
-                File.WriteAllBytes(document, New Byte() {80, 75, 3, 4, 1, 2, 3})
-                desk.Step("frmCustomizableReportTemplateSearch", Sub(f) CType(Desk.Find(Of ToolStrip)(f, "tsNewTemplate").Items(0), ToolStripSplitButton).DropDownItems("tsmiMSWord").PerformClick())
-                desk.Step("frmReportTemplate", Sub(f)
-                                                   Desk.Find(Of TextBox)(f, "txtName").Text = "Welcome Letter"
-                                                   Desk.Find(Of TextBox)(f, "txtDescription").Text = "Letter for new customers"
-                                                   desk.Files.Enqueue(document)
-                                                   Desk.Click(f, "btnBrowse")
-                                                   Desk.Click(f, "btnSave")
-                                               End Sub)
-                desk.Step("frmCustomizableReportTemplateSearch", Sub(f)
-                                                                     SelectRow(f, 0)
-                                                                     Desk.Click(f, "btnCopy")
-                                                                 End Sub)
-                desk.Step("frmReportTemplate", Sub(f)
-                                                   Assert.Equal("Copy of Welcome Letter", Desk.Find(Of TextBox)(f, "txtName").Text)
-                                                   Desk.Click(f, "btnSave")
-                                               End Sub)
-                desk.Step("frmCustomizableReportTemplateSearch", Sub(f)
-                                                                     Desk.Find(Of TextBox)(f, "txtSearchString").Text = "copy"
-                                                                     Desk.Click(f, "btnSearch")
-                                                                     Assert.Equal(1, Desk.Find(Of DataGridView)(f, "dgvResults").Rows.Count)
-                                                                     SelectRow(f, 0)
-                                                                     Desk.Click(f, "btnEdit")
-                                                                 End Sub)
-                desk.Step("frmReportTemplate", Sub(f)
-                                                   Assert.Equal("MSWord document, 7 bytes", Desk.Find(Of Label)(f, "lblDocument").Text)
-                                                   Desk.Click(f, "btnCancel")
-                                               End Sub)
-                desk.Step("frmCustomizableReportTemplateSearch", Sub(f)
-                                                                     SelectRow(f, 0)
-                                                                     Desk.Click(f, "btnDelete")
-                                                                     Assert.Equal(0, Desk.Find(Of DataGridView)(f, "dgvResults").Rows.Count)
-                                                                     Desk.Click(f, "btnCancel")
-                                                                 End Sub)
+            Dim document As String = Path.Combine(fixture.Outbox, "welcome.docx")
+            File.WriteAllBytes(document, New Byte() {80, 75, 3, 4, 1, 2, 3})
+            Run(Sub()
+                    Dim f As Form = Tab("frmCustomizableReportTemplateSearch")
+                    OnForm("frmReportTemplate", Sub(template)
+                                                    Find(Of TextBox)(template, "txtName").Text = "Welcome Letter"
+                                                    Find(Of TextBox)(template, "txtDescription").Text = "Letter for new customers"
+                                                    Files.Enqueue(document)
+                                                    Click(template, "btnBrowse")
+                                                    Click(template, "btnSave")
+                                                End Sub)
+                    CType(Find(Of ToolStrip)(f, "tsNewTemplate").Items(0), ToolStripSplitButton).DropDownItems("tsmiMSWord").PerformClick()
 
-                desk.Run("frmCustomizableReportTemplateSearch")
+                    SelectRow(f, 0)
+                    OnForm("frmReportTemplate", Sub(template)
+                                                    Assert.Equal("Copy of Welcome Letter", Find(Of TextBox)(template, "txtName").Text)
+                                                    Click(template, "btnSave")
+                                                End Sub)
+                    Click(f, "btnCopy")
 
-                Assert.Equal({"Template saved successfully.", "Template saved successfully.", "Are you sure you want to delete this document format?", "Document type template successfully deleted"}, desk.Messages)
-                Dim templates As DataRow() = desk.Server.Store.Rows("tblCustomizableReportTemplate")
-                Assert.Equal({"Welcome Letter"}, templates.Select(Function(r) r("Name")).ToArray())
-                Assert.Equal(New Byte() {80, 75, 3, 4, 1, 2, 3}, templates(0)("CustomizableReportDocument"))
-            End Using
+                    Find(Of TextBox)(f, "txtSearchString").Text = "copy"
+                    Click(f, "btnSearch")
+                    Assert.Equal(1, Find(Of DataGridView)(f, "dgvResults").Rows.Count)
+                    SelectRow(f, 0)
+                    OnForm("frmReportTemplate", Sub(template)
+                                                    Assert.Equal("MSWord document, 7 bytes", Find(Of Label)(template, "lblDocument").Text)
+                                                    Click(template, "btnCancel")
+                                                End Sub)
+                    Click(f, "btnEdit")
+
+                    SelectRow(f, 0)
+                    Click(f, "btnDelete")
+                    Assert.Equal(0, Find(Of DataGridView)(f, "dgvResults").Rows.Count)
+                    Click(f, "btnCancel")
+                End Sub, "Calritro.View.Utility", "frmCustomizableReportTemplateSearch")
+
+            Assert.Equal({"Template saved successfully.", "Template saved successfully.", "Are you sure you want to delete this document format?", "Document type template successfully deleted"}, Messages)
+            Dim templates As DataRow() = fixture.Server.Store.Rows("tblCustomizableReportTemplate")
+            Assert.Equal({"Welcome Letter"}, templates.Select(Function(r) r("Name")).ToArray())
+            Assert.Equal(New Byte() {80, 75, 3, 4, 1, 2, 3}, templates(0)("CustomizableReportDocument"))
         End Sub
 
     End Class

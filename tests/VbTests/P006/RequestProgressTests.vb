@@ -1,5 +1,6 @@
 Imports Calritro.View.Common
 Imports Calritro.View.Utility
+Imports Calritro.Tests.Desktop
 
 Namespace P006
 
@@ -7,23 +8,16 @@ Namespace P006
     ''' frmRequestProgress and frmRequestProgressTMobile activate a saved sale's connections with the stand-in
     ''' network integration service, as the sale wizard opens them after the sale is saved.
     ''' </summary>
-    <Collection("P006")>
+    <Collection("Desktop")>
     Public Class RequestProgressTests
-        Private ReadOnly fixture As ServerFixture
+        Private ReadOnly fixture As P001.BusinessServerFixture
 
-        Public Sub New(ByVal fixture As ServerFixture)
+        Public Sub New(ByVal fixture As P001.BusinessServerFixture)
             Me.fixture = fixture
         End Sub
 
-        ''' <summary>The saved sale: its order, one connection per network path, and what the session caches.</summary>
+        ''' <summary>The saved sale: its order and one connection per network path, on the tariff Vodafone Red of the product cache.</summary>
         Private Shared Function Sale(ByVal ParamArray connections() As Integer) As DataSet
-            cSession.EBusinessProcessList = Common.oWS.EBusinessProcessList(0, cSession.DealerCode)
-            cSession.SiteList = Common.oWS.ActiveSiteList(0, cSession.DealerCode)
-            cSession.dsCache = New DataSet()
-            cSession.dsCache.Tables.Add("tblProduct").Columns.AddRange({New DataColumn("ProductID", GetType(Integer)), New DataColumn("ProductClassID", GetType(Integer)), New DataColumn("name"), New DataColumn("MonthlyCharge", GetType(Decimal))})
-            cSession.dsCache.Tables("tblProduct").Rows.Add(1, 10, "Unlimited 24", 30D)
-            cSession.dsCache.Tables.Add("tblProductClass").Columns.AddRange({New DataColumn("ProductClassID", GetType(Integer)), New DataColumn("ConnectionDuration", GetType(Integer))})
-            cSession.dsCache.Tables("tblProductClass").Rows.Add(10, 24)
             Dim ds As New DataSet()
             ds.Tables.Add("tblSaleOrder").Columns.AddRange({New DataColumn("SaleOrderID", GetType(Integer)), New DataColumn("SiteID", GetType(Integer))})
             ds.Tables("tblSaleOrder").Rows.Add(9001, 1)
@@ -35,7 +29,7 @@ Namespace P006
                 connection.Columns.Add(column, If(column = "bPrePay", GetType(Boolean), If(column = "ConnectionID" OrElse column.EndsWith("TypeID") OrElse column = "MainTariffID", GetType(Integer), GetType(String))))
             Next
             For Each id As Integer In connections
-                Dim row As DataRow = connection.Rows.Add(id, 1, False, 1, "07700900" & id)
+                Dim row As DataRow = connection.Rows.Add(id, 1, False, 9003, "07700900" & id)
                 row("EMEINumber") = "3569380356438" & id
                 row("SIMSerialNumber") = "89441000000000000" & id
                 row("TariffSupplierProductCode") = "UNL24"
@@ -55,32 +49,32 @@ Namespace P006
 
         <Fact>
         Public Sub ActivatesEachNetworksConnectionsRecordsThemAndReturnsTheConnectedIDs()
-            Using desk As New Desk(fixture)
-                ' 101 Vodafone, 102 T-Mobile, 103 EE, 104 the MVNO process (30); the sale's credit check was recorded.
-                Dim checked As DataRow = desk.Server.Store.Table("tblNetworkIntegTransaction").Rows.Add()
-                checked("NetworkIntegTransactionID") = 1
-                checked("VendorTransactionID") = "SALE9001-101"
-                checked("TransactionType") = 1
-                Dim progress As New frmRequestProgress(Sale(101, 102, 103, 104), New Dictionary(Of String, Integer) From {{"101", 11}, {"102", 13}, {"103", 14}, {"104", 30}})
-                progress.CustomerDatarow = Customer()
-                progress.SaleOrderID = 9001
-                progress.MVNO_EBUSINESS_PROCESS_ID = 30
-                progress.MVNO_NETWORK_ID = 31
-                progress.ShowDialog()
+            Run(Sub()
+                    ' 101 Vodafone, 102 T-Mobile, 103 EE, 104 the MVNO process (30); the sale's credit check was recorded.
+                    Dim checked As DataRow = fixture.Server.Store.Table("tblNetworkIntegTransaction").Rows.Add()
+                    checked("NetworkIntegTransactionID") = 1
+                    checked("VendorTransactionID") = "SALE9001-101"
+                    checked("TransactionType") = 1
+                    Dim progress As New frmRequestProgress(Sale(101, 102, 103, 104), New Dictionary(Of String, Integer) From {{"101", 11}, {"102", 13}, {"103", 14}, {"104", 30}})
+                    progress.CustomerDatarow = Customer()
+                    progress.SaleOrderID = 9001
+                    progress.MVNO_EBUSINESS_PROCESS_ID = 30
+                    progress.MVNO_NETWORK_ID = 31
+                    progress.ShowDialog()
 
-                Assert.Equal({"101|07700900101", "102|07700900102|TM-2", "103|07700900103|EE-3", "104|07700900104|MV-4"}, progress.SuccessfulConnection)
-                Assert.False(progress.IsCancelSaleOrder)
-                Dim transactions As DataRow() = desk.Server.Store.Rows("tblNetworkIntegTransaction")
-                Assert.Equal({"101", "102", "103", "104"}, transactions.Where(Function(r) Equals(r("TransactionType"), 2)).Select(Function(r) CStr(r("RequestedConnectionIDs"))).ToArray())
-                Assert.Equal(4, transactions.Count(Function(r) Equals(r("FunctionID"), 3)))
+                    Assert.Equal({"101|07700900101", "102|07700900102|TM-2", "103|07700900103|EE-3", "104|07700900104|MV-4"}, progress.SuccessfulConnection)
+                    Assert.False(progress.IsCancelSaleOrder)
+                    Dim transactions As DataRow() = fixture.Server.Store.Rows("tblNetworkIntegTransaction")
+                    Assert.Equal({"101", "102", "103", "104"}, transactions.Where(Function(r) Equals(r("TransactionType"), 2)).Select(Function(r) CStr(r("RequestedConnectionIDs"))).ToArray())
+                    Assert.Equal(4, transactions.Count(Function(r) Equals(r("FunctionID"), 3)))
 
-                Dim tmobile As New frmRequestProgressTMobile(Sale(201), New Dictionary(Of String, Integer) From {{"201", 13}})
-                tmobile.CustomerDatarow = Customer()
-                tmobile.ShowDialog()
+                    Dim tmobile As New frmRequestProgressTMobile(Sale(201), New Dictionary(Of String, Integer) From {{"201", 13}})
+                    tmobile.CustomerDatarow = Customer()
+                    tmobile.ShowDialog()
 
-                Assert.Equal({"201|07700900201|TM-5"}, tmobile.SuccessfulConnection)
-                Assert.Equal({"Successfully completed", "Connection successfully completed"}, desk.Messages)
-            End Using
+                    Assert.Equal({"201|07700900201|TM-5"}, tmobile.SuccessfulConnection)
+                    Assert.Equal({"Successfully completed", "Connection successfully completed"}, Messages)
+                End Sub)
         End Sub
 
     End Class
