@@ -163,7 +163,7 @@ Namespace Desktop
         End Sub
 
         Public Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
-            Return CType(parent.Controls.Find(name, True).First(), T)
+            Return CType(parent.Controls.Find(name, True).Single(), T)
         End Function
 
         Public Sub Click(ByVal parent As Control, ByVal name As String)
