@@ -14,7 +14,7 @@ namespace Calritro.Tests.EmailJobs
     /// </summary>
     sealed class EmailManagerRun : IDisposable
     {
-        static readonly string ProgramDir = Path.Combine(Root(), "010_CalritroUtilityServicesEmailMana", "src", "bin", "Debug");
+        public static readonly string ProgramDir = Path.Combine(Root(), "010_CalritroUtilityServicesEmailMana", "src", "bin", "Debug");
         readonly string outbox = Path.Combine(Path.GetTempPath(), "emailjobs-" + Guid.NewGuid().ToString("N"));
         public Server Server { get; private set; }
 
@@ -26,21 +26,30 @@ namespace Calritro.Tests.EmailJobs
         /// <summary>One start of the program: its first round of rental, general and campaign mail, then "quit".</summary>
         public void Start()
         {
+            StartAndQuit();
+        }
+
+        /// <summary>Starts the program, types "quit" and returns what it printed once it has ended.</summary>
+        public static string StartAndQuit()
+        {
             var start = new ProcessStartInfo("mono", "\"" + Path.Combine(ProgramDir, "Calritro.UtilityServices.EmailManager.exe") + "\"")
             {
                 WorkingDirectory = ProgramDir,
                 UseShellExecute = false,
-                RedirectStandardInput = true
+                RedirectStandardInput = true,
+                RedirectStandardOutput = true
             };
             start.EnvironmentVariables["MONO_IOMAP"] = "all";
             using (var program = Process.Start(start))
             {
+                var output = program.StandardOutput.ReadToEndAsync();
                 program.StandardInput.WriteLine("quit");
                 if (!program.WaitForExit(300000))
                 {
                     program.Kill();
                     throw new TimeoutException("the email manager did not finish its round");
                 }
+                return output.Result;
             }
         }
 

@@ -1,52 +1,22 @@
 // Tests of 010's start: the email manager console (Program.Main) run as a program, against the stand-in business
 // server and without it; its round goes through 011's EmailGenerator.
 using System;
-using System.Diagnostics;
 using System.IO;
 using BusinessServer;
+using Calritro.Tests.EmailJobs;
 using Xunit;
 
 namespace Calritro.Tests.P010
 {
     public class EmailManagerStartTests
     {
-        static readonly string ProgramDir = Path.Combine(Root(), "010_CalritroUtilityServicesEmailMana", "src", "bin", "Debug");
-
-        static string Root()
-        {
-            var dir = new DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory);
-            while (!File.Exists(Path.Combine(dir.FullName, "Calritro.sln")))
-                dir = dir.Parent;
-            return dir.FullName;
-        }
-
-        /// <summary>Starts the program, types "quit" and returns what it printed once it has ended.</summary>
-        static string StartAndQuit()
-        {
-            var start = new ProcessStartInfo("mono", "\"" + Path.Combine(ProgramDir, "Calritro.UtilityServices.EmailManager.exe") + "\"")
-            {
-                WorkingDirectory = ProgramDir,
-                UseShellExecute = false,
-                RedirectStandardInput = true,
-                RedirectStandardOutput = true
-            };
-            start.EnvironmentVariables["MONO_IOMAP"] = "all";
-            using (var program = Process.Start(start))
-            {
-                program.StandardInput.WriteLine("quit");
-                string output = program.StandardOutput.ReadToEnd();
-                Assert.True(program.WaitForExit(300000));
-                return output;
-            }
-        }
-
         [Fact]
         public void Start_loads_the_base_data_sends_one_round_of_each_category_and_ends_on_quit()
         {
             string outbox = Path.Combine(Path.GetTempPath(), "P010_" + Guid.NewGuid().ToString("N"));
-            using (var server = Server.Start(outbox, ProgramDir))
+            using (var server = Server.Start(outbox, EmailManagerRun.ProgramDir))
             {
-                Assert.Contains("loaded data", StartAndQuit());
+                Assert.Contains("loaded data", EmailManagerRun.StartAndQuit());
                 // Every general and rental queue entry was taken up, and the campaign's prospects were mailed.
                 Assert.Empty(server.Store.Rows("PendingEmail", "ProccessingStatusID = 1 AND EmailCategoryID IN (1, 3)"));
                 Assert.NotEmpty(server.Store.Rows("CustomerCommunicationHistory"));
@@ -57,10 +27,10 @@ namespace Calritro.Tests.P010
         [Fact]
         public void Start_without_the_server_logs_the_failures_and_still_ends_on_quit()
         {
-            string log = Path.Combine(ProgramDir, "Logs", "General.D001.log");
+            string log = Path.Combine(EmailManagerRun.ProgramDir, "Logs", "General.D001.log");
             long before = File.Exists(log) ? new FileInfo(log).Length : 0;
 
-            Assert.Contains("loaded data", StartAndQuit());
+            Assert.Contains("loaded data", EmailManagerRun.StartAndQuit());
 
             string written;
             using (var reader = new StreamReader(log))
