@@ -100,6 +100,13 @@ namespace System.Windows.Forms
             }
         }
 
+        // Mono's TabControl, removing the selected last page while a control on it has the focus, moves the focus here
+        // before it corrects SelectedIndex; its OnEnter would then read the page that is gone and leave the index stale.
+        protected override void OnEnter(EventArgs e)
+        {
+            if (SelectedIndex < TabCount) base.OnEnter(e);
+        }
+
         protected override void OnMouseMove(MouseEventArgs e)
         {
             base.OnMouseMove(e);

@@ -49,6 +49,22 @@ Namespace Desktop
                 End Sub, "Calritro.View.Common", "frmNoteViewer")
         End Sub
 
+        <Fact>
+        Public Sub AScreensOwnCloseButtonClosesOnlyItsTab()
+            Run(Sub(shell)
+                    ' As a mouse click does, the click gives the button the focus first.
+                    Dim close As Button = Find(Of Button)(Tab("frmNoteViewer"), "btnClose")
+                    close.Focus()
+                    close.PerformClick()
+                    Application.DoEvents()
+                    Assert.Equal({"frmMain"}, frmMainTabbed.tcMain.TabPages.Cast(Of TabPage).Select(Function(t) t.Name).ToArray())
+                    Assert.Same(shell.MainForm.Parent, frmMainTabbed.tcMain.SelectedTab)
+                    Assert.Empty(Messages)
+                    Dim again As Form = Open("Calritro.View.Common", "frmNoteViewer")
+                    Assert.Same(again.Parent, frmMainTabbed.tcMain.SelectedTab)
+                End Sub, "Calritro.View.Common", "frmNoteViewer")
+        End Sub
+
     End Class
 
 End Namespace
