@@ -13,11 +13,20 @@ Public Module Program
     <STAThread()>
     Public Sub Main(ByVal args() As String)
         Application.EnableVisualStyles()
-        Application.Run(Start(args))
+        Dim shell As frmMainTabbed
+        Try
+            shell = Start(args)
+        Catch ex As Exception
+            ' A refused login or a server out of reach ends the program with its message.
+            MessageBox.Show(ex.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
+        Application.Run(shell)
     End Sub
 
     ''' <summary>
-    ''' Fills cSession, shows the shell and opens the screen that args name; returns the shell.
+    ''' Fills cSession, shows the shell and opens the screen that args name; returns the shell. A screen that cannot
+    ''' open shows its message and leaves the shell open.
     ''' </summary>
     Public Function Start(ByVal args() As String) As frmMainTabbed
         Dim settings As Specialized.NameValueCollection = ConfigurationManager.AppSettings
@@ -63,9 +72,23 @@ Public Module Program
         shell.MainForm = New frmMain()
         shell.Show()
         If args.Length >= 2 Then
-            ' Late bound, so that a screen derived from frmBase opens through frmBase's own Show.
-            Dim screen As Object = GetFormFromAssembly(args(0), args(1))
-            screen.Show()
+            Dim screen As Object = Nothing
+            ' Mono hands an exception of a form's Load to Application.ThreadException (.NET throws it from the Show that
+            ' loads the form): the screen that cannot open says why and closes.
+            Dim loadFailed As Threading.ThreadExceptionEventHandler = Sub(sender, e)
+                                                                           MessageBox.Show(e.Exception.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                                                           screen.Close()
+                                                                       End Sub
+            AddHandler Application.ThreadException, loadFailed
+            Try
+                ' Late bound, so that a screen derived from frmBase opens through frmBase's own Show.
+                screen = GetFormFromAssembly(args(0), args(1))
+                screen.Show()
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Finally
+                RemoveHandler Application.ThreadException, loadFailed
+            End Try
         End If
         Return shell
     End Function
