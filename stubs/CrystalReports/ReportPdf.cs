@@ -1,5 +1,6 @@
 // Part of the report engine stand-in: lays a report's text objects, parameter values and data rows, and those of
-// its subreports, out as lines of text on PDF pages (PDFsharp).
+// its subreports, out as lines of text on PDF pages (PDFsharp): a data row's fields a line each, each line wrapped to
+// the page's width.
 using System;
 using System.Collections.Generic;
 using System.Data;
@@ -40,21 +41,44 @@ namespace CrystalDecisions
             {
                 var font = new XFont("DejaVu Sans", 9);
                 XGraphics page = null;
-                double y = 0;
-                foreach (string line in lines)
+                double y = 40;
+                foreach (string text in lines)
                 {
-                    if (page == null || y > 800)
+                    if (page == null) page = XGraphics.FromPdfPage(document.AddPage());
+                    foreach (string line in Wrap(page, font, text, page.PageSize.Width - 80))
                     {
-                        if (page != null) page.Dispose();
-                        page = XGraphics.FromPdfPage(document.AddPage());
-                        y = 40;
+                        if (y > 800)
+                        {
+                            page.Dispose();
+                            page = XGraphics.FromPdfPage(document.AddPage());
+                            y = 40;
+                        }
+                        page.DrawString(line, font, XBrushes.Black, 40, y);
+                        y += 12;
                     }
-                    page.DrawString(line, font, XBrushes.Black, 40, y);
-                    y += 12;
                 }
                 if (page != null) page.Dispose();
                 document.Save(fileName);
             }
+        }
+
+        // The line cut into pieces no wider than width, at the last space that fits where there is one; each piece
+        // keeps the line's indent.
+        private static List<string> Wrap(XGraphics page, XFont font, string line, double width)
+        {
+            var pieces = new List<string>();
+            string indent = line.Substring(0, line.Length - line.TrimStart().Length);
+            while (page.MeasureString(line, font).Width > width)
+            {
+                int fit = line.Length - 1;
+                while (fit > indent.Length + 1 && page.MeasureString(line.Substring(0, fit), font).Width > width) fit--;
+                int space = line.LastIndexOf(' ', fit);
+                if (space > indent.Length) fit = space;
+                pieces.Add(line.Substring(0, fit));
+                line = indent + line.Substring(fit).TrimStart();
+            }
+            pieces.Add(line);
+            return pieces;
         }
 
         private static void Describe(ReportDocument report, List<string> lines, string indent)
@@ -74,9 +98,12 @@ namespace CrystalDecisions
             foreach (DataTable table in report.Data)
             {
                 DataColumn[] columns = table.Columns.Cast<DataColumn>().Where(c => c.DataType != typeof(byte[])).ToArray();
-                lines.Add(indent + string.Join(" | ", columns.Select(c => c.ColumnName)));
                 foreach (DataRow row in table.Rows)
-                    lines.Add(indent + string.Join(" | ", columns.Select(c => Convert.ToString(row[c]))));
+                {
+                    lines.Add("");
+                    foreach (DataColumn column in columns)
+                        lines.Add(indent + column.ColumnName + ": " + Convert.ToString(row[column]));
+                }
             }
             foreach (ReportDocument subreport in report.Subreports)
                 Describe(subreport, lines, indent + "    ");

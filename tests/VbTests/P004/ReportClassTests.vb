@@ -9,9 +9,10 @@ Namespace P004
             Dim text = ExportInvoice()
             Assert.Contains("CompanyName: ACME Ltd", text)
             Assert.Contains("VatText: VAT", text)
-            Assert.Contains("Description | Quantity", text)
-            Assert.Contains("Widget | 3", text)
-            Assert.Contains("Gadget | -1", text)
+            ' Each field of a row is readable, however wide the row: a field a line, a long value wrapped.
+            Dim words = String.Join(" ", text.Split(New Char() {" "c, ChrW(10)}, StringSplitOptions.RemoveEmptyEntries))
+            Assert.Contains("Description: Widget Quantity: 3 CustomerName: Jane Smith Address: " & Address, words)
+            Assert.Contains("Description: Gadget Quantity: -1", words)
         End Sub
 
         <Fact>
@@ -26,12 +27,16 @@ Namespace P004
             End Try
         End Sub
 
+        Private Const Address = "Flat 12, Riverside Court, 148 Long Meadow Road, Little Snoring on the Marsh, Fakenham, Norfolk, NR21 0AB, United Kingdom"
+
         Private Shared Function ExportInvoice() As String
             Dim lines As New DataTable()
             lines.Columns.Add("Description")
             lines.Columns.Add("Quantity", GetType(Integer))
-            lines.Rows.Add("Widget", 3)
-            lines.Rows.Add("Gadget", -1)
+            lines.Columns.Add("CustomerName")
+            lines.Columns.Add("Address")
+            lines.Rows.Add("Widget", 3, "Jane Smith", Address)
+            lines.Rows.Add("Gadget", -1, "Jane Smith", Address)
             Dim report As New rptInvoice()
             report.SetDataSource(lines)
             report.SetParameterValue("CompanyName", "ACME Ltd")
