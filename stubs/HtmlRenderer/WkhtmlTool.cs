@@ -1,5 +1,5 @@
 // Stand-in for the HtmlRenderer (TheArtOfDev) engine, which is not served: the HTML is written
-// to a temporary file and rendered by Debian's wkhtmltopdf / wkhtmltoimage, found on the PATH.
+// to a temporary file (UTF-8) and rendered by Debian's wkhtmltopdf / wkhtmltoimage, found on the PATH.
 using System;
 using System.Diagnostics;
 using System.IO;
@@ -19,7 +19,7 @@ namespace TheArtOfDev.HtmlRenderer
             File.WriteAllText(htmlPath, html ?? string.Empty);
             try
             {
-                ProcessStartInfo startInfo = new ProcessStartInfo(tool, "-q " + options + " \"" + htmlPath + "\" \"" + outPath + "\"");
+                ProcessStartInfo startInfo = new ProcessStartInfo(tool, "-q --encoding utf-8 " + options + " \"" + htmlPath + "\" \"" + outPath + "\"");
                 startInfo.UseShellExecute = false;
                 startInfo.RedirectStandardError = true;
                 using (Process process = Process.Start(startInfo))
