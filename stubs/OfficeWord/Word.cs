@@ -1,8 +1,8 @@
 // Stand-in for Word's automation interface (Microsoft.Office.Interop.Word), reached through its types
 // (New Application()); Word, a host program, is not here. It holds only the members the project calls and that
 // 003's own interop declarations (Cell, Cells, Columns) lack. A document is the body of a .docx file
-// (word/document.xml): Find.Execute replaces within its text runs; ExportAsFixedFormat saves the document and hands
-// it on to LibreOffice for the PDF; PrintOut hands that PDF to the printer queue (lp).
+// (word/document.xml): Find.Execute replaces within each paragraph's text, over its runs; ExportAsFixedFormat saves
+// the document and hands it on to LibreOffice for the PDF; PrintOut hands that PDF to the printer queue (lp).
 using System;
 using System.Diagnostics;
 using System.IO;
@@ -67,7 +67,7 @@ namespace Microsoft.Office.Interop.Word
     public class Document
     {
         private const string Body = "word/document.xml";
-        private const string WordNamespace = "http://schemas.openxmlformats.org/wordprocessingml/2006/main";
+        internal const string WordNamespace = "http://schemas.openxmlformats.org/wordprocessingml/2006/main";
         private readonly Application application;
         private readonly string fileName;
         internal readonly XmlDocument Xml = new XmlDocument { PreserveWhitespace = true };
@@ -174,7 +174,10 @@ namespace Microsoft.Office.Interop.Word
             this.document = document;
         }
 
-        /// <summary>Replaces FindText (Word wildcards with MatchWildcards) by ReplaceWith in each text run.</summary>
+        /// <summary>
+        /// Replaces FindText (Word wildcards with MatchWildcards) by ReplaceWith in each paragraph's text, which Word
+        /// often keeps in several runs: a match over runs leaves the replacement in its first run.
+        /// </summary>
         public bool Execute(object FindText = null, object MatchCase = null, object MatchWholeWord = null, object MatchWildcards = null,
             object MatchSoundsLike = null, object MatchAllWordForms = null, object Forward = null, object Wrap = null, object Format = null,
             object ReplaceWith = null, object Replace = null)
@@ -185,17 +188,43 @@ namespace Microsoft.Office.Interop.Word
                 : Regex.Escape(find);
             string with = Convert.ToString(ReplaceWith).Replace("^p", "\n");
             WdReplace mode = Replace == null ? WdReplace.wdReplaceNone : (WdReplace)Replace;
-            int count = mode == WdReplace.wdReplaceAll ? -1 : 1;
             bool found = false;
-            foreach (XmlElement run in document.TextRuns)
+            foreach (XmlElement[] runs in document.TextRuns.GroupBy(Paragraph).Select(p => p.ToArray()))
             {
-                if (!Regex.IsMatch(run.InnerText, pattern)) continue;
+                Match[] matches = Regex.Matches(string.Concat(runs.Select(r => r.InnerText)), pattern).Cast<Match>().ToArray();
+                if (matches.Length == 0) continue;
                 found = true;
                 if (mode == WdReplace.wdReplaceNone) break;
-                run.InnerText = new Regex(pattern).Replace(run.InnerText, with.Replace("$", "$$"), count);
-                if (count == 1) break;
+                if (mode != WdReplace.wdReplaceAll) matches = matches.Take(1).ToArray();
+                foreach (Match match in matches.Reverse()) ReplaceAt(runs, match.Index, match.Length, with);
+                if (mode != WdReplace.wdReplaceAll) break;
             }
             return found;
+        }
+
+        private static XmlNode Paragraph(XmlElement run)
+        {
+            for (XmlNode node = run; node != null; node = node.ParentNode)
+                if (node.LocalName == "p" && node.NamespaceURI == Document.WordNamespace) return node;
+            return run;
+        }
+
+        // Puts with in place of the length characters from start of the runs' joined text.
+        private static void ReplaceAt(XmlElement[] runs, int start, int length, string with)
+        {
+            int offset = 0;
+            foreach (XmlElement run in runs)
+            {
+                string text = run.InnerText;
+                int from = Math.Max(start, offset) - offset, to = Math.Min(start + length, offset + text.Length) - offset;
+                bool first = start >= offset && start < offset + text.Length;
+                if (first || from < to)
+                {
+                    run.InnerText = text.Substring(0, from) + (first ? with : "") + text.Substring(Math.Max(from, to));
+                    run.SetAttribute("space", "http://www.w3.org/XML/1998/namespace", "preserve");
+                }
+                offset += text.Length;
+            }
         }
     }
 
