@@ -1,7 +1,8 @@
 // Stand-in for Amazon.SimpleEmail.AmazonSimpleEmailServiceClient (AWSSDK.SimpleEmail, not served).
 // Instead of Amazon SES it hands each message to the SMTP server named by the appSettings
 // AmazonSESSmtpHost and AmazonSESSmtpPort (the local mail receiver), with a Message-ID made here,
-// and returns that id as SES returns its message id. The credentials and region are not checked.
+// and returns that id as SES returns its message id; a message with no recipient is refused, as SES refuses it.
+// The credentials and region are not checked.
 using System;
 using System.Configuration;
 using System.Net.Mail;
@@ -28,6 +29,8 @@ namespace Amazon.SimpleEmail
                 request.Destination.ToAddresses.ForEach(a => Add(mail.To, a));
                 request.Destination.CcAddresses.ForEach(a => Add(mail.CC, a));
                 request.Destination.BccAddresses.ForEach(a => Add(mail.Bcc, a));
+                if (mail.To.Count + mail.CC.Count + mail.Bcc.Count == 0)
+                    throw new InvalidOperationException("The message must include at least one recipient email address.");
                 mail.Subject = request.Message.Subject.Data;
                 mail.IsBodyHtml = request.Message.Body.Html != null;
                 mail.Body = (request.Message.Body.Html ?? request.Message.Body.Text).Data;
