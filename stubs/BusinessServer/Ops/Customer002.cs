@@ -53,8 +53,10 @@ namespace BusinessServer.Ops
         [Op("wsMain/DealerSearchWithVatNumberForDisplay")]
         static object DealerSearchWithVatNumberForDisplay(Call c)
         {
-            var filter = "CustomerTypeID = 6" + Like("OrganisationName", c.Str("Name")) + Like("CustomerReference", c.Str("Reference"))
+            var filter = "CustomerTypeID = 6" + Like("OrganisationName", c.Str("OrganisationName")) + Like("CustomerReference", c.Str("Reference"))
                 + Like("PostCode", c.Str("PostCode")) + Like("MainContactName", c.Str("FirstName")) + Like("Phone", c.Str("PhoneAll"))
+                + Like("CompanyVATNo", c.Str("VATNumber")) + Like("NetworkDealerCode", c.Str("NetworkDealerCode"))
+                + Like("AlternativeReference", c.Str("AlternativeRef"))
                 + (c.Int("CustomerCategoryID") > 0 ? " AND CustomerCategoryID = " + c.Int("CustomerCategoryID") : "")
                 + (c.Int("AccountManagerID") > 0 ? " AND AccountManagerID = " + c.Int("AccountManagerID") : "")
                 + ((bool)c.Arg("Active") ? " AND bActive = true" : "")
