@@ -165,6 +165,8 @@ Public Class frmAddressImport
     ''' </summary>
     Private Sub ReadTextFile()
         Try
+            dgvMapData.Rows.Clear()
+            dgvMapData.Columns.Clear()
             Dim dsAllData As New DataSet
             Dim dtData As DataTable = dsAllData.Tables.Add("tblData")
             Using oParser As New Microsoft.VisualBasic.FileIO.TextFieldParser(sXlsFilepath)
