@@ -705,13 +705,12 @@ Public Class frmTarrifAndServiceSelection
                         ' tariff leaves the services grid empty.
                         If Not conInfo Is Nothing Then 'Provision
                             If Not listDictionaryServiceOption.ContainsKey(objPricePlan.Code) Then
-                                ' GetAvailableServices is called at most once per form. The first
-                                ' response is stored and reused for every tariff code clicked
-                                ' later, and a caller that presets BusObjOutOfServiceOption skips
-                                ' the call entirely.
+                                ' GetAvailableServices is called once for each tariff code
+                                ' clicked, with its price plan. A caller that presets
+                                ' BusObjOutOfServiceOption skips the call, and that response
+                                ' serves every tariff.
                                 If objBusObjOutOfServiceOption Is Nothing Then
                                     objResponse = service.GetAvailableServices(5, objPricePlan, conInfo, serAuth, netAuth)
-                                    objBusObjOutOfServiceOption = objResponse
                                 Else
                                     objResponse = objBusObjOutOfServiceOption
                                 End If
