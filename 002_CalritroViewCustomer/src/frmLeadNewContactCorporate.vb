@@ -570,7 +570,6 @@ Public Class frmLeadNewContactCorporate
                 End If
             End If
         End If
-        intLeadContactIDIN = 0
         If (txtFirstName.Text = "") Then
             If (strError <> "") Then
                 strError &= vbNewLine & "Please enter First Name."
