@@ -83,6 +83,8 @@ Public Module Program
             Try
                 ' Late bound, so that a screen derived from frmBase opens through frmBase's own Show.
                 screen = GetFormFromAssembly(args(0), args(1))
+                ' Owned by frmMain, as the main form's menu opens a screen: screens read their owner's name.
+                If TypeOf screen Is frmBase Then screen.CalritroOwner = shell.MainForm
                 screen.Show()
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
