@@ -416,17 +416,14 @@ namespace Calritro.UtilityServices.EmailManagerNew
                             string fileNameDoc = "";
 
                             if (intCustomizableReportDocTypeID == (int)Calritro.UtilityServices.AddonCommon.ReportDocType.MS_WORD)
-                            {
-                                // Only the MS Word path reports its output files. The OpenOffice
-                                // path adds nothing to the returned list.
                                 comFnC.MSWordPrint(data, fullFileName, PrintAlwaysRecepient, pdfGen, ref fileNameXl, currencySymbol, htmlGen, ref fileNameDoc);
-                                if (!string.IsNullOrEmpty(fileNameDoc))
-                                    retundFile.Add(fileNameDoc);
-                                if (!string.IsNullOrEmpty(fileNameXl))
-                                    retundFile.Add(fileNameXl);
-                            }
                             else
                                 comFnC.OpenOfficePrint(data, fullFileName, PrintAlwaysRecepient, pdfGen, ref fileNameXl, currencySymbol, htmlGen, ref fileNameDoc, ReportPrinter);
+                            // Both paths report their output files through the two ref arguments.
+                            if (!string.IsNullOrEmpty(fileNameDoc))
+                                retundFile.Add(fileNameDoc);
+                            if (!string.IsNullOrEmpty(fileNameXl))
+                                retundFile.Add(fileNameXl);
                         }
                     }
                     else
@@ -818,15 +815,13 @@ namespace Calritro.UtilityServices.EmailManagerNew
 
 
                         if (intCustomizableReportDocTypeID == (int)Calritro.UtilityServices.AddonCommon.ReportDocType.MS_WORD)
-                        {
                             comFnC.MSWordPrint(data, fullFileName, PrintAlwaysRecepient, pdfGen, ref fileNameXl, currencySymbol, htmlGen, ref fileNameDoc);
-                            if (!string.IsNullOrEmpty(fileNameDoc))
-                                retundFile.Add(fileNameDoc);
-                            if (!string.IsNullOrEmpty(fileNameXl))
-                                retundFile.Add(fileNameXl);
-                        }
                         else
                             comFnC.OpenOfficePrint(data, fullFileName, PrintAlwaysRecepient, pdfGen, ref fileNameXl, currencySymbol, htmlGen, ref fileNameDoc, ReportPrinter);
+                        if (!string.IsNullOrEmpty(fileNameDoc))
+                            retundFile.Add(fileNameDoc);
+                        if (!string.IsNullOrEmpty(fileNameXl))
+                            retundFile.Add(fileNameXl);
                     }
                     logMan.LogConsoleErrorWithData(new Calritro.APP.Utility.Models.LogDetail { Exception = new Exception("AccountStatement Customizable Attachement"), Message = "End" }, cusID);
                 }

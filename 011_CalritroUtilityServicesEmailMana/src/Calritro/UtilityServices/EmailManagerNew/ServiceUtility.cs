@@ -151,6 +151,8 @@ namespace Calritro.UtilityServices.EmailManagerNew
                 // The ASMX proxy takes its address through Url rather than an endpoint, but the
                 // same trailing "/" rule applies.
                 objWS.Url = APIBaseUrl + "wsMain.asmx";
+                // The operations that declare the login header (CustomerList) send this one.
+                objWS.cCalritroAuthenticationValue = new cCalritroAuthentication { UserName = APIUserName, Password = APIPassword };
                 return objWS;
             }
         }
