@@ -4,6 +4,7 @@
 using System;
 using System.Collections.Generic;
 using System.Data;
+using System.Globalization;
 using System.IO;
 using System.IO.Compression;
 using System.Linq;
@@ -229,6 +230,62 @@ namespace BusinessServer.Ops
         static object DespatchList(Call c)
         {
             return c.Store.CopyWhere("tblDespatchedTrackableNumbers", "DespatchID = " + c.Int("DespatchID"));
+        }
+
+        [Op("wsMain/CustomerList")]
+        static object CustomerList(Call c)
+        {
+            return c.Store.CopyWhere("tblCustomer", "CustomerID = " + c.Int("iID"));
+        }
+
+        /// <summary>The customer's account entries dated FromDate to ToDate; only those still outstanding when bOnlyUnallocated.</summary>
+        [Op("wsMain/CustomerAccountDetailSelectForFoerignCustomers")]
+        static object CustomerAccountDetailSelectForFoerignCustomers(Call c)
+        {
+            Func<string, string> date = name => "#" + ((DateTime)c.Arg(name)).ToString("MM/dd/yyyy", CultureInfo.InvariantCulture) + "#";
+            return c.Store.CopyWhere("tblCustomerAccountDetail", "CustomerID = " + c.Int("CustomerID") + " AND TransactionDate >= " + date("FromDate")
+                + " AND TransactionDate <= " + date("ToDate") + ((bool)c.Arg("bOnlyUnallocated") ? " AND OutstandingAmount <> 0" : ""));
+        }
+
+        /// <summary>A self-bill's lines for its CSV: each led by the bill's reference and its dealer's name.</summary>
+        [Op("wsMain/SelfBillExport")]
+        static object SelfBillExport(Call c)
+        {
+            return SelfBillLines(c, 0);
+        }
+
+        /// <summary>A self-bill's commission lines (of the dealer DealerID, 0 any) and, as table SelfBilledInvoice, its totals.</summary>
+        [Op("wsMain/SelfBillCommissionStatmentDetailsRePrint")]
+        static object SelfBillCommissionStatmentDetailsRePrint(Call c)
+        {
+            var ds = SelfBillLines(c, c.Int("DealerID"));
+            if (ds.Tables.Count == 0 || ds.Tables[0].Rows.Count == 0) return ds;
+            DataTable lines = ds.Tables[0], invoice = ds.Tables.Add("SelfBilledInvoice");
+            invoice.Columns.Add("SelfBillReference");
+            invoice.Columns.Add("Dealer");
+            foreach (var col in new[] { "NetAmount", "VatAmount", "GrossAmount" }) invoice.Columns.Add(col, typeof(decimal));
+            decimal net = Convert.ToDecimal(lines.Compute("Sum(Commission)", "")), vat = Convert.ToDecimal(lines.Compute("Sum(VatAmount)", ""));
+            invoice.Rows.Add(lines.Rows[0]["SelfBillReference"], lines.Rows[0]["Dealer"], net, vat, net + vat);
+            return ds;
+        }
+
+        static DataSet SelfBillLines(Call c, int dealer)
+        {
+            int id = c.Int("SelfBillID");
+            var bill = c.Store.Rows("tblSelfBill", "SelfBillID = " + id + (dealer > 0 ? " AND DealerID = " + dealer : "")).FirstOrDefault();
+            if (bill == null) return new DataSet("NewDataSet");
+            var ds = c.Store.CopyWhere("tblSelfBillDetail", "SelfBillID = " + id);
+            var lines = ds.Tables[0];
+            lines.Columns.Add("SelfBillReference").SetOrdinal(0);
+            lines.Columns.Add("Dealer").SetOrdinal(1);
+            var name = c.Store.Rows("tblCustomer", "CustomerID = " + bill["DealerID"]).Select(r => r["OrganisationName"]).FirstOrDefault();
+            foreach (DataRow r in lines.Rows)
+            {
+                r["SelfBillReference"] = bill["SelfBillReference"];
+                r["Dealer"] = name;
+            }
+            lines.Columns.Remove("SelfBillID");
+            return ds;
         }
     }
 }
