@@ -3,6 +3,7 @@ using System.Collections.Generic;
 using System.Diagnostics;
 using System.IO;
 using System.Linq;
+using System.Text.RegularExpressions;
 using BusinessServer;
 using MimeKit;
 
@@ -73,6 +74,22 @@ namespace Calritro.Tests.EmailJobs
             var bytes = new MemoryStream();
             ((MimePart)attachment).Content.DecodeTo(bytes);
             return bytes.ToArray();
+        }
+
+        /// <summary>The text of a PDF attachment as poppler's pdftotext reads it, its white space runs made single spaces.</summary>
+        public static string PdfText(MimeEntity attachment)
+        {
+            var file = Path.GetTempFileName();
+            try
+            {
+                File.WriteAllBytes(file, Content(attachment));
+                using (var pdftotext = Process.Start(new ProcessStartInfo("pdftotext", "\"" + file + "\" -") { UseShellExecute = false, RedirectStandardOutput = true }))
+                    return Regex.Replace(pdftotext.StandardOutput.ReadToEnd(), @"\s+", " ");
+            }
+            finally
+            {
+                File.Delete(file);
+            }
         }
 
         public void Dispose()

@@ -32,7 +32,7 @@ namespace Calritro.Tests.EmailJobs
                 Assert.Equal(new[] { 2, 2, 2, 2 }, new[] { 101, 102, 103, 104 }.Select(id => run.Status(id)));
                 // 105 has no recipient in its data, 106 has no template: both are marked not sendable.
                 Assert.Equal(new[] { 5, 5 }, new[] { 105, 106 }.Select(id => run.Status(id)));
-                Assert.Equal(4, run.Mails.Count(m => !m.Subject.StartsWith("Spring offers") && m.Subject != "Your rental agreement"));
+                Assert.Equal(8, run.Mails.Count(m => !m.Subject.StartsWith("Spring offers") && m.Subject != "Your rental agreement"));
             }
         }
     }

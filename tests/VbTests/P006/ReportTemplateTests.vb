@@ -34,7 +34,7 @@ Namespace P006
                                                 End Sub)
                     CType(Find(Of ToolStrip)(f, "tsNewTemplate").Items(0), ToolStripSplitButton).DropDownItems("tsmiMSWord").PerformClick()
 
-                    SelectRow(f, 0)
+                    SelectRow(f, 1)   ' row 0 is the seed's invoice template
                     OnForm("frmReportTemplate", Sub(template)
                                                     Assert.Equal("Copy of Welcome Letter", Find(Of TextBox)(template, "txtName").Text)
                                                     Click(template, "btnSave")
@@ -59,8 +59,8 @@ Namespace P006
 
             Assert.Equal({"Template saved successfully.", "Template saved successfully.", "Are you sure you want to delete this document format?", "Document type template successfully deleted"}, Messages)
             Dim templates As DataRow() = fixture.Server.Store.Rows("tblCustomizableReportTemplate")
-            Assert.Equal({"Welcome Letter"}, templates.Select(Function(r) r("Name")).ToArray())
-            Assert.Equal(New Byte() {80, 75, 3, 4, 1, 2, 3}, templates(0)("CustomizableReportDocument"))
+            Assert.Equal({"Invoice (Open Office)", "Welcome Letter"}, templates.Select(Function(r) r("Name")).ToArray())
+            Assert.Equal(New Byte() {80, 75, 3, 4, 1, 2, 3}, templates(1)("CustomizableReportDocument"))
         End Sub
 
     End Class
