@@ -94,7 +94,7 @@ Public Module mCommon
             Case GridColumnType.CheckBox
                 column = New DataGridViewCheckBoxColumn()
             Case GridColumnType.ComboBox, GridColumnType.ComboBox_as_Text
-                Dim combo As New DataGridViewComboBoxColumn()
+                Dim combo As New DataGridViewComboBoxColumn() With {.CellTemplate = New ComboBoxValueCell()}
                 If colDataSource IsNot Nothing Then
                     combo.DataSource = colDataSource
                     combo.DisplayMember = colDisplayMember

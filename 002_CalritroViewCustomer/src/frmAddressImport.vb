@@ -301,7 +301,7 @@ Public Class frmAddressImport
                 dsFields(i) = arImportFields(i - 1)
             Next
             For i = miComboRowIndex To lastColumnCount
-                Dim comboboxCell As New DataGridViewComboBoxCell
+                Dim comboboxCell As New ComboBoxValueCell
                 Dim buttoncell As New DataGridViewButtonCell
                 With comboboxCell
                     .DisplayMember = "FieldName"
