@@ -151,6 +151,63 @@ Public Module mCommon
         For Each column As DataGridViewColumn In dgv.Columns
             column.HeaderCell.Style.Alignment = column.DefaultCellStyle.Alignment
         Next
+        ' Under Mono a grid bound to a table adds the row a user starts in its new row through the list's AddNew, then
+        ' loses it, adds it twice or ends the program (OnUserAddedRow): there the new row becomes a row of the table as
+        ' the user enters it. And Mono's form makes its binding context when first asked, binding its grids again, which
+        ' would end the edit of the combo box cell that asks first: the grid asks here.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            Dim context As BindingContext = dgv.BindingContext
+            RemoveHandler dgv.CellEnter, AddressOf EnterNewRow
+            AddHandler dgv.CellEnter, AddressOf EnterNewRow
+            RemoveHandler dgv.RowLeave, AddressOf LeaveNewRow
+            AddHandler dgv.RowLeave, AddressOf LeaveNewRow
+            RemoveHandler dgv.Leave, AddressOf LeaveGrid
+            AddHandler dgv.Leave, AddressOf LeaveGrid
+        End If
+    End Sub
+
+    ''' <summary>The row of the table made of the new row a user entered on Mono.</summary>
+    Private enteredRow As DataRow
+
+    Private Function DataRowOf(ByVal row As DataGridViewRow) As DataRow
+        Return TryCast(row?.DataBoundItem, DataRowView)?.Row
+    End Function
+
+    Private Function IsLeftEmpty(ByVal row As DataRow) As Boolean
+        Return row IsNot Nothing AndAlso row Is enteredRow AndAlso row.RowState = DataRowState.Added AndAlso row.ItemArray.All(Function(v) IsDBNull(v))
+    End Function
+
+    ''' <summary>
+    ''' The new row the user enters is set aside for a fresh one (so that Mono adds no row of its own) and a row added
+    ''' to the table takes its place.
+    ''' </summary>
+    Private Sub EnterNewRow(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        Dim dgv As DataGridView = sender
+        Dim view As DataView = If(dgv.DataSource Is Nothing, Nothing, TryCast(CType(dgv.BindingContext(dgv.DataSource, dgv.DataMember), CurrencyManager).List, DataView))
+        If view Is Nothing OrElse e.RowIndex <> dgv.NewRowIndex OrElse dgv.Rows(e.RowIndex).DataBoundItem IsNot Nothing Then Return
+        dgv.AllowUserToAddRows = False
+        dgv.AllowUserToAddRows = True
+        enteredRow = view.Table.Rows.Add()
+        dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) DataRowOf(r) Is enteredRow).Cells(e.ColumnIndex)
+    End Sub
+
+    ''' <summary>
+    ''' That row goes again when the user leaves it empty: once on another row (Mono leaves the row on every change of
+    ''' cell), or on leaving the grid.
+    ''' </summary>
+    Private Sub LeaveNewRow(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        Dim dgv As DataGridView = sender
+        Dim row As DataRow = DataRowOf(dgv.CurrentRow)
+        If IsLeftEmpty(row) Then dgv.BeginInvoke(New MethodInvoker(Sub() If IsLeftEmpty(row) AndAlso DataRowOf(dgv.CurrentRow) IsNot row Then row.Delete() : dgv.Invalidate()))
+    End Sub
+
+    Private Sub LeaveGrid(ByVal sender As Object, ByVal e As EventArgs)
+        Dim dgv As DataGridView = sender
+        Dim row As DataRow = DataRowOf(dgv.CurrentRow)
+        If Not IsLeftEmpty(row) Then Return
+        dgv.CurrentCell = Nothing
+        row.Delete()
+        dgv.Invalidate()
     End Sub
 
     ''' <summary>
