@@ -136,6 +136,22 @@ Public Module mCommon
     End Function
 
     ''' <summary>
+    ''' The form that gives whether the column is hidden and whether it is read-only in the places of
+    ''' read-only and the kind; the column is a text column.
+    ''' </summary>
+    Public Function AddDataGridViewColumn(ByVal colHeaderText As String, ByVal colDataPropertyName As String, ByVal colWidth As Integer,
+                                          ByVal colAlignment As DataGridViewContentAlignment, ByVal colHidden As Boolean, ByVal colReadOnly As Boolean,
+                                          Optional ByVal colFormat As String = "",
+                                          Optional ByVal colNullValue As Object = Nothing,
+                                          Optional ByVal colDataSource As Object = Nothing,
+                                          Optional ByVal colDisplayMember As String = "",
+                                          Optional ByVal colValueMember As String = "",
+                                          Optional ByVal colSortMode As DataGridViewColumnSortMode = DataGridViewColumnSortMode.Automatic) As DataGridViewColumn
+        Return AddDataGridViewColumn(colHeaderText, colDataPropertyName, colWidth, colAlignment, colReadOnly, GridColumnType.TextBox, colFormat,
+                                     colNullValue, colDataSource, colDisplayMember, colValueMember, colSortMode, colVisible:=Not colHidden)
+    End Function
+
+    ''' <summary>
     ''' Gives a grid and the columns it has the application's look.
     ''' </summary>
     Public Sub GridStyling(ByVal dgv As DataGridView)
