@@ -15,7 +15,9 @@ Public Class CalendarCell
     End Sub
 
     Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
-        MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+        ' Mono's text box cell puts its own text box in place of the grid's editing control (the date
+        ' picker, which it disposes); Mono's grid has placed the picker already.
+        If Type.GetType("Mono.Runtime") Is Nothing Then MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
         Dim picker As CalendarEditingControl = CType(DataGridView.EditingControl, CalendarEditingControl)
         If String.IsNullOrEmpty(dataGridViewCellStyle.Format) Then
             picker.Format = DateTimePickerFormat.Short
