@@ -44,6 +44,7 @@ Namespace P006
                     Find(Of TextBox)(f, "txtSearchString").Text = "copy"
                     Click(f, "btnSearch")
                     Assert.Equal(1, Find(Of DataGridView)(f, "dgvResults").Rows.Count)
+                    Assert.Equal({"Name", "Description"}, Find(Of DataGridView)(f, "dgvResults").Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Select(Function(c) c.HeaderText).ToArray())
                     SelectRow(f, 0)
                     OnForm("frmReportTemplate", Sub(template)
                                                     Assert.Equal("MSWord document, 7 bytes", Find(Of Label)(template, "lblDocument").Text)
