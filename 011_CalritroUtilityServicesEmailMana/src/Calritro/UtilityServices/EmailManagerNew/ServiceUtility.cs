@@ -36,6 +36,17 @@ namespace Calritro.UtilityServices.EmailManagerNew
             this.strAPIBaseUrl = emailAuth.apiBaseUrl; 
         }
 
+        static readonly object clientConfigLock = new object();
+
+        /// <summary>
+        /// A new WCF client. The campaign's batch threads make theirs at the same time, and Mono reads a client's
+        /// configuration through a cache that two threads must not fill at once.
+        /// </summary>
+        static T NewClient<T>() where T : new()
+        {
+            lock (clientConfigLock) return new T();
+        }
+
         public wcfExternalUtility.Authentication ExternalUtilityAuthentication
         {
             get
@@ -127,7 +138,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
             get
             {
                 // Each read opens a separate client that the caller owns and must close or abort.
-                ExternalUtilityServiceClient objWS = new ExternalUtilityServiceClient();
+                ExternalUtilityServiceClient objWS = NewClient<ExternalUtilityServiceClient>();
                 objWS.Endpoint.Address = new EndpointAddress(APIBaseUrl + "ExternalUtilityService.svc");
                 return objWS;
             }
@@ -137,7 +148,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
         {
             get
             {
-                UtilityServiceClient objWS = new UtilityServiceClient();
+                UtilityServiceClient objWS = NewClient<UtilityServiceClient>();
                 objWS.Endpoint.Address = new EndpointAddress(APIBaseUrl + "UtilityService.svc");
                 return objWS;
             }
@@ -161,7 +172,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
         {
             get
             {
-                wcfMarketing.MarketingServiceClient objWS = new wcfMarketing.MarketingServiceClient();
+                wcfMarketing.MarketingServiceClient objWS = NewClient<wcfMarketing.MarketingServiceClient>();
                 objWS.Endpoint.Address = new EndpointAddress(APIBaseUrl + "MarketingService.svc");
                 return objWS;
             }
@@ -171,7 +182,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
         {
             get
             {
-                wcfRental.RentalServiceClient objWS = new wcfRental.RentalServiceClient();
+                wcfRental.RentalServiceClient objWS = NewClient<wcfRental.RentalServiceClient>();
                 objWS.Endpoint.Address = new EndpointAddress(APIBaseUrl + "RentalService.svc");
                 return objWS;
             }
