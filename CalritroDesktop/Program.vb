@@ -18,10 +18,14 @@ Public Module Program
             shell = Start(args)
         Catch ex As Exception
             ' A refused login or a server out of reach ends the program with its message.
-            MessageBox.Show(ex.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ShowError(ex.Message)
             Exit Sub
         End Try
         Application.Run(shell)
+    End Sub
+
+    Private Sub ShowError(ByVal message As String)
+        MessageBox.Show(message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     ''' <summary>
@@ -76,7 +80,7 @@ Public Module Program
             ' Mono hands an exception of a form's Load to Application.ThreadException (.NET throws it from the Show that
             ' loads the form): the screen that cannot open says why and closes.
             Dim loadFailed As Threading.ThreadExceptionEventHandler = Sub(sender, e)
-                                                                           MessageBox.Show(e.Exception.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                                                           ShowError(e.Exception.Message)
                                                                            screen.Close()
                                                                        End Sub
             AddHandler Application.ThreadException, loadFailed
@@ -87,7 +91,7 @@ Public Module Program
                 If TypeOf screen Is frmBase Then screen.CalritroOwner = shell.MainForm
                 screen.Show()
             Catch ex As Exception
-                MessageBox.Show(ex.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ShowError(ex.Message)
             Finally
                 RemoveHandler Application.ThreadException, loadFailed
             End Try
