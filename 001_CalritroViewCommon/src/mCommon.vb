@@ -179,6 +179,8 @@ Public Module mCommon
             AddHandler dgv.RowLeave, AddressOf LeaveNewRow
             RemoveHandler dgv.Leave, AddressOf LeaveGrid
             AddHandler dgv.Leave, AddressOf LeaveGrid
+            RemoveHandler dgv.KeyDown, AddressOf DeleteRows
+            AddHandler dgv.KeyDown, AddressOf DeleteRows
         End If
     End Sub
 
@@ -201,9 +203,10 @@ Public Module mCommon
         Dim dgv As DataGridView = sender
         Dim view As DataView = If(dgv.DataSource Is Nothing, Nothing, TryCast(CType(dgv.BindingContext(dgv.DataSource, dgv.DataMember), CurrencyManager).List, DataView))
         If view Is Nothing OrElse e.RowIndex <> dgv.NewRowIndex OrElse dgv.Rows(e.RowIndex).DataBoundItem IsNot Nothing Then Return
+        ' The row is added with no new row in the grid: an empty table's grid would take that one's place as a row the user added.
         dgv.AllowUserToAddRows = False
-        dgv.AllowUserToAddRows = True
         enteredRow = view.Table.Rows.Add()
+        dgv.AllowUserToAddRows = True
         dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) DataRowOf(r) Is enteredRow).Cells(e.ColumnIndex)
     End Sub
 
@@ -224,6 +227,18 @@ Public Module mCommon
         dgv.CurrentCell = Nothing
         row.Delete()
         dgv.Invalidate()
+    End Sub
+
+    ''' <summary>
+    ''' No cell stays current in the rows a user deletes with Delete: Mono would make the row after them current, and when
+    ''' that is the new row, add a row in their place while they go.
+    ''' </summary>
+    Private Sub DeleteRows(ByVal sender As Object, ByVal e As KeyEventArgs)
+        Dim dgv As DataGridView = sender
+        Dim selected As List(Of DataGridViewRow) = dgv.SelectedRows.Cast(Of DataGridViewRow).ToList()
+        If e.KeyCode <> Keys.Delete OrElse dgv.CurrentRow Is Nothing OrElse Not selected.Contains(dgv.CurrentRow) Then Return
+        dgv.CurrentCell = Nothing
+        selected.ForEach(Sub(r) r.Selected = True)
     End Sub
 
     ''' <summary>

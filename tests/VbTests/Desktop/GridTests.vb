@@ -57,6 +57,37 @@ Namespace Desktop
         End Sub
 
         <Fact>
+        Public Sub ParametersTypedIntoTheEmptyGridOfANewExportCommandAreSavedButTheOneDeleted()
+            Run(Sub()
+                    Dim search As Form = Tab("frmDataExportRequestSearch")
+                    OnForm("frmDataExportRequest", Sub(f)
+                                                       Find(Of TextBox)(f, "txtName").Text = "Contacts By Site"
+                                                       Find(Of TextBox)(f, "txtSPName").Text = "spContactsBySite"
+                                                       Dim grid As DataGridView = Find(Of DataGridView)(f, "dgvDetails")
+                                                       Edit(grid, grid.NewRowIndex, 1, "Site")
+                                                       Assert.Equal(1, CType(grid.DataSource, DataView).Count)
+                                                       Edit(grid, 0, 2, "SiteID")
+                                                       Edit(grid, 0, 3, "Site")
+                                                       Edit(grid, grid.NewRowIndex, 1, "Created")
+                                                       Edit(grid, 1, 2, "CreatedDate")
+                                                       Edit(grid, 1, 3, "Date")
+                                                       Edit(grid, grid.NewRowIndex, 1, "Temp")
+                                                       grid.EndEdit()
+                                                       ' The user deletes the current (last) row with Delete.
+                                                       GetType(DataGridView).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New KeyEventArgs(Keys.Delete)})
+                                                       Click(f, "btnSave")
+                                                   End Sub)
+                    Click(search, "btnNew")
+                    Click(search, "btnClose")
+                End Sub, "Calritro.View.Utility", "frmDataExportRequestSearch")
+
+            Assert.Equal({"Changes saved successfully"}, Messages)
+            Dim command As Integer = fixture.Server.Store.Rows("ExportDataCommand", "CommandName = 'Contacts By Site'").Single()("CommandID")
+            Assert.Equal({"Site|SiteID|4", "Created|CreatedDate|3"},
+                         fixture.Server.Store.Rows("ExportDataParam", "CommandID = " & command).Select(Function(r) r("ParamDisplayName") & "|" & r("ParamSPName") & "|" & r("ParamType")).ToArray())
+        End Sub
+
+        <Fact>
         Public Sub TheDatePickedInADateCellFiltersTheExport()
             Dim csv As String = Path.Combine(fixture.Outbox, "created-from.csv")
             OnForm("frmDataExport", Sub(f)
