@@ -236,7 +236,7 @@ Public Module mCommon
     Private Sub DeleteRows(ByVal sender As Object, ByVal e As KeyEventArgs)
         Dim dgv As DataGridView = sender
         Dim selected As List(Of DataGridViewRow) = dgv.SelectedRows.Cast(Of DataGridViewRow).ToList()
-        If e.KeyCode <> Keys.Delete OrElse dgv.CurrentRow Is Nothing OrElse Not selected.Contains(dgv.CurrentRow) Then Return
+        If e.KeyCode <> Keys.Delete OrElse Not dgv.AllowUserToDeleteRows OrElse dgv.CurrentRow Is Nothing OrElse Not selected.Contains(dgv.CurrentRow) Then Return
         dgv.CurrentCell = Nothing
         selected.ForEach(Sub(r) r.Selected = True)
     End Sub
