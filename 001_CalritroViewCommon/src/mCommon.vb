@@ -235,8 +235,8 @@ Public Module mCommon
     ''' </summary>
     Private Sub DeleteRows(ByVal sender As Object, ByVal e As KeyEventArgs)
         Dim dgv As DataGridView = sender
+        If e.KeyCode <> Keys.Delete OrElse Not dgv.AllowUserToDeleteRows OrElse dgv.CurrentRow Is Nothing OrElse Not dgv.CurrentRow.Selected Then Return
         Dim selected As List(Of DataGridViewRow) = dgv.SelectedRows.Cast(Of DataGridViewRow).ToList()
-        If e.KeyCode <> Keys.Delete OrElse Not dgv.AllowUserToDeleteRows OrElse dgv.CurrentRow Is Nothing OrElse Not selected.Contains(dgv.CurrentRow) Then Return
         dgv.CurrentCell = Nothing
         selected.ForEach(Sub(r) r.Selected = True)
     End Sub
