@@ -76,7 +76,7 @@ namespace Calritro.APP.Utility
             {
                 var successUrl = string.Empty;
                 var authkey = string.Empty;
-                authkey = appData.UserID.ToString() + "|" + DateTime.Now.ToString("yyyyMMddhhmmss");
+                authkey = appData.UserID.ToString() + "|" + DateTime.Now.ToString("yyyyMMddHHmmss");
                 var encMgr = new EncryptionManager();
                 var encauthkey = encMgr.EncryptToString(authkey);
                 string authqstring = (string.IsNullOrEmpty(appData.QueryString) ? "?" : appData.QueryString + "&") + "auth=" + encauthkey;
@@ -84,7 +84,7 @@ namespace Calritro.APP.Utility
                 {
                     return CacheManagerUtil.GetCentralLoginURL() + "Account/AutoLogin" + authqstring;
                 }
-                return GetApplicationBaseUrl(appData.ApplicationID) + "Home/AutoLogin" + authqstring + "&fromurl=" + appData.FromUrl;
+                return GetApplicationBaseUrl(appData.ApplicationID) + "Home/AutoLogin" + authqstring + "&fromurl=" + HttpUtility.UrlEncode(appData.FromUrl);
             }
             catch (Exception ex)
             {
@@ -98,7 +98,7 @@ namespace Calritro.APP.Utility
             {
                 var successUrl = string.Empty;
                 var authkey = string.Empty;
-                authkey = appData.UserID.ToString() + "|" + DateTime.Now.ToString("yyyyMMddhhmmss");
+                authkey = appData.UserID.ToString() + "|" + DateTime.Now.ToString("yyyyMMddHHmmss");
                 var encMgr = new EncryptionManager();
                 var encauthkey = encMgr.EncryptToString(authkey);
                 return encauthkey;
@@ -151,7 +151,7 @@ namespace Calritro.APP.Utility
                 int itemCount = 0;
                 if (queryStringValues.Length > 1)
                 {
-                    long authQueryStringExpiryTime = long.Parse(DateTime.Now.AddSeconds(-1 * expirySeconds).ToString("yyyyMMddhhmmss"));
+                    long authQueryStringExpiryTime = long.Parse(DateTime.Now.AddSeconds(-1 * expirySeconds).ToString("yyyyMMddHHmmss"));
                     long authqueryStringDateTime = long.Parse(queryStringValues[1]);
                     if (authqueryStringDateTime < authQueryStringExpiryTime) { throw new Exception("Auth token expired"); }
                     data.UserID = Int32.Parse(queryStringValues[0]);
