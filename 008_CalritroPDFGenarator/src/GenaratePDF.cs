@@ -71,6 +71,7 @@ namespace Calritro.PDFGenarator
                 }
                 catch (Exception)
                 {
+                    throw;
                 }
             }
 
@@ -227,6 +228,7 @@ namespace Calritro.PDFGenarator
                 }
                 catch (Exception)
                 {
+                    throw;
                 }
             }
             return ls;
@@ -284,6 +286,8 @@ namespace Calritro.PDFGenarator
                         oSaleOrder.Customer.City = dr["City"].ToString();
                         oSaleOrder.Customer.PostCode = dr["PostCode"].ToString();
                         oSaleOrder.Customer.MobileNumber = dr["MobileNumber"].ToString();
+                        oSaleOrder.Customer.SaleOrderReference = dr["SaleOrderRef"].ToString();
+                        oSaleOrder.Customer.Phrase = dr["Phrase"].ToString();
 
                         if (dr["ConnectionID"].ToString() == "" || dr["ConnectionID"].ToString() == "0")
                         {
@@ -350,7 +354,8 @@ namespace Calritro.PDFGenarator
                             RolloverMonths = drConnectionDetails["RollOverMonths"].ToString(),
                             ContractStartDate = drConnectionDetails["ActivatedDate"].ToString(),
                             HandSet = drConnectionDetails["HandSet"].ToString(),
-                            WelcomeLetterTemplate = oTemplate
+                            WelcomeLetterTemplate = oTemplate,
+                            PhoneNumber = drConnectionDetails["PhoneNumber"].ToString()
                         });
                     }
                 }
@@ -407,6 +412,7 @@ namespace Calritro.PDFGenarator
                 }
                 catch (Exception)
                 {
+                    throw;
                 }
             }
 
