@@ -58,12 +58,17 @@ namespace Calritro.PDFGenarator
                 oProcess.StartInfo.WorkingDirectory = Path.GetDirectoryName(fileName);
                 oHTMLToPDFProc = oProcess;
                 oHTMLToPDFProc.Start();
+                System.Threading.Tasks.Task<string> errorTask = oHTMLToPDFProc.StandardError.ReadToEndAsync();
                 sOut = oHTMLToPDFProc.StandardOutput.ReadToEnd();
-                sErrorOut = oHTMLToPDFProc.StandardError.ReadToEnd();
+                sErrorOut = errorTask.Result;
                 oHTMLToPDFProc.WaitForExit(60000);
                 int status = oHTMLToPDFProc.ExitCode;
                 oHTMLToPDFProc.Close();
                 File.Delete(htmlPath);
+                if (status != 0 && !File.Exists(fileName))
+                {
+                    throw new InvalidOperationException("wkhtmltopdf exited with code " + status + ": " + sErrorOut);
+                }
             }
             catch (Exception ex)
             {
