@@ -440,6 +440,10 @@ namespace Calritro.PDFGenarator
 				string sDatabaseConnection = this.sConnection;
 				crAddress = new cAddress(sDatabaseConnection);
 				DataSet dsAddress = null;
+				if (e.Row.RowState == DataRowState.Deleted)
+				{
+					return;
+				}
 				dsAddress = crAddress.GetAddress((int) e.Row["AddressID"]);
 				// An empty or missing result adds nothing, so ds can end up with fewer address
 				// rows than rows saved.
@@ -959,8 +963,8 @@ namespace Calritro.PDFGenarator
 
 
 		/// <summary>
-		/// Insert and Update run the shared commands as configured, so their connection is replaced
-		/// here.
+		/// Insert, Update and Delete run the shared commands as configured, so their connection is
+		/// replaced here.
 		/// </summary>
 		protected int ExecuteNonQuery(SqlCommandType sct)
 		{						
@@ -976,6 +980,7 @@ namespace Calritro.PDFGenarator
 					cmdExecute=sqlUpdate;
 					break;
 				case SqlCommandType.Delete:
+					cmdExecute=sqlDelete;
 					break;
 			}
 
@@ -1017,6 +1022,7 @@ namespace Calritro.PDFGenarator
 					cmdExecute=sqlUpdate;
 					break;
 				case SqlCommandType.Delete:
+					cmdExecute=sqlDelete;
 					break;
 			}
 
