@@ -26,6 +26,7 @@ namespace Calritro.PDFGenarator
 
         public DataSet ListWelcomeLetterRulesForSaleOrder(int SiteID)
         {
+            ClearParameters();
             AddParameter(SqlCommandType.Select, "@SiteID", SiteID);
 
             AddCommandText(SqlCommandType.Select, CommandType.StoredProcedure, "ListWelcomeLetterRulesForSaleOrder");
@@ -36,6 +37,7 @@ namespace Calritro.PDFGenarator
 
         public DataSet GetWelcomeLetterTemplatesSaleOrder(int SaleOrderID)
         {
+            ClearParameters();
             AddParameter(SqlCommandType.Select, "@SaleOrderID", SaleOrderID);
 
             AddCommandText(SqlCommandType.Select, CommandType.StoredProcedure, "GetWelcomeLetterTemplatesSaleOrder");
@@ -84,6 +86,7 @@ namespace Calritro.PDFGenarator
         /// </summary>
         public DataSet GetSaleOrderDetails(string SaleOrderID)
         {
+            ClearParameters();
             AddParameter(SqlCommandType.Select, "@SaleOrderID", SaleOrderID);
             AddCommandText(SqlCommandType.Select, CommandType.StoredProcedure, "LoadWelcomeLetterCustomerDetails");
             DataSet dsWelcomeLetterDetails = ExecuteSelect("tblWelcomeLetterCustomerDetails");
@@ -109,6 +112,7 @@ namespace Calritro.PDFGenarator
         /// </summary>
         public DataSet GetSaleOrderDetailsByID(string SaleOrderID, int welcomeLetterID)
         {
+            ClearParameters();
             AddParameter(SqlCommandType.Select, "@SaleOrderID", SaleOrderID);
             AddParameter(SqlCommandType.Select, "@TemplateID", welcomeLetterID);
             AddCommandText(SqlCommandType.Select, CommandType.StoredProcedure, "LoadWelcomeLetterCustomerDetailsByID");
