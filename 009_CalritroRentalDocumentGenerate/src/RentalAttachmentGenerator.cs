@@ -130,8 +130,8 @@ private bool GenerateInvoice(int InvoiceID, string criteria, string DocumentPath
 			ReportPrinter = ((!string.IsNullOrEmpty(printerValue)) ? printerValue.ToString() : "");
 		}
 		Invoice(InvoiceID, cuzReporTemlID, intDocType, siteID, isPDF, isHtml, ReportPrinter, DocumentPath);
-		// True only means no exception escaped. Invoice catches its own errors and the file list
-		// it returns is discarded.
+		// True only means no exception escaped. Invoice logs and rethrows its errors, and the file
+		// list it returns is discarded.
 		return true;
 	}
 	catch (Exception ex)
@@ -151,13 +151,14 @@ private bool GenerateInvoice(int InvoiceID, string criteria, string DocumentPath
 
 /// <summary>
 /// Builds the invoice PDF into dir and returns the file names that were added. Errors are logged
-/// and a partial list is returned.
+/// and rethrown.
 /// </summary>
 private List<string> Invoice(int invoiceID, int CustomizableReportTemplateID, int intCustomizableReportDocTypeID, int SiteID, bool pdfGen, bool htmlGen, string ReportPrinter, string dir)
 {
 	List<string> filenamelist = new List<string>();
 	string templateNameFull = "";
 	List<string> result;
+	ReportDocument rptDoc = null;
 	try
 	{
 		LogManager.LogConsoleErrorWithData(new Calritro.APP.Utility.Models.LogDetail
@@ -306,7 +307,7 @@ private List<string> Invoice(int invoiceID, int CustomizableReportTemplateID, in
 				bool bShowSiteAddress = false;
 				bool bLogoRequired = false;
 				bool bShowPaymentTerms = false;
-				ReportDocument rptDoc = null;
+				rptDoc = null;
 				DataRow cmSettings = ((CompanyDetailAccess.CompanyInfo != null && CompanyDetailAccess.CompanyInfo.Rows.Count > 0) ? CompanyDetailAccess.CompanyInfo.Rows[0] : null);
 				DataRow companySetting = cmSettings;
 				companySetting = cmSettings;
@@ -568,9 +569,15 @@ private List<string> Invoice(int invoiceID, int CustomizableReportTemplateID, in
 			Exception = ex,
 			Message = "SelfBillInvoice"
 		}, invoiceID);
+		throw;
 	}
 	finally
 	{
+		if (rptDoc != null)
+		{
+			rptDoc.Close();
+			rptDoc.Dispose();
+		}
 		// The template file is removed even when printing fails, so no .docx is left in dir.
 		if (!string.IsNullOrEmpty(templateNameFull) && File.Exists(templateNameFull))
 		{
@@ -603,6 +610,7 @@ private bool GeneratePrintDocument(RentalDocumentType doctype, int rentalbooking
                 {
                     if (printresult.BusinessObjectList != null && printresult.BusinessObjectList.Count() > 0)
                     {
+                        bool allGenerated = true;
                         foreach (var objprintresult in printresult.BusinessObjectList)
                         {
                             byte[] obj = objprintresult.DocumentData;
@@ -612,12 +620,14 @@ private bool GeneratePrintDocument(RentalDocumentType doctype, int rentalbooking
                             // other shape throws on the cast.
                             var cresult =(List<string[,]>) DocumentGenerateUtility.Decompress_Gzip(obj);
                             var finalcontent = this.ProcessDocumentTemplateHtml(tmpldata, mapdata, cresult);
-                            GeneratePdf(finalcontent, savepath, processorType, wkhtmltopdfpath, orientation);
+                            if (string.IsNullOrEmpty(finalcontent) || !GeneratePdf(finalcontent, savepath, processorType, wkhtmltopdfpath, orientation))
+                            {
+                                allGenerated = false;
+                            }
                         }
 
-                        // True is returned once documents were requested, even if an individual
-                        // PDF failed, because the GeneratePdf result is ignored.
-                        return true;
+                        // True is returned only when every requested document produced a PDF.
+                        return allGenerated;
                     }
                 }
             }
@@ -823,7 +833,7 @@ public string ProcessDocumentTemplateHtml(List<RentalCustomizableReportTemplateM
             Message = "ProcessDocumentTemplateHtml"
         }, template);
     }
-    // An empty string is returned on any failure or null input, and callers still render it.
+    // An empty string is returned on any failure or null input.
     return "";
 }
 public bool GeneratePdf(string htmlcontent, string path, int processorType, string wkhtmltopdfpath, RentalDocOrientation orientation)

@@ -91,6 +91,11 @@ namespace CrystalDecisions.CrystalReports.Engine
             ReportPdf.Write(this, fileName);
         }
 
+        public void Close()
+        {
+            Data.Clear();
+        }
+
         public virtual void PrintToPrinter(int nCopies, bool collated, int startPageN, int endPageN)
         {
             string pdf = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") + ".pdf");
