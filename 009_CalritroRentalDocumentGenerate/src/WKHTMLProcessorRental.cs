@@ -44,12 +44,12 @@ namespace Calritro.RentalDocumentGenerate
                     // The footer is written as its own standalone HTML page because the tool loads
                     // it from a file passed via --footer-html.
                     footer = "<!doctype html><html><head><script></script></head><body>" + footers.First().ToString() + "</body></html>";
-                    footerFilePath = Path.Combine(Path.GetDirectoryName(fileName), "footer.html");
+                    footerFilePath = Path.Combine(Path.GetDirectoryName(fileName), Guid.NewGuid().ToString() + "_footer.html");
                     File.WriteAllText(footerFilePath, footer);
                 }
 
                 // A fresh GUID name keeps concurrent calls writing to the same folder from
-                // clobbering each other's body file; footer.html has a fixed name.
+                // clobbering each other's body file; the footer file gets its own GUID name too.
                 var id = Guid.NewGuid().ToString();
                 string htmlFilePath = Path.Combine(Path.GetDirectoryName(fileName), id + ".html");
                  File.WriteAllText(htmlFilePath, html);
@@ -80,18 +80,23 @@ namespace Calritro.RentalDocumentGenerate
                     }
                 };
                 process1.Start();
-                // Standard output is read to the end before standard error, and both are kept so
-                // they appear in the error log if a later step throws.
+                // Standard error is read in the background while standard output is read to the end,
+                // and both are kept so they appear in the error log if a later step throws.
+                var errorTaskWK = process1.StandardError.ReadToEndAsync();
                 outputWK = process1.StandardOutput.ReadToEnd();
-                errorWK = process1.StandardError.ReadToEnd();
-                // The wait is capped at 60 seconds; the exit code is read but never checked, so a
-                // failed render does not raise here.
+                errorWK = errorTaskWK.Result;
+                // The wait is capped at 60 seconds; a non-zero exit code raises when no PDF was
+                // written.
                 process1.WaitForExit(60000);
                 int exitCodeWK = process1.ExitCode;
                 process1.Close();
                 File.Delete(htmlFilePath);
                 if (footer != null)
                     File.Delete(footerFilePath);
+                if (exitCodeWK != 0 && !File.Exists(fileName))
+                {
+                    throw new InvalidOperationException("wkhtmltopdf exited with code " + exitCodeWK + ": " + errorWK);
+                }
             }
             catch (Exception ex)
             {
