@@ -314,6 +314,16 @@ namespace Calritro.UtilityServices.EmailManager
             {
                 LogManager.LogConsoleErrorWithData(new LogDetail() { Exception = ex, Message = "SelfBillInvoice" }, SelfBillId);
             }
+            finally
+            {
+                rptDetails.Close();
+                rptDetails.Dispose();
+                if (rptDocument != null)
+                {
+                    rptDocument.Close();
+                    rptDocument.Dispose();
+                }
+            }
             return null;
 
         }
@@ -329,6 +339,7 @@ namespace Calritro.UtilityServices.EmailManager
         {
             List<string> AttachmentPaths = new List<string>();
             string ReportTemplateFile = "";
+            ReportDocument crystal = null;
             try
             {
                 LogManager.LogConsoleErrorWithData(new LogDetail() { Exception = new Exception("Invoice Attachement"), Message = "Start" }, invoiceID);
@@ -480,7 +491,7 @@ namespace Calritro.UtilityServices.EmailManager
                         bool IsFreeTextOnly = false;
                         bool HideVat = false;
 
-                        ReportDocument crystal = null;
+                        crystal = null;
                         DataRow drComp = (Program.CompanyInfo != null && Program.CompanyInfo.Rows.Count > 0) ? Program.CompanyInfo.Rows[0] : null;
                         DataRow drCompany = drComp;
                         DataRow dr1 = drCompany;
@@ -726,6 +737,11 @@ namespace Calritro.UtilityServices.EmailManager
             }
             finally
             {
+                if (crystal != null)
+                {
+                    crystal.Close();
+                    crystal.Dispose();
+                }
                 // Runs on success and failure alike, so the written template never outlives the
                 // call.
                 if (!string.IsNullOrEmpty(ReportTemplateFile) && File.Exists(ReportTemplateFile))
@@ -938,9 +954,9 @@ namespace Calritro.UtilityServices.EmailManager
         public static string AccountStatement_ByReport(int cusID, DataSet ReportData, int SiteID, DateTime fromDate, DateTime ToDate, bool isOutstanding, bool useCusCurrency, bool isDealer, decimal SalesLedgerBalance, decimal PurchLedgerBalance, decimal OutstandingBalance, decimal mClosingBalance, bool CalculateClosingBalance, string dir)
         {
              string attachmentPath = "";
+             Reports.ReportClass crystal = null;
              try
              {
-                 Reports.ReportClass crystal = null;
                  int intAFormat = 0;
                  int currencyID = 0;
                  int documentCurrencyID = 0;
@@ -1069,8 +1085,9 @@ namespace Calritro.UtilityServices.EmailManager
 
                  string fileName = "AcctSttmt.pdf";
                  // Statements with the same reference in the same directory overwrite each other.
+                 // Characters not allowed in a file name become "_", so "N/A" gives "N_A.pdf".
                  if (!string.IsNullOrEmpty(endCustomerReference))
-                     fileName = endCustomerReference + ".pdf";
+                     fileName = string.Join("_", endCustomerReference.Split(Path.GetInvalidFileNameChars())) + ".pdf";
 
                  if (!string.IsNullOrEmpty(dir))
                  {
@@ -1083,6 +1100,14 @@ namespace Calritro.UtilityServices.EmailManager
              {
                  LogManager.LogConsoleErrorWithData(new LogDetail() { Exception = ex, Message = "AccountStatement_ByReport" }, cusID);
              }
+             finally
+             {
+                 if (crystal != null)
+                 {
+                     crystal.Close();
+                     crystal.Dispose();
+                 }
+             }
 
              return attachmentPath;
          }
@@ -1094,6 +1119,7 @@ namespace Calritro.UtilityServices.EmailManager
         internal static List<string> Receipt(int InvoiceID, int siteID, string dirName)
         {
             DataSet ds = new DataSet();
+            Reports.ReportClass rptClass = null;
             int invoicePrinting = 0;
             List<string> attchfileList = new List<string>();
             try
@@ -1162,7 +1188,7 @@ namespace Calritro.UtilityServices.EmailManager
                         // The first row's discount is shown with two decimals, so 5 becomes
                         // "5.00". A DBNull value throws.
                         parameterValue[5].Value = string.Format("{0:0.00}", Convert.ToDouble(ds.Tables[0].Rows[0]["PromotionDiscount"]));
-                        Reports.ReportClass rptClass = new Reports.rptInvoicePrinting();
+                        rptClass = new Reports.rptInvoicePrinting();
                         dsdatasourse = ServiceUtility.MainService.InvoicePayments(InvoiceID, ServiceUtility.DealerCode);
                         // The payments subreport needs its data before export. CurrencySub is set
                         // on that subreport by name below.
@@ -1192,6 +1218,14 @@ namespace Calritro.UtilityServices.EmailManager
             catch (Exception ex)
             {
                 LogManager.LogConsoleErrorWithData(new LogDetail() { Exception = ex, Message = "EmailReceipt" }, InvoiceID);
+            }
+            finally
+            {
+                if (rptClass != null)
+                {
+                    rptClass.Close();
+                    rptClass.Dispose();
+                }
             }
             return attchfileList;
         }
