@@ -272,8 +272,8 @@ namespace Calritro.UtilityServices.EmailManagerNew
                         Destination = new Amazon.SimpleEmail.Model.Destination
                         {
                             ToAddresses = em.To.ToList(),
-                            CcAddresses = new List<string> { em.CC },
-                            BccAddresses = new List<string> { em.BCC }
+                            CcAddresses = string.IsNullOrEmpty(em.CC) ? new List<string>() : new List<string> { em.CC },
+                            BccAddresses = string.IsNullOrEmpty(em.BCC) ? new List<string>() : new List<string> { em.BCC }
                         },
                         Message = new Amazon.SimpleEmail.Model.Message
                         {

@@ -1,7 +1,8 @@
 // Stand-in for Amazon.SimpleEmail.AmazonSimpleEmailServiceClient (AWSSDK.SimpleEmail, not served).
 // Instead of Amazon SES it hands each message to the SMTP server named by the appSettings
 // AmazonSESSmtpHost and AmazonSESSmtpPort (the local mail receiver), with a Message-ID made here,
-// and returns that id as SES returns its message id; a message with no recipient is refused, as SES refuses it.
+// and returns that id as SES returns its message id; a message with no recipient, or with an empty address, is
+// refused, as SES refuses it.
 // The credentials and region are not checked.
 using System;
 using System.Configuration;
@@ -26,9 +27,9 @@ namespace Amazon.SimpleEmail
             using (MailMessage mail = new MailMessage())
             {
                 mail.From = new MailAddress(request.Source);
-                request.Destination.ToAddresses.ForEach(a => Add(mail.To, a));
-                request.Destination.CcAddresses.ForEach(a => Add(mail.CC, a));
-                request.Destination.BccAddresses.ForEach(a => Add(mail.Bcc, a));
+                request.Destination.ToAddresses.ForEach(a => mail.To.Add(a));
+                request.Destination.CcAddresses.ForEach(a => mail.CC.Add(a));
+                request.Destination.BccAddresses.ForEach(a => mail.Bcc.Add(a));
                 if (mail.To.Count + mail.CC.Count + mail.Bcc.Count == 0)
                     throw new InvalidOperationException("The message must include at least one recipient email address.");
                 mail.Subject = request.Message.Subject.Data;
@@ -38,12 +39,6 @@ namespace Amazon.SimpleEmail
                 smtp.Send(mail);
             }
             return new SendEmailResponse { MessageId = messageId };
-        }
-
-        private static void Add(MailAddressCollection addresses, string address)
-        {
-            if (!string.IsNullOrEmpty(address))
-                addresses.Add(address);
         }
 
         public void Dispose()
