@@ -17,14 +17,15 @@ namespace Calritro.UtilityServices.EmailManager
     class Program
     {
         /// <summary>
-        /// These static fields are filled once by LoadBasicData. They stay null if loading fails,
-        /// and each send's EmailGenerator is made from them.
+        /// These static fields are filled once by LoadBasicData; if loading fails, Main stops before
+        /// any send. Each send's EmailGenerator is made from them.
         /// </summary>
         public static DataTable CompanyInfo;
         public static DataTable Sites;
         public static wcfUtilityService.SystemSetting[] sysSettings;
         public static DataSet dsSiteChanel;
         public static DataSet dsChannel;
+        private static bool basicDataLoaded;
         public static DataSet BaseData;
 
         /// <summary>
@@ -52,6 +53,11 @@ namespace Calritro.UtilityServices.EmailManager
             // This must run before any send so that the settings and company data are in place for
             // the first round of mail.
             LoadBasicData();
+            if (!basicDataLoaded)
+            {
+                Console.WriteLine("Base data not loaded, stopping: " + DateTime.Now);
+                return;
+            }
             Console.WriteLine("loaded data: " + DateTime.Now);
             Send(email => email.SendRentalEmail(EmailCategory.Rental));
             Send(email => email.sendPendingEmails(EmailCategory.General));
@@ -148,7 +154,7 @@ namespace Calritro.UtilityServices.EmailManager
             {
 
                 // Passes 0 as the first argument along with the dealer code. When the call returns
-                // no tables, the settings stay unset and sending still goes ahead.
+                // no tables, the settings stay unset and sending does not start.
                 var ds = ServiceUtility.MainService.GetBaseDataForEmail(0, ServiceUtility.DealerCode);
                 BaseData = ds;
                 if (ds == null || ds.Tables == null || ds.Tables.Count == 0)
@@ -172,11 +178,11 @@ namespace Calritro.UtilityServices.EmailManager
                 sysSettings = objUtil.BusinessObjectList;
                 dsSiteChanel = ServiceUtility.MainService.CustomizableReportSiteChannelList(0, ServiceUtility.DealerCode);
                 dsChannel = ServiceUtility.MainService.ChannelList(ServiceUtility.DealerCode);
+                basicDataLoaded = true;
             }
             catch (Exception ex)
             {
-                // Any exception here is only logged, and startup continues with whatever fields
-                // were already assigned.
+                // Any exception here is logged, and Main stops before sending any mail.
                 LogManager.LogConsoleErrorWithData(new LogDetail { Exception = ex, Message = "LoadBasicData" }, null);
             }
         }

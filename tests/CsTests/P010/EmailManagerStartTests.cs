@@ -25,12 +25,12 @@ namespace Calritro.Tests.P010
         }
 
         [Fact]
-        public void Start_without_the_server_logs_the_failures_and_still_ends_on_quit()
+        public void Start_without_the_server_logs_the_failure_and_stops_before_any_send()
         {
             string log = Path.Combine(EmailManagerRun.ProgramDir, "Logs", "General.D001.log");
             long before = File.Exists(log) ? new FileInfo(log).Length : 0;
 
-            Assert.Contains("loaded data", EmailManagerRun.StartAndQuit());
+            Assert.Contains("Base data not loaded, stopping", EmailManagerRun.StartAndQuit());
 
             string written;
             using (var reader = new StreamReader(log))
@@ -39,7 +39,7 @@ namespace Calritro.Tests.P010
                 written = reader.ReadToEnd();
             }
             Assert.Contains("LoadBasicData", written);
-            Assert.Contains("Program.Send", written);
+            Assert.DoesNotContain("Program.Send", written);
         }
     }
 }
