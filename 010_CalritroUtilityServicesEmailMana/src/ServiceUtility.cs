@@ -161,8 +161,10 @@ namespace Calritro.UtilityServices.EmailManager
             {
                 // The same client instance is returned to every caller, so closing or disposing it
                 // affects all later users of this property.
-                if (utilityclient == null)
+                if (utilityclient == null || utilityclient.State == CommunicationState.Faulted)
                 {
+                    if (utilityclient != null)
+                        utilityclient.Abort();
                     utilityclient = new Calritro.UtilityServices.EmailManager.wcfUtilityService.UtilityServiceClient();
                     // The base URL must end with a slash for the same reason as the external
                     // utility endpoint.
