@@ -34,5 +34,18 @@ namespace Calritro.Tests.EmailJobs
                 Assert.Equal(new[] { 2, 2 }, new[] { 107, 108 }.Select(id => run.Status(id)));
             }
         }
+
+        [Fact]
+        public void AStatementForACustomerWithoutAReferenceIsNamedNA()
+        {
+            using (var run = new EmailManagerRun())
+            {
+                run.Server.Store.Rows("tblCustomer", "CustomerID = 2")[0]["CustomerReference"] = "";
+                run.Start();
+
+                Assert.Equal("N_A.pdf", run.MailTo("accounts@northwind.example.test").Attachments.Single().ContentDisposition.FileName);
+                Assert.Equal(2, run.Status(107));
+            }
+        }
     }
 }

@@ -184,6 +184,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
             DataRow dr = null;
             DataRow drSite = null;
             CrystalDecisions.CrystalReports.Engine.ReportDocument rptCompany = new rptCommissionStatmentDetails();
+            CrystalDecisions.CrystalReports.Engine.ReportDocument rptSelfBillInvoice = null;
 
             try
             {
@@ -244,7 +245,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
                     // Example: vatPer "20" gives "VAT 20%". An empty value leaves plain "VAT".
                     vatText += (string.IsNullOrEmpty(vatPer) ? "" : " " + vatPer + "%");
 
-                    CrystalDecisions.CrystalReports.Engine.ReportDocument rptSelfBillInvoice;
+                    rptSelfBillInvoice = null;
 
                     if (alternateFormat == 0)
                         rptSelfBillInvoice = new rptSelfBilledInvoice();
@@ -314,12 +315,23 @@ namespace Calritro.UtilityServices.EmailManagerNew
             {
                 logMan.LogConsoleErrorWithData(new Calritro.APP.Utility.Models.LogDetail { Exception = e, Message = "SelfBillInvoice" }, SelfBillId);
             }
+            finally
+            {
+                if (rptSelfBillInvoice != null)
+                {
+                    rptSelfBillInvoice.Close();
+                    rptSelfBillInvoice.Dispose();
+                }
+                rptCompany.Close();
+                rptCompany.Dispose();
+            }
             return null;
         }
 
         public List<string> Invoice(int invoiceID, int CustomizableReportTemplateID, int intCustomizableReportDocTypeID, int SiteID, bool pdfGen, bool htmlGen, string ReportPrinter, string dir)
         {
             string fullFileName = "";
+            CrystalDecisions.CrystalReports.Engine.ReportDocument rptInvoice = null;
             List<string> retundFile = new List<string>();
             try
             {
@@ -440,7 +452,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
                         bool bLogoNotRequired = false;
 
 
-                        CrystalDecisions.CrystalReports.Engine.ReportDocument rptInvoice = null;
+                        rptInvoice = null;
 
                         DataRow dr = CompanyInfo != null && CompanyInfo.Rows.Count > 0 ? CompanyInfo.Rows[0] : null;
                         DataRow row = dr;
@@ -659,6 +671,11 @@ namespace Calritro.UtilityServices.EmailManagerNew
             }
             finally
             {
+                if (rptInvoice != null)
+                {
+                    rptInvoice.Close();
+                    rptInvoice.Dispose();
+                }
                 // The template .docx written from the database is removed whether generation
                 // succeeded or threw. fullFileName stays empty until the bytes are written, so
                 // nothing is deleted before that point.
@@ -844,6 +861,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
 
         public string AccountStatement_ByReport(int cusID, DataSet ReportData, int SiteID, DateTime fromDate, DateTime ToDate, bool isOutstanding, bool useCusCurrency, bool isDealer, decimal SalesLedgerBalance, decimal PurchLedgerBalance, decimal OutstandingBalance, decimal mClosingBalance, bool CalculateClosingBalance, string dir)
         {
+            CrystalDecisions.CrystalReports.Engine.ReportDocument rptAccountStatment = null;
             try
             {
                 DataRow drSite = Sites.AsEnumerable().Select(s => s).Where(s => s.Field<int>("SiteID") == SiteID).SingleOrDefault();
@@ -880,7 +898,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
                 if (ss != null) isHidecreditLimit = (string.IsNullOrEmpty(ss.Value) ? false : Convert.ToBoolean(ss.Value));
 
 
-                CrystalDecisions.CrystalReports.Engine.ReportDocument rptAccountStatment = null;
+                rptAccountStatment = null;
 
                 DataTable dt = CompanyInfo;
                 dr = dt != null && dt.Rows.Count > 0 ? dt.Rows[0] : null;
@@ -975,9 +993,10 @@ namespace Calritro.UtilityServices.EmailManagerNew
 
                 string attachmentPath = ("AcctSttmt.pdf");
                 // When a customer was found, companyNo is never empty, since it falls back to
-                // "N/A". The file is then named after the reference, for example "N/A.pdf".
+                // "N/A". The file is then named after the reference, with characters not allowed
+                // in a file name replaced by "_", for example "N_A.pdf".
                 if (!string.IsNullOrEmpty(companyNo))
-                    attachmentPath = companyNo + ".pdf";
+                    attachmentPath = string.Join("_", companyNo.Split(Path.GetInvalidFileNameChars())) + ".pdf";
                 if (!string.IsNullOrEmpty(dir))
                 {
                     attachmentPath = dir + "\\" + attachmentPath;
@@ -991,6 +1010,14 @@ namespace Calritro.UtilityServices.EmailManagerNew
 
                 logMan.LogConsoleErrorWithData(new Calritro.APP.Utility.Models.LogDetail { Exception = e, Message = "AccountStatement_ByReport" }, cusID);
             }
+            finally
+            {
+                if (rptAccountStatment != null)
+                {
+                    rptAccountStatment.Close();
+                    rptAccountStatment.Dispose();
+                }
+            }
 
             // Failure returns an empty string, not null as the self-bill and despatch methods do.
             return "";
@@ -998,6 +1025,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
 
         internal List<string> Receipt(int InvoiceID, int siteID, string dirName)
         {
+            CrystalDecisions.CrystalReports.Engine.ReportDocument rptInvoicePrinting = null;
             DataSet dsInvoicePrinting = new DataSet();
             int PrintAlwaysRecepient = 1;
             List<string> fileName = new List<string>();
@@ -1053,7 +1081,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
                         // becomes "3.50".
                         parameterObject[5].Value = string.Format("{0:0.00}", Convert.ToDouble(dsInvoicePrinting.Tables[0].Rows[0]["PromotionDiscount"]));
 
-                        CrystalDecisions.CrystalReports.Engine.ReportDocument rptInvoicePrinting = new rptInvoicePrinting();
+                        rptInvoicePrinting = new rptInvoicePrinting();
 
                         dsInvoicePayments = serUtil.MainService.InvoicePayments(InvoiceID, serUtil.DealerCode);
 
@@ -1092,6 +1120,14 @@ namespace Calritro.UtilityServices.EmailManagerNew
             catch (Exception e)
             {
                 logMan.LogConsoleErrorWithData(new Calritro.APP.Utility.Models.LogDetail { Exception = e, Message = "EmailReceipt" }, InvoiceID);
+            }
+            finally
+            {
+                if (rptInvoicePrinting != null)
+                {
+                    rptInvoicePrinting.Close();
+                    rptInvoicePrinting.Dispose();
+                }
             }
             return fileName;
         }
