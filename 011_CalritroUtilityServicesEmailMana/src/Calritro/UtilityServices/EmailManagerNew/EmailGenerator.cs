@@ -1049,7 +1049,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
                             // The campaign template is looked up by the queue entry's OwnerID,
                             // which is the campaign ID.
                             var emailTempResults = serUtil.ExternalUtility.CampaignEmailTemplateList(param.OwnerID, serUtil.ExternalUtilityAuthentication);
-                            if (emailTempResults != null)
+                            if (emailTempResults != null && emailTempResults.BusinessObjectList != null && emailTempResults.BusinessObjectList.Count() > 0)
                             {
                                 // Only the first template returned for the campaign is used.
                                 wcfExternalUtility.CampaignEmailTemplate CampaignTempDetails = emailTempResults.BusinessObjectList[0];
@@ -1131,6 +1131,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
                                             // lambda captures its own slice rather than the last
                                             // one.
                                             var batchthread = new Thread(() => ManageCampaignBatchEmails(threadprospects, cmpinfo, emailQ, CampaignTempDetails, useamazon, businessres.PendingProspectCount));
+                                            batchthread.Start();
 
                                             threads.Add(batchthread);
                                         }
@@ -2026,7 +2027,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
                                             Directory.CreateDirectory(addPath);
                                             foreach (RentalDocumentGenerate.wcfRental.RentalDocument md in result.Documents)
                                             {
-                                                String pdfPath = addPath + "\\" + System.DateTime.Now.Ticks.ToString() + ".pdf";
+                                                String pdfPath = addPath + "\\" + Guid.NewGuid().ToString() + ".pdf";
                                                 File.WriteAllBytes(pdfPath, md.RentalDocumentPath);
                                                 attPaths.Add(pdfPath);
                                                 email.AttachementPaths.Add(pdfPath);
