@@ -423,7 +423,7 @@ Public Class frmBaseNew
                 objTempTab.Text = MyBase.Text
             End If
 
-            'TFS 3838 - Customer Enquiry form is the tabbed form, 
+            'Customer Enquiry form is the tabbed form, 
             '           If we open another form from this form we don't want to open another tab 
             If (Me.Name <> "frmCustomerCall" And Me.Name <> "frmCustomerSearchSimple") Then
                 If (CType(frmMainTabbed.tcMain, TabControl).TabPages.ContainsKey(objTempTab.Name)) Then
@@ -440,7 +440,7 @@ Public Class frmBaseNew
 
                     Exit Sub
                 End If
-            Else 'TFS 3838 - Customer Enquiry entry form is the tabbed form,
+            Else 'Customer Enquiry entry form is the tabbed form,
                 'Prevent multiple opens of this form.
                 'Repeated clicks can load several instances, so each time check if this form exists and if present dispose this instance
                 Dim intNoOfTimesFormIsopenDuringDbClick As Integer = 0, intProtectFromMultipleOpens As Integer = 0

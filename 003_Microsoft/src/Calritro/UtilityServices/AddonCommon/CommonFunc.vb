@@ -275,7 +275,7 @@ Public Class CommonFunc
     End Function
 
     ''' <summary>
-    '''This function clear the existing width and height of logo1 image in subreports and set the width and Height as per image type(made fix for the JIRA SAL-982)
+    '''This function clear the existing width and height of logo1 image in subreports and set the width and Height as per image type
     ''' </summary>
     ''' <param name="oReportObject"></param>
     ''' <param name="dsCompany"></param>
