@@ -25,7 +25,7 @@ Public Class frmBaseNew
         Try
             ' If the company table or its first row is missing, the exception is swallowed and the
             ' designer background stays.
-            If CType(cSession.CompanyData, DataSet).Tables("tblCompany").Rows(0)("bTestSystem") = True Then
+            If cSession.CompanyData.Tables("tblCompany").Rows(0)("bTestSystem") = True Then
                 Me.BackgroundImage = WinResourceFile.test_sub_page_background
             Else
                 Me.BackgroundImage = WinResourceFile.ss_inner_bg
@@ -40,7 +40,7 @@ Public Class frmBaseNew
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
         Try
-            If CType(cSession.CompanyData, DataSet).Tables("tblCompany").Rows(0)("bTestSystem") = True Then
+            If cSession.CompanyData.Tables("tblCompany").Rows(0)("bTestSystem") = True Then
                 Me.BackgroundImage = WinResourceFile.test_sub_page_background
             Else
                 Me.BackgroundImage = WinResourceFile.ss_inner_bg

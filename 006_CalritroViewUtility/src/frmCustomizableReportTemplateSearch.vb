@@ -111,7 +111,7 @@ Public Class frmCustomizableReportTemplateSearch
                 frm.IsDoubleBufferEnabled = False
                 ' The editor receives the grid row itself. Only the first selected row is passed,
                 ' even when several are selected.
-                frm.drIN = CType(dgvResults, DataGridView).SelectedRows.Item(0)
+                frm.drIN = dgvResults.SelectedRows.Item(0)
                 frm.StartPosition = FormStartPosition.CenterParent
                 ' ShowDialog blocks until the editor closes, so the search that follows picks up
                 ' its saves.
@@ -140,7 +140,7 @@ Public Class frmCustomizableReportTemplateSearch
             Try
                 If (dgvResults.Rows.Count > 0) Then
                     Dim frm As frmReportTemplate = New frmReportTemplate
-                    frm.drIN = CType(dgvResults, DataGridView).SelectedRows.Item(0)
+                    frm.drIN = dgvResults.SelectedRows.Item(0)
                     ' NewCopy makes the editor start from the selected row as a copy rather than
                     ' editing it in place.
                     frm.NewCopy = True
