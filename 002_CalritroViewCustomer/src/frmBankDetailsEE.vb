@@ -238,7 +238,7 @@ Public Class frmBankDetailsEE
             Dim EnableControl As Boolean = False
             ' If the right is refused, the fields are disabled. Any exception is swallowed and
             ' leaves the fields as they were.
-            EnableControl = Common.frmUserRightsValidate.VerifyUserRight(1026, 2, Common.cSession.LogedInEmployeeID, True)
+            EnableControl = Common.frmUserRightsValidate.VerifyUserRight(1026, Common.UserAccessRight.AccessLevelReadAdd, Common.cSession.LogedInEmployeeID, True)
             DesableBankDetail(EnableControl)
         Catch ex As Exception
 

@@ -401,7 +401,7 @@ Public Class frmUserCredentials
     End Sub
     Private Sub EnableUnlock()
         If frmUserRightsValidate.VerifyUserRight(203, _
-                                          2, _
+                                          UserAccessRight.AccessLevelReadAdd, _
                                           cSession.LogedInEmployeeID, _
                                           False) Then
             If isLockedUser Then

@@ -56,7 +56,7 @@ Partial Public Class frmRequestProgress
                             lstTMobileConnectionID.Add(kvp.Key)
                         End If
 
-                        If kvp.Value = 14 Then
+                        If kvp.Value = EE_EBUSINESS_PROCESS_ID Then
                             lstEEConnectionID.Add(kvp.Key)
                         End If
 
