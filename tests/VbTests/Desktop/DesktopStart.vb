@@ -114,8 +114,7 @@ Namespace Desktop
         End Function
 
         Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
-            For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible AndAlso o.Enabled AndAlso CBool(Field(o, "shown_raised")) AndAlso Not answered.Contains(o)).ToArray()
-                Dim window As Form = f
+            For Each window As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible AndAlso o.Enabled AndAlso CBool(Field(o, "shown_raised")) AndAlso Not answered.Contains(o)).ToArray()
                 Dim kind As String = window.GetType().Name
                 Dim i As Integer = handlers.FindIndex(Function(h) h.Key = kind)
                 If kind = "MessageBoxForm" Then
