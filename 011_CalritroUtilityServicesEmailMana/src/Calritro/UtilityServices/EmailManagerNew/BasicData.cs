@@ -44,18 +44,18 @@ namespace Calritro.UtilityServices.EmailManagerNew
             wcfUtilityService.SystemSettingSearchParams objSysSearchPrm = new wcfUtilityService.SystemSettingSearchParams();
             // Only these setting IDs are requested, so a new document setting must be added here
             // to be fetched.
-            objSysSearchPrm.SystemSettingID = new int[] { 121,
-                                                          130,
-                                                          6,
-                                                          16,
-                                                          53,
-                                                          108,
-                                                          109,
-                                                          48,
-                                                          81,
-                                                          63,
-                                                          120,
-                                                          116,
+            objSysSearchPrm.SystemSettingID = new int[] { (int)SysName.Use_A_F1_Invoice_Format,
+                                                          (int)SysName.Apply_VAT_percentage,
+                                                          (int)SysName.Print_Always_Recepient,
+                                                          (int)SysName.DisplaySiteAddressInDocuments,
+                                                          (int)SysName.Display_Vatreg_Number,
+                                                          (int)SysName.Use_A_F1_StatementFormat,
+                                                          (int)SysName.HideCreditLimit,
+                                                          (int)SysName.Use_Alternative_Invoice,
+                                                          (int)SysName.Use_Alternative_CreditNote,
+                                                          (int)SysName.Print_Site_Address_On_Invoice,
+                                                          (int)SysName.DisplayPaymentTermsOnInvoice,
+                                                          (int)SysName.LogoNotRequired,
                                                           5,
                                                           1040
                                                         };
