@@ -157,12 +157,12 @@ namespace Calritro.UtilityServices.EmailManagerNew
                                     doc.LoadXml(emailDynamicData);
                                     // Only the first Receiver, UserEmail and ReferenceNO found at
                                     // depth three are read. A missing node gives an empty string.
-                                    XmlNodeList helpers1 = doc.SelectNodes("/*/*/Receiver[1]");
-                                    XmlNodeList helpers2 = doc.SelectNodes("/*/*/UserEmail[1]");
-                                    XmlNodeList helpers3 = doc.SelectNodes("/*/*/ReferenceNO[1]");
-                                    string emailReceiver = helpers1 != null && helpers1.Count > 0 ? helpers1[0].InnerText.Trim() : "";
-                                    string emailSender = helpers2 != null && helpers2.Count > 0 ? helpers2[0].InnerText.Trim() : "";
-                                    string referenceNo = helpers3 != null && helpers3.Count > 0 ? helpers3[0].InnerText.Trim() : "";
+                                    XmlNodeList receiverNodes = doc.SelectNodes("/*/*/Receiver[1]");
+                                    XmlNodeList userEmailNodes = doc.SelectNodes("/*/*/UserEmail[1]");
+                                    XmlNodeList referenceNoNodes = doc.SelectNodes("/*/*/ReferenceNO[1]");
+                                    string emailReceiver = receiverNodes != null && receiverNodes.Count > 0 ? receiverNodes[0].InnerText.Trim() : "";
+                                    string emailSender = userEmailNodes != null && userEmailNodes.Count > 0 ? userEmailNodes[0].InnerText.Trim() : "";
+                                    string referenceNo = referenceNoNodes != null && referenceNoNodes.Count > 0 ? referenceNoNodes[0].InnerText.Trim() : "";
 
                                     // Receipt (17) and welcome letter (18) emails can take their
                                     // recipient from the EmailAddress entry in the criteria when
@@ -330,8 +330,8 @@ namespace Calritro.UtilityServices.EmailManagerNew
                         XmlDocument doc = new XmlDocument();
                         doc.XmlResolver = null;
                         doc.LoadXml(xmlString);
-                        XmlNodeList helpers3 = doc.SelectNodes("/*/*/SaleOrderReference[1]");
-                        string soReference = helpers3 != null && helpers3.Count > 0 ? helpers3[0].InnerText.Trim() : "";
+                        XmlNodeList saleOrderReferenceNodes = doc.SelectNodes("/*/*/SaleOrderReference[1]");
+                        string soReference = saleOrderReferenceNodes != null && saleOrderReferenceNodes.Count > 0 ? saleOrderReferenceNodes[0].InnerText.Trim() : "";
                         // The first pass fills in the #COMPANY#, #REF# and #SALEREF# placeholders.
                         // The second pass blanks any that are still present, for example when a
                         // filled value itself contained a placeholder.
