@@ -310,7 +310,6 @@ private List<string> Invoice(int invoiceID, int CustomizableReportTemplateID, in
 				rptDoc = null;
 				DataRow cmSettings = ((CompanyDetailAccess.CompanyInfo != null && CompanyDetailAccess.CompanyInfo.Rows.Count > 0) ? CompanyDetailAccess.CompanyInfo.Rows[0] : null);
 				DataRow companySetting = cmSettings;
-				companySetting = cmSettings;
 				string reportName = "";
 				// Invoice type 1 (invoice) and 2 (credit note) read their layout number from
 				// different settings. Other types keep layout 1 and are saved as DOC.pdf.
@@ -800,28 +799,23 @@ public string ProcessDocumentTemplateHtml(List<RentalCustomizableReportTemplateM
             var lstParentTags = MatchWithTagAll(htm.ToString(), "@@", "\\(\\)@@");
             foreach (var para in startTags)
             {
-                string vstr = para;
-                htm = htm.Replace(vstr, "");
+                htm = htm.Replace(para, "");
             }
 
             foreach (var para in endTags)
             {
-                string vstr = para;
-                htm = htm.Replace(vstr, "");
+                htm = htm.Replace(para, "");
             }
             foreach (var para in lstTags)
             {
-                string vstr = para;
-                htm = htm.Replace(vstr, "");
+                htm = htm.Replace(para, "");
             }
             foreach (var para in lstParentTags)
             {
-                string vstr = para;
-                htm = htm.Replace(vstr, "");
+                htm = htm.Replace(para, "");
             }
 
-            string value = htm.ToString();
-            return value;
+            return htm.ToString();
         }
 
     }

@@ -210,8 +210,6 @@ namespace Calritro.UtilityServices.EmailManager
                 DataRow drCompany = (Program.CompanyInfo != null && Program.CompanyInfo.Rows.Count > 0) ? Program.CompanyInfo.Rows[0] : null;
                 dr = drCompany;
 
-                dr = drCompany;
-
                 // Without a company row no report is produced and null is returned.
                 if (dr != null)
                 {
@@ -495,7 +493,6 @@ namespace Calritro.UtilityServices.EmailManager
                         DataRow drComp = (Program.CompanyInfo != null && Program.CompanyInfo.Rows.Count > 0) ? Program.CompanyInfo.Rows[0] : null;
                         DataRow drCompany = drComp;
                         DataRow dr1 = drCompany;
-                        dr1 = drCompany;
                         string fileName = "";
                         // Only invoices and credit notes read a format setting. Other invoice
                         // types keep format 1 and are exported as DOC.pdf.
@@ -1151,7 +1148,6 @@ namespace Calritro.UtilityServices.EmailManager
                         DataRow drComp = (Program.CompanyInfo != null && Program.CompanyInfo.Rows.Count > 0) ? Program.CompanyInfo.Rows[0] : null;
                         DataRow drCompany = drComp;
                         DataRow dr = drCompany;
-                        dr = drCompany;
                         DataRow drFilterSite = Program.Sites.AsEnumerable().Select(s => s).Where(s => s.Field<int>("SiteID") == siteID).SingleOrDefault();
 
                         if (dr != null)
