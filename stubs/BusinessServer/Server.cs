@@ -37,7 +37,7 @@
 //       using (var server = BusinessServer.Server.Start(outboxDir)) { ...; server.Store ...; }
 //   It then reads the contracts of the part assemblies in the test's own bin folder.
 //   From a shell: MONO_IOMAP=all mono stubs/BusinessServer/bin/Debug/BusinessServer.exe [--outbox DIR] [BINDIR...]
-//   (without BINDIR it reads every */src/bin/Debug and */bin/Debug of the checkout; the outbox defaults to
+//   (without BINDIR it reads every */bin/Debug of the checkout; the outbox defaults to
 //   out/outbox in the checkout); "quit" on its input stops it.
 using System;
 using System.Collections.Generic;
@@ -102,7 +102,7 @@ namespace BusinessServer
             if (dirs.Count == 0)
             {
                 var root = Root();
-                dirs.AddRange(Directory.GetDirectories(root).SelectMany(d => new[] { Path.Combine(d, "src", "bin", "Debug"), Path.Combine(d, "bin", "Debug") }).Where(Directory.Exists));
+                dirs.AddRange(Directory.GetDirectories(root).Select(d => Path.Combine(d, "bin", "Debug")).Where(Directory.Exists));
             }
             using (var server = Start(outbox, dirs.ToArray()))
             {

@@ -15,7 +15,7 @@ namespace Calritro.Tests.EmailJobs
     /// </summary>
     sealed class EmailManagerRun : IDisposable
     {
-        public static readonly string ProgramDir = Path.Combine(Root(), "010_CalritroUtilityServicesEmailMana", "src", "bin", "Debug");
+        public static readonly string ProgramDir = Path.Combine(Root(), "Calritro.UtilityServices.EmailManager", "bin", "Debug");
         readonly string outbox = Path.Combine(Path.GetTempPath(), "emailjobs-" + Guid.NewGuid().ToString("N"));
         public Server Server { get; private set; }
 
