@@ -52,9 +52,8 @@ Public Class CustomPannel
     Private Sub DrawRoundedRectangle(ByVal e As PaintEventArgs)
         Dim g As Graphics = e.Graphics
 
-        ' The border follows the area being repainted, and ResizeRedraw makes that the whole
-        ' client area after a resize.
-        Dim bounds As New Rectangle(e.ClipRectangle.X, e.ClipRectangle.Y, e.ClipRectangle.Width, e.ClipRectangle.Height)
+        ' The border follows the whole client area, whatever part of it is being repainted.
+        Dim bounds As New Rectangle(Me.ClientRectangle.X, Me.ClientRectangle.Y, Me.ClientRectangle.Width, Me.ClientRectangle.Height)
 
         Dim p As New Pen(Me.ForeColor)
 
@@ -92,6 +91,7 @@ Public Class CustomPannel
         arcRect.X = borderRect.Left
         g.DrawArc(p, arcRect, 90, 90)
         g.DrawLine(p, X, Y + CInt(Diameter / 2), X, Y + Height - CInt(Diameter / 2))
+        p.Dispose()
     End Sub
 End Class
 End Namespace
