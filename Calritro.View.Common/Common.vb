@@ -572,11 +572,14 @@ Public Module Common
             End If
             totCredit = 0
             totDebit = 0
+            Dim objSum As Object
             If dsReportData.Tables("tblMain").Columns.Contains("CreditAmount") = True Then
-                totCredit = dsReportData.Tables("tblMain").Compute("sum(CreditAmount)", "")
+                objSum = dsReportData.Tables("tblMain").Compute("sum(CreditAmount)", "")
+                If Not IsDBNull(objSum) Then totCredit = objSum
             End If
             If dsReportData.Tables("tblMain").Columns.Contains("DebitAmount") = True Then
-                totDebit = dsReportData.Tables("tblMain").Compute("sum(DebitAmount)", "")
+                objSum = dsReportData.Tables("tblMain").Compute("sum(DebitAmount)", "")
+                If Not IsDBNull(objSum) Then totDebit = objSum
             End If
             For Each dr As DataRow In dsReportData.Tables("tblMain").Rows
                 dr.BeginEdit()
@@ -671,7 +674,7 @@ Public Module Common
                     End If
                 End If
             End If
-            TempFolderName = System.IO.Path.Combine(System.IO.Path.GetTempPath, cSession.LogedInEmployeeID + CustomizableReportTypeID)
+            TempFolderName = System.IO.Path.Combine(System.IO.Path.GetTempPath, cSession.LogedInEmployeeID & "_" & CustomizableReportTypeID)
             If Not System.IO.Directory.Exists(TempFolderName) Then
                 System.IO.Directory.CreateDirectory(TempFolderName)
             End If
@@ -980,6 +983,7 @@ Public Module Common
 
                     End If
 
+                    strValue = strValue.Replace("&", "&amp;").Replace(">", "&gt;").Replace("<", "&lt;").Replace("'", "&apos;").Replace("""", "&quot;")
                     modifiedXmlData = modifiedXmlData.Replace(cData, strValue)
                 End If
             Next
@@ -999,7 +1003,7 @@ Public Module Common
             NewInvoiceExportPath = Path.Combine(Path.GetDirectoryName(TemplateFileName), "INV.odt")
 
             Using docstrm As New ICSharpCode.SharpZipLib.Zip.ZipInputStream(System.IO.File.OpenRead(TemplateFileName))
-                Using zstrmupdate As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(System.IO.File.OpenWrite(NewInvoiceExportPath))
+                Using zstrmupdate As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(System.IO.File.Create(NewInvoiceExportPath))
                     While Not (InlineAssignHelper(entryupdate, docstrm.GetNextEntry())) Is Nothing
                         newentry = New ICSharpCode.SharpZipLib.Zip.ZipEntry(entryupdate.Name)
                         newentry.DateTime = createdDtTime
@@ -1050,6 +1054,7 @@ Public Module Common
                     processPrint.StartInfo.Arguments = "-writer -pt """ & cSession.RepairTokenPrinter & """ """ & NewInvoiceExportPath & """"
                     processPrint.Start()
                     processPrint.WaitForExit()
+                    processPrint.Dispose()
 
                 Next
             Else
@@ -1275,6 +1280,7 @@ Public Module Common
                         End If
                     End If
 
+                    strValue = strValue.Replace("&", "&amp;").Replace(">", "&gt;").Replace("<", "&lt;").Replace("'", "&apos;").Replace("""", "&quot;")
                     modifiedXmlData = modifiedXmlData.Replace(cData, strValue)
                 End If
             Next
@@ -1294,7 +1300,7 @@ Public Module Common
             NewInvoiceExportPath = Path.Combine(Path.GetDirectoryName(TemplateFileName), "INV.odt")
 
             Using docstrm As New ICSharpCode.SharpZipLib.Zip.ZipInputStream(System.IO.File.OpenRead(TemplateFileName))
-                Using zstrmupdate As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(System.IO.File.OpenWrite(NewInvoiceExportPath))
+                Using zstrmupdate As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(System.IO.File.Create(NewInvoiceExportPath))
                     While Not (InlineAssignHelper(entryupdate, docstrm.GetNextEntry())) Is Nothing
                         newentry = New ICSharpCode.SharpZipLib.Zip.ZipEntry(entryupdate.Name)
                         newentry.DateTime = createdDtTime
@@ -1355,6 +1361,7 @@ Public Module Common
                         processPrint.StartInfo.Arguments = "-writer -pt """ & cSession.ReportPrinter & """ """ & NewInvoiceExportPath & """"
                         processPrint.Start()
                         processPrint.WaitForExit()
+                        processPrint.Dispose()
 
                     Next
                 Else
@@ -1613,7 +1620,7 @@ Public Module Common
                 'Printing label directly
                 wordApp.ActivePrinter = cSession.BoxLabelPrinter
 
-                wordDoc.PrintOut(Background:=True, Copies:=cprintnumber)
+                wordDoc.PrintOut(Background:=False, Copies:=cprintnumber)
 
             End If
 
@@ -1893,6 +1900,7 @@ Public Module Common
                         End If
                     End If
 
+                    strValue = strValue.Replace("&", "&amp;").Replace(">", "&gt;").Replace("<", "&lt;").Replace("'", "&apos;").Replace("""", "&quot;")
                     modifiedXmlData = modifiedXmlData.Replace(cData, strValue)
                 End If
             Next
@@ -1913,7 +1921,7 @@ Public Module Common
             NewInvoiceExportPath = Path.Combine(Path.GetDirectoryName(TemplateFileName), "LABEL.odt")
 
             Using docstrm As New ICSharpCode.SharpZipLib.Zip.ZipInputStream(System.IO.File.OpenRead(TemplateFileName))
-                Using zstrmupdate As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(System.IO.File.OpenWrite(NewInvoiceExportPath))
+                Using zstrmupdate As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(System.IO.File.Create(NewInvoiceExportPath))
                     While Not (InlineAssignHelper(entryupdate, docstrm.GetNextEntry())) Is Nothing
                         newentry = New ICSharpCode.SharpZipLib.Zip.ZipEntry(entryupdate.Name)
                         newentry.DateTime = createdDtTime
@@ -1964,6 +1972,7 @@ Public Module Common
                     processPrint.StartInfo.Arguments = "-writer -pt """ & cSession.BoxLabelPrinter & """ """ & NewInvoiceExportPath & """"
                     processPrint.Start()
                     processPrint.WaitForExit()
+                    processPrint.Dispose()
 
                 Next
             Else
@@ -2318,7 +2327,7 @@ Public Module Common
             If ctl.Controls.Count > 0 Then
                 HideToolstripButtonControl(ctl, controlName)
             Else
-                Exit For
+                Continue For
             End If
         Next
     End Sub
