@@ -30,6 +30,7 @@ Partial Public Class CustomDealPanel
         ' afterwards.
         DealDescriptionFont = Me.Font
         DealPriceFont = Me.Font
+        DealGPFont = Me.Font
 
     End Sub
 
@@ -218,6 +219,8 @@ Partial Public Class CustomDealPanel
         stringFormat.Trimming = StringTrimming.EllipsisCharacter
         Dim DrawBrush As Brush = New SolidBrush(_DealTitleColor)
         e.Graphics.DrawString(DealTitle, DealTitleFont, DrawBrush, Rect, stringFormat)
+        DrawBrush.Dispose()
+        stringFormat.Dispose()
     End Sub
 
     Private Sub PaintDescription(e As System.Windows.Forms.PaintEventArgs)
@@ -228,6 +231,8 @@ Partial Public Class CustomDealPanel
         stringFormat.Trimming = StringTrimming.EllipsisCharacter
         Dim DrawBrush As Brush = New SolidBrush(_DealDescriptionColor)
         e.Graphics.DrawString(DealDescription, DealDescriptionFont, DrawBrush, Rect, stringFormat)
+        DrawBrush.Dispose()
+        stringFormat.Dispose()
     End Sub
 
     Private Sub PaintPrice(e As System.Windows.Forms.PaintEventArgs)
@@ -238,6 +243,8 @@ Partial Public Class CustomDealPanel
         stringFormat.Trimming = StringTrimming.EllipsisCharacter
         Dim DrawBrush As Brush = New SolidBrush(_DealPriceColor)
         e.Graphics.DrawString(DealPrice, DealPriceFont, DrawBrush, Rect, stringFormat)
+        DrawBrush.Dispose()
+        stringFormat.Dispose()
     End Sub
 
     Private Sub PaintGP(e As System.Windows.Forms.PaintEventArgs)
@@ -249,6 +256,8 @@ Partial Public Class CustomDealPanel
         stringFormat.Trimming = StringTrimming.EllipsisCharacter
         Dim DrawBrush As Brush = New SolidBrush(_DealGPColor)
         e.Graphics.DrawString(DealGP, DealGPFont, DrawBrush, Rect, stringFormat)
+        DrawBrush.Dispose()
+        stringFormat.Dispose()
     End Sub
     Private Sub PaintHandsetImage(e As System.Windows.Forms.PaintEventArgs)
         If HandsetImage IsNot Nothing Then
