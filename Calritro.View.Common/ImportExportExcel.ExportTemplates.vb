@@ -48,10 +48,11 @@ Partial Public Class ImportExportExcel
             XlWorkBook.Save()
             Clear(True, fileName)
         Catch ex As Exception
+            Clear(False, "")
             Throw ex
         End Try
 
-        Return False
+        Return True
     End Function
 
     ''' <summary>
@@ -65,7 +66,7 @@ Partial Public Class ImportExportExcel
 
             GetColumnNamesList(sheet, idx, columnNamesList)
 
-            If pPriceBookCombinationCommissionList IsNot Nothing Then
+            If pPriceBookCombinationCommissionList IsNot Nothing AndAlso pPriceBookCombinationCommissionList.Count > 0 Then
                 Dim rowIdx As Integer = 0
                 'Declare Array with RowCount and ColumnCount
                 Dim arrayData(pPriceBookCombinationCommissionList.Count, idx) As Object
@@ -133,10 +134,11 @@ Partial Public Class ImportExportExcel
             XlWorkBook.Save()
             Clear(True, fileName)
         Catch ex As Exception
+            Clear(False, "")
             Throw ex
         End Try
 
-        Return False
+        Return True
     End Function
 
     Private Sub FillProductCommissionDetails(ByVal pPriceBookCommissionList As List(Of PriceBookCommission), ByVal pProductDepartmentList As List(Of ReferenceData), ByVal pProductCategryList As List(Of ReferenceData), ByVal pPriceBookID As Integer, ByVal sheet As Microsoft.Office.Interop.Excel.Worksheet)
@@ -146,7 +148,7 @@ Partial Public Class ImportExportExcel
 
             GetColumnNamesList(sheet, idx, columnNamesList)
 
-            If pPriceBookCommissionList IsNot Nothing Then
+            If pPriceBookCommissionList IsNot Nothing AndAlso pPriceBookCommissionList.Count > 0 Then
                 Dim rowIdx As Integer = 0
                 'Declare Array with RowCount and ColumnCount
                 Dim arrayData(pPriceBookCommissionList.Count, idx) As Object
@@ -352,6 +354,10 @@ Partial Public Class ImportExportExcel
             Clear(True, fileName)
 
         Catch ex As Exception
+            Try
+                Clear(False, "")
+            Catch
+            End Try
             Return False
         Finally
             ' The temp file is deleted whether the export succeeded or failed.
