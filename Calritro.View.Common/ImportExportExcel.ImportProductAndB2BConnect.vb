@@ -65,6 +65,7 @@ Partial Public Class ImportExportExcel
             XlWorkBook.Save()
             Clear(True, fileName)
         Catch ex As Exception
+            Clear(False, "")
             Throw ex
         End Try
 
@@ -104,6 +105,7 @@ Partial Public Class ImportExportExcel
             XlWorkBook.Save()
             Clear(False, fileName)
         Catch ex As Exception
+            Clear(False, "")
             Throw ex
         End Try
     End Sub
@@ -131,12 +133,14 @@ Partial Public Class ImportExportExcel
                 End If
             Next
 
+            If sheetConnIndex = 0 Then Throw New Exception("Invalid File Imported")
             sheet = CType(XlWorkBook.Sheets(sheetConnIndex), Excel.Worksheet)
             b2bDS = GetB2BConnectionsFromSheet(sheet)
 
             XlWorkBook.Save()
             Clear(True, fileName)
         Catch ex As Exception
+            Clear(False, "")
             Throw ex
         End Try
 
@@ -265,6 +269,7 @@ Partial Public Class ImportExportExcel
             Return True
 
         Catch ex As Exception
+            Clear(False, "")
             Throw ex
         End Try
     End Function
@@ -314,8 +319,10 @@ Partial Public Class ImportExportExcel
                 ' The target starts at row 2, below the header, and ends at row + 1. For example,
                 ' 3 written rows fill rows 2 to 4. Excel writes only the part of the larger array
                 ' that fits the range, so the unused tail is dropped.
-                rangeType = sheet.Range(GetColumnLetter(0) & "" & CStr(2), GetColumnLetter(totalColumns - 1) & "" & (row + 1).ToString)
-                rangeType.Value2 = connectionDetailsArray
+                If row > 0 Then
+                    rangeType = sheet.Range(GetColumnLetter(0) & "" & CStr(2), GetColumnLetter(totalColumns - 1) & "" & (row + 1).ToString)
+                    rangeType.Value2 = connectionDetailsArray
+                End If
             End If
 
             ' Locked only takes effect once the sheet is protected below. Connection ID is hidden
