@@ -210,7 +210,7 @@ Partial Public Class ImportExportExcel
                             pMultiArray(rowcount, columns(50)) = ""
                         End If
                     Else
-                        pMultiArray(rowcount, columns(50)) = "'"
+                        pMultiArray(rowcount, columns(50)) = ""
                     End If
                     rowcount += 1
                 Next
@@ -219,8 +219,10 @@ Partial Public Class ImportExportExcel
                 ' and one column larger than this range, and Excel writes only the part that fits.
                 ' Filling the whole block with one Value2 assignment takes a single interop call
                 ' instead of one per cell.
-                Dim Range As Excel.Range = sheet.Range(GetColumnLetter(0) & "" & 2, GetColumnLetter(ColumnCount - 1) & "" & (pProductTemplate.ProductList.Length() + 1).ToString())
-                Range.Value2 = pMultiArray
+                If pProductTemplate.ProductList.Length() > 0 Then
+                    Dim Range As Excel.Range = sheet.Range(GetColumnLetter(0) & "" & 2, GetColumnLetter(ColumnCount - 1) & "" & (pProductTemplate.ProductList.Length() + 1).ToString())
+                    Range.Value2 = pMultiArray
+                End If
             End If
             ' Locked takes effect only once ProtectSheet runs below. With financial details on,
             ' every column except ID is editable. Without them, ID and every consumer and purchase
@@ -316,7 +318,7 @@ Partial Public Class ImportExportExcel
             Dim ColumnCount As Integer
             Dim ColumnNames As List(Of String)
             GetColumnNamesList(sheet, ColumnCount, ColumnNames)
-            If Not IsNothing(pProductTemplate.ProductCategoryList) Then
+            If Not IsNothing(pProductTemplate.ProductCategoryList) AndAlso pProductTemplate.ProductCategoryList.Length() > 0 Then
                 Dim rowcount As Integer = 0
                 Dim pMultiArray(pProductTemplate.ProductCategoryList.Length(), ColumnCount) As Object
                 Dim columns() As Integer = GetProductCategoryColumnIndexArray(ColumnNames, 0)
@@ -412,7 +414,7 @@ Partial Public Class ImportExportExcel
             Dim ColumnCount As Integer
             Dim ColumnNames As List(Of String)
             GetColumnNamesList(sheet, ColumnCount, ColumnNames)
-            If Not IsNothing(pProductTemplate.ProductClassList) Then
+            If Not IsNothing(pProductTemplate.ProductClassList) AndAlso pProductTemplate.ProductClassList.Length() > 0 Then
                 Dim rowcount As Integer = 0
                 Dim pMultiArray(pProductTemplate.ProductClassList.Length(), ColumnCount) As Object
                 Dim columns() As Integer = GetProductClassColumnIndexArray(ColumnNames, 0)
