@@ -203,17 +203,17 @@ Partial Public Class ImportExportExcel
 
                 Dim ProductCategoryColumnIndex() As Integer = GetProductCategoryColumnIndexArray(columnNames, 1)
                 ' The department list must already be filled by GetProductDepartmentFromSheet. If
-                ' no department rows were read it is Nothing, and ToList throws.
-                Dim pProductDepartmentList As List(Of wsStockAPI.ProductDepartment) = pProductTemplate.ProductDepartmentList.ToList
+                ' no department rows were read it is Nothing, and an empty list is used instead.
+                Dim pProductDepartmentList As List(Of wsStockAPI.ProductDepartment) = If(pProductTemplate.ProductDepartmentList Is Nothing, New List(Of wsStockAPI.ProductDepartment), pProductTemplate.ProductDepartmentList.ToList)
 
                 For countINT As Integer = 1 To RowCount
                     Dim OProductCategory As New wsStockAPI.ProductCategory()
                     With OProductCategory
                         .ObjectID = IIf(IsNullOrEmpty(arrayOfVals(countINT, ProductCategoryColumnIndex(0))), CLng(0), arrayOfVals(countINT, ProductCategoryColumnIndex(0)))
                         ' Matches the department by name without regard to case. A blank cell
-                        ' becomes an empty string through CStr, so it can only match a department
+                        ' is treated as an empty string, so it can only match a department
                         ' whose name was also blank.
-                        Dim oProductDepartment As wsStockAPI.ProductDepartment = pProductDepartmentList.Find(Function(o) (o.Name.ToUpper = CStr(arrayOfVals(countINT, ProductCategoryColumnIndex(1))).ToUpper))
+                        Dim oProductDepartment As wsStockAPI.ProductDepartment = pProductDepartmentList.Find(Function(o) (o.Name.ToUpper = If(CStr(arrayOfVals(countINT, ProductCategoryColumnIndex(1))), String.Empty).ToUpper))
                         ' With no match, the category gets a new empty department rather than
                         ' Nothing.
                         .ProductDepartment = New wsStockAPI.ProductDepartment
