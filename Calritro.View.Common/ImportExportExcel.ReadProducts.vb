@@ -124,7 +124,7 @@ Partial Public Class ImportExportExcel
                         If Not PopulatedSalesAccountCodesList Is Nothing Then
                             ' Matches on either the account code or the description, and the
                             ' first match wins. The stored value is always the account code.
-                            SalesAccountCodes = PopulatedSalesAccountCodesList.Find(Function(item) (item.AccountCode = dataArray(index, productColumnIndexArray(9))) OrElse (item.Description = dataArray(index, productColumnIndexArray(9))))
+                            SalesAccountCodes = PopulatedSalesAccountCodesList.Find(Function(item) (item.AccountCode = Convert.ToString(dataArray(index, productColumnIndexArray(9)))) OrElse (item.Description = Convert.ToString(dataArray(index, productColumnIndexArray(9)))))
                         End If
                         ' A match with an empty account code is treated the same as no match.
                         If Not SalesAccountCodes Is Nothing AndAlso Not String.IsNullOrEmpty(SalesAccountCodes.AccountCode) Then
@@ -135,7 +135,7 @@ Partial Public Class ImportExportExcel
 
                         Dim costAccountCodes As AccountCodes = Nothing
                         If Not PopulatedCostAccountCodesList Is Nothing Then
-                            costAccountCodes = PopulatedCostAccountCodesList.Find(Function(item) (item.AccountCode = dataArray(index, productColumnIndexArray(10))) OrElse (item.Description = dataArray(index, productColumnIndexArray(10))))
+                            costAccountCodes = PopulatedCostAccountCodesList.Find(Function(item) (item.AccountCode = Convert.ToString(dataArray(index, productColumnIndexArray(10)))) OrElse (item.Description = Convert.ToString(dataArray(index, productColumnIndexArray(10)))))
                         End If
                         If Not costAccountCodes Is Nothing AndAlso Not String.IsNullOrEmpty(costAccountCodes.AccountCode) Then
                             .CostAccountCodeName = costAccountCodes.AccountCode
