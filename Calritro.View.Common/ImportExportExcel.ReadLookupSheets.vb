@@ -104,7 +104,7 @@ Partial Public Class ImportExportExcel
                 ' Length counts every cell, so dividing by the column count gives the rows: 12
                 ' cells across 2 columns give 6 rows. This holds only while columnCount equals the
                 ' number of columns in the used range.
-                Dim rowCount As Integer = CInt(values.Length / columnCount)
+                Dim rowCount As Integer = CInt(values.Length / columnCount) - 1
                 ' Adjustment 1 turns the 0-based list position into the 1-based column of the
                 ' values array, so a header at position 1 reads column 2. An absent header gives
                 ' column 0, below the array's lower bound, so both headers must be present.
@@ -170,7 +170,7 @@ Partial Public Class ImportExportExcel
 
             If values IsNot Nothing AndAlso values.OfType(Of Object).ToList().Count > 0 Then
                 ' Rows are cells divided by columns: 30 cells across 3 columns give 10 rows.
-                Dim rowCount As Integer = CInt(values.Length / columnCount)
+                Dim rowCount As Integer = CInt(values.Length / columnCount) - 1
                 Dim returnColIndexArray() As Integer = GetSaleAccountCodeColumnIndexArray(columnNames, 1)
 
                 For i As Integer = 1 To rowCount
@@ -234,7 +234,7 @@ Partial Public Class ImportExportExcel
             If values IsNot Nothing AndAlso values.OfType(Of Object).ToList().Count > 0 Then
                 ' 30 cells across 3 columns give 10 rows; columnCount must match the width of the
                 ' used range.
-                Dim rowCount As Integer = CInt(values.Length / columnCount)
+                Dim rowCount As Integer = CInt(values.Length / columnCount) - 1
                 Dim returnColIndexArray() As Integer = GetCostAccountCodeColumnIndexArray(columnNames, 1)
 
                 For i As Integer = 1 To rowCount
@@ -296,7 +296,7 @@ Partial Public Class ImportExportExcel
 
             If values IsNot Nothing AndAlso values.OfType(Of Object).ToList().Count > 0 Then
                 ' 20 cells across 2 columns give 10 rows.
-                Dim rowCount As Integer = CInt(values.Length / columnCount)
+                Dim rowCount As Integer = CInt(values.Length / columnCount) - 1
                 Dim returnColIndexArray() As Integer = GetReplenishingFormulaColumnIndexArray(columnNames, 1)
 
                 For i As Integer = 1 To rowCount
@@ -354,7 +354,7 @@ Partial Public Class ImportExportExcel
 
             If values IsNot Nothing AndAlso values.OfType(Of Object).ToList().Count > 0 Then
                 ' 20 cells across 2 columns give 10 rows.
-                Dim rowCount As Integer = CInt(values.Length / columnCount)
+                Dim rowCount As Integer = CInt(values.Length / columnCount) - 1
                 Dim returnColIndexArray() As Integer = GetTariffProfitabilityColumnIndexArray(columnNames, 1)
 
                 For i As Integer = 1 To rowCount
@@ -411,7 +411,7 @@ Partial Public Class ImportExportExcel
 
             If values IsNot Nothing AndAlso values.OfType(Of Object).ToList().Count > 0 Then
                 ' 20 cells across 2 columns give 10 rows.
-                Dim rowCount As Integer = CInt(values.Length / columnCount)
+                Dim rowCount As Integer = CInt(values.Length / columnCount) - 1
                 Dim returnColIndexArray() As Integer = GetBonusBandColumnIndexArray(columnNames, 1)
 
                 For i As Integer = 1 To rowCount
