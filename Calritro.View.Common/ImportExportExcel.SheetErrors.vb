@@ -201,7 +201,7 @@ Partial Public Class ImportExportExcel
                     worksheet_range.Interior.Color = Drawing.Color.LightPink
                 Next
 
-                UnProtectSheet(sheet.Name)
+                ProtectSheet(sheet.Name)
                 ' Turns off Excel's compatibility checker for this workbook when it is saved.
                 XlWorkBook.CheckCompatibility = False
             End If
