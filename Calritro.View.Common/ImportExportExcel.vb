@@ -76,14 +76,16 @@ Partial Public Class ImportExportExcel
 
         wkSheet.Columns.AutoFit()
 
-        wkBook.SaveAs(filePathName, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Excel.XlSaveAsAccessMode.xlNoChange)
-
-        releaseObject(wkSheet)
-        ' The workbook was already saved above, so it is closed without saving again.
-        wkBook.Close(False)
-        releaseObject(wkBook)
-        excelApp.Quit()
-        releaseObject(excelApp)
+        Try
+            wkBook.SaveAs(filePathName, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Excel.XlSaveAsAccessMode.xlNoChange)
+        Finally
+            releaseObject(wkSheet)
+            ' The workbook is closed without saving again, whether or not the save above succeeded.
+            wkBook.Close(False)
+            releaseObject(wkBook)
+            excelApp.Quit()
+            releaseObject(excelApp)
+        End Try
 
         ' Collecting here lets leftover COM wrappers be finalized so the Excel process can exit.
         GC.Collect()
@@ -101,6 +103,7 @@ Partial Public Class ImportExportExcel
 
             Clear(False, "")
         Catch ex As Exception
+            Clear(False, "")
             Throw ex
         End Try
 
@@ -117,6 +120,7 @@ Partial Public Class ImportExportExcel
 
             Clear(False, "")
         Catch ex As Exception
+            Clear(False, "")
             Throw ex
         End Try
 
@@ -134,6 +138,7 @@ Partial Public Class ImportExportExcel
 
             Clear(True, fileName)
         Catch ex As Exception
+            Clear(False, "")
             Throw ex
         End Try
 
@@ -151,6 +156,7 @@ Partial Public Class ImportExportExcel
 
             Clear(True, fileName)
         Catch ex As Exception
+            Clear(False, "")
             Throw ex
         End Try
 
@@ -224,6 +230,7 @@ Partial Public Class ImportExportExcel
             Clear(True, fileName)
 
         Catch ex As Exception
+            Clear(False, "")
             Throw ex
         End Try
     End Sub
@@ -268,6 +275,7 @@ Partial Public Class ImportExportExcel
 
             Return PriceBookCommissionList
         Catch ex As Exception
+            Clear(False, "")
             Throw ex
         End Try
     End Function
