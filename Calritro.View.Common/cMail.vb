@@ -20,14 +20,12 @@ Public Class cMail
     Private strCurrentContent As String = ""
     Private strCurrentAttachmentFilePath As String = ""
     ''' <summary>
-    ''' Assigned only by SetEmail_SelfBill. It stays on the instance and is attached to every
-    ''' later SMTP send from it.
+    ''' Assigned by SetEmail_SelfBill and cleared at the start of Send and SendGeneralEmail.
     ''' </summary>
     Private mstrFileAttachmentArr As String() = Nothing
     Private mstrFileCCArr As String() = Nothing
     ''' <summary>
-    ''' Starts True and keeps its value between calls. Only some builders and SendGeneralEmail
-    ''' assign it.
+    ''' Starts True. Send resets it to True, and some builders and SendGeneralEmail assign it.
     ''' </summary>
     Private mIsBodyHtml As Boolean = True
     Private strBcc As String = ""
@@ -122,6 +120,11 @@ Public Class cMail
             ' Taken on every call, so a CC list from an earlier call on this instance is never
             ' reused. Nothing means no CC.
             mstrFileCCArr = strMailCCArr
+            ' Extra attachments, body and body format are reset on every call; builders that
+            ' need them assign them again.
+            mstrFileAttachmentArr = Nothing
+            mIsBodyHtml = True
+            strCurrentContent = ""
             ' Cleared on every call; each builder that succeeds assigns it again, either from
             ' an override or from the stored record.
             strCurrentAddressToSend = ""
@@ -334,6 +337,7 @@ Public Class cMail
             Cursor.Current = cSession.BusyMousePointer
             strCurrentAddressToSend = ""
             strBcc = ""
+            mstrFileAttachmentArr = Nothing
 
             If InitializeApplicationEmailSettings(ShowStatus) = False Then
                 SendGeneralEmail = False
@@ -508,6 +512,8 @@ Public Class cMail
     ''' </summary>
     Public Function SendEmail(ByVal strReceiver As String, ByVal strcurrentSubject As String, ByVal strcurrentContent As String, ByVal strAttachmentPath As String, ByVal ShowStatus As Boolean, Optional ByVal Priority As Integer = 2, Optional ByVal strHTMLFilePath As String = "") As Boolean
 
+        Dim msg As System.Net.Mail.MailMessage = Nothing
+
         Try
 
             If bUseModernAuth Then
@@ -555,7 +561,7 @@ Public Class cMail
                 End If
             Else
 
-                Dim msg As New System.Net.Mail.MailMessage
+                msg = New System.Net.Mail.MailMessage
 
                 'assign message properties
                 msg.From = New MailAddress(strEmailSender)
@@ -577,9 +583,8 @@ Public Class cMail
                 ' caller passes another value.
                 msg.Priority = Priority
 
-                ' mIsBodyHtml is an instance field that keeps its value between calls.
-                ' Builders that do not assign it send with whatever the last call on this
-                ' instance left, starting from True.
+                ' mIsBodyHtml is an instance field. Send resets it to True, so builders that
+                ' do not assign it send as HTML.
                 msg.IsBodyHtml = mIsBodyHtml
 
                 Dim mailingListArr() As String = Nothing
@@ -619,9 +624,8 @@ Public Class cMail
 
                 'Added Purcahse Order Email 2011-04-27
                 If mstrFileAttachmentArr IsNot Nothing Then
-                    ' Extra attachments come from SetEmail_SelfBill and stay on the instance.
-                    ' Later SMTP sends from the same instance attach them as well until
-                    ' another self-bill call replaces the array. Nothing entries are skipped.
+                    ' Extra attachments come from SetEmail_SelfBill. Send and SendGeneralEmail
+                    ' clear them at the start of each call. Nothing entries are skipped.
                     If mstrFileAttachmentArr.Length > 0 Then
                         Dim strAttachment As String
                         For Each strAttachment In mstrFileAttachmentArr
@@ -757,6 +761,7 @@ Public Class cMail
             End If
 
         Catch ex As Exception
+            If msg IsNot Nothing Then msg.Dispose()
             Cursor.Current = cSession.NormalMousePointer
             If ShowStatus Then MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "calritro connect")
         End Try
@@ -1307,6 +1312,7 @@ Public Class cMail
                 strCurrentContent = strCurrentContent & "<b><i>Delivery Reference:</i></b> " & HtmlEncodeText(odr.Item("CourierTrackingNumber").ToString) & "<br>"
 
                 CourierTrackingNumber = odr.Item("CourierTrackingNumber").ToString
+                strCourierUrl = ""
 
                 ' CurrierLink is taken from the header row itself, with no lookup on this
                 ' path. The tracking number is appended to it directly.
@@ -1352,7 +1358,7 @@ Public Class cMail
 
 
                 strCurrentContent = strCurrentContent & "</table> <br>" & _
-                                                         "<br>This " & IIf(String.Compare(dtDespatch.Rows(0).Item("SaleOrderStatusID").ToString, "6") = 0, "partially", "fully") & " completes your order.<br>" & _
+                                                         "<br>This " & IIf(String.Compare(odr.Item("SaleOrderStatusID").ToString, "6") = 0, "partially", "fully") & " completes your order.<br>" & _
                                                          "</font>" & _
                                                          "</body>" & _
                                                          "</HTML>"
@@ -1768,7 +1774,7 @@ Public Class cMail
             Call GetCompanyDetails(strCompanyName, strCompanyAddress, strCompanyRegistration, ShowStatus)
 
             ' set Subject
-            If dtCurrDatatable.Rows(0)("CustomerReference") = "" Then
+            If dtCurrDatatable.Rows(0)("CustomerReference").ToString = "" Then
                 ' With a non-empty CustomerReference, the reference is added to the subject in
                 ' square brackets.
                 strCurrentSubject = "Account Statement with " & strCompanyName
@@ -1877,8 +1883,7 @@ Public Class cMail
     End Function
 
     ''' <summary>
-    ''' Prepares a receipt mail. tblInvoice is optional, and no attachment path is assigned
-    ''' here.
+    ''' Prepares a receipt mail. tblInvoice is optional.
     ''' </summary>
     Private Function SetEmail_Receiept(ByRef dsData As DataSet, ByVal strAttachmentFile As String, ByVal ShowStatus As Boolean, Optional ByVal EmailAddress As String = "", Optional ByVal Subject As String = "", Optional ByVal Message As String = "", Optional ByVal strHTMLFilePath As String = "", Optional ByVal IsCustomizable As Boolean = False) As Boolean
         Try
@@ -1950,6 +1955,8 @@ Public Class cMail
             Else
                 mIsBodyHtml = True
             End If
+
+            strCurrentAttachmentFilePath = strAttachmentFile
 
             SetEmail_Receiept = True
 
@@ -2230,8 +2237,8 @@ Public Class cMail
             End If
 
             strCurrentAttachmentFilePath = strAttachmentFile
-            ' Kept on the instance. The SMTP path attaches these files in addition to the main
-            ' one, and they stay for later sends from this instance.
+            ' The SMTP path attaches these files in addition to the main one. Send clears
+            ' them before the next mail.
             mstrFileAttachmentArr = strFileAttachmentArr
 
             SetEmail_SelfBill = True
