@@ -286,8 +286,8 @@ Public Class frmCustomizableEmailSend
 
             If _blnisTextInvoice = True Then
                 Dim _dr As DataRow = _dt.NewRow
-                _dr("SaleOrderReference") = IIf(IsDBNull(EmailData.Tables("tblInvoice")(0).Item("InvoiceReference")), False, EmailData.Tables("tblInvoice")(0).Item("InvoiceReference"))
-                _dr("SaleOrderDate") = IIf(IsDBNull(EmailData.Tables("tblInvoice")(0).Item("InvoiceDate")), False, EmailData.Tables("tblInvoice")(0).Item("InvoiceDate"))
+                _dr("SaleOrderReference") = IIf(IsDBNull(EmailData.Tables("tblInvoice")(0).Item("InvoiceReference")), String.Empty, EmailData.Tables("tblInvoice")(0).Item("InvoiceReference"))
+                _dr("SaleOrderDate") = IIf(IsDBNull(EmailData.Tables("tblInvoice")(0).Item("InvoiceDate")), String.Empty, EmailData.Tables("tblInvoice")(0).Item("InvoiceDate"))
                 _dt.Rows.Add(_dr)
             Else
                 If Not EmailData Is Nothing AndAlso Not EmailData.Tables("tblInvoiceDetail") Is Nothing Then
