@@ -200,7 +200,7 @@ Public Class frmMainTabbed
             If cSession.isMaximised = 1 Then
                 frm.WindowState = FormWindowState.Maximized
             End If
-            MyBase.Show()
+            frm.Show()
         End If
     End Sub
 
