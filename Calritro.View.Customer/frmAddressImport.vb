@@ -276,7 +276,7 @@ Public Class frmAddressImport
             oConnection.Close()
 
         Catch wx As Exception
-            oConnection.Close()
+            If oConnection IsNot Nothing Then oConnection.Close()
             MessageBox.Show(wx.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
         End Try
@@ -642,8 +642,8 @@ Public Class frmAddressImport
                     If cIsEmpty Then cIndexList.Add(cIndex)
                     cIndex = cIndex + 1
                 Next
-                For Each iRemoveIndex As Integer In cIndexList
-                    dtData.Rows.RemoveAt(iRemoveIndex)
+                For k As Integer = cIndexList.Count - 1 To 0 Step -1
+                    dtData.Rows.RemoveAt(CInt(cIndexList(k)))
                 Next
             End If
         Catch wx As Exception
