@@ -283,10 +283,15 @@ Public Class frmContactCategory
     Private Function IsNameAlreadyExists(ByVal objectID As Integer, ByVal cusTypeID As Integer, ByVal strName As String) As Boolean
         Try
             ' Checks the bound table, so unsaved grid edits count. The row's own ObjectID is
-            ' excluded so a row does not clash with itself. Single quotes are doubled for the
-            ' filter syntax, so O'Neil becomes Name ='O''Neil'. DataTable.CaseSensitive defaults
-            ' to False, so names differing only in case are treated as duplicates.
-            Dim dr As DataRow() = dtContactCategories.Select("ObjectID <>" & objectID & " AND CustomerTypeID=" & cusTypeID & " AND Name ='" & strName.Trim.Replace("'", "''") & "'")
+            ' excluded so a row does not clash with itself; a new row has no ObjectID, so it
+            ' clashes when more than one row matches its trimmed name (itself included). Single
+            ' quotes are doubled for the filter syntax, so O'Neil becomes Name ='O''Neil'.
+            ' DataTable.CaseSensitive defaults to False, so names differing only in case are
+            ' treated as duplicates.
+            If objectID = 0 Then
+                Return dtContactCategories.Select("TRIM(Name) ='" & strName.Trim.Replace("'", "''") & "' AND CustomerTypeID=" & cusTypeID).Length > 1
+            End If
+            Dim dr As DataRow() = dtContactCategories.Select("ISNULL(ObjectID, 0) <>" & objectID & " AND CustomerTypeID=" & cusTypeID & " AND Name ='" & strName.Trim.Replace("'", "''") & "'")
             If Not dr Is Nothing AndAlso dr.Length > 0 Then
                 Return True
             End If
