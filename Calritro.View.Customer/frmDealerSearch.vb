@@ -194,6 +194,8 @@ Public Class frmDealerSearch
                     MessageBox.Show("Authentication failed", "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ElseIf exp.Message.Contains("Please supply credentials") Then
                     MessageBox.Show("Please supply credentials", "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Else
+                    MessageBox.Show(exp.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
                 ' This returns before the placeholder rows below are added, so the combos bind
                 ' without the All and Any entries.
