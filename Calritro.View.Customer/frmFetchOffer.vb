@@ -418,7 +418,7 @@ Public Class frmFetchOffer
                         Next
                     Else
                         dgvOffers.Rows(e.RowIndex).Cells("Selected").Value = 0
-                        objOffer = New Offer
+                        objOffer = Nothing
                     End If
 
                     If CBool(dgvOffers.Rows(e.RowIndex).Cells("Selected").Value) = True Then
@@ -733,7 +733,7 @@ Public Class frmFetchOffer
 
     ''' <summary>
     ''' Looks among the parent form's owned forms. With no parent, it looks among this form's own
-    ''' owned forms only when this form is named frmMain. A match is restored and brought to the
+    ''' owned forms. A match is restored and brought to the
     ''' front as a side effect.
     ''' </summary>
     Public Function FormLoaded(ByVal FormName As String) As Boolean
@@ -746,15 +746,13 @@ Public Class frmFetchOffer
                 End If
             Next
         Else
-            If Me.Name = "frmMain" Then
-                For Each frm As Form In Me.OwnedForms
-                    If FormName = frm.Name Then
-                        frm.WindowState = FormWindowState.Normal
-                        frm.BringToFront()
-                        Return True
-                    End If
-                Next
-            End If
+            For Each frm As Form In Me.OwnedForms
+                If FormName = frm.Name Then
+                    frm.WindowState = FormWindowState.Normal
+                    frm.BringToFront()
+                    Return True
+                End If
+            Next
         End If
         Return False
     End Function
