@@ -51,7 +51,7 @@ Public Class frmUserCredentials
         LoadEmployee()
         LoadSite()
 
-        If Not IsDBNull(mdsEmp) Then
+        If Not mdsEmp Is Nothing Then
             If mdsEmp.Tables("tblEmployee").Rows.Count > 0 Then
                 If (IsDBNull(mdsEmp.Tables("tblEmployee").Rows(0).Item("DefaultSiteID"))) Then
                     cmbdefSite.SelectedValue = 0
@@ -144,7 +144,7 @@ Public Class frmUserCredentials
                 Return retValue
             End If
 
-            If txtPassword.Text <> txtRepassword.Text.Trim Then
+            If txtPassword.Text.Trim <> txtRepassword.Text.Trim Then
                 retValue = "Passwords do not match"
                 Return retValue
             End If
@@ -191,6 +191,8 @@ Public Class frmUserCredentials
                         MessageBox.Show("Authentication failed", "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     ElseIf ex.Message.Contains("Please supply credentials") Then
                         MessageBox.Show("Please supply credentials", "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Else
+                        MessageBox.Show(ex.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
                     LoadEmployeePermission = False
                     Exit Function
@@ -255,6 +257,8 @@ Public Class frmUserCredentials
                     MessageBox.Show("Authentication failed", "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ElseIf ex.Message.Contains("Please supply credentials") Then
                     MessageBox.Show("Please supply credentials", "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Else
+                    MessageBox.Show(ex.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
                 LoadEmployee = False
                 Exit Function
@@ -310,8 +314,8 @@ Public Class frmUserCredentials
 
     Private Sub chkSelectAll_CheckedChanged(sender As System.Object, _
                                          e As System.EventArgs) Handles chkSelectAll.Click
-        For Each row As DataRow In mdsEmpRole.Tables("tblEmployeeRole").Rows
-            row("Allowed") = chkSelectAll.Checked
+        For Each rowView As DataRowView In dvSearchDataPer
+            rowView.Row("Allowed") = chkSelectAll.Checked
         Next
         If chkSelectAll.Checked Then
             chkSelectAll.Text = mCommon.TranslateText("Deselect All")
@@ -502,6 +506,7 @@ Public Class frmUserCredentials
 
                 Else
                     MessageBox.Show("There is no any email address to send.", "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    Exit Sub
                 End If
 
                 sentMail = cMail.Send(cMail.enumMailType.SendDealerLoginDetails, ds, False, "", "", Nothing, "", Nothing, "", True, False, "", False)
