@@ -41,7 +41,7 @@ Public Class CommonFunc
             End Using
 
             ' Placeholders typed as <Name> are stored escaped in content.xml, so this turns them
-            ' into @Name#, which the pattern "@[^#]+#" can find. Any other escaped angle bracket
+            ' into @Name#, which the pattern "@[^@#<]+#" can find. Any other escaped angle bracket
             ' in the text becomes @ or # as well.
             Dim szContentXml As String = contentXml.Replace("&lt;", "@").Replace("&gt;", "#")
             Dim xDoc As New XmlDocument()
@@ -51,7 +51,7 @@ Public Class CommonFunc
             xTableNs.AddNamespace("table", "urn:oasis:names:tc:opendocument:xmlns:table:1.0")
             Dim listTableElements As New List(Of String)()
             Dim collectionObjectMatches As MatchCollection
-            collectionObjectMatches = Regex.Matches(szContentXml, "@[^#]+#")
+            collectionObjectMatches = Regex.Matches(szContentXml, "@[^@#<]+#")
 
             Dim listColumnElements As New List(Of String)()
             ' listTableElements is still empty here, so every placeholder in the document is
@@ -85,7 +85,7 @@ Public Class CommonFunc
                 If objODCTable IsNot Nothing Then
 
                     Dim collectionColRowObjectMatches As MatchCollection
-                    collectionColRowObjectMatches = Regex.Matches(objODCTable.InnerXml, "@[^#]+#")
+                    collectionColRowObjectMatches = Regex.Matches(objODCTable.InnerXml, "@[^@#<]+#")
                     For Each singleMatch As Match In collectionColRowObjectMatches
                         listTableElements.Add(singleMatch.Value.ToString())
                     Next
@@ -140,7 +140,7 @@ Public Class CommonFunc
 
                                     End If
                                     End If
-                                    newInnerXml = newInnerXml.Replace(szColumn, replaceValue)
+                                    newInnerXml = newInnerXml.Replace(szColumn, System.Security.SecurityElement.Escape(replaceValue))
 
                                 End If
                             Next
@@ -191,7 +191,7 @@ Public Class CommonFunc
                     End If
                     ' String.Replace changes every occurrence, so a repeated placeholder is filled
                     ' everywhere at once.
-                    szContentXml = szContentXml.Replace(szColumn, replaceValue)
+                    szContentXml = szContentXml.Replace(szColumn, System.Security.SecurityElement.Escape(replaceValue))
                 End If
             Next
             Dim chunk As Integer
@@ -200,7 +200,7 @@ Public Class CommonFunc
             Dim timeStampEntries As DateTime = DateTime.Now
             ' Placeholders no DataTable could fill become a single space, so no @Name# markers
             ' reach the output.
-            collectionObjectMatches = Regex.Matches(szContentXml, "@[^#]+#")
+            collectionObjectMatches = Regex.Matches(szContentXml, "@[^@#<]+#")
             For Each singleMatch As Match In collectionObjectMatches
                 szContentXml = szContentXml.Replace(singleMatch.Value.ToString(), " ")
             Next
@@ -209,7 +209,7 @@ Public Class CommonFunc
             ' once printed or converted.
             Dim ReportFileName As String = Path.Combine(Path.GetDirectoryName(TemplateFileName), "INV.odt")
             Using zipRead As New ZipInputStream(File.OpenRead(TemplateFileName))
-                Using zipOutput As New ZipOutputStream(File.OpenWrite(ReportFileName))
+                Using zipOutput As New ZipOutputStream(File.Create(ReportFileName))
                     ' Zip64 entries make the document unreadable to LibreOffice.
                     zipOutput.UseZip64 = UseZip64.Off
                     ' Entries are copied in the template's order. Only content.xml is swapped for
@@ -240,7 +240,7 @@ Public Class CommonFunc
                 ' deleted while it is still printing.
                 For I = 1 To iNumberofCopies
                     Dim sOfficeExePath As String = Path.Combine(sOpenOfficeInstalledPath, "program\soffice.exe")
-                    Dim printProcess As New Process()
+                    Using printProcess As New Process()
 
                     printProcess.StartInfo.FileName = sOfficeExePath
                     printProcess.StartInfo.WorkingDirectory = Path.GetDirectoryName(sOfficeExePath)
@@ -249,6 +249,7 @@ Public Class CommonFunc
                     printProcess.StartInfo.Arguments = "-writer -pt """ & Replace(ReportPrinter, """", "\""") & """ """ & ReportFileName & """"
                     printProcess.Start()
                     printProcess.WaitForExit()
+                    End Using
                 Next
             Else    'If the user doesn't need to generate the report but PDF file is to be generated
                 ' The PDF sits beside INV.odt and is not deleted here. The caller receives its
