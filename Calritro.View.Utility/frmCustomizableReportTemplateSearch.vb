@@ -15,8 +15,7 @@ Public Class frmCustomizableReportTemplateSearch
 #Region " Search "
 
     ''' <summary>
-    ''' Returns Nothing on any failure. SOAP faults are swallowed silently, and other errors are
-    ''' shown before returning.
+    ''' Returns Nothing on any failure. SOAP faults and other errors are shown before returning.
     ''' </summary>
     Private Function Search() As DataSet
         Dim strSearchString As String = txtSearchString.Text
@@ -29,7 +28,7 @@ Public Class frmCustomizableReportTemplateSearch
             Return oDs
 
         Catch oSoapException As Web.Services.Protocols.SoapException
-            Return Nothing
+            MessageBox.Show(oSoapException.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
