@@ -117,7 +117,10 @@ Public Class frmDataExport
                 End If
 
                 ' Send One time passcode in Email
-                SendEmailOneTimePasscode()
+                If Not SendEmailOneTimePasscode() Then
+                    pnlOTPConfirmation.Visible = False
+                    Exit Sub
+                End If
 
                 ' Display OTP conformation screen.
                 pnlOTPConfirmation.Visible = True
@@ -352,9 +355,12 @@ Public Class frmDataExport
             ' ShowDialog blocks until the lookup closes, so the FormClosed handler has read
             ' SelectedData before Dispose runs.
             searchForm.ShowDialog()
-            searchForm.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If searchForm IsNot Nothing Then
+                searchForm.Dispose()
+            End If
         End Try
     End Sub
 
@@ -620,7 +626,7 @@ Public Class frmDataExport
                     ' goes ahead.
                     Dim tblCol() As Data.DataRow = dt.Select("TABLE_NAME ='" & tblName & "'")
                     If tblCol.Length > 0 Then
-                        cmd.CommandText = "Drop Table " & tblName
+                        cmd.CommandText = "Drop Table [" & tblName & "]"
                         cmd.ExecuteNonQuery()
                     End If
                 End If
@@ -633,7 +639,7 @@ Public Class frmDataExport
             cmd.ExecuteNonQuery()
 
             'insert data to the table
-            Dim recs As String() = data.Split(Environment.NewLine)
+            Dim recs As String() = data.Split(New String() {Environment.NewLine}, StringSplitOptions.None)
             If recs.Length > 1 Then
                 Dim start As Integer = 0
                 Dim finish As Integer = recs.Length
@@ -672,9 +678,7 @@ Public Class frmDataExport
             Dim length As Integer = data.Length
 
             For Each item As String In data
-                ' Quotes are doubled in the same way as the insert text. Every column is created
-                ' as string, whatever the data holds.
-                item = item.Replace("'", "''")
+                ' Every column is created as string, whatever the data holds.
                 If i = length - 1 Then
                     sql.Append("[" + item + "] string")
                 Else
