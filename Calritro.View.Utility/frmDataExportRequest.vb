@@ -63,6 +63,9 @@ Public Class frmDataExportRequest
                     Common.oWsUtiltiy.ExportDataParamSelect(selItem.CommandID, Common.ObjUtilityAuthentication)
                 If (Not oResult Is Nothing AndAlso Not oResult.IsError) Then
                     dtMain = ConvertToTable(oResult.BusinessObjectList)
+                Else
+                    dtMain = ConvertToTable(Nothing)
+                    MessageBox.Show("Error occured while loading parameters", "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
             Else
                 ' A new command starts with an empty table that has the same columns, so the grid
@@ -230,11 +233,17 @@ Public Class frmDataExportRequest
                     RefreshParent()
                     Close()
                 Else
-                    bContainPersonalData = False
-                    ' Only error code 1003 shows a message. Any other service error leaves the
-                    ' form open with no message.
+                    bContainPersonalData = rbContainPersonalDataYes.Checked
+                    ' A command that was not created is sent as Create again on the next save.
+                    If (selItem.ObjectMode = wsUtility.ObjectState.Create) Then
+                        selItem = Nothing
+                    End If
+                    ' Error code 1003 shows a duplicate-name message. Any other service error
+                    ' shows a general save message and leaves the form open.
                     If (oResult.ErrorCode = 1003) Then
                         MessageBox.Show("Command Name already exists", "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Else
+                        MessageBox.Show("Error occured while saving", "calritro connect", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
                 End If
             End If
