@@ -115,7 +115,7 @@ Public Class frmNewTask
             GetData()
             oWS.NetworkChangePasswordRequestSave(dsNetworkChangePasswordRequest.GetChanges, dsJob, cSession.DealerCode)
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "calritro connect")
+            Throw
         End Try
     End Sub
 
