@@ -307,7 +307,7 @@ Public Class frmQuickLinkSetup
                     ' carries exactly one QuickLinkParameters. A row with ID 7 and parameters A
                     ' and B gives two entries, both with ID 7. An existing entry is matched on
                     ' both ID and parameter name.
-                    If oQuickLinkList.Find(Function(p) CType(p.QuicklinkID = CType(IIf(IsDBNull(drv.Cells("QuicklinkID").Value), "0", drv.Cells("QuicklinkID").Value), Integer) And p.QuickLinkParameters.ParameterName = QLTParam.ParameterName, Boolean)) Is Nothing Then
+                    If CType(IIf(IsDBNull(drv.Cells("QuicklinkID").Value), "0", drv.Cells("QuicklinkID").Value), Integer) = 0 OrElse oQuickLinkList.Find(Function(p) CType(p.QuicklinkID = CType(IIf(IsDBNull(drv.Cells("QuicklinkID").Value), "0", drv.Cells("QuicklinkID").Value), Integer) And p.QuickLinkParameters.ParameterName = QLTParam.ParameterName, Boolean)) Is Nothing Then
                         ' DBNull.ToString gives an empty string, so a null parameter cell is
                         ' treated as missing.
                         If drv.Cells(QLTParam.ParameterName).Value.ToString = String.Empty Then
@@ -397,7 +397,7 @@ Public Class frmQuickLinkSetup
             ' Index 3 is the icon column only because of the order columns are added in
             ' CreateGridColumns. Reordering those columns changes which cell opens the file
             ' dialog.
-            If e.ColumnIndex = 3 Then
+            If e.ColumnIndex = 3 AndAlso e.RowIndex >= 0 Then
                 Dim dlg As New OpenFileDialog()
                 dlg.Multiselect = False
                 dlg.Filter = "*.png|*.png|*.gif|*.gif|*.jpg|*.jpg|*.bmp|*.bmp|" & _
@@ -415,7 +415,8 @@ Public Class frmQuickLinkSetup
                         Dim img As System.Drawing.Image = System.Drawing.Image.FromFile(dlg.FileName)
                         ' Every image is stored as PNG bytes, whatever format the file was in.
                         img.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
-                        bImage = CType(ms.GetBuffer(), Byte())
+                        img.Dispose()
+                        bImage = CType(ms.ToArray(), Byte())
                         dgvQuickLinks.CurrentRow.Cells(e.ColumnIndex).Value = bImage
                         ms.Close()
                     End If
