@@ -216,7 +216,7 @@ Partial Public Class frmRequestProgress
                         ' must list connections in the order they were sent.
                         For s As Integer = 0 To objBoj.ConnectionInfo.Length - 1
                             If objBoj.ConnectionInfo(s).Status = wsNetworkIntegration.ConnectionStatusType.Activated Then
-                                Dim intConnID As Integer = dsInDataset.Tables("tblConnection").Select("EMEINumber=" & objBoj.ConnectionInfo(0).IMEINo)(0)("ConnectionID")
+                                Dim intConnID As Integer = bojbNew.ConnectionInfo(s).ConnectionID
                                 If lstSuccessfulConnectionIDs Is Nothing Then
                                     lstSuccessfulConnectionIDs = New List(Of String)
                                 End If
@@ -258,7 +258,7 @@ ConnEnd:
                                     For Each objBoj As wsNetworkIntegration.ContractInfo In objReply.BusinessObjectList
                                         For s As Integer = 0 To objBoj.ConnectionInfo.Length - 1
                                             If objBoj.ConnectionInfo(s).Status = wsNetworkIntegration.ConnectionStatusType.Activated Then
-                                                Dim intConnID As Integer = dsInDataset.Tables("tblConnection").Select("EMEINumber=" & objBoj.ConnectionInfo(0).IMEINo)(0)("ConnectionID")
+                                                Dim intConnID As Integer = bojbNew.ConnectionInfo(s).ConnectionID
                                                 If lstSuccessfulConnectionIDs Is Nothing Then
                                                     lstSuccessfulConnectionIDs = New List(Of String)
                                                 End If
@@ -388,6 +388,7 @@ ConnEnd:
                             End If
                             lstSuccessfulConnectionIDs.Add(intConnID)
                             lstSucConnPlusVendorTransactionID.Add(intConnID & "|" & bojbUpgrade.TransactionID)
+                            IsUpgradeConsignmentNoteCreated = True
                         End If
 
                         If objReply.ErrorCode = 6 Then
@@ -406,10 +407,8 @@ UpgradeEnd:
                                             End If
                                             lstSuccessfulConnectionIDs.Add(intConnID)
                                             lstSucConnPlusVendorTransactionID.Add(intConnID & "|" & bojbUpgrade.TransactionID)
-                                            ' Only a success seen while polling marks the upgrade
-                                            ' as complete. A success on the first reply adds the
-                                            ' connection to the lists but writes no completion
-                                            ' record.
+                                            ' A success, whether on the first reply or seen while
+                                            ' polling, marks the upgrade as complete.
                                             IsUpgradeConsignmentNoteCreated = True
                                         End If
 
