@@ -206,11 +206,10 @@ Partial Public Class frmRequestProgress
                 oCurrentAddress.PostCode = dtrCreditAddress("PostCode")
                 oCurrentAddress.City = dtrCreditAddress("City")
 
-                Dim objResidential As Object = drCustomer("ResedentialStatusID")
-                ' Unlike customer type and employment status, a DBNull residential status is not
-                ' mapped to 0. The conversion throws, and the outer Catch reports it and returns
-                ' False.
-                oCurrentAddress.Status = CType([Enum].Parse(GetType(WSNetworkIntegration.ResidentialStatusType), drCustomer("ResedentialStatusID")), WSNetworkIntegration.ResidentialStatusType)
+                Dim objResidential As Object = IIf(IsDBNull(drCustomer("ResedentialStatusID")) = True, 0, drCustomer("ResedentialStatusID"))
+                ' Like customer type and employment status, a DBNull residential status is
+                ' mapped to 0.
+                oCurrentAddress.Status = CType([Enum].Parse(GetType(WSNetworkIntegration.ResidentialStatusType), objResidential), WSNetworkIntegration.ResidentialStatusType)
                 oCurrentAddress.StatusSpecified = True
                 Dim intDuration As Integer = dtrCreditAddress("DurationForm")
 
