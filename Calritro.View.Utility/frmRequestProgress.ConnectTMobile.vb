@@ -416,6 +416,7 @@ Partial Public Class frmRequestProgress
                         objPaymentCardDtls.IssueNumber = dsInDataset.Tables("CreditCard").Rows(0)("IssueNo")
                         objPaymentCardDtls.ValidFrom = dsInDataset.Tables("CreditCard").Rows(0)("ValidityStartDate")
                         objPaymentCardDtls.ValidTo = dsInDataset.Tables("CreditCard").Rows(0)("ValidityEndDate")
+                        objPaymentCardDtls.CardVerified = Convert.ToBoolean(IIf(IsDBNull(dsInDataset.Tables("CreditCard").Rows(0)("CardVerified")), "False", dsInDataset.Tables("CreditCard").Rows(0)("CardVerified")))
                         objPayment.PaymentCardDetail = objPaymentCardDtls
                         objPayment.Amount = dsInDataset.Tables("CreditCard").Rows(0)("TotalDeposit")
                         objContractInfoTMobile.paymentInformation = objPayment
