@@ -106,8 +106,9 @@ Partial Public Class frmRequestProgress
 
                 Dim strSimSerialNo As String = CStr(IIf(IsDBNull(dtConnection(0)("SIMSerialNumber")) = True, "", dtConnection(0)("SIMSerialNumber")))
 
-                ' Only contract (non-prepay) connections of type 2 or 3 set this value. Because it
-                ' is declared outside the loop, it is not reset between connections.
+                ' Only contract (non-prepay) connections of type 2 or 3 set this value. It is
+                ' reset for each connection.
+                sConnectionType = 0
                 If ((IIf(IsDBNull(dtConnection(0)("ConnectionTypeID")) = True, 0, dtConnection(0)("ConnectionTypeID")) = 2) And (IIf(IsDBNull(dtConnection(0)("bPrePay")) = True, False, dtConnection(0)("bPrePay")) = False)) Then
                     sConnectionType = 2
                 Else
@@ -211,7 +212,7 @@ Partial Public Class frmRequestProgress
                                 If serOptionChk.Contains("^") Then
 
                                     Dim regexObjOptionCodeMatcher As Match = Regex.Match(serOptionChk, "(^[^~/^]+).+")
-                                    Dim regexObjOptionGrpType As Match = Regex.Match(serOptionChk, ".*^(.+)^.*")
+                                    Dim regexObjOptionGrpType As Match = Regex.Match(serOptionChk, ".*\^(.+)\^.*")
 
 
                                     If regexObjOptionCodeMatcher.Success Then
@@ -559,7 +560,8 @@ Partial Public Class frmRequestProgress
                         oPaymentCard.IssueNumber = CStr(dsInDataset.Tables("CreditCard").Rows(0)("IssueNo"))
                         oPaymentCard.ValidFrom = CStr(dsInDataset.Tables("CreditCard").Rows(0)("ValidityStartDate"))
                         oPaymentCard.ValidTo = CStr(dsInDataset.Tables("CreditCard").Rows(0)("ValidityEndDate"))
-                        ' CardVerified is not set on this batch's payment card.
+                        ' A null CardVerified is sent as False.
+                        oPaymentCard.CardVerified = Convert.ToBoolean(IIf(IsDBNull(dsInDataset.Tables("CreditCard").Rows(0)("CardVerified")) = True, "False", dsInDataset.Tables("CreditCard").Rows(0)("CardVerified")))
                         oPayment.PaymentCardDetail = oPaymentCard
                         oPayment.Amount = CDec(dsInDataset.Tables("CreditCard").Rows(0)("TotalDeposit"))
                         oContractInfo.paymentInformation = oPayment
