@@ -110,7 +110,8 @@ Partial Public Class frmRequestProgress
                 objConnectinInfo.IMEINo = CStr(IIf(IsDBNull(drTblConnectTemp("EMEINumber")), "", drTblConnectTemp("EMEINumber")))
                 Dim strSimSerialNumber As String = CStr(IIf(IsDBNull(drTblConnectTemp("SIMSerialNumber")), "", drTblConnectTemp("SIMSerialNumber")))
                 ' connectionType is only assigned for non-prepay types 2 and 3. It is declared
-                ' outside the loop and is not reset per connection.
+                ' outside the loop and is reset for each connection.
+                connectionType = 0
                 If IIf(IsDBNull(drTblConnectTemp("ConnectionTypeID")), 0, drTblConnectTemp("ConnectionTypeID")) = 2 And _
                     IIf(IsDBNull(drTblConnectTemp("bPrePay")), False, drTblConnectTemp("bPrePay")) = False Then
                     connectionType = 2
@@ -367,8 +368,8 @@ Partial Public Class frmRequestProgress
                 For Each connectObject As wsNetworkIntegration.ConnectionInfo In connectionInfoList
                     lstConnectioninfoToSales.Add(connectObject)
                     ' strSingleConnectionID and strNewVendorTransactionIDOut are form-level and
-                    ' are not cleared between the two requests, so the out-of-contract record also
-                    ' lists the contract connection IDs and reuses the contract's external ID.
+                    ' are cleared before the out-of-contract request, so each record lists only
+                    ' its own connection IDs and external ID.
                     If strSingleConnectionID = "" Then
                         strSingleConnectionID = connectObject.ConnectionID
                     Else
@@ -479,9 +480,9 @@ Partial Public Class frmRequestProgress
                                 ' and must already exist. The reference is appended even when
                                 ' empty, giving e.g. "1045|".
                                 lstSucConnPlusVendorTransactionID.Add(ContInfo.ConnectionInfo(i).ConnectionID + "|" + ContractConn.ConnectionReference)
+                                boolIsConnectionSucess = True
 
                             End If
-                            boolIsConnectionSucess = True
                         Next
                     Next
                 End If
@@ -576,6 +577,8 @@ Partial Public Class frmRequestProgress
                     End If
                 End If
 
+                strSingleConnectionID = ""
+                strNewVendorTransactionIDOut = ""
                 For Each connectObject As wsNetworkIntegration.ConnectionInfo In connectionInfoListOutofContract
                     connectionInfoListtoSales.Add(connectObject)
                     If strSingleConnectionID = "" Then
@@ -615,6 +618,7 @@ Partial Public Class frmRequestProgress
                         PaymentCard.IssueNumber = CStr(dsInDataset.Tables("CreditCard").Rows(0).Item("IssueNo"))
                         PaymentCard.ValidFrom = CStr(dsInDataset.Tables("CreditCard").Rows(0).Item("ValidityStartDate"))
                         PaymentCard.ValidTo = CStr(dsInDataset.Tables("CreditCard").Rows(0).Item("ValidityEndDate"))
+                        PaymentCard.CardVerified = Convert.ToBoolean(IIf(IsDBNull(dsInDataset.Tables("CreditCard").Rows(0).Item("CardVerified")), "False", dsInDataset.Tables("CreditCard").Rows(0).Item("CardVerified")))
                         payment.PaymentCardDetail = PaymentCard
                         payment.Amount = CDec(dsInDataset.Tables("CreditCard").Rows(0).Item("TotalDeposit"))
                         credt.paymentInformation = payment
@@ -637,7 +641,7 @@ Partial Public Class frmRequestProgress
                 If Not ConnectionResult.IsError Then
                     Dim Compcontractreference As String
                     Dim RetObjNetworkIntegTransaction As Integer
-                    If ConnectionResult.BusinessObjectList(0).ConnectionInfo(0).ConnectionReference <> "" Then
+                    If Not ConnectionResult.BusinessObjectList(0).ConnectionInfo Is Nothing AndAlso ConnectionResult.BusinessObjectList(0).ConnectionInfo(0).ConnectionReference <> "" Then
                         Compcontractreference = ConnectionResult.BusinessObjectList(0).ConnectionInfo(0).ConnectionReference
                     Else
                         Compcontractreference = ConnectionResult.BusinessObjectList(0).ConnectionReference
@@ -662,8 +666,8 @@ Partial Public Class frmRequestProgress
                                 End If
                                 lstSuccessfulConnectionIDs.Add(CStr(credt.ConnectionInfo(i).ConnectionID & (IIf(IsNullOrEmpty(ContractConn.ConnectionInfo(i).MSISDN), "", "|" & ContractConn.ConnectionInfo(i).MSISDN)) & IIf(IsNullOrEmpty(ContractConn.ConnectionReference), "", "|" & ContractConn.ConnectionReference)))
                                 lstSucConnPlusVendorTransactionID.Add(credt.ConnectionInfo(i).ConnectionID + "|" + ContractConn.ConnectionReference)
+                                boolIsConnectionSucess = True
                             End If
-                            boolIsConnectionSucess = True
                         Next
                     Next
                 End If
@@ -678,7 +682,9 @@ Partial Public Class frmRequestProgress
                                 Exit For
                             End If
                         Next
-                        MessageBox.Show("Connection successfully completed")
+                        If boolIsConnectionAllSucess = False Then
+                            MessageBox.Show("Connection successfully completed")
+                        End If
                     Next
                 End If
 
