@@ -320,9 +320,10 @@ Public Class frmRequestProgressTMobile
                 objCurrentAddress.AddressLine2 = CStr(drCurrentAddress("AddressLine2"))
                 objCurrentAddress.PostCode = CStr(drCurrentAddress("PostCode"))
                 objCurrentAddress.City = CStr(drCurrentAddress("City"))
-                Dim objectResID As Object = drCustomer("ResedentialStatusID")
+                ' Like customer type and employment status, a null residential status becomes 0.
+                Dim objectResID As Object = IIf(IsDBNull(drCustomer("ResedentialStatusID")), 0, drCustomer("ResedentialStatusID"))
 
-                objCurrentAddress.Status = [Enum].Parse(GetType(ResidentialStatusType), CStr(drCustomer("ResedentialStatusID")))
+                objCurrentAddress.Status = [Enum].Parse(GetType(ResidentialStatusType), CStr(objectResID))
                 objCurrentAddress.StatusSpecified = True
                 Dim intDuration As Integer = CInt(drCurrentAddress("DurationForm"))
                 ' DurationForm is in months, so 18 sets DateSince to 18 months before now. Zero or
@@ -714,7 +715,7 @@ Public Class frmRequestProgressTMobile
                                         End If
                                     End If
 
-                                    Dim matchType As Match = Regex.Match(ServiceOption, ".*^(.+)^.*")
+                                    Dim matchType As Match = Regex.Match(ServiceOption, ".*\^(.+)\^.*")
                                     If matchType.Success Then
                                         serviceTypeString = matchType.Groups(1).Value
                                         If serviceTypeString <> "" Then
@@ -774,11 +775,11 @@ Public Class frmRequestProgressTMobile
 
                 ' IDs 1 and 3 go in the first batch and ID 2 in a second Connect call. A line with
                 ' any other ID is built but sent in neither.
-                If drConnection("ConnectionTypeID") = 1 Or drConnection("ConnectionTypeID") = 3 Then
+                If IIf(IsDBNull(drConnection("ConnectionTypeID")), 0, drConnection("ConnectionTypeID")) = 1 Or IIf(IsDBNull(drConnection("ConnectionTypeID")), 0, drConnection("ConnectionTypeID")) = 3 Then
 
                     lstConnectInfo.Add(conInfo)
 
-                ElseIf drConnection("ConnectionTypeID") = 2 Then
+                ElseIf IIf(IsDBNull(drConnection("ConnectionTypeID")), 0, drConnection("ConnectionTypeID")) = 2 Then
                     lstConnectInfoNoUpFront.Add(conInfo)
                 End If
 
@@ -1019,6 +1020,7 @@ Public Class frmRequestProgressTMobile
                         cardReconnect.IssueNumber = CStr(dsInDataset.Tables("CreditCard").Rows(0)("IssueNo"))
                         cardReconnect.ValidFrom = CStr(dsInDataset.Tables("CreditCard").Rows(0)("ValidityStartDate"))
                         cardReconnect.ValidTo = CStr(dsInDataset.Tables("CreditCard").Rows(0)("ValidityEndDate"))
+                        cardReconnect.CardVerified = Convert.ToBoolean((IIf(IsDBNull(dsInDataset.Tables("CreditCard").Rows(0)("CardVerified")), "False", dsInDataset.Tables("CreditCard").Rows(0)("CardVerified"))))
                         payObjReconnect.PaymentCardDetail = cardReconnect
                         payObjReconnect.Amount = CDec(dsInDataset.Tables("CreditCard").Rows(0)("TotalDeposit"))
                         conInfoReconnect.paymentInformation = payObjReconnect
