@@ -81,4 +81,43 @@ Namespace P001
 
     End Class
 
+    ''' <summary>
+    ''' One cMail instance sending two kinds in turn, as a screen that keeps its cMail does.
+    ''' </summary>
+    Public Class MailInstanceTests
+        Implements IClassFixture(Of BusinessServerFixture)
+
+        Private ReadOnly fixture As BusinessServerFixture
+
+        Public Sub New(ByVal fixture As BusinessServerFixture)
+            Me.fixture = fixture
+        End Sub
+
+        <Fact>
+        Public Sub ALaterMailOnTheSameCMailCarriesNoneOfTheSelfBillsFilesOrBody()
+            cSession.CompanyData = Common.oWS.CompanyList(cSession.DealerCode)
+            Dim folder As String = Directory.CreateDirectory(Path.Combine(fixture.Outbox, "files")).FullName
+            Dim selfBillPdf As String = Path.Combine(folder, "selfbill.pdf"), linesCsv As String = Path.Combine(folder, "selfbill-lines.csv"), statementPdf As String = Path.Combine(folder, "statement.pdf")
+            For Each f As String In {selfBillPdf, linesCsv, statementPdf}
+                File.WriteAllText(f, "file")
+            Next
+            Dim customer As New DataSet()
+            With customer.Tables.Add("tblCustomer")
+                .Columns.Add("CustomerID") : .Columns.Add("CustomerReference")
+                .Rows.Add(5, DBNull.Value)
+            End With
+            Dim mail As New cMail()
+
+            Assert.True(mail.Send(cMail.enumMailType.SelfBills, customer, False, selfBillPdf, strFileAttachmentArr:={linesCsv}, strMessage:="Self-bill for March"))
+            Dim message As String = Nothing
+            Assert.True(mail.Send(cMail.enumMailType.AccountStatement, customer, False, statementPdf, strMessage:=message))
+
+            Dim statement As String = Directory.GetFiles(fixture.Outbox).Select(Function(f) File.ReadAllText(f)).Single(Function(m) m.Contains("Subject: Account Statement with Calritro Demo Ltd"))
+            Assert.Contains("statement.pdf", statement)
+            Assert.DoesNotContain("selfbill-lines.csv", statement)
+            Assert.Equal("", message)
+        End Sub
+
+    End Class
+
 End Namespace
