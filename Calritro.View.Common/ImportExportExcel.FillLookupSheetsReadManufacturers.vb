@@ -73,7 +73,7 @@ Partial Public Class ImportExportExcel
             GetColumnNamesList(sheet, lcolumnCount, lcolumnNames)
 
             'Fill Module Sale AccountCodes
-            If Not pProductTemplate.SalesAccountCodesList Is Nothing Then
+            If Not pProductTemplate.SalesAccountCodesList Is Nothing AndAlso pProductTemplate.SalesAccountCodesList.Length > 0 Then
                 Dim rangeProducts As Excel.Range
                 ' Array row 0 maps to sheet row 2.
                 Dim lcurrentRowCount As Integer = 0
@@ -167,7 +167,7 @@ Partial Public Class ImportExportExcel
             GetColumnNamesList(sheet, lcolumnCount, lcolumnNames)
 
             'Fill Module Cost AccountCodes
-            If Not pProductTemplate.CostAccountCodesList Is Nothing Then
+            If Not pProductTemplate.CostAccountCodesList Is Nothing AndAlso pProductTemplate.CostAccountCodesList.Length > 0 Then
                 Dim rangeProducts As Excel.Range
                 Dim lcurrentRowCount As Integer = 0
                 ' Same sizing as the sales version: one spare row and column that Excel drops.
@@ -245,7 +245,7 @@ Partial Public Class ImportExportExcel
             GetColumnNamesList(sheet, lcolumnCount, lcolumnNames)
 
             'Fill Module ReplenishingFormula
-            If Not pProductTemplate.ReplenishingFormulaList Is Nothing Then
+            If Not pProductTemplate.ReplenishingFormulaList Is Nothing AndAlso pProductTemplate.ReplenishingFormulaList.Length > 0 Then
                 Dim rangeProducts As Excel.Range
                 Dim lcurrentRowCount As Integer = 0
                 Dim lDataArrayForSheet(pProductTemplate.ReplenishingFormulaList.Length, lcolumnCount) As Object 'define array size and populate the array
@@ -320,7 +320,7 @@ Partial Public Class ImportExportExcel
             GetColumnNamesList(sheet, lcolumnCount, lcolumnNames)
 
             'Fill Module TariffProfitabilityList
-            If Not pProductTemplate.TariffProfitabilityList Is Nothing Then
+            If Not pProductTemplate.TariffProfitabilityList Is Nothing AndAlso pProductTemplate.TariffProfitabilityList.Length > 0 Then
                 Dim rangeSupplier As Excel.Range
                 Dim lcurrentRowCount As Integer = 0
                 Dim lDataArrayForSheet(pProductTemplate.TariffProfitabilityList.Length, lcolumnCount) As Object 'define array size and populate the array
@@ -394,7 +394,7 @@ Partial Public Class ImportExportExcel
             GetColumnNamesList(sheet, lcolumnCount, lcolumnNames)
 
             'Fill Module BonusBandList
-            If Not pProductTemplate.BonusBandList Is Nothing Then
+            If Not pProductTemplate.BonusBandList Is Nothing AndAlso pProductTemplate.BonusBandList.Length > 0 Then
                 Dim rangeSupplier As Excel.Range
                 Dim lcurrentRowCount As Integer = 0
                 Dim lDataArrayForSheet(pProductTemplate.BonusBandList.Length, lcolumnCount) As Object 'define array size and populate the array
