@@ -53,6 +53,30 @@ Namespace P003
         End Sub
 
         <Fact>
+        Public Sub OpenOfficePrintKeepsAmpersandsInTheDataAndFillsAFieldAfterAnEmailAddress()
+            Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+            Dim template = Path.Combine(folder, "invoice.odt")
+            WriteTemplate(template,
+                "<text:p>Dear &lt;CustomerName&gt;, mail accounts@calritro.test or call &lt;Phone&gt;.</text:p>" &
+                "<table:table table:name=""Table""><table:table-column/>" &
+                "<table:table-row><table:table-cell><text:p>Item</text:p></table:table-cell></table:table-row>" &
+                "<table:table-row><table:table-cell><text:p>&lt;Item&gt;</text:p></table:table-cell></table:table-row>" &
+                "</table:table>")
+            Dim data As New DataSet()
+            data.Tables.Add("Master").Columns.AddRange({New DataColumn("CustomerName"), New DataColumn("Phone")})
+            data.Tables(0).Rows.Add("Smith & Sons", "01904 000000")
+            data.Tables.Add("Lines").Columns.Add("Item")
+            data.Tables(1).Rows.Add("Nuts & Bolts")
+
+            Dim pdf As String = ""
+            Call New CommonFunc().OpenOfficePrint(data, template, 0, True, pdf)
+
+            Dim text = PdfText.TextOf(pdf)
+            Assert.Contains("Dear Smith & Sons, mail accounts@calritro.test or call 01904 000000.", text)
+            Assert.Contains("Nuts & Bolts", text)
+        End Sub
+
+        <Fact>
         Public Sub SetImageSizeLaysOutTheLogosOfAPreprintedInvoice()
             Dim invoice As New LogoReport()
             invoice.ReportDefinition.Sections(0).ReportObjects("InvoicePreprintedSubReport").Width = 6000
