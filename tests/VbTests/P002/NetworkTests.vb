@@ -72,6 +72,34 @@ Namespace P002
         End Sub
 
         <Fact>
+        Public Sub FetchOfferAsksForAnOfferWhenTheTickedOneIsUnticked()
+            Dim chosen As wsNetworkIntegration.Offer = Nothing
+            Run(Sub()
+                    OnForm("frmFetchOffer", Sub(f)
+                                                Dim grid As DataGridView = Find(Of DataGridView)(f, "dgvOffers")
+                                                Dim tick As New DataGridViewCellEventArgs(grid.Columns("Selected").Index, 0)
+                                                Raise(f, "dgvOffers_CellContentClick", grid, tick)
+                                                Raise(f, "dgvOffers_CellContentClick", grid, tick)
+                                                Click(f, "btnSelect")
+                                                Assert.True(f.Visible)
+                                                Raise(f, "dgvOffers_CellContentClick", grid, tick)
+                                                Click(f, "btnSelect")
+                                            End Sub)
+                    Dim screen As Form = Open("Calritro.View.Customer", "frmFetchOffer", Sub(f)
+                                                                              CallByName(f, "NetworkID", CallType.Let, 21)
+                                                                              CallByName(f, "MRC", CallType.Let, 25D)
+                                                                              CallByName(f, "ApplyMRCThreshold", CallType.Let, "Y")
+                                                                              CallByName(f, "ContractInfo", CallType.Let, New wsNetworkIntegration.ContractInfo With {.TransactionID = "T-1", .ExternalTransactionID = "APP-1",
+                                                                                  .ConnectionInfo = {New wsNetworkIntegration.ConnectionInfo With {.MSISDN = "07700900789"}}})
+                                                                              CallByName(f, "NetworkAuth", CallType.Let, NetworkLogin(21))
+                                                                          End Sub)
+                    chosen = CallByName(screen, "OfferInfo", CallType.Get)
+                End Sub)
+            Assert.Equal({"Please select an Offer to proceed"}, Messages)
+            Assert.Equal("EEUP20", chosen.PricePlan.Code)
+        End Sub
+
+        <Fact>
         Public Sub TariffSelectionReturnsThePlanWithItsServicesAndTheListsReturnTheChosenRow()
             Dim selection As DataSet = Nothing
             Dim tariff As DataRow = Nothing
