@@ -86,6 +86,37 @@ Namespace P002
             Assert.Contains("anna@northwind.test", mail)
             Assert.Contains("User Name:- anna.berg", mail)
         End Sub
+
+        <Fact>
+        Public Sub SelectAllGrantsOnlyTheShownRolesAndNoLoginMailGoesWithoutAnAddress()
+            Dim emails As New DataTable()
+            emails.Columns.Add("CommunicationTypeID", GetType(Integer))
+            emails.Columns.Add("CommunicationData")
+            Dim phones As DataTable = emails.Clone()
+            emails.Rows.Add(3, "anna@northwind.test")
+            phones.Rows.Add(1, "01904000002")
+            Dim mails As Integer = Directory.GetFiles(fixture.Outbox, "*.eml").Length
+            Dim granted As String() = Nothing
+            Run(Sub()
+                    For Each contact In {emails, phones}
+                        OnForm("frmUserCredentials", Sub(f)
+                                                         Dim selectAll As CheckBox = Find(Of CheckBox)(f, "chkSelectAll")
+                                                         selectAll.Checked = True
+                                                         Raise(f, "chkSelectAll_CheckedChanged", selectAll, EventArgs.Empty)
+                                                         granted = CType(Find(Of DataGridView)(f, "dgvRoles").DataSource, DataView).Table.Select("Allowed = True").Select(Function(r) CStr(r("Name"))).ToArray()
+                                                         Enter(f, "txtUserName", "anna.berg")
+                                                         Enter(f, "txtPassword", "portal42 ")
+                                                         Enter(f, "txtRepassword", "portal42 ")
+                                                         Click(f, "btnSendLoginDetails")
+                                                         f.Close()
+                                                     End Sub)
+                        Open("Calritro.View.Customer", "frmUserCredentials", Sub(f) CallByName(f, "CommunicationContactTable", CallType.Let, contact))
+                    Next
+                End Sub)
+            Assert.Equal({"Portal ordering", "Portal reports"}, granted)
+            Assert.Equal({"There is no any email address to send."}, Messages)
+            Assert.Equal(mails + 1, Directory.GetFiles(fixture.Outbox, "*.eml").Length)
+        End Sub
     End Class
 
 End Namespace
