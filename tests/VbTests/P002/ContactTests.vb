@@ -117,6 +117,19 @@ Namespace P002
             Assert.Equal({"There is no any email address to send."}, Messages)
             Assert.Equal(mails + 1, Directory.GetFiles(fixture.Outbox, "*.eml").Length)
         End Sub
+
+        <Fact>
+        Public Sub TwoNewCategoriesOfTheSameNameAndTypeAreRefused()
+            Run(Sub()
+                    Dim screen As Form = Tab("frmContactCategory")
+                    Dim categories As DataTable = Find(Of DataGridView)(screen, "dgvContactCategories").DataSource
+                    categories.Rows.Add(DBNull.Value, 2, "Reseller", "North")
+                    categories.Rows.Add(DBNull.Value, 2, "Reseller", "South")
+                    Click(screen, "btnSave")
+                End Sub, "Calritro.View.Customer", "frmContactCategory")
+            Assert.Equal({"Name is already exists for the selected Customer Type"}, Messages)
+            Assert.Empty(fixture.Server.Store.Rows("tblContactCategory", "Name = 'Reseller'"))
+        End Sub
     End Class
 
 End Namespace
