@@ -77,6 +77,70 @@ Namespace P006
                 End Sub)
         End Sub
 
+        ''' <summary>Runs the body on the client, then takes out the transactions and network connections it left, so the other cases see the seed's.</summary>
+        Private Sub KeepingTransactions(ByVal body As Action)
+            Dim tables As DataTable() = {fixture.Server.Store.Table("tblNetworkIntegTransaction"), fixture.Server.Store.Table("NetworkConnection")}
+            Dim before As Integer() = tables.Select(Function(t) t.Rows.Count).ToArray()
+            firstNew = before(0)
+            Try
+                Run(Sub() body())
+            Finally
+                For i As Integer = 0 To tables.Length - 1
+                    While tables(i).Rows.Count > before(i)
+                        tables(i).Rows.RemoveAt(tables(i).Rows.Count - 1)
+                    End While
+                Next
+            End Try
+        End Sub
+
+        Private firstNew As Integer
+
+        ''' <summary>The transactions of this case that fit the filter.</summary>
+        Private Function Transactions(ByVal filter As String) As DataRow()
+            Dim t As DataTable = fixture.Server.Store.Table("tblNetworkIntegTransaction")
+            Return t.Select(filter).Where(Function(r) t.Rows.IndexOf(r) >= firstNew).ToArray()
+        End Function
+
+        <Fact>
+        Public Sub VodafoneChecksTheCreditOfACustomerWithNoResidentialStatusAndCompletesANewLineWithoutIMEIAndAnUpgrade()
+            KeepingTransactions(Sub()
+                                    Dim ds As DataSet = Sale(301, 302)
+                                    ds.Tables("tblConnection").Rows(0)("EMEINumber") = ""
+                                    ds.Tables("tblConnection").Rows(1)("ConnectionTypeID") = 2
+                                    Dim progress As New frmRequestProgress(ds, New Dictionary(Of String, Integer) From {{"301", 11}, {"302", 11}})
+                                    progress.CustomerDatarow = Customer()
+                                    progress.CustomerDatarow("CustomerID") = 501
+                                    progress.CustomerDatarow("ResedentialStatusID") = DBNull.Value
+                                    progress.SaleOrderID = 9001
+                                    progress.ShowDialog()
+
+                                    Assert.Equal({"301|07700900301", "302"}, progress.SuccessfulConnection)
+                                    Assert.Equal(1, Transactions("VendorTransactionID = 'SALE9001-302' AND TransactionType = 3").Length)
+                                    Assert.Equal(1, Transactions("FunctionID = 3 AND TransactionType = 0").Length)
+                                End Sub)
+        End Sub
+
+        <Fact>
+        Public Sub MvnoRecordsAndReportsOnlyTheConnectionsThatSucceeded()
+            KeepingTransactions(Sub()
+                                    Dim ds As DataSet = Sale(304, 305)
+                                    ds.Tables("tblConnection").Rows(0)("SIMSerialNumber") = DBNull.Value
+                                    ds.Tables("tblConnection").Rows(1)("ConnectionTypeID") = 2
+                                    Dim progress As New frmRequestProgress(ds, New Dictionary(Of String, Integer) From {{"304", 30}, {"305", 30}})
+                                    progress.CustomerDatarow = Customer()
+                                    progress.SaleOrderID = 9001
+                                    progress.MVNO_EBUSINESS_PROCESS_ID = 30
+                                    progress.MVNO_NETWORK_ID = 31
+                                    progress.ShowDialog()
+
+                                    Assert.Equal(1, progress.SuccessfulConnection.Count)
+                                    Assert.StartsWith("305|", progress.SuccessfulConnection(0))
+                                    Assert.Equal({"304", "305"}, Transactions("TransactionType = 2").Select(Function(r) CStr(r("RequestedConnectionIDs"))).ToArray())
+                                    Assert.Equal(1, Transactions("FunctionID = 3").Length)
+                                    Assert.Equal({"Connection failed. You can try to connect again from workflow (Connection Pending)", "Connection successfully completed"}, Messages.Take(2).ToArray())
+                                End Sub)
+        End Sub
+
     End Class
 
 End Namespace
