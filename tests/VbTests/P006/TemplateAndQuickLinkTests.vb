@@ -64,6 +64,37 @@ Namespace P006
             Assert.Equal("Export Data", cSession.UserProfileQuickLinks.QuickLinkList.Single().QuicklinkName)
         End Sub
 
+        <Fact>
+        Public Sub SavesEveryNewQuickLinkAddedBeforeTheSave()
+            Dim tables As DataTable() = {fixture.Server.Store.Table("QuickLink"), fixture.Server.Store.Table("QuickLinkParameter")}
+            Dim before As Integer() = tables.Select(Function(t) t.Rows.Count).ToArray()
+            Try
+                Run(Sub()
+                        Dim f As Form = Tab("frmQuickLinkSetup")
+                        Dim links As DataTable = Find(Of DataGridView)(f, "dgvQuickLinks").DataSource
+                        For Each link As String() In {New String() {"Scheduler", "F8", "frmScheduler"}, New String() {"Tasks", "F9", "frmNewTask"}}
+                            Dim added As DataRow = links.NewRow()
+                            added("QuicklinkName") = link(0)
+                            added("QuicklinkShortcutKey") = link(1)
+                            added("ScreenName") = link(2)
+                            links.Rows.Add(added)
+                        Next
+                        Click(f, "btnSave")
+                        Click(f, "btnCancel")
+                    End Sub, "Calritro.View.Utility", "frmQuickLinkSetup")
+
+                Assert.Equal({"Quick links saved successfully."}, Messages)
+                Assert.Equal({"Scheduler|F8", "Tasks|F9"}, tables(0).Rows.Cast(Of DataRow)().Skip(before(0)).Select(Function(r) r("QuicklinkName") & "|" & r("QuicklinkShortcutKey")).ToArray())
+                Assert.Equal({"frmScheduler", "frmNewTask"}, tables(1).Rows.Cast(Of DataRow)().Skip(before(1)).Select(Function(r) r("Value")).ToArray())
+            Finally
+                For i As Integer = 0 To tables.Length - 1
+                    While tables(i).Rows.Count > before(i)
+                        tables(i).Rows.RemoveAt(tables(i).Rows.Count - 1)
+                    End While
+                Next
+            End Try
+        End Sub
+
     End Class
 
 End Namespace
