@@ -77,6 +77,35 @@ Namespace P006
                          fixture.Server.Store.Rows("ExportDataParam", "CommandID = 2").Select(Function(r) r("ParamDisplayName") & "|" & r("ParamSPName") & "|" & r("ParamType")).ToArray())
         End Sub
 
+        <Fact>
+        Public Sub CreatesANewCommandWithPersonalDataOnceItsTakenNameIsChanged()
+            Dim commands As DataTable = fixture.Server.Store.Table("ExportDataCommand")
+            Dim before As Integer = commands.Rows.Count
+            Try
+                Run(Sub()
+                        Dim search As Form = Tab("frmDataExportRequestSearch")
+                        OnForm("frmDataExportRequest", Sub(f)
+                                                           Find(Of TextBox)(f, "txtName").Text = "Customer Contacts"
+                                                           Find(Of TextBox)(f, "txtSPName").Text = "spExportCustomerPhones"
+                                                           Find(Of RadioButton)(f, "rbContainPersonalDataYes").Checked = True
+                                                           Click(f, "btnSave")
+                                                           Find(Of TextBox)(f, "txtName").Text = "Customer Phones"
+                                                           Click(f, "btnSave")
+                                                           If f.Visible Then Click(f, "btnCancel")
+                                                       End Sub)
+                        Click(search, "btnNew")
+                        Click(search, "btnClose")
+                    End Sub, "Calritro.View.Utility", "frmDataExportRequestSearch")
+
+                Assert.Equal({"Command Name already exists", "Changes saved successfully"}, Messages)
+                Assert.Equal({"Customer Phones|True"}, commands.Rows.Cast(Of DataRow)().Skip(before).Select(Function(r) r("CommandName") & "|" & r("IsContainPersonalData")).ToArray())
+            Finally
+                While commands.Rows.Count > before
+                    commands.Rows.RemoveAt(commands.Rows.Count - 1)
+                End While
+            End Try
+        End Sub
+
     End Class
 
 End Namespace
