@@ -416,7 +416,7 @@ Public Class frmQuickLinkSetup
                         ' Every image is stored as PNG bytes, whatever format the file was in.
                         img.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
                         img.Dispose()
-                        bImage = CType(ms.ToArray(), Byte())
+                        bImage = ms.ToArray()
                         dgvQuickLinks.CurrentRow.Cells(e.ColumnIndex).Value = bImage
                         ms.Close()
                     End If

@@ -841,7 +841,7 @@ Public Class frmRequestProgressTMobile
                         cardReconnect.ValidFrom = CStr(dsInDataset.Tables("CreditCard").Rows(0)("ValidityStartDate"))
                         cardReconnect.ValidTo = CStr(dsInDataset.Tables("CreditCard").Rows(0)("ValidityEndDate"))
                         ' A null CardVerified is sent as False.
-                        cardReconnect.CardVerified = Convert.ToBoolean((IIf(IsDBNull(dsInDataset.Tables("CreditCard").Rows(0)("CardVerified")), "False", dsInDataset.Tables("CreditCard").Rows(0)("CardVerified"))))
+                        cardReconnect.CardVerified = Convert.ToBoolean(IIf(IsDBNull(dsInDataset.Tables("CreditCard").Rows(0)("CardVerified")), "False", dsInDataset.Tables("CreditCard").Rows(0)("CardVerified")))
                         payObjReconnect.PaymentCardDetail = cardReconnect
                         payObjReconnect.Amount = CDec(dsInDataset.Tables("CreditCard").Rows(0)("TotalDeposit"))
                         conInfoReconnect.paymentInformation = payObjReconnect
@@ -1020,7 +1020,7 @@ Public Class frmRequestProgressTMobile
                         cardReconnect.IssueNumber = CStr(dsInDataset.Tables("CreditCard").Rows(0)("IssueNo"))
                         cardReconnect.ValidFrom = CStr(dsInDataset.Tables("CreditCard").Rows(0)("ValidityStartDate"))
                         cardReconnect.ValidTo = CStr(dsInDataset.Tables("CreditCard").Rows(0)("ValidityEndDate"))
-                        cardReconnect.CardVerified = Convert.ToBoolean((IIf(IsDBNull(dsInDataset.Tables("CreditCard").Rows(0)("CardVerified")), "False", dsInDataset.Tables("CreditCard").Rows(0)("CardVerified"))))
+                        cardReconnect.CardVerified = Convert.ToBoolean(IIf(IsDBNull(dsInDataset.Tables("CreditCard").Rows(0)("CardVerified")), "False", dsInDataset.Tables("CreditCard").Rows(0)("CardVerified")))
                         payObjReconnect.PaymentCardDetail = cardReconnect
                         payObjReconnect.Amount = CDec(dsInDataset.Tables("CreditCard").Rows(0)("TotalDeposit"))
                         conInfoReconnect.paymentInformation = payObjReconnect
