@@ -242,13 +242,13 @@ Public Class CommonFunc
                     Dim sOfficeExePath As String = Path.Combine(sOpenOfficeInstalledPath, "program\soffice.exe")
                     Using printProcess As New Process()
 
-                    printProcess.StartInfo.FileName = sOfficeExePath
-                    printProcess.StartInfo.WorkingDirectory = Path.GetDirectoryName(sOfficeExePath)
-                    ' Quotes inside the printer name are escaped with a backslash so the name
-                    ' stays one quoted argument.
-                    printProcess.StartInfo.Arguments = "-writer -pt """ & Replace(ReportPrinter, """", "\""") & """ """ & ReportFileName & """"
-                    printProcess.Start()
-                    printProcess.WaitForExit()
+                        printProcess.StartInfo.FileName = sOfficeExePath
+                        printProcess.StartInfo.WorkingDirectory = Path.GetDirectoryName(sOfficeExePath)
+                        ' Quotes inside the printer name are escaped with a backslash so the name
+                        ' stays one quoted argument.
+                        printProcess.StartInfo.Arguments = "-writer -pt """ & Replace(ReportPrinter, """", "\""") & """ """ & ReportFileName & """"
+                        printProcess.Start()
+                        printProcess.WaitForExit()
                     End Using
                 Next
             Else    'If the user doesn't need to generate the report but PDF file is to be generated
