@@ -509,6 +509,12 @@ Public Module Common
                     iDocType = IIf(IsDBNull(drTemplate(0)("CustomizableReportDocTypeID")), 0, drTemplate(0)("CustomizableReportDocTypeID"))
                 End If
             End If
+            If iDocType = 0 Then
+                ds = oWS.CustomizableReportTemplateByCustomizableReportTemplateIDList(CustomizableReportTemplateID, cSession.DealerCode)
+                If ds IsNot Nothing AndAlso ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+                    iDocType = ds.Tables(0).Rows(0)("CustomizableReportDocTypeID")
+                End If
+            End If
 
             TempFolderName = System.IO.Path.Combine(System.IO.Path.GetTempPath, cSession.LogedInEmployeeID)
             If Not System.IO.Directory.Exists(TempFolderName) Then
@@ -724,6 +730,12 @@ Public Module Common
                 drTemplate = cSession.dsSiteChannels.Tables("tblCustomizableReportSiteChannel").Select("CustomizableReportTemplateID =" & CustomizableReportTemplateID)
                 If drTemplate.Length > 0 Then
                     iDocType = IIf(IsDBNull(drTemplate(0)("CustomizableReportDocTypeID")), 0, drTemplate(0)("CustomizableReportDocTypeID"))
+                End If
+            End If
+            If iDocType = 0 Then
+                ds = oWS.CustomizableReportTemplateByCustomizableReportTemplateIDList(CustomizableReportTemplateID, cSession.DealerCode)
+                If ds IsNot Nothing AndAlso ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0 Then
+                    iDocType = ds.Tables(0).Rows(0)("CustomizableReportDocTypeID")
                 End If
             End If
 
