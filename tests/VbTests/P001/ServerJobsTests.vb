@@ -79,6 +79,25 @@ Namespace P001
             Assert.Contains("Your invoice is attached.", invoiceMail)
         End Sub
 
+        <Fact>
+        Public Sub PrintCustomizableReportFetchesATemplateMissingFromTheSiteChannelsAsItsOwnDocument()
+            cSession.ReportPrinter = "Office"
+            cSession.LogedInEmployeeID = 2
+            cSession.LoggedInSite = Common.oWS.SiteList(1, cSession.DealerCode)
+            cSession.dsSiteChannels = New DataSet()
+            cSession.dsSiteChannels.Tables.Add("tblCustomizableReportSiteChannel")
+            Dim template As String = Path.Combine(Path.GetTempPath(), "2", "1$1$0.odt")
+            File.Delete(template)
+            Dim report As New DataSet()
+            report.Tables.Add("tblMain").Columns.Add("InvoiceNumber")
+            report.Tables("tblMain").Rows.Add("INV-7")
+
+            ' Template 1 of the seed is the Open Office invoice; the print after the fetch needs Open Office.
+            Dim err As Exception = Record.Exception(Sub() Common.PrintCustomizableReport(report, 1, 1, 0, bPDFGenerate:=True))
+
+            Assert.True(File.Exists(template), If(err Is Nothing, "", err.Message))
+        End Sub
+
     End Class
 
     ''' <summary>
