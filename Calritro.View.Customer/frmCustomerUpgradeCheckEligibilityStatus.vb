@@ -22,8 +22,8 @@ Public Class frmCustomerUpgradeCheckEligibilityStatus
     Private dtConnectionTobeMade As DataTable
     Private dsEBusinessProcessList As DataSet
     ''' <summary>
-    ''' One service proxy is shared by both network paths. It is created, and its Url set, only when
-    ''' a network's entry is first added to dictServObject.
+    ''' One service proxy is shared by both network paths. It is created when a network's entry is
+    ''' first added to dictServObject, and each request sets its Url to that network's address.
     ''' </summary>
     Private service As wsNetworkIntegration.NetworkService
     Private netAuth As wsNetworkIntegration.Authentication
@@ -198,10 +198,10 @@ Public Class frmCustomerUpgradeCheckEligibilityStatus
 
             dgvUpgradeEligibilityStatus.Update()
 
-            ' Changes are gathered before the checks. A failed check leaves them in dtChanges for
-            ' the next attempt.
+            ' Changes are gathered before the checks. A failed check leaves them unaccepted in
+            ' dtResult, so the next attempt gathers them again, each row once.
             If dtResult.GetChanges IsNot Nothing Then
-                If dtChanges Is Nothing Then dtChanges = New DataTable
+                dtChanges = New DataTable
                 dtChanges.Merge(dtResult.GetChanges)
             End If
             ' Nothing gives DateTime.MinValue, so a row with no eligible date passes the date test
@@ -784,6 +784,8 @@ Public Class frmCustomerUpgradeCheckEligibilityStatus
                 dictServObject.Add(11, net)
             End If
             If dictServObject.ContainsKey(11) Then
+                Dim dr() As DataRow = cSession.EBusinessProcessList.Tables("tblEbusinessProcess").Select("EBusinessProcessID = 11")
+                service.Url = dr(0).Item("AddressToSend").ToString()
                 Dim net() As Object = dictServObject(11)
                 netAuth = net(0)
                 serAuth = net(1)
@@ -797,11 +799,11 @@ Public Class frmCustomerUpgradeCheckEligibilityStatus
             Dim upgradeinfo As New wsNetworkIntegration.UpgradeInfo
             upgradeinfo.Dealer = netAuth.DealerCode
             ' The ID is the dealer code, then the workstation ID padded to three digits, then the
-            ' clock ticks, cut to 25 characters. For example, dealer "D1" and workstation 7 give
-            ' "D1007" plus the first 20 digits of the ticks. Substring needs at least 25
-            ' characters, otherwise it throws and the Catch returns Nothing.
-            upgradeinfo.TransactionID = (upgradeinfo.Dealer.ToString & _
-                cSession.LogedInWorkstationID.ToString.PadLeft(3, "0") & System.DateTime.Now.Ticks.ToString).Substring(0, 25)
+            ' clock ticks (18 digits for present-day dates), cut to 25 characters. For example,
+            ' dealer "VF1001" and workstation 7 give "VF1001007" plus the first 16 digits of the
+            ' ticks. A shorter ID, such as the 23 characters for dealer "D1", is sent whole.
+            upgradeinfo.TransactionID = Mid(upgradeinfo.Dealer.ToString & _
+                cSession.LogedInWorkstationID.ToString.PadLeft(3, "0") & System.DateTime.Now.Ticks.ToString, 1, 25)
             upgradeinfo.IsPreAuthenticated = True
             upgradeinfo.Msisdn = strPhoneNumber
 
@@ -932,6 +934,7 @@ Public Class frmCustomerUpgradeCheckEligibilityStatus
             End If
             If dictServObject.ContainsKey(13) Then
                 Dim dr() As DataRow = cSession.EBusinessProcessList.Tables("tblEbusinessProcess").Select("EBusinessProcessID = 13")
+                service.Url = dr(0).Item("AddressToSend").ToString()
                 Dim net() As Object = dictServObject(13)
                 netAuth = net(0)
                 serAuth = net(1)
@@ -1351,7 +1354,7 @@ Public Class frmCustomerUpgradeCheckEligibilityStatus
                                     result = New wsNetworkIntegration.BusinessObjectOutOfContractInfo
                                     ' The status query takes the local and external IDs joined by
                                     ' "|".
-                                    result = service.QueryStatus(1, StrTransactionId & "|" & ExternTranID, serAuth, netAuth)
+                                    result = service.QueryStatus(5, StrTransactionId & "|" & ExternTranID, serAuth, netAuth)
                                     intReSendAttempts = intReSendAttempts - 1
                                     If Not result Is Nothing AndAlso result.IsError = False Then
                                         ' Polling stops once the status leaves ReferralOk. The
