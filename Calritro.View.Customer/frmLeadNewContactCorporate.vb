@@ -292,7 +292,7 @@ Public Class frmLeadNewContactCorporate
             btnDelete.Enabled = True
         End If
 
-        If bInactiveDeleteContactIn = True Then
+        If bInactiveDeleteContactIn = True Or bDesableDeleteButton = True Then
             btnDelete.Enabled = False
         Else
             btnDelete.Enabled = True
@@ -331,12 +331,12 @@ Public Class frmLeadNewContactCorporate
         Try
             ' Rows flagged bDisable cannot be removed. Errors, such as having no current row, are
             ' swallowed.
-            If IIf(IsDBNull(dtLeadContactCommunication.Rows(dgvCommunication.CurrentRow.Index).Item("bDisable")), False, dtLeadContactCommunication.Rows(dgvCommunication.CurrentRow.Index).Item("bDisable")) = True Then
+            If IIf(IsDBNull(CType(dgvCommunication.CurrentRow.DataBoundItem, DataRowView).Row.Item("bDisable")), False, CType(dgvCommunication.CurrentRow.DataBoundItem, DataRowView).Row.Item("bDisable")) = True Then
                 Exit Sub
             End If
 
             If (MessageBox.Show("The selected communication type will be deleted. Do you want to continue?", cSession.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes) Then
-                dtLeadContactCommunication.Rows(dgvCommunication.CurrentRow.Index).Delete()
+                CType(dgvCommunication.CurrentRow.DataBoundItem, DataRowView).Row.Delete()
             End If
         Catch ex As Exception
         End Try
