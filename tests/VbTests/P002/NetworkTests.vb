@@ -142,6 +142,70 @@ Namespace P002
             Assert.Equal("H200", tariff("Code"))
             Assert.Equal("760", address.AddressKey)
         End Sub
+
+        <Fact>
+        Public Sub UpgradeCheckAsksEachNetworkAtItsOwnAddress()
+            ' Nothing answers at T-Mobile's address here: only T-Mobile's check fails.
+            Dim tmobile As DataRow = fixture.Server.Store.Rows("tblEBusinessProcess", "EBusinessProcessID = 13").Single()
+            Dim address As Object = tmobile("AddressToSend")
+            tmobile("AddressToSend") = "http://127.0.0.1:8766/NetworkService.asmx"
+            Try
+                Run(Sub()
+                        Dim screen As Form = OpenUpgradeCheck()
+                        Dim vodafone As DataRow = NewConnection(screen, "07700900456", 1)
+                        Click(screen, "btnCheck")
+                        OnForm("frmProofSelection", Sub(proofs) proofs.Close())
+                        Answers.Enqueue(DialogResult.Cancel)
+                        NewConnection(screen, "07700900123", 5)
+                        Click(screen, "btnCheck")
+                        Dim again As DataRow = NewConnection(screen, "07700900456", 1)
+                        Click(screen, "btnCheck")
+                        Assert.Equal({0, 0}, {vodafone("ResponseID"), again("ResponseID")})
+                    End Sub)
+            Finally
+                tmobile("AddressToSend") = address
+            End Try
+        End Sub
+
+        <Fact>
+        Public Sub UpgradeCheckWorksWithAShortNetworkDealerCode()
+            Dim login As DataRow = fixture.Server.Store.Rows("tblNetworkIntegDetail", "NetworkID = 1").Single()
+            Dim dealer As Object = login("DealerID")
+            login("DealerID") = "VF1"
+            Dim checkedRow As DataRow = Nothing
+            Try
+                Run(Sub()
+                        Dim screen As Form = OpenUpgradeCheck()
+                        checkedRow = NewConnection(screen, "07700900456", 1)
+                        Click(screen, "btnCheck")
+                    End Sub)
+            Finally
+                login("DealerID") = dealer
+            End Try
+            Assert.Equal(0, checkedRow("ResponseID"))
+            Assert.StartsWith("VF1001", CStr(checkedRow("VendorTransactionID")))
+        End Sub
+
+        ''' <summary>The upgrade check of the seed's first customer, as the customer screens open it.</summary>
+        Private Shared Function OpenUpgradeCheck() As Form
+            Dim customer As DataRow = Common.oWS.CustomerListAll(1, cSession.DealerCode).Tables("tblCustomer").Rows(0)
+            Return Open("Calritro.View.Customer", "frmCustomerUpgradeCheckEligibilityStatus", Sub(f) CallByName(f, "CustomerDataRow", CallType.Let, customer))
+        End Function
+
+        ''' <summary>Adds a row with Add New Row, types the number and network into it and ticks it, the other rows unticked.</summary>
+        Private Shared Function NewConnection(ByVal screen As Form, ByVal phone As String, ByVal network As Integer) As DataRow
+            Click(screen, "btnAddNewRow")
+            Dim connections As DataTable = Find(Of DataGridView)(screen, "dgvUpgradeEligibilityStatus").DataSource
+            For Each other As DataRow In connections.Rows
+                other("Select") = False
+            Next
+            Dim row As DataRow = connections.Rows(connections.Rows.Count - 1)
+            row("PhoneNumber") = phone
+            row("NetworkID") = network
+            row("Select") = True
+            Return row
+        End Function
+
         ''' <summary>The dealer's login with the network, as the sale wizard hands it to the network screens.</summary>
         Private Shared Function NetworkLogin(ByVal networkID As Integer) As wsNetworkIntegration.Authentication
             Dim login As DataRow = Common.oWS.GetNetworkIntegratePassword(networkID, cSession.DealerCode).Tables("tblNetworkIntegDetail").Rows(0)
