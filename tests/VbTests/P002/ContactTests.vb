@@ -88,6 +88,62 @@ Namespace P002
         End Sub
 
         <Fact>
+        Public Sub ContactsDeleteButtonStaysDisabledWhenTheCallerDisablesIt()
+            Dim deletable As Boolean = True
+            Run(Sub()
+                    OnForm("frmLeadNewContactCorporate", Sub(f)
+                                                            deletable = Find(Of Button)(f, "btnDelete").Enabled
+                                                            f.Close()
+                                                        End Sub)
+                    Open("Calritro.View.Customer", "frmLeadNewContactCorporate", Sub(f)
+                                                                             CallByName(f, "bDesableDelete", CallType.Let, True)
+                                                                             CallByName(f, "InDataSet", CallType.Let, LeadContact())
+                                                                         End Sub)
+                End Sub)
+            Assert.False(deletable)
+        End Sub
+
+        <Fact>
+        Public Sub EachCommunicationRemovedIsTheOneChosenInTheGrid()
+            Dim saved As DataSet = Nothing
+            Run(Sub()
+                    OnForm("frmLeadNewContactCorporate", Sub(f)
+                                                            Dim grid As DataGridView = Find(Of DataGridView)(f, "dgvCommunication")
+                                                            For Each row As Integer In {1, 1}
+                                                                grid.CurrentCell = grid.Rows(row).Cells(1)
+                                                                Answers.Enqueue(DialogResult.Yes)
+                                                                Click(f, "btnRemove")
+                                                            Next
+                                                            Click(f, "btnUpdate")
+                                                        End Sub)
+                    saved = CallByName(Open("Calritro.View.Customer", "frmLeadNewContactCorporate", Sub(f) CallByName(f, "InDataSet", CallType.Let, LeadContact())), "OutDataSet", CallType.Get)
+                End Sub)
+            Assert.Equal({"anna@northwind.test False", "01904000002 True", "07700900999 True"},
+                         saved.Tables("tblLeadContactCommunication").Rows.Cast(Of DataRow).Select(Function(r) r("CommunicationData") & " " & r("bDelete")).ToArray())
+        End Sub
+
+        ''' <summary>A saved contact as the customer screens hand it over: its e-mail (the preferred medium), phone and mobile.</summary>
+        Private Shared Function LeadContact() As DataSet
+            Dim contact As New DataSet
+            Dim lead As DataTable = contact.Tables.Add("tblLeadContact")
+            For Each col In {"LeadContactID", "TitleID", "FirstName", "LastName", "Designation", "bMainContact", "bDicisionMaker", "Birthday"}
+                lead.Columns.Add(col)
+            Next
+            lead.Rows.Add(5, 3, "Anna", "Berg", "Buyer", False, False, DBNull.Value)
+            Dim communications As DataTable = contact.Tables.Add("tblLeadContactCommunication")
+            communications.Columns.Add("LeadContactCommunicationID", GetType(Integer))
+            communications.Columns.Add("CommunicationTypeID", GetType(Integer))
+            communications.Columns.Add("CommunicationData")
+            For Each col In {"bPreferredMedium", "bDisable", "bPreferenceService"}
+                communications.Columns.Add(col, GetType(Boolean))
+            Next
+            communications.Rows.Add(11, 3, "anna@northwind.test", True, False, False)
+            communications.Rows.Add(12, 1, "01904000002", False, False, False)
+            communications.Rows.Add(13, 2, "07700900999", False, False, False)
+            Return contact
+        End Function
+
+        <Fact>
         Public Sub SelectAllGrantsOnlyTheShownRolesAndNoLoginMailGoesWithoutAnAddress()
             Dim emails As New DataTable()
             emails.Columns.Add("CommunicationTypeID", GetType(Integer))
