@@ -273,7 +273,8 @@ Partial Public Class frmRequestProgress
                         If intReSendAttempts >= 0 Then
                             Dim intIndex As Integer
 
-                            ' Polling runs intReqAtt times with the same transaction ID. If
+                            ' Polling runs intReqAtt times with the same transaction ID, with a 5
+                            ' second pause after each reply that does not end it. If
                             ' intReqAtt is 0 or less the body never runs, blnSaveTransaction stays
                             ' False and the function ends returning False.
                             For intIndex = 0 To intReqAtt - 1
@@ -303,6 +304,7 @@ Partial Public Class frmRequestProgress
                                         End If
                                     End If
                                 End If
+                                System.Threading.Thread.Sleep(5000) ' 5 second delay
                             Next
                         End If
                     Else
