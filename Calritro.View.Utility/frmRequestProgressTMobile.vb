@@ -415,6 +415,7 @@ Public Class frmRequestProgressTMobile
                                         End If
                                     End If
                                 End If
+                                System.Threading.Thread.Sleep(5000) ' 5 second delay
                             Next
                         End If
 
