@@ -322,6 +322,7 @@ Partial Public Class frmRequestProgress
                 Dim oContractInfo As ContractInfo = New ContractInfo
                 Dim lstconnectioninfo1 As List(Of ConnectionInfo) = New List(Of ConnectionInfo)
 
+                strNewVendorTransactionIDOut = ""
                 For Each oConnectionInfo1 As ConnectionInfo In lstConnectionInfo
                     lstconnectioninfo1.Add(oConnectionInfo1)
 
@@ -333,10 +334,10 @@ Partial Public Class frmRequestProgress
                         strConnectionIDs = oConnectionInfo1.ConnectionID & "," & strConnectionIDs
                     End If
 
-                    ' This value is not declared in this method, so a value that is already set
-                    ' before the call is kept. Otherwise, the first connection with a vendor
-                    ' transaction ID supplies it, and it is sent as ExternalTransactionID and
-                    ' shown as the reference number on failure.
+                    ' This value is not declared in this method, and it is cleared before each
+                    ' batch. The batch's first connection with a vendor transaction ID supplies
+                    ' it, and it is sent as ExternalTransactionID and shown as the reference
+                    ' number on failure.
                     If strNewVendorTransactionIDOut = "" Then
                         strNewVendorTransactionIDOut = oConnectionInfo1.NetworkVendorTransactionID
                     End If
@@ -520,6 +521,7 @@ Partial Public Class frmRequestProgress
                 Dim oContractInfo As ContractInfo = New ContractInfo
                 Dim lstconnectioninfo1 As List(Of ConnectionInfo) = New List(Of ConnectionInfo)
 
+                strNewVendorTransactionIDOut = ""
                 For Each oConnectionInfo1 As ConnectionInfo In lstReactivateConnectionInfo
                     lstconnectioninfo1.Add(oConnectionInfo1)
 

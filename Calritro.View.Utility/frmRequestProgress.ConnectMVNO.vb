@@ -365,11 +365,13 @@ Partial Public Class frmRequestProgress
                 End If
 
                 Dim lstConnectioninfoToSales As List(Of wsNetworkIntegration.ConnectionInfo) = New List(Of wsNetworkIntegration.ConnectionInfo)
+                strNewVendorTransactionIDOut = ""
                 For Each connectObject As wsNetworkIntegration.ConnectionInfo In connectionInfoList
                     lstConnectioninfoToSales.Add(connectObject)
-                    ' strSingleConnectionID and strNewVendorTransactionIDOut are form-level and
-                    ' are cleared before the out-of-contract request, so each record lists only
-                    ' its own connection IDs and external ID.
+                    ' strSingleConnectionID and strNewVendorTransactionIDOut are form-level;
+                    ' the external ID is cleared before each request and the connection IDs
+                    ' before the out-of-contract one, so each record lists only its own
+                    ' connection IDs and external ID.
                     If strSingleConnectionID = "" Then
                         strSingleConnectionID = connectObject.ConnectionID
                     Else

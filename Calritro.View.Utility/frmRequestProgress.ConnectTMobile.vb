@@ -229,6 +229,7 @@ Partial Public Class frmRequestProgress
                 Dim lstTransactionIDForWelsaNo As String = ""
                 Dim objContractInfo As New wsNetworkIntegration.ContractInfo()
                 Dim lstWelsaNoContractInfo As New List(Of wsNetworkIntegration.ConnectionInfo)
+                strNewVendorTransactionIDOut = ""
                 ' Connection IDs are prepended, so sending 10, 11 and 12 gives "12,11,10" in
                 ' RequestedConnectionIDs.
                 For Each objConnectinoInfo As wsNetworkIntegration.ConnectionInfo In lstWelsaNoConnectionInfo
@@ -238,10 +239,10 @@ Partial Public Class frmRequestProgress
                     Else
                         lstConnectionIDsForWelsaNo = objConnectinoInfo.ConnectionID & "," & lstConnectionIDsForWelsaNo
                     End If
-                    ' strNewVendorTransactionIDOut is a class field and is only filled while
-                    ' empty. It takes the first non-empty NetworkVendorTransactionID in the
-                    ' list, and a value set by the first group is kept and reused as
-                    ' ExternalTransactionID for the second group.
+                    ' strNewVendorTransactionIDOut is a class field, cleared before each group
+                    ' and only filled while empty. It takes the first non-empty
+                    ' NetworkVendorTransactionID of the group, so each group sends its own
+                    ' ExternalTransactionID.
                     If strNewVendorTransactionIDOut = "" Then
                         strNewVendorTransactionIDOut = objConnectinoInfo.NetworkVendorTransactionID
                     End If
@@ -376,13 +377,14 @@ Partial Public Class frmRequestProgress
 
             End If
             ' The second group is reached only when the first group's reply was not an error.
-            ' It gets its own TransactionID and Connect call, but it shares both
-            ' Authentication objects and strNewVendorTransactionIDOut with the first group.
+            ' It gets its own TransactionID, ExternalTransactionID and Connect call, but it
+            ' shares both Authentication objects with the first group.
             If lstTMobileConnectionInfo.Count > 0 Then
                 Dim lstConnectionIDsForTMobile As String = ""
                 Dim lstTransactionIDForTMobile As String = ""
                 Dim objContractInfoTMobile As New wsNetworkIntegration.ContractInfo()
                 Dim lstTMobileContractInfo As New List(Of wsNetworkIntegration.ConnectionInfo)
+                strNewVendorTransactionIDOut = ""
                 For Each objConnectionInfoTP As wsNetworkIntegration.ConnectionInfo In lstTMobileConnectionInfo
                     lstTMobileContractInfo.Add(objConnectionInfoTP)
                     If lstConnectionIDsForTMobile = "" Then
