@@ -376,7 +376,8 @@ namespace BusinessServer.Ops
         /// Credit vetting. The applicant's name, date of birth and current post code are needed. T-Mobile (network 5)
         /// decides by its records: each number of the applicant must be a subscriber that is not declined, and a proof
         /// must be given (Approved, Declined, RequestInfo, with the subscriber's credit class and deposit); the other
-        /// networks accept (Accepted). ErrorCode is the status as the proxy's NetworkConnectionStatus numbers it.
+        /// networks accept (Accepted), a self-employed applicant after a review of two seconds (Pending until then, see
+        /// Vetting). ErrorCode is the status as the proxy's NetworkConnectionStatus numbers it.
         /// </summary>
         [Op("tempuri.org/VetConsumer")]
         static object VetConsumer(Call c)
@@ -386,7 +387,9 @@ namespace BusinessServer.Ops
                 return new { IsError = true, Status = "Credit check declined: the applicant's name, date of birth and current address are needed" };
             var proofs = (Array)Shape.Member(applicant, "Proofs");
             var subs = ((Array)Shape.Member(applicant, "Connections") ?? new object[0]).Cast<object>().Select(n => Subscriber(c, (string)Shape.Member(n, "PhoneNumber"))).ToList();
-            string status = c.Int("networkID") != 5 ? "Accepted"
+            bool review = Convert.ToString(Shape.Member(applicant, "Status")) == "SelfEmpl";
+            if (c.Int("networkID") != 5 && review) lock (Reviews) Reviews[c.Str("contractInfo.TransactionID")] = DateTime.Now.AddSeconds(2);
+            string status = c.Int("networkID") != 5 ? (review ? "Pending" : "Accepted")
                 : subs.Count == 0 || subs.Any(s => s == null || (bool)s["bDeclined"]) ? "Declined" : proofs == null || proofs.Length == 0 ? "RequestInfo" : "Approved";
             var sub = subs.FirstOrDefault(s => s != null);
             var external = "EXT-" + c.Str("contractInfo.TransactionID");
@@ -398,6 +401,16 @@ namespace BusinessServer.Ops
                     CreditCheck = new { CreditClass = sub == null ? "" : sub["CreditClass"], DepositAmount = sub == null ? 0m : sub["DepositAmount"] },
                     Applicant = new { Proofs = proofs } } }
             };
+        }
+
+        static readonly Dictionary<string, DateTime> Reviews = new Dictionary<string, DateTime>();
+
+        /// <summary>QueryStatus of a vetting under review: Pending (6) until its review ends, then Accepted (1); null for another transaction.</summary>
+        internal static object Vetting(string transaction)
+        {
+            DateTime until;
+            lock (Reviews) if (!Reviews.TryGetValue(transaction ?? "", out until)) return null;
+            return DateTime.Now < until ? new { IsError = false, ErrorCode = 6, Status = "Pending" } : new { IsError = false, ErrorCode = 1, Status = "Accepted" };
         }
 
         /// <summary>The network's upgrade offers; for EE only to a number that is a subscriber.</summary>

@@ -524,6 +524,7 @@ namespace BusinessServer.Ops
                 var network = networks.FirstOrDefault(n => Equals(n["ConnectionType"], Text(ci, "ConnectionType"))) ?? networks.First(n => Convert.ToString(n["ConnectionType"]) == "");
                 var row = Add(connections, "NetworkConnectionID", c);
                 row["TransactionID"] = transaction;
+                row["ExternalTransactionID"] = Text(contract, "ExternalTransactionID");
                 row["NetworkID"] = network["NetworkID"];
                 row["ConnectionID"] = Text(ci, "ConnectionID");
                 row["IMEINo"] = Text(ci, "IMEINo");
@@ -535,11 +536,11 @@ namespace BusinessServer.Ops
             return Contract(c, transaction);
         }
 
-        /// <summary>The contract as the network holds it: the statuses its connections reached.</summary>
+        /// <summary>The contract as the network holds it: the statuses its connections reached (or a credit vetting's status).</summary>
         [Op("tempuri.org/QueryStatus")]
         static object QueryStatus(Call c)
         {
-            return Contract(c, c.Str("transactionID"));
+            return Customer002.Vetting(c.Str("transactionID")) ?? Contract(c, c.Str("transactionID"));
         }
 
         static object Contract(Call c, string transaction)
