@@ -121,6 +121,41 @@ Namespace P006
         End Sub
 
         <Fact>
+        Public Sub VodafoneWaitsWhileTheCreditCheckIsUnderReviewAndThenCompletesTheLine()
+            KeepingTransactions(Sub()
+                                    Dim progress As New frmRequestProgress(Sale(303), New Dictionary(Of String, Integer) From {{"303", 11}})
+                                    progress.CustomerDatarow = Customer()
+                                    progress.CustomerDatarow("CustomerID") = 501
+                                    progress.CustomerDatarow("EmploymentStatusID") = 3
+                                    progress.SaleOrderID = 9001
+                                    progress.ShowDialog()
+
+                                    Assert.Equal({"303|07700900303"}, progress.SuccessfulConnection)
+                                    Assert.Equal(1, Transactions("FunctionID = 1 AND TransactionType = 1 AND ConnectionID = 303").Length)
+                                End Sub)
+        End Sub
+
+        <Fact>
+        Public Sub EachRequestOfTMobileEEAndMvnoSendsItsOwnConnectionsVendorTransactionID()
+            KeepingTransactions(Sub()
+                                    ' T-Mobile and EE each send a request for types 1 and 3 and one for type 2.
+                                    Dim ds As DataSet = Sale(401, 402, 403, 404, 405)
+                                    ds.Tables("tblConnection").Rows(1)("ConnectionTypeID") = 2
+                                    ds.Tables("tblConnection").Rows(3)("ConnectionTypeID") = 2
+                                    Dim progress As New frmRequestProgress(ds, New Dictionary(Of String, Integer) From {{"401", 13}, {"402", 13}, {"403", 14}, {"404", 14}, {"405", 30}})
+                                    progress.CustomerDatarow = Customer()
+                                    progress.SaleOrderID = 9001
+                                    progress.MVNO_EBUSINESS_PROCESS_ID = 30
+                                    progress.MVNO_NETWORK_ID = 31
+                                    progress.ShowDialog()
+
+                                    Dim sent As DataTable = fixture.Server.Store.Table("NetworkConnection")
+                                    Assert.Equal({"401", "402", "403", "404", "405"}, sent.Select("ConnectionID >= '401'").Select(Function(r) CStr(r("ConnectionID"))).ToArray())
+                                    Assert.All(sent.Select("ConnectionID >= '401'"), Sub(r) Assert.Equal("SALE9001-" & CStr(r("ConnectionID")), r("ExternalTransactionID")))
+                                End Sub)
+        End Sub
+
+        <Fact>
         Public Sub MvnoRecordsAndReportsOnlyTheConnectionsThatSucceeded()
             KeepingTransactions(Sub()
                                     Dim ds As DataSet = Sale(304, 305)
