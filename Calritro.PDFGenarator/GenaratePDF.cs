@@ -238,6 +238,7 @@ namespace Calritro.PDFGenarator
 
         private void PopulateSaleOrderDetailsByID(byte[] data)
         {
+            oSaleOrder.ConnectionDetails = new List<cConnectionDetails>();
             DataSet dsSaleOrderDetails = new DataSet();
             byte[] bufferData;
             using (GZipStream zipStream = new GZipStream(new MemoryStream(data), CompressionMode.Decompress))
@@ -262,6 +263,7 @@ namespace Calritro.PDFGenarator
             using (MemoryStream rawDataStream = new MemoryStream(bufferData))
             {
                 BinaryFormatter bf = new BinaryFormatter();
+                bf.Binder = new DataSetBinder();
                 dsSaleOrderDetails = (DataSet)bf.Deserialize(rawDataStream);
                 rawDataStream.Close();
             }
@@ -532,6 +534,7 @@ namespace Calritro.PDFGenarator
 
         private void PopulateSaleOrderDetails(string ConnectionString, string OwnerID)
         {
+            oSaleOrder.ConnectionDetails = new List<cConnectionDetails>();
             cWelcomeLetter ocWelcomeLetter = new cWelcomeLetter(ConnectionString);
             DataSet dsSaleOrderDetails = new DataSet();
             dsSaleOrderDetails = ocWelcomeLetter.GetSaleOrderDetails(OwnerID);
@@ -715,6 +718,20 @@ namespace Calritro.PDFGenarator
                 }
             }
             return strContent.ToString();
+        }
+
+        /// <summary>
+        /// Lets the caller's bytes make only a DataSet, in its default (XML) remoting form, which records the
+        /// Version of that form; any other type is refused.
+        /// </summary>
+        sealed class DataSetBinder : System.Runtime.Serialization.SerializationBinder
+        {
+            public override Type BindToType(string assemblyName, string typeName)
+            {
+                if (typeName == typeof(DataSet).FullName) return typeof(DataSet);
+                if (typeName == typeof(Version).FullName) return typeof(Version);
+                throw new System.Runtime.Serialization.SerializationException("Unexpected type " + typeName);
+            }
         }
     }
 }
