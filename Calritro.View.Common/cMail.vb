@@ -531,12 +531,12 @@ Public Class cMail
                     Return False
                 End If
 
-                ' This path always reads strAttachmentPath, so it needs a real file. An empty
-                ' path makes ReadAllBytes throw, and the outer Catch then returns False.
+                ' An empty path (a mail with no attachment) sends an empty Base64 text and
+                ' file name.
                 ' InsertLineBreaks wraps the Base64 text every 76 characters. Every 3 bytes
                 ' become 4 characters, so a 30,000-byte file becomes 40,000 characters plus
                 ' line breaks.
-                Dim bytes() As Byte = File.ReadAllBytes(strAttachmentPath)
+                Dim bytes() As Byte = If(strAttachmentPath.Length > 0, File.ReadAllBytes(strAttachmentPath), New Byte() {})
 
                 ' Perform the Base64 Encoding
                 Dim base64Cont As String = Convert.ToBase64String(bytes, Base64FormattingOptions.InsertLineBreaks)
@@ -551,11 +551,11 @@ Public Class cMail
                 ' Callers must not expect the file to exist after SendEmail has run in
                 ' modern-authentication mode.
                 If Result = True Then
-                    System.IO.File.Delete(strAttachmentPath)
+                    If strAttachmentPath.Length > 0 Then System.IO.File.Delete(strAttachmentPath)
                     SendEmail = True
                     Exit Function
                 Else
-                    System.IO.File.Delete(strAttachmentPath)
+                    If strAttachmentPath.Length > 0 Then System.IO.File.Delete(strAttachmentPath)
                     SendEmail = False
                     Exit Function
                 End If
@@ -1214,7 +1214,8 @@ Public Class cMail
     End Function
 
     ''' <summary>
-    ''' Builds a despatch mail only from the fulfilment import header and detail tables. A
+    ''' Builds a despatch mail only from the fulfilment import header and detail tables, one
+    ''' per header row, and sends those of all rows but the last, which Send delivers. A
     ''' header row with an empty Email stops the build with False.
     ''' </summary>
     Private Function SetEmail_FulfilmentDespatchImportMail(ByRef dsData As DataSet, ByVal ShowStatus As Boolean, Optional ByVal bAttachFiles As Boolean = False, Optional ByVal bFromLablePrint As Boolean = False) As Boolean
@@ -1268,8 +1269,9 @@ Public Class cMail
                 Exit Function
             End If
 
-            ' Each header row rebuilds the address, subject and content from scratch. After
-            ' the loop, only the last header row's mail is left for Send to deliver.
+            ' Each header row rebuilds the address, subject and content from scratch. Every
+            ' row's mail but the last is sent at the end of its pass; the last is left for
+            ' Send to deliver.
             For Each odr As DataRow In dtDespatch.Rows
 
                 'set email address
@@ -1366,6 +1368,11 @@ Public Class cMail
 
                 If Not bAttachFiles Then
                     strCurrentAttachmentFilePath = ""
+                End If
+
+                If odr IsNot dtDespatch.Rows(dtDespatch.Rows.Count - 1) AndAlso SendEmail(strCurrentAddressToSend, strCurrentSubject, strCurrentContent, "", ShowStatus) = False Then
+                    SetEmail_FulfilmentDespatchImportMail = False
+                    Exit Function
                 End If
 
             Next
