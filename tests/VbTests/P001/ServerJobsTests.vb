@@ -101,7 +101,8 @@ Namespace P001
     End Class
 
     ''' <summary>
-    ''' One cMail instance sending two kinds in turn, as a screen that keeps its cMail does.
+    ''' One cMail instance sending two kinds in turn, as a screen that keeps its cMail does, and sends of one
+    ''' call that make more than the usual single mail or go the company's modern-authentication way.
     ''' </summary>
     Public Class MailInstanceTests
         Implements IClassFixture(Of BusinessServerFixture)
@@ -135,6 +136,42 @@ Namespace P001
             Assert.Contains("statement.pdf", statement)
             Assert.DoesNotContain("selfbill-lines.csv", statement)
             Assert.Equal("", message)
+        End Sub
+
+        <Fact>
+        Public Sub AFulfilmentImportMailsEachDespatchToItsOwnCustomer()
+            cSession.CompanyData = Common.oWS.CompanyList(cSession.DealerCode)
+            Dim import As New DataSet()
+            With import.Tables.Add("tblFulfilmentDespatchFileImportHeader")
+                For Each col As String In {"DespatchID", "Email", "SaleOrderRef", "ChannelID", "CustomerSaleOrderRef", "OrganisationName", "DeliveryAddress", "Deliverymethod", "CourierTrackingNumber", "Courier", "CurrierLink", "SaleDate", "CurrencySymbol", "SaleOrderStatusID"}
+                    .Columns.Add(col)
+                Next
+                .Rows.Add(1, "ann@first.test", "SO-71", 1, "", "First Ltd", "1 Quay St", "Courier", "TRK-1", 0, "", "2024-03-01", "", 5)
+                .Rows.Add(2, "bob@second.test", "SO-72", 1, "", "Second plc", "2 Mill Ln", "Courier", "TRK-2", 0, "", "2024-03-02", "", 5)
+            End With
+            With import.Tables.Add("tblFulfilmentDespatchFileImportDetail")
+                .Columns.Add("DespatchID", GetType(Integer)) : .Columns.Add("SaleOrderDetailID", GetType(Integer)) : .Columns.Add("QtyDespatched", GetType(Integer))
+                .Columns.Add("ProductName") : .Columns.Add("SellingPrice", GetType(Decimal)) : .Columns.Add("ExchangeRate", GetType(Decimal))
+                .Rows.Add(1, 11, 1, "Handset", 10D, 1D)
+                .Rows.Add(2, 12, 2, "Charger", 5D, 1D)
+            End With
+
+            Assert.True(New cMail().Send(cMail.enumMailType.FulfilmentDespatchImportMail, import, False))
+
+            Dim mails As String() = Directory.GetFiles(fixture.Outbox).Select(Function(f) File.ReadAllText(f)).Where(Function(m) m.Contains(" Despatched: SO-7")).ToArray()
+            Assert.Contains("To: ann@first.test", mails.Single(Function(m) m.Contains("Subject: Your Order with Calritro Demo Ltd Despatched: SO-71")))
+            Assert.Contains("To: bob@second.test", mails.Single(Function(m) m.Contains("Subject: Your Order with Calritro Demo Ltd Despatched: SO-72")))
+        End Sub
+
+        <Fact>
+        Public Sub AModernAuthenticationMailWithNoAttachmentIsSent()
+            cSession.CompanyData = Common.oWS.CompanyList(cSession.DealerCode)
+            cSession.CompanyData.Tables(0).Rows(0)("bUseModernAuth") = True
+
+            Assert.True(New cMail().SendGeneralEmail(False, "jane@buyer.test", "Opening hours", strMessage:="We open at nine."))
+
+            Dim mail As String = Directory.GetFiles(fixture.Outbox).Select(Function(f) File.ReadAllText(f)).Single(Function(m) m.Contains("Subject: Opening hours"))
+            Assert.Contains("To: jane@buyer.test", mail)
         End Sub
 
     End Class
