@@ -18,6 +18,16 @@ namespace Calritro.UtilityServices.EmailManager
     public class AttachmentGenerator
     {
         /// <summary>
+        /// One CSV field: a value holding a comma, quote or line break is put in quotes, with its
+        /// quotes doubled, so it stays in its own column.
+        /// </summary>
+        static string CsvField(object value)
+        {
+            string text = Convert.ToString(value);
+            return text.IndexOfAny(new[] { ',', '"', '\r', '\n' }) < 0 ? text : "\"" + text.Replace("\"", "\"\"") + "\"";
+        }
+
+        /// <summary>
         /// Builds the self-billing CSV from the first table of the SelfBillExport result. The first
         /// two columns are written once, from the first row, as "name,value" lines above the grid.
         /// Columns from index 2 onward form the header and one line per row. For columns A,B,C,D
@@ -51,7 +61,7 @@ namespace Calritro.UtilityServices.EmailManager
                                 // Only columns 0 and 1 get their own "name,value" line. Every
                                 // other column name is appended to a single header line.
                                 if (j < 2)
-                                    sb.AppendLine(dc.ColumnName + "," + dr[dc.ColumnName]);
+                                    sb.AppendLine(dc.ColumnName + "," + CsvField(dr[dc.ColumnName]));
                                 else
                                     sb.Append((dc.ColumnName) + ",");
                             }
@@ -64,9 +74,9 @@ namespace Calritro.UtilityServices.EmailManager
                         for (Int32 j = 2; j < ds.Tables[0].Columns.Count; j++)
                         {
                             DataColumn dc = ds.Tables[0].Columns[j];
-                            // Values are written with ToString and no quoting. DBNull becomes an
-                            // empty field.
-                            sb.Append(dr[dc.ColumnName] + ",");
+                            // Values are written with ToString, quoted where CsvField needs it.
+                            // DBNull becomes an empty field.
+                            sb.Append(CsvField(dr[dc.ColumnName]) + ",");
                         }
                     }
 
@@ -117,7 +127,7 @@ namespace Calritro.UtilityServices.EmailManager
                         DataRow row = dataTable.Rows[i];
                         for (int j = 0; j < dataTable.Columns.Count; j++)
                         {
-                            sb.Append(row[dataTable.Columns[j].ColumnName] + ",");
+                            sb.Append(CsvField(row[dataTable.Columns[j].ColumnName]) + ",");
                         }
                         sb.AppendLine();
                     }

@@ -66,6 +66,16 @@ namespace Calritro.UtilityServices.EmailManagerNew
         }
 
 
+        /// <summary>
+        /// One CSV field: a value holding a comma, quote or line break is put in quotes, with its
+        /// quotes doubled, so it stays in its own column.
+        /// </summary>
+        static string CsvField(object value)
+        {
+            string text = Convert.ToString(value);
+            return text.IndexOfAny(new[] { ',', '"', '\r', '\n' }) < 0 ? text : "\"" + text.Replace("\"", "\"\"") + "\"";
+        }
+
         public string SelfBillCSV(int SelfBillID, string dir)
         {
             try
@@ -91,7 +101,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
                                 // form a single header line. Every row, including the first,
                                 // writes its values from the third column onward.
                                 if (c < 2)
-                                    csv.AppendLine(dc.ColumnName + "," + dr[dc.ColumnName]);
+                                    csv.AppendLine(dc.ColumnName + "," + CsvField(dr[dc.ColumnName]));
                                 else
                                     csv.Append(dc.ColumnName + ",");
                             }
@@ -103,8 +113,8 @@ namespace Calritro.UtilityServices.EmailManagerNew
                         {
                             DataColumn dc = dsSelfBills.Tables[0].Columns[c];
                             // Each value is followed by a comma, so every line ends with a
-                            // trailing comma. Values are written as-is with no quoting.
-                            csv.Append(dr[dc.ColumnName] + ",");
+                            // trailing comma. Values are quoted where CsvField needs it.
+                            csv.Append(CsvField(dr[dc.ColumnName]) + ",");
                         }
                     }
                     // The file name is fixed, so a second call for the same dir overwrites the
@@ -147,7 +157,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
                         DataRow dr = dt.Rows[row];
                         for (int col = 0; col < dt.Columns.Count; col++)
                         {
-                            csv.Append(dr[dt.Columns[col].ColumnName] + ",");
+                            csv.Append(CsvField(dr[dt.Columns[col].ColumnName]) + ",");
                         }
                         csv.AppendLine();
                     }
