@@ -1750,8 +1750,8 @@ namespace Calritro.UtilityServices.EmailManagerNew
                                 if (!string.IsNullOrEmpty(emailReceiver) || !string.IsNullOrEmpty(emailSender))
                                 {
                                     // Each rental type fills its template from booking data. Types
-                                    // 19 to 22 and 26 may return null or an empty string on
-                                    // failure, and the email is still sent with that body.
+                                    // 19 to 22 and 26 to 28 return null or an empty string on
+                                    // failure; such an email is not sent and is marked failed.
                                     switch (emailQ.EmailTypeID)
                                     {
                                         case 19: //Agreement
@@ -1777,7 +1777,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
                                             break;
                                     }
 
-                                    bool isSuc = SendEmailForRental(emailQ, htmlContent, tempEmailTemplate[0].EmailSubject, emailReceiver, emailSender, tempEmailTemplate[0].BccEmail, emailQ.Criteria, (int)emailQ.OwnerID);
+                                    bool isSuc = !string.IsNullOrEmpty(htmlContent) && SendEmailForRental(emailQ, htmlContent, tempEmailTemplate[0].EmailSubject, emailReceiver, emailSender, tempEmailTemplate[0].BccEmail, emailQ.Criteria, (int)emailQ.OwnerID);
 
                                     logMan.LogConsoleErrorWithData(new APP.Utility.Models.LogDetail() { Exception = new Exception("Status"), Message = "Email Sending Status" }, isSuc);
 
@@ -2224,7 +2224,7 @@ namespace Calritro.UtilityServices.EmailManagerNew
                 wsLog.SaveTextToFileEmailTypewise(logData.ProfileName + " - GenerateEmailContentForInvoice Error : " + ex.Message.ToString() + Environment.NewLine, logData.FullPath, logData.ProfileName, logData.LogFileName, "General");
             }
 
-            // On an exception, null is returned and the rental email is still sent with that body.
+            // On an exception, null is returned and the rental email is not sent.
             return null;
         }
         /// <summary>
