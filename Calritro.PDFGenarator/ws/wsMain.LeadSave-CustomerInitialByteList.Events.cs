@@ -7,10 +7,6 @@ namespace Calritro.PDFGenarator.ws {
     using System.ComponentModel;
     using System.Xml.Serialization;
 
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4161.0")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
 
         public event LeadSaveCompletedEventHandler LeadSaveCompleted;

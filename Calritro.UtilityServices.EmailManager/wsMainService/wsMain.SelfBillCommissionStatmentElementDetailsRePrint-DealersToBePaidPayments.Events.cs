@@ -7,10 +7,6 @@ namespace Calritro.UtilityServices.EmailManager.wsMainService {
     
     
     /// <remarks/>
-    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.81.0")]
-    [System.Diagnostics.DebuggerStepThroughAttribute()]
-    [System.ComponentModel.DesignerCategoryAttribute("code")]
-    [System.Web.Services.WebServiceBindingAttribute(Name="wsMainSoap", Namespace="http://tempuri.org/calritroservices/wsMain")]
     public partial class wsMain : System.Web.Services.Protocols.SoapHttpClientProtocol {
         /// <remarks/>
         public event SelfBillCommissionStatmentElementDetailsRePrintCompletedEventHandler SelfBillCommissionStatmentElementDetailsRePrintCompleted;
