@@ -11,6 +11,7 @@ namespace Calritro.Tests.EmailJobs
         {
             using (var run = new EmailManagerRun())
             {
+                run.Server.Store.Rows("tblSelfBillDetail", "CustomerName = 'Grace Bell'")[0]["Product"] = "SIM only, 12m \"Saver\"";
                 run.Start();
 
                 var statement = run.MailTo("accounts@northwind.example.test");
@@ -28,6 +29,8 @@ namespace Calritro.Tests.EmailJobs
                 var csv = Encoding.UTF8.GetString(EmailManagerRun.Content(selfBill[0]));
                 Assert.StartsWith("SelfBillReference,SB-6001\nDealer,Leeds Phone Centre\n", csv.Replace("\r", ""));
                 Assert.Contains("Omar Patel,Smart 24m 30GB,", csv);
+                // A value holding a comma or quote stays in its own column.
+                Assert.Contains("Grace Bell,\"SIM only, 12m \"\"Saver\"\"\",", csv);
                 Assert.Contains("150.00", EmailManagerRun.PdfText(selfBill[1]));
                 Assert.Contains("Grace Bell", EmailManagerRun.PdfText(selfBill[2]));
 

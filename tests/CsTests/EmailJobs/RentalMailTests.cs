@@ -25,5 +25,19 @@ namespace Calritro.Tests.EmailJobs
                 Assert.Single(run.Mails, m => m.Subject == "Your rental agreement");
             }
         }
+
+        [Fact]
+        public void ARentalMailWhoseBodyCannotBeFilledFromThePrintDataIsNotSentAndMarkedFailed()
+        {
+            using (var run = new EmailManagerRun())
+            {
+                // The booking's print data lacks the booking reference that the template maps.
+                run.Server.Store.Rows("RentalPrintData", "RentalBookingId = 8001 AND TabelIndex = 0")[0]["Cells"] = "Rita Renter";
+                run.Start();
+
+                Assert.DoesNotContain(run.Mails, m => m.Subject == "Your rental agreement");
+                Assert.Equal(4, run.Status(301));
+            }
+        }
     }
 }
