@@ -114,7 +114,15 @@ Namespace Desktop
         End Function
 
         Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
-            For Each window As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible AndAlso o.Enabled AndAlso CBool(Field(o, "shown_raised")) AndAlso Not answered.Contains(o)).ToArray()
+            Dim windows As Form()
+            Try
+                windows = Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible AndAlso o.Enabled AndAlso CBool(Field(o, "shown_raised")) AndAlso Not answered.Contains(o)).ToArray()
+            Catch ex As InvalidOperationException
+                ' A worker thread's window opened or closed while the list was read: it is read again at the next tick (a
+                ' tick that throws would stop Mono's timer for good, and no window would be answered any more).
+                Return
+            End Try
+            For Each window As Form In windows
                 Dim kind As String = window.GetType().Name
                 Dim i As Integer = handlers.FindIndex(Function(h) h.Key = kind)
                 If kind = "MessageBoxForm" Then
